@@ -1,0 +1,57 @@
+Partial Class frmMessage
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents tabMessage As DevComponents.DotNetBar.TabControl
+    Friend WithEvents TabControlPanel1 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents MenuBar As DevComponents.DotNetBar.ContextMenuBar
+    Friend WithEvents btnMsgPopup As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSelectS As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnSelectD As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnAllS As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnAllD As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnBlockS As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents btnBlockD As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents sprMe As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprMe_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents txtNeyong As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents PanelEx1 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents BtnAnswer As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents txtSender As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents TabItem1 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel3 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents sprMessage As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprMessage_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents btnSeek As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents dtpEymd As System.Windows.Forms.DateTimePicker
+    Friend WithEvents dtpSymd As System.Windows.Forms.DateTimePicker
+    Friend WithEvents optOpenAll As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents optOpen As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents optOpenNot As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents optReceive As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents optSend As DevComponents.DotNetBar.Controls.CheckBoxX
+    Friend WithEvents TabItem3 As DevComponents.DotNetBar.TabItem
+    Friend WithEvents TabControlPanel2 As DevComponents.DotNetBar.TabControlPanel
+    Friend WithEvents txtNeyong1 As DevComponents.DotNetBar.Controls.RichTextBoxEx
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents btnCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents btnOk As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents txtComputer As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtUser As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents sprComputer As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprComputer_Sheet1 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprComputer_Sheet2 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents pnlBuseo As System.Windows.Forms.Panel
+    Friend WithEvents cmbsebu As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents cmbBu As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+End Class

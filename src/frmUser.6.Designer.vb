@@ -1,0 +1,54 @@
+Partial Class frmUser
+    Inherits DevComponents.DotNetBar.OfficeForm
+
+    Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
+    Friend WithEvents sprUserList1 As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprUserList1_현재사용중 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprUserList1_중지 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents PanelEx5 As DevComponents.DotNetBar.PanelEx
+    Friend WithEvents txtManagerPass As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents cmdEnd As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdKita As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents mnuButton1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents mnuButton2 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents mnuButton3 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents mnuButton4 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents cmdCancel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdDel As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdSave As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdCertMng As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmbJikgub As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmbPart As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmbSebuCode As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmbBuCode As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents cmdChange As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdCert As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdSignClear As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents cmdSign As DevComponents.DotNetBar.ButtonX
+    Friend WithEvents imgSign As System.Windows.Forms.PictureBox
+    Friend WithEvents LabelX11 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents txtCertDN As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtCertId As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtName As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtPass As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtUser As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents lblCertDN As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX9 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX8 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX7 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX6 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX3 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX2 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents LabelX1 As DevComponents.DotNetBar.LabelX
+    Friend WithEvents sprUserAuth1 As FarPoint.Win.Spread.FpSpread
+    Friend WithEvents sprUserAuth_프로그램별 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents sprUserAuth_분류별 As FarPoint.Win.Spread.SheetView
+    Friend WithEvents ExpandableSplitter1 As DevComponents.DotNetBar.ExpandableSplitter
+    Friend WithEvents dtpJungji As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents mnuButton5 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents dtpYmd As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents LabelX10 As DevComponents.DotNetBar.LabelX
+End Class
