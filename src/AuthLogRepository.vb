@@ -1,7 +1,7 @@
 Imports ConvenientLib.Extensions.DataReaderEx
-Imports cspModels
+Imports pelnodexModels
 Imports System.Linq
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 
 Public Class AuthLogRepository
 

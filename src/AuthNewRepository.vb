@@ -1,9 +1,9 @@
 Imports ConvenientLib.Extensions.DataReaderEx
-Imports cspModels
-Imports cspModels.Cs2002
+Imports pelnodexModels
+Imports pelnodexModels.Cs2002
 Imports System.Linq
-Imports cspModCommon
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
 Imports ConvenientLib.Common.Sqls
 Imports MySql.Data.MySqlClient
 

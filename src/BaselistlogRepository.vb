@@ -1,9 +1,9 @@
 Imports ConvenientLib.Common.Sqls
 Imports ConvenientLib.Extensions.DataReaderEx
-Imports cspModels
-Imports cspModels.Cs2002log
+Imports pelnodexModels
+Imports pelnodexModels.Cs2002log
 Imports System.Linq
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 
 Public Class BaselistlogRepository
 

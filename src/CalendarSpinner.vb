@@ -1,4 +1,4 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 
 ''' <summary>
 ''' Finds keyword hits tab by tab, recursing into nested tab controls, then selects the matching tab

@@ -1,8 +1,8 @@
 Imports ConvenientLib.Common.Sqls
 Imports ConvenientLib.Extensions.DataReaderEx
-Imports cspModels
+Imports pelnodexModels
 Imports System.Linq
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 Imports MySql.Data.MySqlClient
 
 Public Class CeruserauthRepository

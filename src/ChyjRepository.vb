@@ -1,6 +1,6 @@
 Imports ConvenientLib.Common.Sqls
 Imports ConvenientLib.Extensions.DataReaderEx
-Imports cspModels
+Imports pelnodexModels
 Imports System.Linq
 Imports MySql.Data.MySqlClient
 

@@ -2,7 +2,7 @@
 Partial Public Class frmNhicList
     Inherits DevComponents.DotNetBar.OfficeForm
 
-    Public busrR As cspVarSetup.clsVarSetup.userRecord
+    Public busrR As pelnodexVarSetup.clsVarSetup.userRecord
     Private nhicTable As String = ""
     Private nhicCodeTable As String = ""
 

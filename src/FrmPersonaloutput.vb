@@ -1,8 +1,8 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 
 Partial Public Class FrmPersonaloutput
     Public PGNAME As String = "인적사항출력"
-    Public bUsrR As cspVarSetup.clsVarSetup.userRecord
+    Public bUsrR As pelnodexVarSetup.clsVarSetup.userRecord
     Private Declare Function GetPrivateProfileString Lib "kernel32.dll" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As System.Text.StringBuilder, ByVal nSize As Integer, ByVal lpFileName As String) As Integer
     Private Declare Function WritePrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Integer
     ''' <summary>
@@ -82,10 +82,10 @@ Partial Public Class FrmPersonaloutput
         RbtnHolsu.Enabled = False
         PgBar.Hide()
         Call SpreadSetCursor(Me)
-        cspModCommon.modCommon.BasePath = Application.StartupPath
+        pelnodexModCommon.modCommon.BasePath = Application.StartupPath
         ' The returned id is what FormClosed uses to record the logout.
-        bUsrR.plogAuto = cspModCommon.modCommon.LoginLogInsert(bUsrR, "인적사항출력")
-        Call cspModCommon.modCommon.DbConLoad(True)
+        bUsrR.plogAuto = pelnodexModCommon.modCommon.LoginLogInsert(bUsrR, "인적사항출력")
+        Call pelnodexModCommon.modCommon.DbConLoad(True)
     End Sub
     ''' <summary>
     ''' The progress bar is visible only while the buttons are disabled, and it restarts at zero
@@ -206,7 +206,7 @@ Partial Public Class FrmPersonaloutput
             ' If the postcode check fails, a message has been shown already, and IjList stays
             ' empty, so the caller shows no rows.
             If SetQueryString(Sql) = False Then Exit Sub
-            Dim dt = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, Sql, cspModCommon.modCommon.WSREC.DBDir)
+            Dim dt = pelnodexModCommon.modCommon.My_SELECT(pelnodexModCommon.modCommon.myCon, Sql, pelnodexModCommon.modCommon.WSREC.DBDir)
             If (dt.Rows.Count > 0) Then
                 For i As Integer = 0 To dt.Rows.Count - 1
                     ' Int truncates, so the 3rd of 200 rows shows 1%.
@@ -227,7 +227,7 @@ Partial Public Class FrmPersonaloutput
     SELECT jh_saupkiho, jh_yuhyung, jh_saupmyung
     FROM jh
     WHERE jh_saupkiho IN ('{Join(arySaupKiho.Select(Function(x) MySql.Data.MySqlClient.MySqlHelper.EscapeString(x)).ToArray(), "','")}')"
-            Dim dt = cspModCommon.modCommon.My_SELECT(cspModCommon.modCommon.myCon, Sql, cspModCommon.modCommon.WSREC.DBDir)
+            Dim dt = pelnodexModCommon.modCommon.My_SELECT(pelnodexModCommon.modCommon.myCon, Sql, pelnodexModCommon.modCommon.WSREC.DBDir)
             If (dt.Rows.Count > 0) Then
                 For Each dr As DataRow In dt.Rows
                     Dim saupkiho = Trim(dr("jh_saupkiho") & "")
@@ -354,7 +354,7 @@ Partial Public Class FrmPersonaloutput
             Me.wjChamgo = Trim(dR("wj_chamgo") & "")
             Me.wjMemo = Trim(dR("wj_memo") & "")
             If wjJumin <> "" Then
-                wjJumin = cspModCommon.modCommon.DecryptValue(wjJumin, "")
+                wjJumin = pelnodexModCommon.modCommon.DecryptValue(wjJumin, "")
                 ' Val drops leading zeros and the format puts them back, so "0512034..." becomes
                 ' 512034 and then "051203-4******". Only the first seven digits survive the
                 ' masking.
@@ -482,7 +482,7 @@ End1:
         ' These codes must match the ones BtnStart1_Click puts in yList.
         Dim aryYuhyung = {"04", "05", "06", "07", "08", "09"}
         For Each yuhyung In aryYuhyung
-            Dim yuhyungMyung = cspModCommon.modCommon.CodeMyungSeek("유형", yuhyung, False, "", False)
+            Dim yuhyungMyung = pelnodexModCommon.modCommon.CodeMyungSeek("유형", yuhyung, False, "", False)
             Dim cnt = counter.GetCount(yuhyung, kind)
             Dim oneData = String.Format("{0} {1}명,", yuhyungMyung, cnt)
             dataList.Add(oneData)
@@ -721,11 +721,11 @@ End1:
         Me.Close()
     End Sub
     Private Sub ButtonX1_Click(sender As Object, e As EventArgs) Handles BtnWoo1.Click
-        cspModCommon.modCommon.BasePath = Application.StartupPath
+        pelnodexModCommon.modCommon.BasePath = Application.StartupPath
         Call PtSearch("")
     End Sub
     Private Sub BtnWoo2_Click(sender As Object, e As EventArgs) Handles BtnWoo2.Click
-        cspModCommon.modCommon.BasePath = Application.StartupPath
+        pelnodexModCommon.modCommon.BasePath = Application.StartupPath
         Call PtSearch("", "", "1")
     End Sub
     '우편번호 검색
@@ -738,7 +738,7 @@ End1:
         Jibun = "1"
         If Me.optdoro.CheckState = CheckState.Checked Then Jibun = "2"
         Dim X As New Object
-        X = DllReflection("cspSeek.dll", "clsSeek")
+        X = DllReflection("pelnodexSeek.dll", "clsSeek")
         ' Post, Seq and optno come back through late-bound ByRef arguments. An empty Post leaves
         ' the boxes unchanged.
         X.PTSearch(WSREC, myCon, Gubun, Post, Jibun, Seq, Juso1, Juso2, optno)

@@ -1,4 +1,4 @@
-Imports cspModels.Cs2002
+Imports pelnodexModels.Cs2002
 ''' <summary>
 ''' View for the yearly hemodialysis base setup of staff, equipment and water checks.
 ''' </summary>

@@ -1,4 +1,4 @@
-Imports cspModels.Cs2002
+Imports pelnodexModels.Cs2002
 ''' <summary>
 ''' View for hemodialysis staffing and volume figures; all counts pass as strings.
 ''' </summary>

@@ -1,4 +1,4 @@
-Imports cspModels.Cs2002
+Imports pelnodexModels.Cs2002
 
 ''' <summary>
 ''' View for hemodialysis patient evaluation; Index is a String here but an Integer in

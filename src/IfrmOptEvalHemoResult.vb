@@ -1,4 +1,4 @@
-Imports cspModels.Cs2002
+Imports pelnodexModels.Cs2002
 Imports DevExpress.XtraEditors
 Public Interface IfrmOptEvalHemoResult
     ReadOnly Property Saup As String

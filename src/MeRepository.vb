@@ -1,4 +1,4 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 Public Class MeRepository
     Public Function Save(sendType As SendType, userId As String, reciever As String, sendMessage As String) As Boolean
         ' Both dates come from the local clock; time keeps milliseconds, e.g. 14:05:09 123.

@@ -1,6 +1,6 @@
 Imports elveNix.ModOptEvaluation
-Imports cspModCommon.modCommon
-Imports cspVarSetup.clsVarSetup
+Imports pelnodexModCommon.modCommon
+Imports pelnodexVarSetup.clsVarSetup
 
 ''' <summary>
 ''' Controller for the first-half hemodialysis evaluation. It gathers doctor, nurse and machine
@@ -100,7 +100,7 @@ Public Class OptEvalHemoDialysisController
 
     Public Function GetAllByType(saup As String,
                                  year As String,
-                                 type As HemoDialysisType) As List(Of cspModels.Cs2002.Hemodialysisbase)
+                                 type As HemoDialysisType) As List(Of pelnodexModels.Cs2002.Hemodialysisbase)
         Dim gubunList = New List(Of String)
         Dim gubunValues As String
         Select Case type

@@ -1,6 +1,6 @@
-Imports cspModCommon.modCommon
-Imports cspModels
-Imports cspModCommon
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModels
+Imports pelnodexModCommon
 
 ''' <summary>
 ''' Links the hemodialysis patient form to the repositories and keeps the record that is
@@ -8,14 +8,14 @@ Imports cspModCommon
 ''' </summary>
 Public Class OptEvalHemoPatientController
    Private ReadOnly _view As IfrmOptEvalHemoPatient
-   Private ReadOnly _mUsrR As cspVarSetup.clsVarSetup.userRecord
+   Private ReadOnly _mUsrR As pelnodexVarSetup.clsVarSetup.userRecord
    ''' <summary>
    ''' Set only when a list row is double-clicked. Until then HdlDelete and HdlSave receive
    ''' Nothing.
    ''' </summary>
    Private _nhdlR As HemoDialysisListRecord
 
-   Public Sub New(ByVal view As IfrmOptEvalHemoPatient, ByVal mUsrR As cspVarSetup.clsVarSetup.userRecord)
+   Public Sub New(ByVal view As IfrmOptEvalHemoPatient, ByVal mUsrR As pelnodexVarSetup.clsVarSetup.userRecord)
       _view = view
       _mUsrR = mUsrR
       _view.SetController(Me)

@@ -1,14 +1,14 @@
-Imports cspModels
-Imports cspModCommon
+Imports pelnodexModels
+Imports pelnodexModCommon
 
 ''' <summary>
 ''' Loads lab results or dialysis counts for one patient into the result form.
 ''' </summary>
 Public Class OptEvalHemoResultController
    Private ReadOnly _view As IfrmOptEvalHemoResult
-   Private ReadOnly _mUsrR As cspVarSetup.clsVarSetup.userRecord
+   Private ReadOnly _mUsrR As pelnodexVarSetup.clsVarSetup.userRecord
 
-   Public Sub New(ByVal view As IfrmOptEvalHemoResult, ByVal mUsrR As cspVarSetup.clsVarSetup.userRecord)
+   Public Sub New(ByVal view As IfrmOptEvalHemoResult, ByVal mUsrR As pelnodexVarSetup.clsVarSetup.userRecord)
       _view = view
       _mUsrR = mUsrR
       _view.SetController(Me)
@@ -18,9 +18,9 @@ Public Class OptEvalHemoResultController
       Dim resultQuery As String
       Select Case UCase(labName)
          Case "CHESTPA"
-            resultQuery = cspModels.ChyjRepository.QueryChstpaMaking(_view.Saup, _view.Chart, Fymd, Lymd, labCode, chTbl)
+            resultQuery = pelnodexModels.ChyjRepository.QueryChstpaMaking(_view.Saup, _view.Chart, Fymd, Lymd, labCode, chTbl)
          Case Else
-            resultQuery = cspModels.LaysRepository.QueryMaking(_view.Saup, _view.Chart, labCode, labName, Fymd, Lymd, chTbl, laTbl)
+            resultQuery = pelnodexModels.LaysRepository.QueryMaking(_view.Saup, _view.Chart, labCode, labName, Fymd, Lymd, chTbl, laTbl)
       End Select
       Return resultQuery
    End Function
@@ -108,7 +108,7 @@ Public Class OptEvalHemoResultController
    Private Function HemoCountLoad(ByVal labCode As String, ByVal labName As String,
                                     ByVal Ym As String, ByVal Fymd As String, ByVal Lymd As String) As Boolean
       Dim row As Integer
-      Dim lrR = cspModels.JyyjRepository.HemoCountLoad(_view.Saup, _view.Weibgu, _view.Chart, Ym, labCode, labName, Fymd, Lymd)
+      Dim lrR = pelnodexModels.JyyjRepository.HemoCountLoad(_view.Saup, _view.Weibgu, _view.Chart, Ym, labCode, labName, Fymd, Lymd)
       If IsNothing(lrR) Then Return False
 
       _view.SpreadInsert(lrR, row, 0)

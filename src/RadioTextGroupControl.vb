@@ -1,5 +1,5 @@
 Imports System.ComponentModel
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 Imports DevExpress.XtraEditors
 
 Public Class RadioTextGroupControl

@@ -1,7 +1,7 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 Public Class SendController
     Private ReadOnly _view As ISend
-    Private ReadOnly _mUsrR As cspVarSetup.clsVarSetup.userRecord
+    Private ReadOnly _mUsrR As pelnodexVarSetup.clsVarSetup.userRecord
     Private ReadOnly _sendType As SendType
     Private ReadOnly _reciever As String
 
@@ -30,7 +30,7 @@ Public Class SendController
     ''' SetReciever must run before SetOriginalMessage, which reads the recipient back from the view
     ''' for the From line.
     ''' </summary>
-    Public Sub New(view As ISend, mUsrR As cspVarSetup.clsVarSetup.userRecord, sendType As SendType, reciever As String, originalMessage As String)
+    Public Sub New(view As ISend, mUsrR As pelnodexVarSetup.clsVarSetup.userRecord, sendType As SendType, reciever As String, originalMessage As String)
         _view = view
         _mUsrR = mUsrR
         _sendType = sendType

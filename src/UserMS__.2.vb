@@ -1,8 +1,8 @@
 Imports DevComponents.DotNetBar.Controls
-Imports cspCalculateStructure
-Imports cspModCommon.BaseListData
-Imports cspModels
-Imports cspModComSpread
+Imports pelnodexCalculateStructure
+Imports pelnodexModCommon.BaseListData
+Imports pelnodexModels
+Imports pelnodexModComSpread
 
 Partial Public Class UserMS병동
     Inherits System.Windows.Forms.UserControl

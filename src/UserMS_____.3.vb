@@ -1,4 +1,4 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 
 Public Class UserMS_기간설정 : Implements IMasterSetting
     Private Const GUBUN As String = "EMR뷰어"

@@ -1,5 +1,5 @@
-Imports cspModCommon
-Imports cspModels.Models
+Imports pelnodexModCommon
+Imports pelnodexModels.Models
 
 Public Class UserMS_커스텀출력
 	Implements IMasterSetting

@@ -1,11 +1,11 @@
 Option Strict Off
 Option Explicit On
 
-Imports cspModCommon
-Imports cspModCommon.clsBaseList
-Imports cspModCommon.modCommon
-Imports cspModComSpread
-Imports cspModCommon.PublicVar
+Imports pelnodexModCommon
+Imports pelnodexModCommon.clsBaseList
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModComSpread
+Imports pelnodexModCommon.PublicVar
 Imports MySql.Data.MySqlClient
 
 Public Class UserMS_실손보험청구

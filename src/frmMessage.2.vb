@@ -1,9 +1,9 @@
-Imports cspControls
-Imports cspModCommon
-Imports cspModCommon.ControlEvent
-Imports cspModCommon.modControl
-Imports cspModComSpread
-Imports cspModels
+Imports pelnodexControls
+Imports pelnodexModCommon
+Imports pelnodexModCommon.ControlEvent
+Imports pelnodexModCommon.modControl
+Imports pelnodexModComSpread
+Imports pelnodexModels
 Imports DevComponents.DotNetBar
 Imports DevExpress.Utils.Layout
 Imports DevExpress.XtraEditors

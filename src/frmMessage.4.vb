@@ -1,10 +1,10 @@
 Option Explicit On
 
 Imports elveNix.modBojo
-Imports cspModels
-Imports cspModCommon.modCommon
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModels
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Imports DevComponents.DotNetBar
 Imports FarPoint.Win.Spread
 Imports System.Runtime.InteropServices

@@ -78,7 +78,7 @@ Partial Class frmMessage
         Me.cmbBu = New DevComponents.DotNetBar.Controls.ComboBoxEx()
         Me.LabelX5 = New DevComponents.DotNetBar.LabelX()
         Me.tabGubun = New DevComponents.DotNetBar.TabStrip()
-        Me.cc부서항목 = New cspControls.ComboCheckList()
+        Me.cc부서항목 = New pelnodexControls.ComboCheckList()
         Me.TabItem7 = New DevComponents.DotNetBar.TabItem(Me.components)
         Me.tabiId = New DevComponents.DotNetBar.TabItem(Me.components)
         Me.TabItem2 = New DevComponents.DotNetBar.TabItem(Me.components)
@@ -982,7 +982,7 @@ Partial Class frmMessage
         Me.cc부서항목.Location = New System.Drawing.Point(333, -1)
         Me.cc부서항목.Name = "cc부서항목"
         Me.cc부서항목.ReadOnly = True
-        Me.cc부서항목.Set_AutoText = cspControls.ComboCheckList.Set_AutoTextValues.None
+        Me.cc부서항목.Set_AutoText = pelnodexControls.ComboCheckList.Set_AutoTextValues.None
         Me.cc부서항목.Set_DropDownWidth = 200
         Me.cc부서항목.Size = New System.Drawing.Size(64, 24)
         Me.cc부서항목.Style = DevComponents.DotNetBar.eDotNetBarStyle.StyleManagerControlled

@@ -2,10 +2,10 @@ Imports DevComponents.DotNetBar
 Imports Devcomponents
 Imports FarPoint.Win.Spread
 Imports DevExpress.XtraGrid
-Imports cspModCommon
+Imports pelnodexModCommon
 Imports System.Drawing.Color
 Imports FarPoint.Win.Spread.Model
-Imports cspModComSpread
+Imports pelnodexModComSpread
 Imports DevExpress.Utils
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _

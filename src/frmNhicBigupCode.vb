@@ -1,14 +1,14 @@
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
-Imports cspModComSpread
-Imports cspModCommon
+Imports pelnodexModComSpread
+Imports pelnodexModCommon
 ''' <summary>
 ''' Screen for mapping non-covered codes to standard reporting codes. Grid columns are looked up by
 ''' the names the designer sets as both Label and Tag, so renaming a column header breaks every
 ''' lookup below.
 ''' </summary>
 Public Class frmNhicBigupCode
-    Public busrR As cspVarSetup.clsVarSetup.userRecord
+    Public busrR As pelnodexVarSetup.clsVarSetup.userRecord
 
     Private selR As selectRecord
     Private formLoading As Boolean

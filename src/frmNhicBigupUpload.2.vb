@@ -10,9 +10,9 @@ Imports DevExpress.Utils
 Imports DevComponents.DotNetBar.Controls
 Imports DevComponents.DotNetBar
 Imports DevExpress.XtraEditors
-Imports cspModels
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModels
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Imports System
 
 

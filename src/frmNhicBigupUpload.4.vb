@@ -1,13 +1,13 @@
 Imports System.Windows.Forms
 Imports FarPoint.Win.Spread
 
-Imports cspModels.modCommonStructure
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports cspCalculateStructure
+Imports pelnodexModels.modCommonStructure
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
+Imports pelnodexCalculateStructure
 
-Imports cspModels.modFormState
-Imports cspModels.modBaseInterfaces
+Imports pelnodexModels.modFormState
+Imports pelnodexModels.modBaseInterfaces
 Imports FarPoint.Excel
 
 Imports MySql.Data.MySqlClient

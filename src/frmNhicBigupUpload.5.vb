@@ -1,8 +1,8 @@
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports cspModComSpread.modComSpread
-Imports cspModComSpread.clsSpreadPrint
-Imports cspCalculateStructure.clsCalculateStructure
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModComSpread.modComSpread
+Imports pelnodexModComSpread.clsSpreadPrint
+Imports pelnodexCalculateStructure.clsCalculateStructure
 
 Partial Public Class frmNhicBigupUpload
     Inherits DevExpress.XtraBars.FluentDesignSystem.FluentDesignForm
@@ -254,7 +254,7 @@ Partial Public Class frmNhicBigupUpload
         Dim totCount As Integer = MyTable.Rows.Count
         nlogR.totalCount += totCount
 
-        Dim jrR As cspCalculateStructure.clsCalculateStructure.jrRecord
+        Dim jrR As pelnodexCalculateStructure.clsCalculateStructure.jrRecord
         Dim onblR As nhicBigupListRecord
         Dim obR As bigupCodeRecord
         For Each row As DataRow In MyTable.Rows()

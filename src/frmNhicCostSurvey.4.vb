@@ -1,9 +1,9 @@
 Imports MySql.Data.MySqlClient
 Imports FarPoint.Excel
-Imports cspCalculateStructure.clsSangbyungStructure
-Imports cspModels.DentalCalcuModel
-Imports cspModels.DentalReceiveModel
-Imports cspModCommon.modCommon
+Imports pelnodexCalculateStructure.clsSangbyungStructure
+Imports pelnodexModels.DentalCalcuModel
+Imports pelnodexModels.DentalReceiveModel
+Imports pelnodexModCommon.modCommon
 
 
 Partial Public Class frmNhicCostSurvey

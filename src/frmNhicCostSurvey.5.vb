@@ -3,8 +3,8 @@ Imports System.IO
 Imports System.IO.StreamReader
 Imports System.Data.SqlClient
 Imports System.Text
-Imports cspModCommon
-Imports cspCalculateStructure
+Imports pelnodexModCommon
+Imports pelnodexCalculateStructure
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.SheetView
 

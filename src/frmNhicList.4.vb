@@ -1,13 +1,13 @@
 Option Explicit On
 Imports FarPoint.Win
-Imports cspCalculateStructure.siksaModule
+Imports pelnodexCalculateStructure.siksaModule
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.CellType
-Imports cspModels.clsIfModels
-Imports cspModels.clsBojangModels
+Imports pelnodexModels.clsIfModels
+Imports pelnodexModels.clsBojangModels
 Imports BojoCommon.Models
-Imports cspModCommon.modCommon
-Imports cspModComSpread
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModComSpread
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 Imports GrapeCity.Windows.Common
 Imports MySql.Data.MySqlClient
@@ -289,7 +289,7 @@ Partial Public Class frmNhicList
                 .Chart = ""
             End If
 
-            .clsYongsu = DllReflection("cspAccounting.dll", "clsBill")
+            .clsYongsu = DllReflection("pelnodexAccounting.dll", "clsBill")
             ' billNhicNew runs before the calculation. The object is disposed and released right
             ' after nhicCalculate returns, whether it succeeded or not, so the display step runs
             ' without it.

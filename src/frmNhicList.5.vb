@@ -1,4 +1,4 @@
-Imports cspModCommon
+Imports pelnodexModCommon
 
 Partial Public Class frmNhicList
     Inherits DevComponents.DotNetBar.OfficeForm
@@ -291,8 +291,8 @@ Partial Public Class frmNhicList
     ''' Adds the twelve listed fields one by one into a new record. Any field not listed keeps the
     ''' default from New.
     ''' </summary>
-    Private Function subRecordPlus(subR As cspCalculateStructure.clsCalculateStructure.snTotalSubRecord, subR2 As cspCalculateStructure.clsCalculateStructure.snTotalSubRecord) As cspCalculateStructure.clsCalculateStructure.snTotalSubRecord
-        Dim tmpSubRecord = New cspCalculateStructure.clsCalculateStructure.snTotalSubRecord
+    Private Function subRecordPlus(subR As pelnodexCalculateStructure.clsCalculateStructure.snTotalSubRecord, subR2 As pelnodexCalculateStructure.clsCalculateStructure.snTotalSubRecord) As pelnodexCalculateStructure.clsCalculateStructure.snTotalSubRecord
+        Dim tmpSubRecord = New pelnodexCalculateStructure.clsCalculateStructure.snTotalSubRecord
         tmpSubRecord.Kumak1 = subR.Kumak1 + subR2.Kumak1
         tmpSubRecord.Kumak2 = subR.Kumak2 + subR2.Kumak2
         tmpSubRecord.allKumak = subR.allKumak + subR2.allKumak
@@ -318,7 +318,7 @@ Partial Public Class frmNhicList
             ElseIf UBound(Split(stbLS(0), vbTab)) < 18 Then
                 stLineToType = False
             Else
-                Dim i As Long, stR As cspCalculateStructure.clsCalculateStructure.snTotalSubRecord
+                Dim i As Long, stR As pelnodexCalculateStructure.clsCalculateStructure.snTotalSubRecord
                 For i = 1 To 30
                     If stLineSubToType(stR, stbLS(i)) Then
                         Select Case i
@@ -392,7 +392,7 @@ Partial Public Class frmNhicList
             ElseIf UBound(Split(stbLS(0), vbTab)) < 18 Then
                 stLineToTypeH = False
             Else
-                Dim i As Long, stR As cspCalculateStructure.clsCalculateStructure.snTotalSubRecord
+                Dim i As Long, stR As pelnodexCalculateStructure.clsCalculateStructure.snTotalSubRecord
                 For i = 1 To 30
                     If i <> 28 Then
                         If stLineSubToType(stR, stbLS(i)) Then
@@ -451,7 +451,7 @@ Partial Public Class frmNhicList
     ''' Reads the first four tab fields as the bon, chung, all and bigup amounts. With fewer than
     ''' four fields it returns False without touching StsR, and extra fields are ignored.
     ''' </summary>
-    Private Function stLineSubToType(ByRef StsR As cspCalculateStructure.clsCalculateStructure.snTotalSubRecord, stbLineSub As String) As Boolean
+    Private Function stLineSubToType(ByRef StsR As pelnodexCalculateStructure.clsCalculateStructure.snTotalSubRecord, stbLineSub As String) As Boolean
         Dim stbLS() As String
         stbLS = Split(stbLineSub, vbTab)
         If UBound(stbLS) < 3 Then

@@ -1,9 +1,9 @@
-Imports Utility = cspModCommon.Utility
+Imports Utility = pelnodexModCommon.Utility
 Imports MySql.Data.MySqlClient
-Imports cspModels.Models
-Imports cspModCommon
+Imports pelnodexModels.Models
+Imports pelnodexModCommon
 Imports elveNix.frmPicking
-Imports cspControls
+Imports pelnodexControls
 
 Partial Public Class frmNhicList
     Inherits DevComponents.DotNetBar.OfficeForm

@@ -6,11 +6,11 @@ Imports FarPoint.Win.Spread.Model
 Imports FarPoint.CalcEngine
 Imports FarPoint.Excel
 Imports DevExpress.Data
-Imports cspCalculateStructure.clsCalculateStructure
-Imports cspModCommon.modCommon
+Imports pelnodexCalculateStructure.clsCalculateStructure
+Imports pelnodexModCommon.modCommon
 Imports DevExpress.XtraEditors.Repository
 Imports DevComponents.DotNetBar
-Imports cspControls
+Imports pelnodexControls
 Imports DevExpress.XtraBars
 Imports System.Resources
 Imports System.Linq

@@ -1,8 +1,8 @@
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 
 Public Class frmNhicMatchCode
-    Public busrR As cspVarSetup.clsVarSetup.userRecord
+    Public busrR As pelnodexVarSetup.clsVarSetup.userRecord
     Public Hanbang As Boolean
     Public Code, bName, Subject, Gubun As String
     Private Structure selectRecord

@@ -1,7 +1,7 @@
 Option Explicit On
 Imports FarPoint.Win.Spread
-Imports cspModCommon.modCommon
-Imports cspModComSpread.modComSpread
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModComSpread.modComSpread
 Partial Public Class frmNhicPatientList
     Inherits DevComponents.DotNetBar.OfficeForm
 

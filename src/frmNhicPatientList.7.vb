@@ -1,12 +1,12 @@
-Imports cspCalculateStructure.ModChang
-Imports cspModels
+Imports pelnodexCalculateStructure.ModChang
+Imports pelnodexModels
 Imports ConvenientLib.Common.Sqls
 Imports System.Data.SqlClient
 Imports System.Linq
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement.Tab
-Imports cspVarSetup.clsVarSetup
+Imports pelnodexVarSetup.clsVarSetup
 Imports DevExpress.Utils.VisualEffects
-Imports cspModCommon.modCommon
+Imports pelnodexModCommon.modCommon
 Imports FarPoint.Win.Spread
 
 Partial Public Class frmNhicPatientList

@@ -1,5 +1,5 @@
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 
 Public Class frmOptEvalHemoResult
     Implements IfrmOptEvalHemoResult
@@ -106,10 +106,10 @@ Public Class frmOptEvalHemoResult
     Private Sub spreadInsert(lrR As LabResultRecord, Row As Integer, Optional sCol As Integer = 0) Implements IfrmOptEvalHemoResult.SpreadInsert
         ' A six-character Ymd is formatted with the 0000-00 mask, any other length with
         ' 0000-00-00.
-        cspModComSpread.modComSpread.CellX(Sv, Row, sCol).Value = If(Len(lrR.Ymd) = 6, modCommon.sFormat(lrR.Ymd, "0000-00"), modCommon.sFormat(lrR.Ymd, "0000-00-00"))
+        pelnodexModComSpread.modComSpread.CellX(Sv, Row, sCol).Value = If(Len(lrR.Ymd) = 6, modCommon.sFormat(lrR.Ymd, "0000-00"), modCommon.sFormat(lrR.Ymd, "0000-00-00"))
         ' Only a trimmed "1" shows as checked.
-        cspModComSpread.modComSpread.CellX(Sv, Row, sCol + 1).Value = (Trim(lrR.Chk) = "1")
-        cspModComSpread.modComSpread.CellX(Sv, Row, sCol + 2).Value = Trim(lrR.Values)
+        pelnodexModComSpread.modComSpread.CellX(Sv, Row, sCol + 1).Value = (Trim(lrR.Chk) = "1")
+        pelnodexModComSpread.modComSpread.CellX(Sv, Row, sCol + 2).Value = Trim(lrR.Values)
     End Sub
 
     Private Sub cmdOk_Click() Implements IfrmOptEvalHemoResult.CmdOk_Click

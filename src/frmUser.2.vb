@@ -1,8 +1,8 @@
 Imports FarPoint.Win.Spread
-Imports cspControls
-Imports cspModCommon
-Imports cspModels
-Imports cspModComSpread
+Imports pelnodexControls
+Imports pelnodexModCommon
+Imports pelnodexModels
+Imports pelnodexModComSpread
 Imports ConvenientLib
 Imports FarPoint.Win
 Imports DevExpress.XtraGrid

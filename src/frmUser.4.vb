@@ -1,16 +1,16 @@
-Imports cspCalculateStructure.classMsvc
-Imports cspCalculateStructure.classCmms
+Imports pelnodexCalculateStructure.classMsvc
+Imports pelnodexCalculateStructure.classCmms
 
 
-Imports cspModels.Models
-Imports cspModels.EmrFormModels
+Imports pelnodexModels.Models
+Imports pelnodexModels.EmrFormModels
 
-Imports cspModels.CppModels
-Imports cspModels.ComboModels
+Imports pelnodexModels.CppModels
+Imports pelnodexModels.ComboModels
 
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports cspModComSpread.modComSpread
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
+Imports pelnodexModComSpread.modComSpread
 
 Imports System.Drawing.Imaging
 
@@ -495,11 +495,11 @@ Partial Public Class frmUser
     End Sub
 
     Private Sub loginLogShow()
-        DllReflection("cspLogin.dll", "clsLogin").loginLogList(WSREC, myCon, txtUser.Text)
+        DllReflection("pelnodexLogin.dll", "clsLogin").loginLogList(WSREC, myCon, txtUser.Text)
 
     End Sub
     Private Sub loginAccLogShow()
-        DllReflection("cspLogin.dll", "clsLogin").loginAccLogList(_mUsrR)
+        DllReflection("pelnodexLogin.dll", "clsLogin").loginAccLogList(_mUsrR)
 
     End Sub
 

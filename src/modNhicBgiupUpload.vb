@@ -1,6 +1,6 @@
-Imports cspModCommon
-Imports cspModCommon.modCommon
-Imports cspCalculateStructure
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
+Imports pelnodexCalculateStructure
 Imports MySql.Data.MySqlClient
 
 Module modNhicBgiupUpload

@@ -1,6 +1,6 @@
 Imports FarPoint.Win.Spread
-Imports cspModCommon
-Imports cspModComSpread
+Imports pelnodexModCommon
+Imports pelnodexModComSpread
 Imports ConvenientLib
 
 Public Class userMS_지원실

@@ -1,0 +1,7 @@
+#!/bin/bash
+# Builds everything and runs all tests: bash scripts/test.sh
+set -e
+source "$(dirname "$0")/env.sh"
+cd "$ROOT"
+dotnet build elveNix.slnx -nologo -v q -clp:ErrorsOnly
+mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe bin/elveNix.Tests.dll -noshadow -parallel none "$@"
