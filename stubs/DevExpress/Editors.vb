@@ -1007,6 +1007,8 @@ Namespace DevExpress.XtraEditors
                 Dim w = Math.Max(1, (area.Width - 6) \ cols), h = Math.Max(1, area.Height \ rows)
                 For i = 0 To _buttons.Count - 1
                     Dim b = _buttons(i)
+                    b.AutoSize = False
+                    b.Size = New Size(Math.Max(1, w - 4), Math.Min(h, Math.Max(b.PreferredSize.Height, Font.Height + 4)))
                     b.Location = New Point(area.X + 3 + (i Mod cols) * w, area.Y + (i \ cols) * h + (h - b.Height) \ 2)
                 Next
             End If

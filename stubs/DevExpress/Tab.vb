@@ -75,6 +75,7 @@ Namespace DevExpress.XtraTab
         Private _lastPage As XtraTabPage
         Private _pendingSelect As XtraTabPage
         Private _showing As Boolean
+        Private _initializing As Boolean
         Private WithEvents _headerButtons As New CustomHeaderButtonCollection
         Private ReadOnly _appearance As New AppearanceObject
         Private _strip As FlowLayoutPanel
@@ -119,8 +120,10 @@ Namespace DevExpress.XtraTab
             End Set
         End Property
 
+        ''' <summary>Raises SelectedPageChanged when the selected page is another than last time; not while the designer builds the control.</summary>
         Private Sub CheckPageChanged()
             Dim page = SelectedTabPage
+            If _initializing Then _lastPage = page : Return
             If page Is _lastPage Then Return
             Dim prev = _lastPage
             _lastPage = page
@@ -176,19 +179,21 @@ Namespace DevExpress.XtraTab
                 _pendingSelect = Nothing
                 SelectedTab = p
             End If
-            If _lastPage Is Nothing Then _lastPage = SelectedTabPage
+            _lastPage = SelectedTabPage
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _initializing = True
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             ApplyPending()
+            _initializing = False
         End Sub
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
-            ApplyPending()
+            If _pendingSelect IsNot Nothing OrElse _allPages.Any(Function(p) Not p.PageVisible AndAlso TabPages.Contains(p)) Then ApplyPending()
             PlaceStrip()
         End Sub
 
