@@ -1,0 +1,357 @@
+' Stand-in for the Spread grid control: printing a sheet through System.Drawing.Printing as its
+' PrintInfo says (header/footer codes, margins, orientation, grid, smart-print scaling, preview
+' or printer dialog). See README.
+
+Imports System.Drawing.Printing
+
+Namespace FarPoint.Win.Spread
+
+    Public Enum PrintOrientation
+        Auto = 0
+        Portrait = 1
+        Landscape = 2
+    End Enum
+
+    Public Enum PrintType
+        All = 0
+        CurrentPage = 1
+        CellRange = 2
+        PageRange = 3
+    End Enum
+
+    ''' <summary>Whether a header prints: as the sheet shows it (Inherit), always (Show) or never (Hide).</summary>
+    Public Enum PrintHeader
+        Inherit = 0
+        Show = 1
+        Hide = 2
+    End Enum
+
+    <Flags>
+    Public Enum Centering
+        None = 0
+        Horizontal = 1
+        Vertical = 2
+        Both = 3
+    End Enum
+
+    Public Enum ResetOption
+        None = 0
+        Current = 1
+        All = 2
+    End Enum
+
+    ''' <summary>Page margins in hundredths of an inch.</summary>
+    Public Class PrintMargin
+        Public Property Left As Integer
+        Public Property Right As Integer
+        Public Property Top As Integer
+        Public Property Bottom As Integer
+        Public Property Header As Integer
+        Public Property Footer As Integer
+    End Class
+
+    ''' <summary>A step smart printing may take to fit the sheet on the pages asked for.</summary>
+    Public MustInherit Class SmartPrintRule
+        Public Property ResetOption As ResetOption
+    End Class
+
+    ''' <summary>Turn the page to landscape when the sheet is wider than a portrait page.</summary>
+    Public Class LandscapeRule
+        Inherits SmartPrintRule
+        Public Sub New(resetOption As ResetOption)
+            Me.ResetOption = resetOption
+        End Sub
+    End Class
+
+    ''' <summary>Scale from StartFactor towards EndFactor in Interval steps until the sheet fits.</summary>
+    Public Class ScaleRule
+        Inherits SmartPrintRule
+        Public Property StartFactor As Single
+        Public Property EndFactor As Single
+        Public Property Interval As Single
+
+        Public Sub New(resetOption As ResetOption, startFactor As Single, endFactor As Single, interval As Single)
+            Me.ResetOption = resetOption
+            Me.StartFactor = startFactor
+            Me.EndFactor = endFactor
+            Me.Interval = interval
+        End Sub
+    End Class
+
+    Public Class SmartPrintRulesCollection
+        Inherits System.Collections.ObjectModel.Collection(Of SmartPrintRule)
+    End Class
+
+    ''' <summary>How a sheet prints.</summary>
+    Public Class PrintInfo
+        Public Property Header As String = ""
+        Public Property Footer As String = ""
+        Public Property JobName As String = ""
+        Public Property Printer As String = ""
+        Public Property FirstPageNumber As Integer = 1
+        Public Property Margin As New PrintMargin()
+        Public Property Opacity As Integer = 255
+        Public Property Orientation As PrintOrientation = PrintOrientation.Auto
+        Public Property PrintType As PrintType = PrintType.All
+        Public Property ShowBorder As Boolean = True
+        Public Property ShowColor As Boolean = True
+        Public Property ShowGrid As Boolean = True
+        Public Property ShowShadows As Boolean
+        Public Property ShowColumnHeader As PrintHeader = PrintHeader.Inherit
+        Public Property ShowRowHeader As PrintHeader = PrintHeader.Inherit
+        Public Property ZoomFactor As Single = 1.0F
+        Public Property SmartPrintRules As New SmartPrintRulesCollection()
+        Public Property SmartPrintPagesWide As Integer = 1
+        Public Property SmartPrintPagesTall As Integer = 1
+        Public Property UseSmartPrint As Boolean
+        Public Property UseMax As Boolean = True
+        Public Property Centering As Centering = Centering.None
+        ''' <summary>Shows a print preview instead of printing.</summary>
+        Public Property Preview As Boolean
+        ''' <summary>Lets the user pick the printer first.</summary>
+        Public Property ShowPrintDialog As Boolean
+    End Class
+
+    Public Class PrintMessageBoxEventArgs
+        Inherits EventArgs
+        Public Property BeginPrinting As Boolean
+        Public Property Message As String = ""
+    End Class
+
+    Public Delegate Sub PrintMessageBoxEventHandler(sender As Object, e As PrintMessageBoxEventArgs)
+
+    ''' <summary>Lays a sheet out on pages and prints it.</summary>
+    Friend Class SheetPrinter
+        Private ReadOnly _sheet As SheetView
+        Private ReadOnly _info As PrintInfo
+        Private ReadOnly _font As Font
+        Private _rows As List(Of Integer)
+        Private _cols As List(Of Integer)
+        Private _scale As Single = 1
+        Private _nextRow As Integer
+        Private _page As Integer
+        Private _pageCount As Integer
+
+        Private Sub New(spread As FpSpread, sheet As SheetView)
+            _sheet = sheet
+            _info = sheet.PrintInfo
+            _font = spread.Font
+        End Sub
+
+        Friend Shared Sub Print(spread As FpSpread, sheet As SheetView)
+            Dim p As New SheetPrinter(spread, sheet)
+            Using doc As New PrintDocument()
+                doc.DocumentName = If(p._info.JobName <> "", p._info.JobName, sheet.SheetName)
+                If p._info.Printer <> "" Then doc.PrinterSettings.PrinterName = p._info.Printer
+                Dim m = p._info.Margin
+                doc.DefaultPageSettings.Margins = New Margins(Math.Max(m.Left, 10), Math.Max(m.Right, 10), Math.Max(m.Top, 10), Math.Max(m.Bottom, 10))
+                If p._info.Orientation <> PrintOrientation.Auto Then doc.DefaultPageSettings.Landscape = p._info.Orientation = PrintOrientation.Landscape
+                AddHandler doc.BeginPrint, AddressOf p.OnBeginPrint
+                AddHandler doc.PrintPage, AddressOf p.OnPrintPage
+                If p._info.ShowPrintDialog Then
+                    Using dlg As New PrintDialog() With {.Document = doc, .UseEXDialog = True}
+                        If dlg.ShowDialog() <> DialogResult.OK Then Return
+                    End Using
+                End If
+                If p._info.Preview Then
+                    Using pv As New PrintPreviewDialog() With {.Document = doc, .WindowState = FormWindowState.Maximized}
+                        pv.ShowDialog()
+                    End Using
+                Else
+                    doc.Print()
+                End If
+            End Using
+        End Sub
+
+        Private ReadOnly Property ColHeadShown As Boolean
+            Get
+                Return _info.ShowColumnHeader = PrintHeader.Show OrElse (_info.ShowColumnHeader = PrintHeader.Inherit AndAlso _sheet.ColumnHeader.Visible)
+            End Get
+        End Property
+
+        Private ReadOnly Property RowHeadShown As Boolean
+            Get
+                Return _info.ShowRowHeader = PrintHeader.Show OrElse (_info.ShowRowHeader = PrintHeader.Inherit AndAlso _sheet.RowHeader.Visible)
+            End Get
+        End Property
+
+        Private Function RowHeadWidth() As Integer
+            If Not RowHeadShown Then Return 0
+            Return Enumerable.Range(0, _sheet.RowHead.ColTotal).Where(Function(c) _sheet.RowHead.ColShown(c)).Sum(Function(c) _sheet.RowHead.ColWidth(c))
+        End Function
+
+        Private Function ColHeadHeight() As Integer
+            If Not ColHeadShown Then Return 0
+            Return Enumerable.Range(0, _sheet.ColHead.RowTotal).Where(Function(r) _sheet.ColHead.RowShown(r)).Sum(Function(r) _sheet.ColHead.RowHeight(r))
+        End Function
+
+        Private Sub OnBeginPrint(sender As Object, e As PrintEventArgs)
+            Dim last = _sheet.GetLastNonEmptyRow(NonEmptyItemFlag.Data)
+            _rows = Enumerable.Range(0, Math.Max(0, last + 1)).Where(Function(r) _sheet.Data.RowShown(r)).ToList()
+            _cols = Enumerable.Range(0, _sheet.ColumnCount).Where(Function(c) _sheet.Data.ColShown(c)).ToList()
+            _nextRow = 0
+            _page = 0
+            Dim doc = CType(sender, PrintDocument)
+            Dim area = doc.DefaultPageSettings.Bounds
+            Dim mg = doc.DefaultPageSettings.Margins
+            Dim width = RowHeadWidth() + _cols.Sum(Function(c) _sheet.Data.ColWidth(c))
+            ' Landscape rule: turn the page when the sheet does not fit a portrait page across.
+            If _info.UseSmartPrint AndAlso _info.Orientation = PrintOrientation.Auto AndAlso _info.SmartPrintRules.OfType(Of LandscapeRule).Any() Then
+                If width > area.Width - mg.Left - mg.Right Then doc.DefaultPageSettings.Landscape = True
+                area = doc.DefaultPageSettings.Bounds
+            End If
+            Dim pageW = If(doc.DefaultPageSettings.Landscape, Math.Max(area.Width, area.Height), Math.Min(area.Width, area.Height)) - mg.Left - mg.Right
+            Dim pageH = If(doc.DefaultPageSettings.Landscape, Math.Min(area.Width, area.Height), Math.Max(area.Width, area.Height)) - mg.Top - mg.Bottom
+            _scale = _info.ZoomFactor
+            ' Scale rule: from its start factor down to its end factor until the sheet fits the pages wide.
+            If _info.UseSmartPrint Then
+                For Each sr In _info.SmartPrintRules.OfType(Of ScaleRule)()
+                    Dim f = sr.StartFactor
+                    Dim stepSize = Math.Max(0.001F, Math.Abs(sr.Interval))
+                    Dim fits = Function(k As Single) width * k <= pageW * Math.Max(1, _info.SmartPrintPagesWide)
+                    While Not fits(f) AndAlso f - stepSize >= Math.Min(sr.StartFactor, sr.EndFactor) - 0.0001
+                        f -= stepSize
+                    End While
+                    _scale = f
+                Next
+            End If
+            ' Pages: rows are split by the page height less the header text and column header.
+            Dim bodyH = Math.Max(20, (pageH - HeaderTextHeight()) / _scale - ColHeadHeight())
+            _pageCount = 0
+            Dim y = 0.0
+            For Each r In _rows
+                Dim h = _sheet.Data.RowHeight(r)
+                If y + h > bodyH AndAlso y > 0 Then
+                    _pageCount += 1
+                    y = 0
+                End If
+                y += h
+            Next
+            _pageCount += 1
+        End Sub
+
+        Private Function HeaderTextHeight() As Single
+            If _info.Header = "" Then Return 0
+            Return (PageText(_info.Header, 1, 1).Split(ChrW(10)).Length) * (_font.Height + 2) + 6
+        End Function
+
+        ''' <summary>Header text with the page codes filled in (/p page, /pc count, /n new line); font and alignment codes are taken out.</summary>
+        Private Function PageText(code As String, page As Integer, count As Integer) As String
+            Dim s = code
+            s = System.Text.RegularExpressions.Regex.Replace(s, "/f[nz]""[^""]*""", "")
+            s = System.Text.RegularExpressions.Regex.Replace(s, "/f[bi][01]", "")
+            s = System.Text.RegularExpressions.Regex.Replace(s, "/f[0-9]+", "")
+            s = s.Replace("/pc", ChrW(1)).Replace("/p", CStr(page)).Replace(ChrW(1), CStr(count))
+            s = s.Replace("/n", ChrW(10))
+            s = s.Replace("//", "/")
+            Return s
+        End Function
+
+        ''' <summary>Draws one header/footer line: "/l", "/c" and "/r" split it into left, centre and right parts.</summary>
+        Private Sub DrawHeaderText(g As Graphics, text As String, bounds As RectangleF)
+            Dim y = bounds.Top
+            For Each line In text.Split(ChrW(10))
+                Dim parts = System.Text.RegularExpressions.Regex.Split(line, "(/[lcr])")
+                Dim align = "c"
+                Dim segs As New Dictionary(Of String, String) From {{"l", ""}, {"c", ""}, {"r", ""}}
+                For Each p In parts
+                    If p = "/l" OrElse p = "/c" OrElse p = "/r" Then
+                        align = p.Substring(1)
+                    Else
+                        segs(align) &= p
+                    End If
+                Next
+                Using sfL As New StringFormat() With {.Alignment = StringAlignment.Near}, sfC As New StringFormat() With {.Alignment = StringAlignment.Center}, sfR As New StringFormat() With {.Alignment = StringAlignment.Far}
+                    Dim rc As New RectangleF(bounds.Left, y, bounds.Width, _font.Height + 2)
+                    g.DrawString(segs("l"), _font, Brushes.Black, rc, sfL)
+                    g.DrawString(segs("c"), _font, Brushes.Black, rc, sfC)
+                    g.DrawString(segs("r"), _font, Brushes.Black, rc, sfR)
+                End Using
+                y += _font.Height + 2
+            Next
+        End Sub
+
+        Private Sub OnPrintPage(sender As Object, e As PrintPageEventArgs)
+            _page += 1
+            Dim g = e.Graphics
+            Dim mb = e.MarginBounds
+            Dim pageNo = _info.FirstPageNumber + _page - 1
+            Dim top As Single = mb.Top
+            If _info.Header <> "" Then
+                DrawHeaderText(g, PageText(_info.Header, pageNo, _pageCount + _info.FirstPageNumber - 1), New RectangleF(mb.Left, mb.Top, mb.Width, HeaderTextHeight()))
+                top += HeaderTextHeight()
+            End If
+            If _info.Footer <> "" Then
+                Dim ft = PageText(_info.Footer, pageNo, _pageCount + _info.FirstPageNumber - 1)
+                DrawHeaderText(g, ft, New RectangleF(mb.Left, mb.Bottom - (ft.Split(ChrW(10)).Length) * (_font.Height + 2), mb.Width, _font.Height * 4))
+            End If
+            Dim width = (RowHeadWidth() + _cols.Sum(Function(c) _sheet.Data.ColWidth(c))) * _scale
+            Dim left As Single = mb.Left
+            If (_info.Centering And Centering.Horizontal) <> 0 AndAlso width < mb.Width Then left += (mb.Width - width) / 2
+            Dim st = g.Save()
+            g.TranslateTransform(left, top)
+            g.ScaleTransform(_scale, _scale)
+            Dim bodyH = (mb.Bottom - top) / _scale - ColHeadHeight()
+            Dim x0 = RowHeadWidth()
+            Dim y = 0
+            ' Column header rows.
+            If ColHeadShown Then
+                For hr = 0 To _sheet.ColHead.RowTotal - 1
+                    If Not _sheet.ColHead.RowShown(hr) Then Continue For
+                    Dim h = _sheet.ColHead.RowHeight(hr)
+                    Dim x = x0
+                    For Each c In _cols
+                        Dim w = _sheet.Data.ColWidth(c)
+                        Dim text = If(hr = _sheet.ColHead.RowTotal - 1, _sheet.ColumnLabel(c), _sheet.ColHead.GetText(hr, c))
+                        DrawCell(g, New Rectangle(x, y, w, h), text, _sheet.ColHead.EffFont(hr, c), Color.Empty, Color.FromArgb(236, 236, 236), CellHorizontalAlignment.Center)
+                        x += w
+                    Next
+                    y += h
+                Next
+            End If
+            ' Rows of this page.
+            Dim used = 0
+            While _nextRow < _rows.Count
+                Dim r = _rows(_nextRow)
+                Dim h = _sheet.Data.RowHeight(r)
+                If used + h > bodyH AndAlso used > 0 Then Exit While
+                If RowHeadShown Then DrawCell(g, New Rectangle(0, y, x0, h), _sheet.RowLabel(r), Nothing, Color.Empty, Color.FromArgb(236, 236, 236), CellHorizontalAlignment.Center)
+                Dim x = x0
+                For Each c In _cols
+                    Dim w = _sheet.Data.ColWidth(c)
+                    Dim sp = _sheet.Data.SpanAt(r, c)
+                    If sp Is Nothing OrElse (sp.Row = r AndAlso sp.Col = c) Then
+                        Dim sw = w
+                        If sp IsNot Nothing Then sw = Enumerable.Range(c, sp.ColCount).Where(Function(i) i < _sheet.ColumnCount AndAlso _sheet.Data.ColShown(i)).Sum(Function(i) _sheet.Data.ColWidth(i))
+                        Dim back = If(_info.ShowColor, _sheet.Data.EffBack(r, c), Color.Empty)
+                        Dim fore = If(_info.ShowColor, _sheet.Data.EffFore(r, c), Color.Empty)
+                        Dim ct = _sheet.Data.EffCellType(r, c)
+                        DrawCell(g, New Rectangle(x, y, sw, h), ct.Format(_sheet.Data.GetValue(r, c)), _sheet.Data.EffFont(r, c), fore, back, _sheet.Data.EffHAlign(r, c))
+                    End If
+                    x += w
+                Next
+                y += h
+                used += h
+                _nextRow += 1
+            End While
+            g.Restore(st)
+            e.HasMorePages = _nextRow < _rows.Count AndAlso _info.PrintType <> PrintType.CurrentPage
+        End Sub
+
+        Private Sub DrawCell(g As Graphics, r As Rectangle, text As String, font As Font, fore As Color, back As Color, h As CellHorizontalAlignment)
+            If Not back.IsEmpty Then
+                Using b As New SolidBrush(back)
+                    g.FillRectangle(b, r)
+                End Using
+            End If
+            If _info.ShowGrid OrElse _info.ShowBorder Then g.DrawRectangle(Pens.Gray, r)
+            Using sf As New StringFormat() With {.LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisCharacter}
+                sf.Alignment = If(h = CellHorizontalAlignment.Center, StringAlignment.Center, If(h = CellHorizontalAlignment.Right, StringAlignment.Far, StringAlignment.Near))
+                Using b As New SolidBrush(If(fore.IsEmpty, Color.Black, fore))
+                    g.DrawString(text, If(font, _font), b, RectangleF.Inflate(r, -2, 0), sf)
+                End Using
+            End Using
+        End Sub
+    End Class
+
+End Namespace
