@@ -501,6 +501,7 @@ Namespace FarPoint.Win.Spread.CellType
         Public Property ActiveBackgroundColor As Color
         Public Property AllowGradient As Boolean
         Public Property BackColor As Color
+        Public Property BackColor2 As Color
         Public Property DarkColor As Color
         Public Property LightColor As Color
         Public Property Font As Font
@@ -518,12 +519,17 @@ Namespace FarPoint.Win.Spread.CellType
         Inherits EnhancedColumnHeaderRenderer
     End Class
 
+    ''' <summary>Sheet-corner look the designers set (kept; the stand-in paints the corner flat).</summary>
     Public Class FlatCornerHeaderRenderer
         Implements ICellRenderer
+        Public Property ActiveForeColor As Color
+        Public Property ActiveMouseOverForeColor As Color
+        Public Property GridLineColor As Color
+        Public Property NormalTriangleColor As Color
     End Class
 
     Public Class FlatCornerFooterRenderer
-        Implements ICellRenderer
+        Inherits FlatCornerHeaderRenderer
     End Class
 
 End Namespace

@@ -187,6 +187,16 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
 
+        ''' <summary>The named style (of the sheet or grid) the cell takes its look from.</summary>
+        Public Property StyleName As String
+            Get
+                Return Data().StyleName
+            End Get
+            Set(value As String)
+                EachData(Sub(d) d.StyleName = If(value, ""))
+            End Set
+        End Property
+
         ''' <summary>How many rows the cell spans (1 = none).</summary>
         Public Property RowSpan As Integer
             Get
@@ -403,6 +413,17 @@ Namespace FarPoint.Win.Spread
             End Get
             Set(value As Border)
                 D.Border = value
+            End Set
+        End Property
+
+        ''' <summary>The named style (of the sheet or grid) the column's cells take their look from.</summary>
+        Public Property StyleName As String
+            Get
+                Return D.StyleName
+            End Get
+            Set(value As String)
+                D.StyleName = If(value, "")
+                A.Sheet.Changed()
             End Set
         End Property
 
@@ -631,6 +652,16 @@ Namespace FarPoint.Win.Spread
             End Get
             Set(value As Boolean)
                 D.Resizable = value
+            End Set
+        End Property
+
+        Public Property StyleName As String
+            Get
+                Return D.StyleName
+            End Get
+            Set(value As String)
+                D.StyleName = If(value, "")
+                A.Sheet.Changed()
             End Set
         End Property
 

@@ -133,6 +133,13 @@ Namespace FarPoint.Win.Spread
         Public Property EditModeReplace As Boolean
 #End Region
 
+        Private ReadOnly _cursors As New Dictionary(Of CursorType, Cursor)
+
+        ''' <summary>The mouse cursor shown over cells of a kind (Normal, LockedCell).</summary>
+        Public Sub SetCursor(type As CursorType, cursor As Cursor)
+            _cursors(type) = cursor
+        End Sub
+
 #Region "Sheets"
         Public ReadOnly Property Sheets As SheetViewCollection
             Get
@@ -880,7 +887,14 @@ Namespace FarPoint.Win.Spread
                 Invalidate()
                 Return
             End If
-            Cursor = If(ResizeColumnAt(e.X, e.Y) >= 0, Cursors.VSplit, Cursors.Default)
+            If ResizeColumnAt(e.X, e.Y) >= 0 Then
+                Cursor = Cursors.VSplit
+            Else
+                Dim over = HitTest(e.X, e.Y)
+                Dim kind = If(over.Kind = HitKind.Data AndAlso s.Protect AndAlso s.Data.EffLocked(over.Row, over.Col), CursorType.LockedCell, CursorType.Normal)
+                Dim cur As Cursor = Nothing
+                Cursor = If(_cursors.TryGetValue(kind, cur), cur, Cursors.Default)
+            End If
             If e.Button = MouseButtons.Left AndAlso _editor Is Nothing AndAlso s.SelectionPolicy <> SelectionPolicy.Single Then
                 Dim hit = HitTest(e.X, e.Y)
                 If hit.Kind = HitKind.Data AndAlso (hit.Row <> s.ActiveRowIndex OrElse hit.Col <> s.ActiveColumnIndex) AndAlso hit.Row >= 0 Then

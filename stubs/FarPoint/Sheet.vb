@@ -497,6 +497,93 @@ Namespace FarPoint.Win.Spread
             Changed()
         End Sub
 
+        ''' <summary>The grid showing the sheet.</summary>
+        Public ReadOnly Property FpSpread As FpSpread
+            Get
+                Return Owner
+            End Get
+        End Property
+
+        ''' <summary>A named style of the sheet, else of its grid.</summary>
+        Friend Function FindNamedStyle(name As String) As NamedStyle
+            Dim ns = NamedStyles.Item(name)
+            If ns Is Nothing AndAlso Owner IsNot Nothing Then ns = Owner.NamedStyles.Item(name)
+            Return ns
+        End Function
+
+        Public Function GetRowVisible(row As Integer) As Boolean
+            Return row >= 0 AndAlso row < RowList.Count AndAlso Data.RowShown(row)
+        End Function
+
+        Public Function GetColumnVisible(column As Integer) As Boolean
+            Return column >= 0 AndAlso column < ColList.Count AndAlso Data.ColShown(column)
+        End Function
+
+        ''' <summary>Copies a block of cells (values, and with dataOnly False their look, note and tag) to another place.</summary>
+        Public Sub CopyRange(fromRow As Integer, fromColumn As Integer, toRow As Integer, toColumn As Integer, rowCount As Integer, columnCount As Integer, dataOnly As Boolean)
+            Dim snap As New List(Of Tuple(Of Integer, Integer, CellData))
+            For i = 0 To rowCount - 1
+                For j = 0 To columnCount - 1
+                    Dim d = Data.CellAt(fromRow + i, fromColumn + j, False)
+                    Dim copy As New CellData()
+                    If d IsNot Nothing Then
+                        copy.CopyFrom(d)
+                        copy.Value = d.Value
+                        copy.Note = d.Note
+                        copy.Tag = d.Tag
+                        copy.Formula = d.Formula
+                    End If
+                    snap.Add(Tuple.Create(i, j, copy))
+                Next
+            Next
+            For Each t In snap
+                Dim r = toRow + t.Item1, c = toColumn + t.Item2
+                If r < 0 OrElse c < 0 OrElse r >= RowList.Count OrElse c >= ColList.Count Then Continue For
+                Data.SetValue(r, c, t.Item3.Value)
+                If Not dataOnly Then
+                    Dim d = Data.CellAt(r, c, True)
+                    d.CopyFrom(t.Item3)
+                    d.Note = t.Item3.Note
+                    d.Tag = t.Item3.Tag
+                    d.Formula = t.Item3.Formula
+                End If
+            Next
+            Changed()
+        End Sub
+
+        ''' <summary>Puts the selected cells (or the active cell) on the clipboard as tab-separated text.</summary>
+        Public Sub ClipboardCopy()
+            Dim rng = If(_selections.Count > 0, _selections(0), New CellRange(_activeRow, _activeCol, 1, 1))
+            Dim r1 = If(rng.Row < 0, 0, rng.Row), c1 = If(rng.Column < 0, 0, rng.Column)
+            Dim rc = If(rng.Row < 0, RowList.Count, rng.RowCount), cc = If(rng.Column < 0, ColList.Count, rng.ColumnCount)
+            Dim sb As New System.Text.StringBuilder()
+            For r = r1 To Math.Min(RowList.Count, r1 + rc) - 1
+                Dim parts As New List(Of String)
+                For c = c1 To Math.Min(ColList.Count, c1 + cc) - 1
+                    parts.Add(Data.GetText(r, c))
+                Next
+                sb.Append(String.Join(vbTab, parts)).Append(vbCrLf)
+            Next
+            If sb.Length > 0 Then Clipboard.SetText(sb.ToString())
+        End Sub
+
+        ''' <summary>Moves the active cell one to the right; at the row's end, with wrap, to the next row's first cell.</summary>
+        Public Sub MoveNextCell(wrap As Boolean)
+            Dim r = _activeRow, c = _activeCol + 1
+            While c < ColList.Count AndAlso Not Data.ColShown(c)
+                c += 1
+            End While
+            If c >= ColList.Count Then
+                If Not wrap OrElse r + 1 >= RowList.Count Then Return
+                r += 1
+                c = 0
+                While c < ColList.Count - 1 AndAlso Not Data.ColShown(c)
+                    c += 1
+                End While
+            End If
+            SetActiveCell(r, c)
+        End Sub
+
 #Region "Labels"
         Friend Function AutoColumnText(c As Integer) As String
             Select Case _colHeader.AutoText
@@ -583,6 +670,27 @@ Namespace FarPoint.Win.Spread
             Set(value As Integer)
                 SetActiveCell(_activeRow, value)
             End Set
+        End Property
+
+        Public ReadOnly Property ActiveRow As Row
+            Get
+                If RowList.Count = 0 Then Return Nothing
+                Return Rows(_activeRow)
+            End Get
+        End Property
+
+        Public ReadOnly Property ActiveColumn As Column
+            Get
+                If ColList.Count = 0 Then Return Nothing
+                Return Columns(_activeCol)
+            End Get
+        End Property
+
+        ''' <summary>True while a block of cells (not just the active cell) is selected.</summary>
+        Public ReadOnly Property IsBlockSelected As Boolean
+            Get
+                Return _selections.Count > 0
+            End Get
         End Property
 
         Public ReadOnly Property ActiveCell As Cell

@@ -111,14 +111,22 @@ Namespace FarPoint.Win.Spread
 
         ''' <summary>The style levels a cell's look is read from, nearest first.</summary>
         Public Iterator Function Chain(r As Integer, c As Integer) As IEnumerable(Of StyleData)
+            Dim levels As New List(Of StyleData)
             Dim cd = CellAt(r, c, False)
-            If cd IsNot Nothing Then Yield cd
-            If RowStyled AndAlso r >= 0 AndAlso r < RowTotal Then Yield RowAt(r)
-            If ColStyled AndAlso c >= 0 AndAlso c < ColTotal Then Yield ColAt(c)
-            If RowStyled Then Yield DefaultRow
-            If ColStyled Then Yield DefaultCol
-            Yield DefaultStyle.D
-            If SheetStyled Then Yield Sheet.DefaultStyle.D
+            If cd IsNot Nothing Then levels.Add(cd)
+            If RowStyled AndAlso r >= 0 AndAlso r < RowTotal Then levels.Add(RowAt(r))
+            If ColStyled AndAlso c >= 0 AndAlso c < ColTotal Then levels.Add(ColAt(c))
+            If RowStyled Then levels.Add(DefaultRow)
+            If ColStyled Then levels.Add(DefaultCol)
+            levels.Add(DefaultStyle.D)
+            If SheetStyled Then levels.Add(Sheet.DefaultStyle.D)
+            For Each lv In levels
+                Yield lv
+                If lv.StyleName <> "" Then
+                    Dim ns = Sheet.FindNamedStyle(lv.StyleName)
+                    If ns IsNot Nothing Then Yield ns.D
+                End If
+            Next
         End Function
 
         Public Function EffCellType(r As Integer, c As Integer) As BaseCellType

@@ -33,6 +33,8 @@ Namespace FarPoint.Win.Spread
         Public VisualStyles As VisualStyles = VisualStyles.Auto
         Public CanFocus As Boolean?
         Public Renderer As ICellRenderer
+        ''' <summary>Name of a named style whose look applies below this level's own.</summary>
+        Public StyleName As String = ""
 
         Friend Sub CopyFrom(s As StyleData)
             CellType = s.CellType
@@ -46,6 +48,7 @@ Namespace FarPoint.Win.Spread
             VisualStyles = s.VisualStyles
             CanFocus = s.CanFocus
             Renderer = s.Renderer
+            StyleName = s.StyleName
         End Sub
 
         ''' <summary>Clears what a cell sets of its own look (ClearRange with dataOnly False).</summary>
