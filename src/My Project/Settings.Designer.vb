@@ -1,0 +1,49 @@
+Option Strict On
+Option Explicit On
+
+Namespace My
+
+    ' The module's settings (My Project/Settings.settings).
+    Partial Friend NotInheritable Class MySettings
+        Inherits Global.System.Configuration.ApplicationSettingsBase
+
+        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()), MySettings)
+
+        Public Shared ReadOnly Property [Default]() As MySettings
+            Get
+                Return defaultInstance
+            End Get
+        End Property
+
+        ' Key of the AES_ENCRYPT/AES_DECRYPT calls that keep the call-manager passwords in baselist.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("elveNixTonghwa")>
+        Public ReadOnly Property ENC_PWD() As String
+            Get
+                Return CType(Me("ENC_PWD"), String)
+            End Get
+        End Property
+
+        ' The departments last chosen as note recipients (frmMessage).
+        <Global.System.Configuration.UserScopedSettingAttribute()>
+        Public Property 쪽지_부서항목() As Global.System.Collections.Specialized.StringCollection
+            Get
+                Return CType(Me("쪽지_부서항목"), Global.System.Collections.Specialized.StringCollection)
+            End Get
+            Set(value As Global.System.Collections.Specialized.StringCollection)
+                Me("쪽지_부서항목") = value
+            End Set
+        End Property
+    End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleName()>
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.elveNix.My.MySettings
+            Get
+                Return Global.elveNix.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+
+End Namespace
