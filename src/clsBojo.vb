@@ -2,6 +2,6 @@
 ''' The module's entry class: the host program creates it (New clsBojo, or DllRef("elveNix.dll", "clsBojo", {}))
 ''' and calls one Show method per screen with the signed-in user's record.
 ''' </summary>
-Public Class clsBojo
+Partial Public Class clsBojo
 
 End Class
