@@ -179,12 +179,19 @@ Namespace FarPoint.Win.Spread
             Invalidate()
         End Sub
 
+        ''' <summary>A change to the shown sheet: scroll bars are laid out again before the next paint.</summary>
         Friend Sub SheetChanged(sheet As SheetView)
-            If _layingOut Then Return
             If sheet Is ActiveSheet Then
-                UpdateScrollBars()
+                _layoutDirty = True
                 Invalidate()
             End If
+        End Sub
+
+        Private _layoutDirty As Boolean
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            UpdateScrollBars()
         End Sub
 #End Region
 
@@ -246,6 +253,7 @@ Namespace FarPoint.Win.Spread
 
         Private Sub UpdateScrollBars()
             If _layingOut Then Return
+            _layoutDirty = False
             Dim s = ActiveSheet
             If s Is Nothing Then
                 _h.Visible = False
@@ -499,6 +507,7 @@ Namespace FarPoint.Win.Spread
         Private Shared ReadOnly HeaderLine As Color = Color.FromArgb(171, 171, 171)
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If _layoutDirty Then UpdateScrollBars()
             Dim g = e.Graphics
             Dim s = ActiveSheet
             g.Clear(If(s Is Nothing, SystemColors.AppWorkspace, s.GrayAreaBackColor))
@@ -642,7 +651,7 @@ Namespace FarPoint.Win.Spread
             Dim x = ClientRectangle.Left + 2
             Dim f = If(TabStrip.DefaultSheetTab.Font, Me.Font)
             For Each sh In _sheets
-                Dim w = TextRenderer.MeasureText(sh.SheetName, f).Width + 16
+                Dim w = If(sh.Visible, TextRenderer.MeasureText(sh.SheetName, f).Width + 16, 0)
                 list.Add(New Rectangle(x, ClientRectangle.Bottom - sbH, w, sbH))
                 x += w
             Next

@@ -356,25 +356,28 @@ Namespace FarPoint.Win.Spread
 
         Protected Overrides Sub InsertItem(index As Integer, item As SheetView)
             MyBase.InsertItem(index, item)
-            item.Owner = _owner
+            item.Owners.Remove(_owner)
+            item.Owners.Add(_owner)
             _owner.SheetsChanged()
         End Sub
 
         Protected Overrides Sub SetItem(index As Integer, item As SheetView)
+            Me(index).Owners.Remove(_owner)
             MyBase.SetItem(index, item)
-            item.Owner = _owner
+            item.Owners.Remove(_owner)
+            item.Owners.Add(_owner)
             _owner.SheetsChanged()
         End Sub
 
         Protected Overrides Sub RemoveItem(index As Integer)
-            If Me(index).Owner Is _owner Then Me(index).Owner = Nothing
+            Me(index).Owners.Remove(_owner)
             MyBase.RemoveItem(index)
             _owner.SheetsChanged()
         End Sub
 
         Protected Overrides Sub ClearItems()
             For Each s In Me
-                If s.Owner Is _owner Then s.Owner = Nothing
+                s.Owners.Remove(_owner)
             Next
             MyBase.ClearItems()
             _owner.SheetsChanged()

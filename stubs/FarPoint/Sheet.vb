@@ -188,8 +188,14 @@ Namespace FarPoint.Win.Spread
         Private _dataSource As Object
         Private _printInfo As New PrintInfo()
 
-        ''' <summary>The grid that shows this sheet (the last one it was added to).</summary>
-        Friend Owner As FpSpread
+        ''' <summary>The grids that hold this sheet; the last one it was added to is its Owner.</summary>
+        Friend ReadOnly Owners As New List(Of FpSpread)
+
+        Friend ReadOnly Property Owner As FpSpread
+            Get
+                Return If(Owners.Count = 0, Nothing, Owners(Owners.Count - 1))
+            End Get
+        End Property
 
         Public Sub New()
             Reset()
@@ -210,6 +216,7 @@ Namespace FarPoint.Win.Spread
             _activeRow = 0
             _activeCol = 0
             _selections.Clear()
+            _dataSource = Nothing
             SetColumnCount(3)
             SetRowCount(3)
             Changed()
@@ -224,7 +231,9 @@ Namespace FarPoint.Win.Spread
 
         ''' <summary>Asks the grid showing the sheet to draw it again.</summary>
         Friend Sub Changed()
-            If Owner IsNot Nothing Then Owner.SheetChanged(Me)
+            For Each o In Owners
+                o.SheetChanged(Me)
+            Next
         End Sub
 
 #Region "Designer-set properties (kept)"
@@ -709,7 +718,9 @@ Namespace FarPoint.Win.Spread
             _activeRow = Math.Max(0, Math.Min(row, RowList.Count - 1))
             _activeCol = Math.Max(0, Math.Min(column, ColList.Count - 1))
             If clearSelection Then _selections.Clear()
-            If Owner IsNot Nothing Then Owner.ActiveCellMoved(Me)
+            For Each o In Owners
+                o.ActiveCellMoved(Me)
+            Next
             Changed()
         End Sub
 
