@@ -1,6 +1,6 @@
 ' Stand-in for the Spread grid control (FarPoint.Win.Spread.CellType): the cell types that say how
 ' a cell shows its value, turns typed text into a value and is edited, and the header renderers
-' the designers set. See README.
+' the designers set. See README.md in this folder.
 
 Imports System.Globalization
 

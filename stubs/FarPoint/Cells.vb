@@ -1,5 +1,5 @@
 ' Stand-in for the Spread grid control: the Cell, Column and Row objects and their collections,
-' which read and write a sheet's cells, columns and rows (data area or header). See README.
+' which read and write a sheet's cells, columns and rows (data area or header). See README.md in this folder.
 
 Imports FarPoint.Win.Spread.CellType
 

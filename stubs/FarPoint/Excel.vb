@@ -1,5 +1,5 @@
 ' Stand-in for the Spread grid control (FarPoint.Excel): saving a grid's sheets to an Excel file.
-' The file is written by NPOI (.xls through HSSF, .xlsx through XSSF). See README.
+' The file is written by NPOI (.xls through HSSF, .xlsx through XSSF). See README.md in this folder.
 
 Imports System.IO
 Imports NPOI.SS.UserModel

@@ -1,7 +1,7 @@
 ' Stand-in for the Spread grid control: FpSpread, the grid control itself. It draws the active
 ' sheet (headers, cells, check boxes, combo values, spans, selection, sheet tabs), scrolls,
 ' edits text/number/date/combo cells in place with a TextBox/ComboBox overlay and raises the
-' grid's events. Built on System.Windows.Forms; see README.
+' grid's events. Built on System.Windows.Forms; see README.md in this folder.
 
 Imports System.ComponentModel
 Imports FarPoint.Win.Spread.CellType

@@ -1,5 +1,5 @@
 ' Stand-in for the Spread grid control's input-cell add-on (GrapeCity.Win.Spread.InputMan):
-' the text cell type one settings page uses, with its shortcut keys. See README.
+' the text cell type one settings page uses, with its shortcut keys. See README.md in this folder.
 
 Namespace GrapeCity.Win.Spread.InputMan.CellType
 

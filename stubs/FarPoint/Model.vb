@@ -1,5 +1,5 @@
 ' Stand-in for the Spread grid control (FarPoint.Win.Spread.Model): the model-side enums and the
-' cell range the selections are kept as. See README.
+' cell range the selections are kept as. See README.md in this folder.
 
 Namespace FarPoint.Win.Spread.Model
 

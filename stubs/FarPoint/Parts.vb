@@ -1,6 +1,6 @@
 ' Stand-in for the Spread grid control: the event arguments, key maps, scroll-bar, tab-strip,
 ' tip and skin settings the grid and its designers use. Renderers and skins are kept and not
-' drawn. See README.
+' drawn. See README.md in this folder.
 
 Imports FarPoint.Win.Spread.Model
 

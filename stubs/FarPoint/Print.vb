@@ -1,6 +1,6 @@
 ' Stand-in for the Spread grid control: printing a sheet through System.Drawing.Printing as its
 ' PrintInfo says (header/footer codes, margins, orientation, grid, smart-print scaling, preview
-' or printer dialog). See README.
+' or printer dialog). See README.md in this folder.
 
 Imports System.Drawing.Printing
 

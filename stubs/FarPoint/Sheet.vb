@@ -1,6 +1,6 @@
 ' Stand-in for the Spread grid control: SheetView, one sheet of a grid (its cells, rows, columns,
 ' headers, spans, active cell, selections, sorting and DataTable binding), with its headers and
-' the enums it takes. See README.
+' the enums it takes. See README.md in this folder.
 
 Imports System.ComponentModel
 Imports FarPoint.Win.Spread.CellType

@@ -1,6 +1,6 @@
 ' Stand-in for the Spread grid control: how a sheet keeps its cells, rows, columns and spans.
 ' The data area, the column header/footer and the row header are each a CellArea; the public
-' Cells/Columns/Rows objects read and write through one. See README.
+' Cells/Columns/Rows objects read and write through one. See README.md in this folder.
 
 Imports FarPoint.Win.Spread.CellType
 

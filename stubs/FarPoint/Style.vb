@@ -1,6 +1,6 @@
 ' Stand-in for the Spread grid control: styles (alignment, colours, font, lock, cell type) that
 ' cells, rows, columns, headers and sheets carry, and the named styles the designers declare.
-' See README.
+' See README.md in this folder.
 
 Imports FarPoint.Win.Spread.CellType
 

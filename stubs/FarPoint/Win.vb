@@ -1,5 +1,5 @@
 ' Stand-in for the Spread grid control (FarPoint.Win): the shared enums, borders and pictures
-' that the grid's styles and cell types take. Built on System.Drawing; see README.
+' that the grid's styles and cell types take. Built on System.Drawing; see README.md in this folder.
 
 Imports System.Drawing.Drawing2D
 
