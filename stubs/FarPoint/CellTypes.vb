@@ -63,6 +63,11 @@ Namespace FarPoint.Win.Spread.CellType
             Return text
         End Function
 
+        ''' <summary>Whether a typed character may go into the cell's editor.</summary>
+        Friend Overridable Function AcceptsChar(ch As Char) As Boolean
+            Return True
+        End Function
+
         ''' <summary>Draws the cell's content (background, borders and grid lines are drawn by the grid).</summary>
         Friend Overridable Sub Paint(g As Graphics, r As Rectangle, value As Object, text As String, font As Font, fore As Color, h As CellHorizontalAlignment, v As CellVerticalAlignment, wrap As Boolean)
             DrawText(g, r, text, font, fore, h, v, wrap)
@@ -156,6 +161,10 @@ Namespace FarPoint.Win.Spread.CellType
             Return d.ToString(If(ShowSeparator, "#,##0.", "0.") & New String("#"c, DecimalPlaces))
         End Function
 
+        Friend Overrides Function AcceptsChar(ch As Char) As Boolean
+            Return Char.IsDigit(ch) OrElse ch = "."c OrElse ch = "-"c OrElse ch = ","c
+        End Function
+
         Friend Overrides Function Parse(text As String) As Object
             Dim d As Double
             If text Is Nothing OrElse text.Trim() = "" Then Return Nothing
@@ -206,6 +215,10 @@ Namespace FarPoint.Win.Spread.CellType
                 Return Convert.ToString(value)
             End If
             Return d.ToString(Pattern())
+        End Function
+
+        Friend Overrides Function AcceptsChar(ch As Char) As Boolean
+            Return Char.IsDigit(ch) OrElse "-/.: ".IndexOf(ch) >= 0
         End Function
 
         Friend Overrides Function Parse(text As String) As Object

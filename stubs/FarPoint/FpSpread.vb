@@ -1052,11 +1052,11 @@ Namespace FarPoint.Win.Spread
         Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
             MyBase.OnKeyPress(e)
             If e.Handled OrElse _editor IsNot Nothing Then Return
-            If Char.IsControl(e.KeyChar) OrElse e.KeyChar = " "c AndAlso False Then Return
+            If Char.IsControl(e.KeyChar) Then Return
             Dim s = ActiveSheet
             If s Is Nothing Then Return
-            Dim k = s.Data.EffCellType(s.ActiveRowIndex, s.ActiveColumnIndex).Editor
-            If k = EditorKind.Text AndAlso CanEdit(s, s.ActiveRowIndex, s.ActiveColumnIndex) Then
+            Dim ct = s.Data.EffCellType(s.ActiveRowIndex, s.ActiveColumnIndex)
+            If ct.Editor = EditorKind.Text AndAlso ct.AcceptsChar(e.KeyChar) AndAlso CanEdit(s, s.ActiveRowIndex, s.ActiveColumnIndex) Then
                 StartEditing(e.KeyChar.ToString())
                 e.Handled = True
             End If
@@ -1173,6 +1173,14 @@ Namespace FarPoint.Win.Spread
                     End If
                     tb.Text = If(typed, s.Data.GetText(r, c))
                     AddHandler tb.TextChanged, Sub() RaiseEvent EditChange(Me, New EditorNotifyEventArgs(Me, tb, _editRow, _editCol))
+                    ' Number and date cells take only the characters they can read.
+                    AddHandler tb.KeyPress, Sub(o, ke)
+                                                If Not Char.IsControl(ke.KeyChar) AndAlso Not ct.AcceptsChar(ke.KeyChar) Then ke.Handled = True
+                                            End Sub
+                    ' Focus moving elsewhere on the form ends the edit, keeping the text.
+                    AddHandler tb.Leave, Sub()
+                                             If _editor Is tb Then StopCellEditing()
+                                         End Sub
                     _editor = tb
                 Case EditorKind.Combo
                     Dim lct = CType(ct, ListCellTypeBase)
@@ -1225,6 +1233,7 @@ Namespace FarPoint.Win.Spread
         Private Sub EndEditing(keep As Boolean)
             If _editor Is Nothing Then Return
             Dim ed = _editor
+            Dim hadFocus = ed.ContainsFocus
             _editor = Nothing
             Dim s = ActiveSheet
             Dim changed = False
@@ -1245,7 +1254,7 @@ Namespace FarPoint.Win.Spread
             End If
             Controls.Remove(ed)
             ed.Dispose()
-            If Not Focused AndAlso CanFocus Then Focus()
+            If hadFocus AndAlso CanFocus Then Focus()
             Invalidate()
             RaiseEvent EditModeOff(Me, EventArgs.Empty)
             If changed Then RaiseEvent Change(Me, New ChangeEventArgs(Me, _editRow, _editCol))
