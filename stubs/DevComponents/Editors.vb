@@ -112,6 +112,35 @@ Namespace DevComponents.Editors.DateTimeAdv
         Inherits DateTimePicker
         Implements ComponentModel.ISupportInitialize
 
+        Public Sub New()
+            Format = DateTimePickerFormat.Short
+        End Sub
+
+        ''' <summary>The latest date that can be chosen; later dates are held at the latest the picker takes.</summary>
+        Public Shadows Property MaxDate As Date
+            Get
+                Return MyBase.MaxDate
+            End Get
+            Set(value As Date)
+                MyBase.MaxDate = If(value > MaximumDateTime, MaximumDateTime, value)
+            End Set
+        End Property
+
+        ''' <summary>The date as text in the picker's format; setting it takes any date text (like "9998-12-31").</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                Dim d As Date
+                If Date.TryParse(value, d) OrElse Date.TryParse(value, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) Then
+                    Me.Value = If(d > MaxDate, MaxDate, If(d < MinDate, MinDate, d))
+                Else
+                    MyBase.Text = value
+                End If
+            End Set
+        End Property
+
         Public ReadOnly Property BackgroundStyle As New DotNetBar.ElementStyle
         Public ReadOnly Property ButtonDropDown As New DotNetBar.InputButtonSettings() With {.Visible = True}
         Public ReadOnly Property MonthCalendar As New MonthCalendarSettings

@@ -161,17 +161,17 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class TextBoxX
         Inherits TextBox
 
-        Private ReadOnly _custom As New Button() With {.Dock = DockStyle.Right, .Visible = False, .Cursor = Cursors.Default, .TabStop = False}
-        Private ReadOnly _custom2 As New Button() With {.Dock = DockStyle.Right, .Visible = False, .Cursor = Cursors.Default, .TabStop = False}
+        Private ReadOnly _custom As New EdgeButton() With {.Dock = DockStyle.Right, .Visible = False, .Cursor = Cursors.Default, .TabStop = False}
+        Private ReadOnly _custom2 As New EdgeButton() With {.Dock = DockStyle.Right, .Visible = False, .Cursor = Cursors.Default, .TabStop = False}
         Private ReadOnly _watermark As New Label() With {.ForeColor = SystemColors.GrayText, .BackColor = Color.Transparent, .AutoSize = False, .Visible = False, .Cursor = Cursors.IBeam}
         Private _watermarkBehavior As eWatermarkBehavior = eWatermarkBehavior.HideOnFocus
 
         Public Sub New()
             ButtonCustom = New InputButtonSettings(_custom)
             ButtonCustom2 = New InputButtonSettings(_custom2)
-            Controls.Add(_watermark)
             Controls.Add(_custom)
             Controls.Add(_custom2)
+            Controls.Add(_watermark)
             AddHandler _custom.Click, Sub() RaiseEvent ButtonCustomClick(Me, EventArgs.Empty)
             AddHandler _custom2.Click, Sub() RaiseEvent ButtonCustom2Click(Me, EventArgs.Empty)
             AddHandler _watermark.MouseDown, Sub() Focus()
@@ -209,8 +209,11 @@ Namespace DevComponents.DotNetBar.Controls
         Private Sub ShowWatermark()
             Dim show = _watermark.Text <> "" AndAlso Text = "" AndAlso
                        (_watermarkBehavior <> eWatermarkBehavior.HideOnFocus OrElse Not Focused)
+            Dim right = ClientSize.Width - 1
+            If _custom.Visible Then right = Math.Min(right, _custom.Left)
+            If _custom2.Visible Then right = Math.Min(right, _custom2.Left)
             _watermark.Font = Font
-            _watermark.Bounds = New Rectangle(1, 0, Math.Max(0, ClientSize.Width - 2), ClientSize.Height)
+            _watermark.Bounds = New Rectangle(1, 0, Math.Max(0, right - 1), ClientSize.Height)
             _watermark.Visible = show
         End Sub
 
@@ -229,14 +232,39 @@ Namespace DevComponents.DotNetBar.Controls
             MyBase.OnLostFocus(e)
         End Sub
 
-        Protected Overrides Sub OnResize(e As EventArgs)
-            MyBase.OnResize(e)
+        Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
+            MyBase.OnLayout(levent)
             ShowWatermark()
         End Sub
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             If e.KeyCode = Keys.Enter AndAlso PreventEnterBeep AndAlso Not Multiline Then e.SuppressKeyPress = True
             MyBase.OnKeyDown(e)
+        End Sub
+    End Class
+
+    ''' <summary>A button small enough to sit inside a text box: drawn as a plain raised box with its text.</summary>
+    Friend Class EdgeButton
+        Inherits Button
+
+        Private _down As Boolean
+
+        Protected Overrides Sub OnMouseDown(mevent As MouseEventArgs)
+            _down = True
+            Invalidate()
+            MyBase.OnMouseDown(mevent)
+        End Sub
+
+        Protected Overrides Sub OnMouseUp(mevent As MouseEventArgs)
+            _down = False
+            Invalidate()
+            MyBase.OnMouseUp(mevent)
+        End Sub
+
+        Protected Overrides Sub OnPaint(pevent As PaintEventArgs)
+            ControlPaint.DrawButton(pevent.Graphics, ClientRectangle, If(_down, ButtonState.Pushed, ButtonState.Normal))
+            TextRenderer.DrawText(pevent.Graphics, Text, Font, ClientRectangle, ForeColor,
+                                  TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine)
         End Sub
     End Class
 

@@ -133,6 +133,7 @@ Namespace DevComponents.DotNetBar
     ''' <summary>Holds the context menus of a form; it is not shown itself.</summary>
     Public Class ContextMenuBar
         Inherits Control
+        Implements ComponentModel.ISupportInitialize
 
         Private ReadOnly _menus As New Dictionary(Of BaseItem, ContextMenuStrip)
 
@@ -155,6 +156,12 @@ Namespace DevComponents.DotNetBar
                 _menus(item) = menu
             End If
             control.ContextMenuStrip = menu
+        End Sub
+
+        Public Sub BeginInit() Implements ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ComponentModel.ISupportInitialize.EndInit
         End Sub
 
         Protected Overrides Sub Dispose(disposing As Boolean)

@@ -37,6 +37,15 @@ Namespace DevComponents.DotNetBar
         Friend Owner As TabStrip
 
         Public Property AttachedControl As Control
+            Get
+                Return _attached
+            End Get
+            Set(value As Control)
+                _attached = value
+                If Owner IsNot Nothing Then Owner.ShowAttached()
+            End Set
+        End Property
+        Private _attached As Control
 
         Public Overrides Property Text As String
             Get
@@ -218,7 +227,7 @@ Namespace DevComponents.DotNetBar
             Invalidate()
         End Sub
 
-        Private Sub ShowAttached()
+        Friend Sub ShowAttached()
             If Not AutoSelectAttachedControl Then Return
             For Each page In Tabs
                 If page.AttachedControl Is Nothing Then Continue For
@@ -375,6 +384,11 @@ Namespace DevComponents.DotNetBar
         Protected Overrides Sub OnBackColorChanged(e As EventArgs)
             MyBase.OnBackColorChanged(e)
             _strip.BackColor = BackColor
+        End Sub
+
+        Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
+            MyBase.OnControlAdded(e)
+            _strip.ShowAttached()
         End Sub
 
         Public Sub BeginInit() Implements ComponentModel.ISupportInitialize.BeginInit
