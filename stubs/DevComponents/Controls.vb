@@ -104,8 +104,6 @@ Namespace DevComponents.DotNetBar
 
         Public Property SelectedColorImageRectangle As Rectangle
 
-        Public Event SelectedColorChanged As EventHandler
-
         Public Property SelectedColor As Color
             Get
                 Return _selectedColor
@@ -114,7 +112,6 @@ Namespace DevComponents.DotNetBar
                 If value = _selectedColor Then Return
                 _selectedColor = value
                 Invalidate()
-                RaiseEvent SelectedColorChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -148,8 +145,6 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Public ReadOnly Property Style As New ItemStyle
-        Public ReadOnly Property StyleMouseDown As New ItemStyle
-        Public ReadOnly Property StyleMouseOver As New ItemStyle
         Public Property CanvasColor As Color = SystemColors.Control
         Public Property ColorSchemeStyle As eDotNetBarStyle
         Public Property DisabledBackColor As Color = Color.Empty

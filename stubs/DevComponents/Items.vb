@@ -28,7 +28,7 @@ Namespace DevComponents.DotNetBar
         Public Event Click As EventHandler
 
         ''' <summary>Raises Click, as a press on the item does.</summary>
-        Public Sub RaiseClick()
+        Friend Sub RaiseClick()
             OnClick(EventArgs.Empty)
         End Sub
 
@@ -77,20 +77,9 @@ Namespace DevComponents.DotNetBar
         End Function
     End Class
 
-    ''' <summary>An entry with a check mark.</summary>
+    ''' <summary>An entry with a check mark; the screens only place it in a list, so it has no menu entry here.</summary>
     Public Class CheckBoxItem
         Inherits BaseItem
-
-        Public Property Checked As Boolean
-
-        Friend Overrides Function CreateMenuItem() As ToolStripItem
-            Dim entry As New ToolStripMenuItem(Text) With {.Name = Name, .Enabled = Enabled, .Checked = Checked, .CheckOnClick = True}
-            AddHandler entry.Click, Sub()
-                                        Checked = entry.Checked
-                                        RaiseClick()
-                                    End Sub
-            Return entry
-        End Function
     End Class
 
     ''' <summary>A container of items laid out as a gallery; it has no menu entry of its own.</summary>
