@@ -174,7 +174,14 @@ Namespace DevComponents.DotNetBar.Controls
             Controls.Add(_watermark)
             AddHandler _custom.Click, Sub() RaiseEvent ButtonCustomClick(Me, EventArgs.Empty)
             AddHandler _custom2.Click, Sub() RaiseEvent ButtonCustom2Click(Me, EventArgs.Empty)
-            AddHandler _watermark.MouseDown, Sub() Focus()
+            ' A press on the watermark is a press on the text box.
+            AddHandler _watermark.MouseDown, Sub(sender, e)
+                                                  Focus()
+                                                  OnMouseDown(Shifted(e))
+                                              End Sub
+            AddHandler _watermark.MouseUp, Sub(sender, e) OnMouseUp(Shifted(e))
+            AddHandler _watermark.Click, Sub(sender, e) OnClick(e)
+            AddHandler _watermark.MouseClick, Sub(sender, e) OnMouseClick(Shifted(e))
         End Sub
 
         Public ReadOnly Property Border As New ElementStyle
@@ -205,6 +212,10 @@ Namespace DevComponents.DotNetBar.Controls
                 ShowWatermark()
             End Set
         End Property
+
+        Private Function Shifted(e As MouseEventArgs) As MouseEventArgs
+            Return New MouseEventArgs(e.Button, e.Clicks, e.X + _watermark.Left, e.Y + _watermark.Top, e.Delta)
+        End Function
 
         Private Sub ShowWatermark()
             Dim show = _watermark.Text <> "" AndAlso Text = "" AndAlso
