@@ -95,3 +95,34 @@ CREATE TABLE IF NOT EXISTS cs2002.computer (
   com_ip varchar(50) NOT NULL DEFAULT '',
   PRIMARY KEY (com_name)
 );
+
+-- CsLog.Save: data-change log (MemberLogRepository reads the member rows' password changes from it).
+CREATE TABLE IF NOT EXISTS cs2002log.cslog (
+  cl_auto bigint NOT NULL AUTO_INCREMENT,
+  cl_datetime varchar(14) NOT NULL DEFAULT '',
+  cl_db varchar(50) NOT NULL DEFAULT '',
+  cl_table varchar(100) NOT NULL DEFAULT '',
+  cl_kind varchar(20) NOT NULL DEFAULT '',
+  cl_key varchar(100) NOT NULL DEFAULT '',
+  cl_user varchar(20) NOT NULL DEFAULT '',
+  cl_computer varchar(100) NOT NULL DEFAULT '',
+  cl_memo text NULL,
+  cl_row mediumtext NULL,
+  PRIMARY KEY (cl_auto),
+  KEY (cl_table, cl_kind)
+);
+
+-- MeData: the notes.
+CREATE TABLE IF NOT EXISTS cs2002.me (
+  me_auto bigint NOT NULL AUTO_INCREMENT,
+  me_ymd varchar(8) NOT NULL DEFAULT '',
+  me_gubun varchar(2) NOT NULL DEFAULT '',
+  me_songsin varchar(100) NOT NULL DEFAULT '',
+  me_susin varchar(100) NOT NULL DEFAULT '',
+  me_time varchar(20) NOT NULL DEFAULT '',
+  me_neyong text NULL,
+  me_chk varchar(2) NOT NULL DEFAULT '0',
+  me_datagubun varchar(10) NOT NULL DEFAULT '',
+  PRIMARY KEY (me_auto),
+  KEY (me_ymd)
+);
