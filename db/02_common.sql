@@ -126,3 +126,20 @@ CREATE TABLE IF NOT EXISTS cs2002.me (
   PRIMARY KEY (me_auto),
   KEY (me_ymd)
 );
+
+-- clsCommon.GonghyuCheck: public holidays besides Sundays.
+CREATE TABLE IF NOT EXISTS cs2002.gonghyu (
+  gh_ymd varchar(8) NOT NULL,
+  gh_myung varchar(50) NOT NULL DEFAULT '',
+  PRIMARY KEY (gh_ymd)
+);
+
+-- clsCalcModule.getJumdanga: point unit prices from jd_ymd on (saup/yuhyung '' = all).
+CREATE TABLE IF NOT EXISTS cs2002.jumdanga (
+  jd_saup varchar(2) NOT NULL DEFAULT '',
+  jd_yuhyung varchar(2) NOT NULL DEFAULT '',
+  jd_hanbang varchar(1) NOT NULL DEFAULT '0',
+  jd_ymd varchar(8) NOT NULL,
+  jd_danga double NOT NULL DEFAULT 0,
+  PRIMARY KEY (jd_saup, jd_yuhyung, jd_hanbang, jd_ymd)
+);

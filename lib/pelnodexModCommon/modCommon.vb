@@ -142,7 +142,7 @@ Namespace pelnodexModCommon
 
         ''' <summary>Maps a column to a property: by name, else by the name without its table prefix and underscores
         ''' (hdl_lab_satisfy → Labsatisfy, doctor_code → Code).</summary>
-        Private Function ColumnProperty(t As Type, column As String) As PropertyInfo
+        Friend Function ColumnProperty(t As Type, column As String) As PropertyInfo
             Dim flags = BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase
             Dim p = t.GetProperty(column, flags)
             If p Is Nothing AndAlso column.Contains("_") Then
