@@ -1,5 +1,5 @@
 -- The common library's tables (lib/pelnodexModCommon): site setup, businesses, the baselist settings,
--- their change log, the program login log, the error log, computers, notes, and the database of table
+-- their change log, the program login log, the error log, the data-change log, notes, and the database of table
 -- templates that TableCreate copies monthly tables from.
 CREATE DATABASE IF NOT EXISTS cstemplate CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;
 
@@ -89,12 +89,6 @@ CREATE TABLE IF NOT EXISTS cs2002log.errlog (
   PRIMARY KEY (el_auto)
 );
 
--- ComputerIPSeek: the site's computers.
-CREATE TABLE IF NOT EXISTS cs2002.computer (
-  com_name varchar(100) NOT NULL,
-  com_ip varchar(50) NOT NULL DEFAULT '',
-  PRIMARY KEY (com_name)
-);
 
 -- CsLog.Save: data-change log (MemberLogRepository reads the member rows' password changes from it).
 CREATE TABLE IF NOT EXISTS cs2002log.cslog (

@@ -8,7 +8,7 @@ Imports pelnodexVarSetup.clsVarSetup
 
 Namespace pelnodexModCommon
 
-    Public Module modCommon
+    Partial Public Module modCommon
 
         ''' <summary>The program's open connection to the database server.</summary>
         Public myCon As MySqlConnection

@@ -68,6 +68,14 @@ Namespace pelnodexVarSetup
                 {"060", "kSetup31"}, {"061", "kSetup32"}}
         End Class
 
+        ''' <summary>A table that modCommon.TableCreate makes from its template when it is missing.</summary>
+        Public Class CreateTableRecord
+            Public Property Database As String
+            Public Property TableName As String
+            ''' <summary>The template set ("" for the main database's tables, "jinryo"/"hjinryo" for visit tables).</summary>
+            Public Property DataDir As String = ""
+        End Class
+
     End Class
 
 End Namespace
