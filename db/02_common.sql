@@ -137,3 +137,22 @@ CREATE TABLE IF NOT EXISTS cs2002.jumdanga (
   jd_danga double NOT NULL DEFAULT 0,
   PRIMARY KEY (jd_saup, jd_yuhyung, jd_hanbang, jd_ymd)
 );
+
+-- modCommon.bshJinchalSeek: the ward history of inpatient stays (attending doctor from bsh_ymd on).
+CREATE TABLE IF NOT EXISTS cs2002.bsh (
+  bsh_chart varchar(8) NOT NULL,
+  bsh_ibymd varchar(8) NOT NULL,
+  bsh_ymd varchar(8) NOT NULL,
+  bsh_bscode varchar(9) NOT NULL DEFAULT '',
+  bsh_jinchal varchar(10) NOT NULL DEFAULT '',
+  PRIMARY KEY (bsh_chart, bsh_ibymd, bsh_ymd)
+);
+
+-- modCommon.roomClassCodeSeek: the beds (ward, room-class fee code) from bs_ymd on.
+CREATE TABLE IF NOT EXISTS cs2002.bs (
+  bs_code varchar(9) NOT NULL,
+  bs_ymd varchar(8) NOT NULL,
+  bs_ward varchar(10) NOT NULL DEFAULT '',
+  bs_class varchar(20) NOT NULL DEFAULT '',
+  PRIMARY KEY (bs_code, bs_ymd)
+);

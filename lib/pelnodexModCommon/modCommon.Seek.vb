@@ -39,6 +39,31 @@ Namespace pelnodexModCommon
             Return If(withCode, code & " " & name, name)
         End Function
 
+        ''' <summary>The attending doctor of an inpatient stay on ymd: the latest ward-history row (bsh) of the stay
+        ''' from ymd back, else the doctor of the admission (it).</summary>
+        Public Function bshJinchalSeek(con As MySqlConnection, chart As String, ibymd As String, ymd As String, bscode As String) As String
+            Dim j = DpQueryFirst(Of String)(con, "SELECT bsh_jinchal FROM bsh WHERE bsh_chart = @chart AND bsh_ibymd = @ibymd AND bsh_ymd <= @ymd ORDER BY bsh_ymd DESC LIMIT 1",
+                                            New With {chart, ibymd, ymd}, WSREC.DBDir)
+            If j Is Nothing Then j = DpQueryFirst(Of String)(con, "SELECT it_jinchal FROM it WHERE it_chart = @chart AND it_ibymd = @ibymd ORDER BY it_auto DESC LIMIT 1",
+                                                             New With {chart, ibymd}, WSREC.DBDir)
+            Return If(j, "")
+        End Function
+
+        ''' <summary>The room-class fee code of a bed on ymd (the bed row in effect then); ward receives the bed's ward.</summary>
+        Public Function roomClassCodeSeek(bscode As String, ymd As String, yuhyung As String, ByRef ward As String) As String
+            Dim dt = My_SELECT(myCon, "SELECT bs_class, bs_ward FROM bs WHERE bs_code = '" & MySqlHelper.EscapeString(bscode & "") & "' AND bs_ymd <= '" &
+                               MySqlHelper.EscapeString(ymd & "") & "' ORDER BY bs_ymd DESC LIMIT 1", WSREC.DBDir)
+            If dt.Rows.Count = 0 Then Return ""
+            ward = dt.Rows(0)("bs_ward").ToString()
+            Return dt.Rows(0)("bs_class").ToString()
+        End Function
+
+        ''' <summary>Readmission index of a stay: how many earlier stays of the patient ended (were discharged) by its admission day.</summary>
+        Public Function reIbwonIndexSeek(chart As String, ibymd As String, teymd As String, startymd As String, endymd As String, yuhyung As String) As Integer
+            Return DpQueryFirst(Of Integer)(myCon, "SELECT COUNT(*) FROM it WHERE it_chart = @chart AND it_ibymd < @ibymd AND it_teymd <> '' AND it_teymd <= @ibymd",
+                                            New With {chart, ibymd}, WSREC.DBDir)
+        End Function
+
         ''' <summary>IP address of a computer of the site ("" when unknown).</summary>
         Public Function ComputerIPSeek(computerName As String) As String
             Return If(DpQueryFirst(Of String)(myCon, "SELECT computer_ip FROM computer WHERE computer_name = @computerName", New With {computerName}, WSREC.DBDir), "")
