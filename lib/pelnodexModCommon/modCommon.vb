@@ -129,9 +129,7 @@ Namespace pelnodexModCommon
         ''' <summary>Opens a reader on a query in the named database; the caller disposes it.</summary>
         Public Function My_Reader(con As MySqlConnection, sql As String, Optional dbName As String = "") As MySqlDataReader
             UseDb(con, dbName)
-            Using cmd As New MySqlCommand(sql, con)
-                Return cmd.ExecuteReader()
-            End Using
+            Return New MySqlCommand(sql, con).ExecuteReader()
         End Function
 
         Public Function MyReader(con As MySqlConnection, sql As String, Optional dbName As String = "") As MySqlDataReader
