@@ -4,7 +4,7 @@ Namespace pelnodexModels.Cs2002
     ''' A row of cs2002.hemodialysislist (hdl_*): one patient's dialysis evaluation survey.
     ''' </summary>
     Public Class Hemodialysislist
-        Public Property Count As Double
+        Public Property Count As Integer
         Public Property Labsatisfy As Double
         Public Property Apsatisfy As String
         Public Property Capsatisfy As String
