@@ -19,6 +19,16 @@ Namespace DevComponents.DotNetBar
         Public Property SymbolSize As Single
         Public Property SymbolColor As Color = Color.Empty
 
+        ''' <summary>Whether the text is drawn bold.</summary>
+        Public Property FontBold As Boolean
+            Get
+                Return Font.Bold
+            End Get
+            Set(value As Boolean)
+                Font = New Font(Font, If(value, Font.Style Or FontStyle.Bold, Font.Style And Not FontStyle.Bold))
+            End Set
+        End Property
+
         Public Property TextAlignment As StringAlignment
             Get
                 Return _textAlignment
