@@ -163,7 +163,7 @@ Namespace DevComponents.DotNetBar.Controls
 
         Private ReadOnly _custom As New EdgeButton() With {.Dock = DockStyle.Right, .Visible = False, .Cursor = Cursors.Default, .TabStop = False}
         Private ReadOnly _custom2 As New EdgeButton() With {.Dock = DockStyle.Right, .Visible = False, .Cursor = Cursors.Default, .TabStop = False}
-        Private ReadOnly _watermark As New Label() With {.ForeColor = SystemColors.GrayText, .BackColor = Color.Transparent, .AutoSize = False, .Visible = False, .Cursor = Cursors.IBeam}
+        Private ReadOnly _watermark As New WatermarkView() With {.Visible = False, .Cursor = Cursors.IBeam}
         Private _watermarkBehavior As eWatermarkBehavior = eWatermarkBehavior.HideOnFocus
 
         Public Sub New()
@@ -251,6 +251,23 @@ Namespace DevComponents.DotNetBar.Controls
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             If e.KeyCode = Keys.Enter AndAlso PreventEnterBeep AndAlso Not Multiline Then e.SuppressKeyPress = True
             MyBase.OnKeyDown(e)
+        End Sub
+    End Class
+
+    ''' <summary>The grey watermark text over an empty text box (a plain control, so that searches for labels
+    ''' do not take it for one).</summary>
+    Friend Class WatermarkView
+        Inherits Control
+
+        Public Sub New()
+            SetStyle(ControlStyles.Selectable, False)
+            SetStyle(ControlStyles.ResizeRedraw, True)
+            TabStop = False
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, SystemColors.GrayText,
+                                  TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis)
         End Sub
     End Class
 
