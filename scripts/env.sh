@@ -3,10 +3,13 @@
 # when there is no display.
 ROOT="$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)"
 export MONO_IOMAP=all
+# The program runs on Korean Windows: Korean culture (dates as yyyy-MM-dd) and Korean fonts.
+export LANG=ko_KR.UTF-8
 need=""
 command -v mono >/dev/null || need="$need mono-complete"
 command -v mariadbd >/dev/null || need="$need mariadb-server"
 command -v Xvfb >/dev/null || need="$need xvfb xauth"
+[ -d /usr/share/fonts/truetype/nanum ] || need="$need fonts-nanum"
 if [ -n "$need" ]; then
   apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null
 fi
