@@ -4,10 +4,10 @@ Namespace ConvenientLib.Common.Sqls
 
     Public Class DataReaderEx
         ''' <summary>Sets each property of target from the reader's current row: the column of the property's name,
-        ''' or of it with a table prefix and underscores (hdb_only_day → Onlyday). NULL leaves the property as it is.</summary>
+        ''' or of it without its table prefix and underscores (pelnodexModels.ColumnMap: hdb_only_day → Onlyday). NULL leaves the property as it is.</summary>
         Public Shared Sub SetProperties(Of T)(target As T, dr As IDataReader)
             For i = 0 To dr.FieldCount - 1
-                Dim p = pelnodexModCommon.modCommon.ColumnProperty(target.GetType(), dr.GetName(i))
+                Dim p = pelnodexModels.ColumnMap.FindProperty(target.GetType(), dr.GetName(i))
                 If p Is Nothing OrElse Not p.CanWrite OrElse dr.IsDBNull(i) Then Continue For
                 Dim v = dr.GetValue(i)
                 Dim pt = If(Nullable.GetUnderlyingType(p.PropertyType), p.PropertyType)

@@ -1,3 +1,5 @@
+Imports pelnodexModels
+
 Namespace pelnodexModCommon
 
     ''' <summary>One baselist row as GetList/GetModel return it (the columns not selected stay Nothing).</summary>
@@ -36,6 +38,20 @@ Namespace pelnodexModCommon
             Return If(GetList(columns, whereTail).FirstOrDefault(), New BaseListModel)
         End Function
 
+        ''' <summary>The prescription barcode label layouts: one row ("처방바코드", type name) per BarcodeType with
+        ''' LineCount in bl_myung and FontSize, YTerm, ToyakX, YongbupX, MyungWidth in bl_etc1-5.</summary>
+        Public Class 처방바코드
+            Public Shared Function GetSettings(barcodeType As BarcodeType) As BarcodeCustomSettings
+                Dim r = clsBaseList.Get_DataTable("처방바코드", barcodeType.ToString(), "bl_myung", "bl_etc1", "bl_etc2", "bl_etc3", "bl_etc4", "bl_etc5")
+                Dim v = Function(i As Integer) If(r.Rows.Count = 0, 0, Val(r.Rows(0)(i) & ""))
+                Return New BarcodeCustomSettings With {.BarcodeType = barcodeType, .LineCount = CInt(v(0)), .FontSize = CSng(v(1)), .YTerm = CSng(v(2)),
+                                                       .ToyakX = CSng(v(3)), .YongbupX = CSng(v(4)), .MyungWidth = CInt(v(5))}
+            End Function
+
+            Public Shared Sub SaveSettings(s As BarcodeCustomSettings)
+                clsBaseList.Replace("처방바코드", s.BarcodeType.ToString(), s.LineCount, s.FontSize, s.YTerm, s.ToyakX, s.YongbupX, s.MyungWidth)
+            End Sub
+        End Class
         Public Class CsMedi
             Public Shared Property Key As String
                 Get

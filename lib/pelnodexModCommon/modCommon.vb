@@ -138,23 +138,15 @@ Namespace pelnodexModCommon
 
         Private ReadOnly mappedTypes As New HashSet(Of Type)
 
-        ''' <summary>Maps a column to a property: by name, else by the name without its table prefix and underscores
-        ''' (hdl_lab_satisfy → Labsatisfy, doctor_code → Code).</summary>
-        Friend Function ColumnProperty(t As Type, column As String) As PropertyInfo
-            Dim flags = BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase
-            Dim p = t.GetProperty(column, flags)
-            If p Is Nothing AndAlso column.Contains("_") Then
-                p = t.GetProperty(column.Substring(column.IndexOf("_"c) + 1).Replace("_", ""), flags)
-            End If
-            If p Is Nothing Then p = t.GetProperty(column.Replace("_", ""), flags)
-            Return p
-        End Function
-
+        ''' <summary>Lets Dapper fill T from prefixed columns by the models' rule (pelnodexModels.ColumnMap): the models at
+        ''' once, any other class on its first query.</summary>
         Private Sub MapType(t As Type)
+            pelnodexModels.ColumnMap.Register()
             SyncLock mappedTypes
                 If mappedTypes.Contains(t) OrElse t.IsPrimitive OrElse t Is GetType(String) OrElse t Is GetType(Decimal) OrElse
-                   t Is GetType(Date) OrElse Nullable.GetUnderlyingType(t) IsNot Nothing Then Return
-                SqlMapper.SetTypeMap(t, New CustomPropertyTypeMap(t, Function(tt, col) ColumnProperty(tt, col)))
+                   t Is GetType(Date) OrElse Nullable.GetUnderlyingType(t) IsNot Nothing OrElse
+                   (t.Namespace IsNot Nothing AndAlso t.Namespace.StartsWith("pelnodexModels.")) Then Return
+                SqlMapper.SetTypeMap(t, New CustomPropertyTypeMap(t, AddressOf pelnodexModels.ColumnMap.FindProperty))
                 mappedTypes.Add(t)
             End SyncLock
         End Sub
