@@ -294,3 +294,51 @@ Namespace DevExpress.Data.Mask
     End Class
 
 End Namespace
+
+Namespace DevExpress.XtraEditors.Controls
+
+    ''' <summary>The list of a ComboBoxEdit: its combo box's own items, with AddRange taking any collection.</summary>
+    Public Class ComboBoxItemCollection
+        Implements IEnumerable
+
+        Private ReadOnly _list As ComboBox.ObjectCollection
+
+        Friend Sub New(list As ComboBox.ObjectCollection)
+            _list = list
+        End Sub
+
+        Default Public Property Item(index As Integer) As Object
+            Get
+                Return _list(index)
+            End Get
+            Set(value As Object)
+                _list(index) = value
+            End Set
+        End Property
+
+        Public ReadOnly Property Count As Integer
+            Get
+                Return _list.Count
+            End Get
+        End Property
+
+        Public Function Add(value As Object) As Integer
+            Return _list.Add(value)
+        End Function
+
+        Public Sub AddRange(values As ICollection)
+            Dim all(values.Count - 1) As Object
+            values.CopyTo(all, 0)
+            _list.AddRange(all)
+        End Sub
+
+        Public Sub Clear()
+            _list.Clear()
+        End Sub
+
+        Public Function GetEnumerator() As IEnumerator Implements IEnumerable.GetEnumerator
+            Return _list.GetEnumerator()
+        End Function
+    End Class
+
+End Namespace

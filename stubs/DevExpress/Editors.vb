@@ -144,7 +144,7 @@ Namespace DevExpress.XtraEditors
 
         ''' <summary>A picture beside the text is put at the side ImageAlignToText names, the text after it.</summary>
         Private Sub ShowImage()
-            Image = _imageOptions.Image
+            Image = _imageOptions.Picture()
             If Image Is Nothing Then Return
             Select Case _imageAlignToText
                 Case ImageAlignToText.LeftTop, ImageAlignToText.LeftCenter, ImageAlignToText.LeftBottom
@@ -223,7 +223,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Private Sub ImageChanged(sender As Object, e As EventArgs) Handles _imageOptions.Changed
-            Image = _imageOptions.Image
+            Image = _imageOptions.Picture()
             If Image IsNot Nothing Then
                 ImageAlign = _imageOptions.Alignment
                 If ImageAlign <> ContentAlignment.MiddleCenter Then TextImageRelation = TextImageRelation.ImageBeforeText

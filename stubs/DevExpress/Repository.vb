@@ -141,13 +141,13 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemComboBox
         Inherits RepositoryItemButtonEdit
 
-        Private ReadOnly _items As ComboBox.ObjectCollection
+        Private ReadOnly _items As ComboBoxItemCollection
 
-        Friend Sub New(items As ComboBox.ObjectCollection)
-            _items = items
+        Friend Sub New(list As ComboBox.ObjectCollection)
+            _items = New ComboBoxItemCollection(list)
         End Sub
 
-        Public ReadOnly Property Items As ComboBox.ObjectCollection
+        Public ReadOnly Property Items As ComboBoxItemCollection
             Get
                 Return _items
             End Get

@@ -215,7 +215,7 @@ Namespace DevExpress.XtraTab
             ' RightToLeft flow: the last button goes in first so the buttons read in their own order.
             For i = _headerButtons.Count - 1 To 0 Step -1
                 Dim hb = _headerButtons(i)
-                Dim b As New Button With {.Text = hb.Caption, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink,
+                Dim b As New Button With {.Text = ButtonText(hb), .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink,
                     .Visible = hb.Visible, .Enabled = hb.Enabled, .Tag = hb, .Margin = New System.Windows.Forms.Padding(1, 0, 1, 0),
                     .Font = Font, .Height = Math.Max(18, ItemSize.Height - 2), .FlatStyle = FlatStyle.System}
                 If hb.Width > 0 Then b.AutoSize = False : b.Width = hb.Width
@@ -225,6 +225,17 @@ Namespace DevExpress.XtraTab
             PlaceStrip()
         End Sub
 
+        ''' <summary>A glyph button shows its caption; the predefined kinds show their sign.</summary>
+        Private Shared Function ButtonText(hb As CustomHeaderButton) As String
+            Select Case hb.Kind
+                Case ButtonPredefines.Delete : Return "✕"
+                Case ButtonPredefines.Combo : Return "▾"
+                Case ButtonPredefines.Ellipsis : Return "…"
+                Case ButtonPredefines.OK : Return "✓"
+                Case Else : Return hb.Caption
+            End Select
+        End Function
+
         Private Sub HeaderButtonClicked(sender As Object, e As EventArgs)
             Dim hb = CType(CType(sender, Control).Tag, CustomHeaderButton)
             RaiseEvent CustomHeaderButtonClick(Me, New CustomHeaderButtonEventArgs(hb))
@@ -233,7 +244,7 @@ Namespace DevExpress.XtraTab
         Private Sub HeaderButtonChanged(hb As CustomHeaderButton) Handles _headerButtons.ButtonChanged
             If _strip Is Nothing Then Return
             For Each b As Control In _strip.Controls
-                If b.Tag Is hb Then b.Text = hb.Caption : b.Visible = hb.Visible : b.Enabled = hb.Enabled
+                If b.Tag Is hb Then b.Text = ButtonText(hb) : b.Visible = hb.Visible : b.Enabled = hb.Enabled
             Next
             PlaceStrip()
         End Sub
@@ -290,6 +301,10 @@ Namespace DevExpress.XtraTab.Buttons
 
         Public Sub New()
             MyBase.New(ButtonPredefines.Glyph)
+        End Sub
+
+        Public Sub New(kind As ButtonPredefines)
+            MyBase.New(kind)
         End Sub
 
         Public Sub New(kind As ButtonPredefines, caption As String, width As Integer, enabled As Boolean, visible As Boolean,

@@ -208,8 +208,34 @@ Namespace DevExpress.Utils
                 _alignment = value : RaiseEvent Changed(Me, EventArgs.Empty)
             End Set
         End Property
+        Private _svgImage As Svg.SvgImage
+        Private _svgImageSize As Size
+
         Public Property SvgImage As Svg.SvgImage
+            Get
+                Return _svgImage
+            End Get
+            Set(value As Svg.SvgImage)
+                _svgImage = value : RaiseEvent Changed(Me, EventArgs.Empty)
+            End Set
+        End Property
+
         Public Property SvgImageSize As Size
+            Get
+                Return _svgImageSize
+            End Get
+            Set(value As Size)
+                _svgImageSize = value : RaiseEvent Changed(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        ''' <summary>The picture to show: Image, or else the SvgImage's picture at SvgImageSize.</summary>
+        Friend Function Picture() As Image
+            If _image IsNot Nothing Then Return _image
+            If _svgImage Is Nothing OrElse _svgImage.Picture Is Nothing Then Return Nothing
+            If _svgImageSize.IsEmpty OrElse _svgImageSize = _svgImage.Picture.Size Then Return _svgImage.Picture
+            Return New Bitmap(_svgImage.Picture, _svgImageSize)
+        End Function
     End Class
 
     <Serializable>
@@ -235,9 +261,24 @@ End Namespace
 
 Namespace DevExpress.Utils.Svg
 
-    ''' <summary>A vector image from the designers' resources; kept, drawn by nothing here.</summary>
+    ''' <summary>
+    ''' A vector image of the designers' resources. The stand-in draws no vector data: an SvgImage
+    ''' made from a picture (the module's resources are pictures) is shown as that picture.
+    ''' </summary>
     <Serializable>
     Public Class SvgImage
+        Friend ReadOnly Picture As Image
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(picture As Image)
+            Me.Picture = picture
+        End Sub
+
+        Public Shared Widening Operator CType(picture As Image) As SvgImage
+            Return If(picture Is Nothing, Nothing, New SvgImage(picture))
+        End Operator
     End Class
 
 End Namespace
