@@ -468,16 +468,20 @@ Namespace DevExpress.XtraEditors
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
 
-        ''' <summary>A checked radio-style edit stays checked when clicked again; a read-only one never changes.</summary>
+        ''' <summary>
+        ''' Click is raised while Checked still holds the state before the click; then the state turns.
+        ''' A checked radio-style edit stays checked when clicked again; a read-only one never changes.
+        ''' </summary>
         Protected Overrides Sub OnClick(e As EventArgs)
+            If Not AutoCheck Then MyBase.OnClick(e) : Return
             Dim keep = _properties.ReadOnly OrElse (InRadioGroup AndAlso Checked)
-            If keep AndAlso AutoCheck Then
-                AutoCheck = False
+            AutoCheck = False
+            Try
                 MyBase.OnClick(e)
+            Finally
                 AutoCheck = True
-            Else
-                MyBase.OnClick(e)
-            End If
+            End Try
+            If Not keep Then Checked = Not Checked
         End Sub
 
         Protected Overrides Sub OnPaint(pevent As PaintEventArgs)
