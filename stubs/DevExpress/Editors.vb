@@ -298,6 +298,8 @@ Namespace DevExpress.XtraEditors
                     [ReadOnly] = _properties.ReadOnly
                 Case NameOf(RepositoryItemTextEdit.PasswordChar)
                     PasswordChar = _properties.PasswordChar
+                Case NameOf(RepositoryItem.AutoHeight)
+                    AutoSize = _properties.AutoHeight
             End Select
         End Sub
 
@@ -736,7 +738,8 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             Format = DateTimePickerFormat.Custom
-            CustomFormat = "yyyy-MM-dd"
+            _isNull = True
+            ShowFormat()
         End Sub
 
         Public ReadOnly Property Properties As RepositoryItemDateEdit

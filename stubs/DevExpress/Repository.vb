@@ -31,7 +31,17 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
 
         Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property AutoHeight As Boolean = True
+        Private _autoHeight As Boolean = True
+
+        ''' <summary>False keeps the editor at the height it is given instead of its font's height.</summary>
+        Public Property AutoHeight As Boolean
+            Get
+                Return _autoHeight
+            End Get
+            Set(value As Boolean)
+                _autoHeight = value : OnChanged(NameOf(AutoHeight))
+            End Set
+        End Property
 
         Public Property [ReadOnly] As Boolean
             Get
