@@ -24,8 +24,6 @@ Namespace DevExpress.XtraBars
         Public Property Caption As String = ""
         Public Property Id As Integer
         Public Property Name As String = ""
-        Public Property Enabled As Boolean = True
-        Public Property ImageOptions As New DevExpress.Utils.ImageOptions
 
         Public Sub PerformClick()
             RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
@@ -34,14 +32,6 @@ Namespace DevExpress.XtraBars
 
     Public Class BarButtonItem
         Inherits BarItem
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(manager As BarManager, caption As String)
-            Me.Caption = caption
-            If manager IsNot Nothing Then manager.Items.Add(Me)
-        End Sub
     End Class
 
     Public Class BarItems
@@ -101,13 +91,7 @@ Namespace DevExpress.XtraBars
             Me.Item = item
         End Sub
 
-        Public Sub New(item As BarItem, beginGroup As Boolean)
-            Me.Item = item
-            Me.BeginGroup = beginGroup
-        End Sub
-
         Public ReadOnly Property Item As BarItem
-        Public Property BeginGroup As Boolean
     End Class
 
     Public Class LinksInfo
@@ -135,16 +119,11 @@ Namespace DevExpress.XtraBars
         Public Property Name As String = ""
         Public ReadOnly Property LinksPersistInfo As New LinksInfo
 
-        Public Sub AddItem(item As BarItem)
-            LinksPersistInfo.Add(New LinkPersistInfo(item))
-        End Sub
-
         Public Sub ShowPopup(position As Point)
             Dim menu As New ContextMenuStrip()
             For Each link In LinksPersistInfo
-                If link.BeginGroup AndAlso menu.Items.Count > 0 Then menu.Items.Add(New ToolStripSeparator())
                 Dim item = link.Item
-                Dim mi As New ToolStripMenuItem(item.Caption, item.ImageOptions.Image) With {.Enabled = item.Enabled}
+                Dim mi As New ToolStripMenuItem(item.Caption)
                 AddHandler mi.Click, Sub() item.PerformClick()
                 menu.Items.Add(mi)
             Next

@@ -7,38 +7,26 @@ Namespace DevExpress.XtraEditors.Controls
         Glyph
         Combo
         Delete
-        Ellipsis
-        OK
     End Enum
 
     Public Enum TextEditStyles
         Standard
         DisableTextEditor
-        HideTextEditor
     End Enum
 
     Public Enum CheckBoxStyle
         [Default]
-        CheckBox
-        Radio
         SvgRadioButton1
     End Enum
 
     Public Enum CameraMenuItemVisibility
         Auto
-        Always
         Never
     End Enum
 
     Public Enum BorderStyles
         [Default]
         NoBorder
-        Simple
-        Flat
-        HotFlat
-        UltraFlat
-        Style3D
-        Office2003
     End Enum
 
     Public Class EditorButtonImageOptions
@@ -51,10 +39,6 @@ Namespace DevExpress.XtraEditors.Controls
         Private _caption As String = ""
         Private _visible As Boolean = True
         Private _enabled As Boolean = True
-
-        Public Sub New()
-            Me.New(ButtonPredefines.Ellipsis)
-        End Sub
 
         Public Sub New(kind As ButtonPredefines)
             Me.Kind = kind
@@ -162,9 +146,6 @@ Namespace DevExpress.XtraEditors.Controls
 
     ''' <summary>One choice of a RadioGroup: the value it stands for and the text it shows.</summary>
     Public Class RadioGroupItem
-        Public Sub New()
-        End Sub
-
         Public Sub New(value As Object, description As String)
             Me.Value = value
             Me.Description = description
@@ -172,7 +153,6 @@ Namespace DevExpress.XtraEditors.Controls
 
         Public Property Value As Object
         Public Property Description As String = ""
-        Public Property Enabled As Boolean = True
 
         Public Overrides Function ToString() As String
             Return Description
@@ -181,10 +161,6 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Class RadioGroupItemCollection
         Inherits NotifyingCollection(Of RadioGroupItem)
-
-        Public Overloads Sub Add(value As Object, description As String)
-            Add(New RadioGroupItem(value, description))
-        End Sub
 
         Public Function GetItemIndexByValue(value As Object) As Integer
             For i = 0 To Count - 1
@@ -200,25 +176,11 @@ Namespace DevExpress.XtraEditors.Controls
         Friend Owner As CheckedListBoxControl
         Private _checkState As CheckState
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(value As Object)
             Me.Value = value
         End Sub
 
-        Public Sub New(value As Object, description As String)
-            Me.Value = value
-            Me.Description = description
-        End Sub
-
-        Public Sub New(value As Object, isChecked As Boolean)
-            Me.Value = value
-            _checkState = If(isChecked, CheckState.Checked, CheckState.Unchecked)
-        End Sub
-
         Public Property Value As Object
-        Public Property Description As String
 
         Public Property CheckState As CheckState
             Get
@@ -232,7 +194,6 @@ Namespace DevExpress.XtraEditors.Controls
         End Property
 
         Public Overrides Function ToString() As String
-            If Not String.IsNullOrEmpty(Description) Then Return Description
             Return If(Value Is Nothing, "", Value.ToString())
         End Function
     End Class
@@ -263,13 +224,13 @@ Namespace DevExpress.XtraEditors.Mask
             RaiseEvent Changed(Me, EventArgs.Empty)
         End Sub
 
-        Public Function [Get](name As String) As Object
+        Friend Function [Get](name As String) As Object
             Dim v As Object = Nothing
             _values.TryGetValue(name, v)
             Return v
         End Function
 
-        Public ReadOnly Property MaskExpression As String
+        Friend ReadOnly Property MaskExpression As String
             Get
                 Return If(TryCast([Get]("mask"), String), "")
             End Get
@@ -307,13 +268,10 @@ Namespace DevExpress.XtraEditors.Controls
             _list = list
         End Sub
 
-        Default Public Property Item(index As Integer) As Object
+        Default Public ReadOnly Property Item(index As Integer) As Object
             Get
                 Return _list(index)
             End Get
-            Set(value As Object)
-                _list(index) = value
-            End Set
         End Property
 
         Public ReadOnly Property Count As Integer

@@ -10,18 +10,7 @@ Namespace DevExpress.XtraEditors
 
     Public Enum ImageAlignToText
         None
-        LeftTop
         LeftCenter
-        LeftBottom
-        RightTop
-        RightCenter
-        RightBottom
-        TopLeft
-        TopCenter
-        TopRight
-        BottomLeft
-        BottomCenter
-        BottomRight
     End Enum
 
     Public Enum LabelAutoSizeMode
@@ -33,22 +22,16 @@ Namespace DevExpress.XtraEditors
 
     Public Enum LineLocation
         [Default]
-        Top
         Center
-        Bottom
-        Left
-        Right
     End Enum
 
     Public Enum LabelLineOrientation
         [Default]
         Horizontal
-        Vertical
     End Enum
 
     Public Enum RadioGroupItemsLayout
         [Default]
-        Columns
         Flow
     End Enum
 
@@ -132,7 +115,6 @@ Namespace DevExpress.XtraEditors
         Public Property LineLocation As LineLocation
         Public Property LineOrientation As LabelLineOrientation
         Public Property LineStyle As Drawing2D.DashStyle = Drawing2D.DashStyle.Solid
-        Public Property LineColor As Color
 
         Private Sub AppearanceChanged(sender As Object, e As EventArgs) Handles _appearance.Changed
             _appearance.ApplyTo(Me)
@@ -146,16 +128,12 @@ Namespace DevExpress.XtraEditors
         Private Sub ShowImage()
             Image = _imageOptions.Picture()
             If Image Is Nothing Then Return
-            Select Case _imageAlignToText
-                Case ImageAlignToText.LeftTop, ImageAlignToText.LeftCenter, ImageAlignToText.LeftBottom
-                    ImageAlign = ContentAlignment.MiddleLeft
-                    Padding = New Padding(Image.Width + 3, Padding.Top, Padding.Right, Padding.Bottom)
-                Case ImageAlignToText.RightTop, ImageAlignToText.RightCenter, ImageAlignToText.RightBottom
-                    ImageAlign = ContentAlignment.MiddleRight
-                    Padding = New Padding(Padding.Left, Padding.Top, Image.Width + 3, Padding.Bottom)
-                Case Else
-                    ImageAlign = _imageOptions.Alignment
-            End Select
+            If _imageAlignToText = ImageAlignToText.LeftCenter Then
+                ImageAlign = ContentAlignment.MiddleLeft
+                Padding = New Padding(Image.Width + 3, Padding.Top, Padding.Right, Padding.Bottom)
+            Else
+                ImageAlign = _imageOptions.Alignment
+            End If
         End Sub
 
         Private Sub FitHeight()
@@ -181,18 +159,11 @@ Namespace DevExpress.XtraEditors
                 MyBase.OnPaint(e)
             End If
             If _lineVisible Then
-                Dim sz = TextRenderer.MeasureText(Text, Font)
-                Using pen As New Pen(If(LineColor.IsEmpty, SystemColors.ControlDark, LineColor))
+                ' A horizontal line through the middle, after the text.
+                Dim x0 = Math.Min(Width, TextRenderer.MeasureText(Text, Font).Width + 4)
+                Using pen As New Pen(SystemColors.ControlDark)
                     pen.DashStyle = LineStyle
-                    If LineOrientation = LabelLineOrientation.Vertical Then
-                        e.Graphics.DrawLine(pen, Width \ 2, 0, Width \ 2, Height)
-                    Else
-                        Dim y = Height \ 2
-                        If LineLocation = LineLocation.Top Then y = 0
-                        If LineLocation = LineLocation.Bottom Then y = Height - 1
-                        Dim x0 = If(LineLocation = LineLocation.Center OrElse LineLocation = LineLocation.Default, Math.Min(Width, sz.Width + 4), 0)
-                        e.Graphics.DrawLine(pen, x0, y, Width, y)
-                    End If
+                    e.Graphics.DrawLine(pen, x0, Height \ 2, Width, Height \ 2)
                 End Using
             End If
         End Sub
@@ -236,7 +207,6 @@ Namespace DevExpress.XtraEditors
         Inherits SimpleButton
 
         Public Property DropDownControl As Object
-        Public Property MenuManager As Object
 
         Protected Overrides Sub OnClick(e As EventArgs)
             MyBase.OnClick(e)
@@ -258,7 +228,6 @@ Namespace DevExpress.XtraEditors
     Public Class TextEdit
         Inherits TextBox
 
-        Public Event EditValueChanged As EventHandler
         Private WithEvents _properties As RepositoryItemTextEdit
         Private _normalBackColor As Color = Color.Empty
 
@@ -285,10 +254,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Protected Overrides Sub OnTextChanged(e As EventArgs)
-            MyBase.OnTextChanged(e)
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-        End Sub
 
         Private Sub PropertiesChanged(name As String) Handles _properties.Changed
             Select Case name
@@ -415,11 +380,9 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' <summary>A drop-down list of check boxes; kept to its list and text.</summary>
+    ''' <summary>A drop-down list of check boxes; src only asks whether a control is one.</summary>
     Public Class CheckedComboBoxEdit
         Inherits ComboBox
-
-        Public ReadOnly Property Properties As New RepositoryItemCheckedComboBoxEdit
     End Class
 
     ''' <summary>
@@ -429,7 +392,6 @@ Namespace DevExpress.XtraEditors
     Public Class CheckEdit
         Inherits CheckBox
 
-        Public Event EditValueChanged As EventHandler
         Private WithEvents _properties As New RepositoryItemCheckEdit
 
         Public ReadOnly Property Properties As RepositoryItemCheckEdit
@@ -467,7 +429,6 @@ Namespace DevExpress.XtraEditors
                 Next
             End If
             MyBase.OnCheckedChanged(e)
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
 
         ''' <summary>
@@ -487,7 +448,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub OnPaint(pevent As PaintEventArgs)
-            If InRadioGroup OrElse _properties.CheckBoxOptions.Style = CheckBoxStyle.Radio OrElse _properties.CheckBoxOptions.Style = CheckBoxStyle.SvgRadioButton1 Then
+            If InRadioGroup OrElse _properties.CheckBoxOptions.Style = CheckBoxStyle.SvgRadioButton1 Then
                 ' Radio-style check edits show a round glyph.
                 pevent.Graphics.Clear(If(BackColor.A = 255, BackColor, If(Parent IsNot Nothing, Parent.BackColor, SystemColors.Control)))
                 Dim glyph = RadioButtonRenderer.GetGlyphSize(pevent.Graphics, VisualStyles.RadioButtonState.CheckedNormal)
@@ -613,7 +574,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnDrawItem(e As DrawItemEventArgs)
             If e.Index < 0 OrElse e.Index >= _items.Count Then Return
             Dim item = _items(e.Index)
-            Dim args As New ListBoxDrawItemEventArgs(item.ToString(), e.Index, e.Bounds, e.State, Font, ForeColor)
+            Dim args As New ListBoxDrawItemEventArgs(item.ToString())
             RaiseEvent DrawItem(Me, args)
             Dim selected = (e.State And DrawItemState.Selected) = DrawItemState.Selected
             Using back As New SolidBrush(If(selected, SystemColors.Highlight, If(args.Appearance.Options.UseBackColor, args.Appearance.BackColor, BackColor)))
@@ -638,18 +599,14 @@ Namespace DevExpress.XtraEditors
     Public Class ListBoxDrawItemEventArgs
         Inherits EventArgs
 
-        Public Sub New(item As Object, index As Integer, bounds As Rectangle, state As DrawItemState, font As Font, foreColor As Color)
+        Public Sub New(item As Object)
             Me.Item = item
-            Me.Index = index
-            Me.Bounds = bounds
-            Me.State = state
             Appearance = New AppearanceObject()
         End Sub
 
+        ''' <summary>The item's text.</summary>
         Public ReadOnly Property Item As Object
-        Public ReadOnly Property Index As Integer
-        Public ReadOnly Property Bounds As Rectangle
-        Public ReadOnly Property State As DrawItemState
+        ''' <summary>Colours and font to draw this item with; a handler may change them.</summary>
         Public ReadOnly Property Appearance As AppearanceObject
     End Class
 
@@ -657,8 +614,6 @@ Namespace DevExpress.XtraEditors
     Public Class ColorEdit
         Inherits Control
 
-        Public Event EditValueChanged As EventHandler
-        Public Event ColorChanged As EventHandler
         Private _color As Color = Color.Empty
 
         Public Sub New()
@@ -677,8 +632,6 @@ Namespace DevExpress.XtraEditors
                 If _color = value Then Return
                 _color = value
                 Invalidate()
-                RaiseEvent ColorChanged(Me, EventArgs.Empty)
-                RaiseEvent EditValueChanged(Me, EventArgs.Empty)
             End Set
         End Property
 
@@ -729,8 +682,6 @@ Namespace DevExpress.XtraEditors
     Public Class DateEdit
         Inherits DateTimePicker
 
-        Public Event EditValueChanged As EventHandler
-        Public Event DateTimeChanged As EventHandler
         Private WithEvents _properties As New RepositoryItemDateEdit
         Private _isNull As Boolean
         Private _setting As Boolean
@@ -777,7 +728,6 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Date)
                 If value < MinDate OrElse value > MaxDate Then SetNull() : Return
-                Dim changed = _isNull OrElse Me.Value <> value
                 _setting = True
                 Try
                     _isNull = False
@@ -786,7 +736,6 @@ Namespace DevExpress.XtraEditors
                 Finally
                     _setting = False
                 End Try
-                If changed Then RaiseChanged()
             End Set
         End Property
 
@@ -794,12 +743,6 @@ Namespace DevExpress.XtraEditors
             If _isNull Then Return
             _isNull = True
             ShowFormat()
-            RaiseChanged()
-        End Sub
-
-        Private Sub RaiseChanged()
-            RaiseEvent DateTimeChanged(Me, EventArgs.Empty)
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
 
         Private Function DisplayFormatString() As String
@@ -834,17 +777,12 @@ Namespace DevExpress.XtraEditors
             _isNull = False
             ShowFormat()
             MyBase.OnValueChanged(eventargs)
-            RaiseChanged()
         End Sub
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
             If _readOnly Then e.SuppressKeyPress = True : e.Handled = True : Return
             If (e.KeyCode = Keys.Delete OrElse e.KeyCode = Keys.Back) Then SetNull() : e.Handled = True : Return
             MyBase.OnKeyDown(e)
-        End Sub
-
-        Protected Overrides Sub OnDropDown(eventargs As EventArgs)
-            MyBase.OnDropDown(eventargs)
         End Sub
 
         Private Sub PropertiesChanged(name As String) Handles _properties.Changed
@@ -861,7 +799,6 @@ Namespace DevExpress.XtraEditors
     Public Class SpinEdit
         Inherits NumericUpDown
 
-        Public Event EditValueChanged As EventHandler
         Private WithEvents _properties As New RepositoryItemSpinEdit
 
         Public Sub New()
@@ -885,10 +822,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Protected Overrides Sub OnValueChanged(e As EventArgs)
-            MyBase.OnValueChanged(e)
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
-        End Sub
 
         Private Sub PropertiesChanged(name As String) Handles _properties.Changed
             Select Case name
@@ -965,7 +898,7 @@ Namespace DevExpress.XtraEditors
             Select Case name
                 Case NameOf(RepositoryItemRadioGroup.Items)
                     BuildButtons()
-                Case NameOf(RepositoryItemRadioGroup.ItemsLayout), NameOf(RepositoryItemRadioGroup.Columns)
+                Case NameOf(RepositoryItemRadioGroup.ItemsLayout)
                     PerformLayout()
                 Case NameOf(RepositoryItem.Appearance)
                     _properties.Appearance.ApplyTo(Me)
@@ -980,7 +913,7 @@ Namespace DevExpress.XtraEditors
             _buttons.Clear()
             _selectedIndex = -1
             For Each item In _properties.Items
-                Dim b As New RadioButton With {.Text = item.Description, .AutoSize = True, .Enabled = item.Enabled, .Tag = item}
+                Dim b As New RadioButton With {.Text = item.Description, .AutoSize = True, .Tag = item}
                 AddHandler b.CheckedChanged, AddressOf ButtonCheckedChanged
                 _buttons.Add(b)
                 Controls.Add(b)
@@ -997,7 +930,7 @@ Namespace DevExpress.XtraEditors
             If b.Checked Then SelectedIndex = _buttons.IndexOf(b)
         End Sub
 
-        ''' <summary>Flow puts the buttons side by side at their own width; the default layout gives each an equal column.</summary>
+        ''' <summary>Flow puts the buttons side by side at their own width; the default layout gives each an equal share of the width.</summary>
         Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
             MyBase.OnLayout(levent)
             If _buttons.Count = 0 Then Return
@@ -1009,14 +942,12 @@ Namespace DevExpress.XtraEditors
                     x += b.Width + 6
                 Next
             Else
-                Dim cols = If(_properties.Columns > 0, _properties.Columns, _buttons.Count)
-                Dim rows = CInt(Math.Ceiling(_buttons.Count / cols))
-                Dim w = Math.Max(1, (area.Width - 6) \ cols), h = Math.Max(1, area.Height \ rows)
+                Dim w = Math.Max(1, (area.Width - 6) \ _buttons.Count), h = area.Height
                 For i = 0 To _buttons.Count - 1
                     Dim b = _buttons(i)
                     b.AutoSize = False
                     b.Size = New Size(Math.Max(1, w - 4), Math.Min(h, Math.Max(b.PreferredSize.Height, Font.Height + 4)))
-                    b.Location = New Point(area.X + 3 + (i Mod cols) * w, area.Y + (i \ cols) * h + (h - b.Height) \ 2)
+                    b.Location = New Point(area.X + 3 + i * w, area.Y + (h - b.Height) \ 2)
                 Next
             End If
         End Sub
@@ -1154,8 +1085,7 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As BorderStyles)
                 _borderStyle = value
-                MyBase.BorderStyle = If(value = BorderStyles.NoBorder, System.Windows.Forms.BorderStyle.None,
-                                      If(value = BorderStyles.Style3D, System.Windows.Forms.BorderStyle.Fixed3D, System.Windows.Forms.BorderStyle.FixedSingle))
+                MyBase.BorderStyle = If(value = BorderStyles.NoBorder, System.Windows.Forms.BorderStyle.None, System.Windows.Forms.BorderStyle.FixedSingle)
             End Set
         End Property
 
@@ -1180,30 +1110,14 @@ Namespace DevExpress.XtraEditors.Controls
 
         Private ReadOnly _owner As CheckedListBoxControl
 
-        Public Sub New()
-        End Sub
-
         Friend Sub New(owner As CheckedListBoxControl)
             _owner = owner
         End Sub
 
         Public Overloads Function Add(value As Object) As Integer
-            Dim item = TryCast(value, CheckedListBoxItem)
-            If item Is Nothing Then item = New CheckedListBoxItem(value)
-            MyBase.Add(item)
+            MyBase.Add(New CheckedListBoxItem(value))
             Return Count - 1
         End Function
-
-        Public Overloads Function Add(value As Object, isChecked As Boolean) As Integer
-            MyBase.Add(New CheckedListBoxItem(value, isChecked))
-            Return Count - 1
-        End Function
-
-        Public Sub AddRange(items As CheckedListBoxItem())
-            For Each i In items
-                MyBase.Add(i)
-            Next
-        End Sub
 
         Protected Overrides Sub InsertItem(index As Integer, item As CheckedListBoxItem)
             MyBase.InsertItem(index, item)

@@ -9,11 +9,9 @@ Namespace DevExpress.Utils.Layout
         LeftToRight
         RightToLeft
         TopDown
-        BottomUp
     End Enum
 
     Public Enum TablePanelEntityStyle
-        AutoSize
         Absolute
         Relative
     End Enum
@@ -43,7 +41,6 @@ Namespace DevExpress.Utils.Layout
                 Select Case value
                     Case StackPanelLayoutDirection.RightToLeft : FlowDirection = FlowDirection.RightToLeft
                     Case StackPanelLayoutDirection.TopDown : FlowDirection = FlowDirection.TopDown
-                    Case StackPanelLayoutDirection.BottomUp : FlowDirection = FlowDirection.BottomUp
                     Case Else : FlowDirection = FlowDirection.LeftToRight
                 End Select
             End Set
@@ -54,10 +51,6 @@ Namespace DevExpress.Utils.Layout
             If value Then _stretched.Add(control)
             PerformLayout()
         End Sub
-
-        Public Function GetStretched(control As Control) As Boolean
-            Return _stretched.Contains(control)
-        End Function
 
         Private ReadOnly Property Horizontal As Boolean
             Get
@@ -104,9 +97,6 @@ Namespace DevExpress.Utils.Layout
         Public Property Style As TablePanelEntityStyle = TablePanelEntityStyle.Relative
         Public Property Width As Single = 1.0!
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(style As TablePanelEntityStyle, width As Single)
             Me.Style = style
             Me.Width = width
@@ -117,9 +107,6 @@ Namespace DevExpress.Utils.Layout
     Public Class TablePanelRow
         Public Property Style As TablePanelEntityStyle = TablePanelEntityStyle.Relative
         Public Property Height As Single = 1.0!
-
-        Public Sub New()
-        End Sub
 
         Public Sub New(style As TablePanelEntityStyle, height As Single)
             Me.Style = style
@@ -186,11 +173,7 @@ Namespace DevExpress.Utils.Layout
         End Property
 
         Private Shared Function ToSizeType(style As TablePanelEntityStyle) As SizeType
-            Select Case style
-                Case TablePanelEntityStyle.Absolute : Return SizeType.Absolute
-                Case TablePanelEntityStyle.AutoSize : Return SizeType.AutoSize
-                Case Else : Return SizeType.Percent
-            End Select
+            Return If(style = TablePanelEntityStyle.Absolute, SizeType.Absolute, SizeType.Percent)
         End Function
 
         Private Sub ColumnsChanged()

@@ -164,13 +164,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
     End Class
 
-    Public Class RepositoryItemCheckedComboBoxEdit
-        Inherits RepositoryItemButtonEdit
-
-        Public ReadOnly Property Items As New CheckedListBoxItemCollection
-        Public Property SeparatorChar As Char = ","c
-    End Class
-
     Public Class RepositoryItemColorEdit
         Inherits RepositoryItemButtonEdit
     End Class
@@ -277,7 +270,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Private WithEvents _items As New RadioGroupItemCollection
         Private _itemsLayout As RadioGroupItemsLayout
-        Private _columns As Integer
 
         Public ReadOnly Property Items As RadioGroupItemCollection
             Get
@@ -291,16 +283,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Get
             Set(value As RadioGroupItemsLayout)
                 _itemsLayout = value : OnChanged(NameOf(ItemsLayout))
-            End Set
-        End Property
-
-        ''' <summary>Columns of the default layout; 0 puts every item in one row.</summary>
-        Public Property Columns As Integer
-            Get
-                Return _columns
-            End Get
-            Set(value As Integer)
-                _columns = value : OnChanged(NameOf(Columns))
             End Set
         End Property
 

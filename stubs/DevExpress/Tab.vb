@@ -230,8 +230,6 @@ Namespace DevExpress.XtraTab
             Select Case hb.Kind
                 Case ButtonPredefines.Delete : Return "✕"
                 Case ButtonPredefines.Combo : Return "▾"
-                Case ButtonPredefines.Ellipsis : Return "…"
-                Case ButtonPredefines.OK : Return "✓"
                 Case Else : Return hb.Caption
             End Select
         End Function
@@ -298,10 +296,6 @@ Namespace DevExpress.XtraTab.Buttons
     ''' <summary>A button at the right end of a tab control's tab row.</summary>
     Public Class CustomHeaderButton
         Inherits EditorButton
-
-        Public Sub New()
-            MyBase.New(ButtonPredefines.Glyph)
-        End Sub
 
         Public Sub New(kind As ButtonPredefines)
             MyBase.New(kind)

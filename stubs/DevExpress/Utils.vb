@@ -20,7 +20,6 @@ Namespace DevExpress.Utils
         None
         Numeric
         DateTime
-        Custom
     End Enum
 
     ''' <summary>Which of an appearance's settings are in force.</summary>
