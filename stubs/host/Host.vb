@@ -20,6 +20,7 @@ Public Module Host
             Console.Error.WriteLine("no such user: " & args(1))
             Return 1
         End If
+        USERNAME = user.ID
         Dim bojo = DllReflection("elveNix.dll", "clsBojo")
         Console.WriteLine("signed in " & user.ID & ", created " & bojo.GetType().FullName)
         CallByName(bojo, args(0), CallType.Method, user)
