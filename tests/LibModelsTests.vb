@@ -1,35 +1,25 @@
-Imports Dapper
+Imports pelnodexModCommon.modCommon
 Imports Xunit
 
 ''' <summary>The library's models, calculation records and grid helpers.</summary>
 Public Class LibModelsTests
 
-    ''' <summary>A DataTable with the given columns and one row of values, read as Dapper reads a query.</summary>
-    Private Shared Function Rows(columns As String(), values As Object()) As IDataReader
-        Dim dt As New DataTable
-        For i = 0 To columns.Length - 1
-            dt.Columns.Add(columns(i), values(i).GetType())
-        Next
-        dt.Rows.Add(values)
-        Return dt.CreateDataReader()
-    End Function
-
     <Fact>
     Public Sub ModelIsFilledFromItsTablesPrefixedColumns()
-        pelnodexModels.ColumnMap.Register()
+        DbConLoad(True)
 
-        Dim doc = Rows({"doctor_code", "doctor_name", "doctor_meonheo", "doctor_etc14"}, {"D01", "김의사", "12345", "1"}).Parse(Of pelnodexModels.Cs2002.Doctor)().Single()
+        Dim doc = DpQuery(Of pelnodexModels.Cs2002.Doctor)(myCon, "SELECT @code AS doctor_code, '김의사' AS doctor_name, '12345' AS doctor_meonheo, '1' AS doctor_etc14", New With {.code = "D01"}, "cs2002").Single()
         Assert.Equal("D01", doc.Code)
         Assert.Equal("김의사", doc.Name)
         Assert.Equal("12345", doc.Meonheo)
         Assert.Equal("1", doc.Etc14)
 
-        Dim hdl = Rows({"hdl_count", "hdl_lab_satisfy", "hdl_hb_satisfy"}, {12, 1.0, "1"}).Parse(Of pelnodexModels.Cs2002.Hemodialysislist)().Single()
+        Dim hdl = DpQueryFirst(Of pelnodexModels.Cs2002.Hemodialysislist)(myCon, "SELECT 12 AS hdl_count, 1.0E0 AS hdl_lab_satisfy, '1' AS hdl_hb_satisfy", Nothing, "cs2002")
         Assert.Equal(12, hdl.Count)
-        Assert.Equal("1", hdl.Hbsatisfy)
         Assert.Equal(1.0, hdl.Labsatisfy)
+        Assert.Equal("1", hdl.Hbsatisfy)
 
-        Dim log = Rows({"bl_logdatetime", "bl_loggubun", "bl_myung"}, {"2026-12-15 10:00:00", "U", "값"}).Parse(Of pelnodexModels.Cs2002log.Baselistlog)().Single()
+        Dim log = DpQuery(Of pelnodexModels.Cs2002log.Baselistlog)(myCon, "SELECT '2026-12-15 10:00:00' AS bl_logdatetime, 'U' AS bl_loggubun, '값' AS bl_myung", Nothing, "cs2002").Single()
         Assert.Equal("2026-12-15 10:00:00", log.LogDateTime)
         Assert.Equal("U", log.LogGubun)
         Assert.Equal("값", log.Myung)
