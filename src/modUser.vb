@@ -208,4 +208,20 @@ Module modUser
 
         userReadFromRs = ousrR
     End Function
+
+    ''' <summary>Runs a query in the named database with @-parameters taken from an anonymous object.</summary>
+    Friend Function UserSelect(sql As String, db As String, Optional param As Object = Nothing) As DataTable
+        myCon.ChangeDatabase(db)
+        Dim dt As New DataTable
+        Using rd = Dapper.SqlMapper.ExecuteReader(myCon, sql, param)
+            dt.Load(rd)
+        End Using
+        Return dt
+    End Function
+
+    ''' <summary>Runs a statement in the named database with @-parameters taken from an anonymous object.</summary>
+    Friend Function UserExecute(sql As String, db As String, Optional param As Object = Nothing) As Integer
+        myCon.ChangeDatabase(db)
+        Return Dapper.SqlMapper.Execute(myCon, sql, param)
+    End Function
 End Module
