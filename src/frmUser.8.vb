@@ -16,30 +16,30 @@ Partial Public Class frmUser
 
         Dim nSheet As Integer = sprUserAuth.ActiveSheetIndex
         With sprUserAuth.Sheets(nSheet)
-            Dim cAll As Integer = .Columns("전체").Index
-            Dim cLast As Integer = .Columns("인쇄").Index
-            If column < cAll Or column > cLast Then Exit Sub
+            Dim allCol As Integer = .Columns("전체").Index
+            Dim lastCol As Integer = .Columns("인쇄").Index
+            If column < allCol Or column > lastCol Then Exit Sub
             If TypeOf .Cells(row, column).CellType Is TextCellType Then Exit Sub
 
-            If column = cAll Then
-                For c As Integer = cAll + 1 To cLast
-                    .Cells(row, c).Value = (.Cells(row, cAll).Value = True)
+            If column = allCol Then
+                For c As Integer = allCol + 1 To lastCol
+                    .Cells(row, c).Value = (.Cells(row, allCol).Value = True)
                 Next
             Else
                 Dim all As Boolean = True
-                For c As Integer = cAll + 1 To cLast
+                For c As Integer = allCol + 1 To lastCol
                     If Not .Cells(row, c).Value = True Then all = False
                 Next
-                .Cells(row, cAll).Value = all
+                .Cells(row, allCol).Value = all
             End If
 
             ' 프로그램별(sheet 0: name col 0) and 분류별(sheet 1: name col 2) hold the same programs.
             Dim other As Integer = 1 - nSheet
             Dim oRow As Integer = spreadRowSeek(0, .Cells(row, If(nSheet = 0, 0, 2)).Text, other)
             If oRow < 0 Then Exit Sub
-            Dim oAll As Integer = sprUserAuth.Sheets(other).Columns("전체").Index
-            For c As Integer = 0 To cLast - cAll
-                sprUserAuth.Sheets(other).Cells(oRow, oAll + c).Value = (.Cells(row, cAll + c).Value = True)
+            Dim otherAllCol As Integer = sprUserAuth.Sheets(other).Columns("전체").Index
+            For c As Integer = 0 To lastCol - allCol
+                sprUserAuth.Sheets(other).Cells(oRow, otherAllCol + c).Value = (.Cells(row, allCol + c).Value = True)
             Next
         End With
     End Sub
