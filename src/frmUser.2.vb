@@ -125,7 +125,7 @@ Partial Public Class frmUser
             Case 1
                 ' The delete target is chosen by the tab's caption text, so renaming a tab page
                 ' changes which records are deleted.
-                Select Case XTabUser2.SelectedTabPage.Text
+                Select Case XTabUser1.SelectedTabPage.Text
                     Case "일반사항"
                         If Not userDelete() Then Exit Sub
                         Resetting()

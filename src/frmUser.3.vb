@@ -525,7 +525,7 @@ CONTINUE_1:
                 uaRs = My_SELECT(myCon, sql, WSREC.DBDir)
                 If uaRs.Rows.Count > 0 Then
                     For Each row As DataRow In uaRs.Rows
-                        uaReadFromRs(row)
+                        uaRecord = uaReadFromRs(row)
                         Call authLogTableInsert(uaRecord, "D", "", "A")
                     Next
                     sql = " DELETE FROM authnew "
