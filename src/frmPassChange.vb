@@ -1,3 +1,4 @@
+Imports pelnodexModCommon
 Imports pelnodexModCommon.modCommon
 
 ''' <summary>
@@ -38,7 +39,9 @@ Public Class frmPassChange
         UserExecute(sql, WSREC.DBDir, New With {.Prev = If(uPass, ""), .Pass = passwordEncryption("SHA256", newPass),
                     .Lock = If(uInit, "3", ""), .Manager = If(modBojo.bUsrR.ID, ""), .Id = uID})
 
-        memberLogInsert()
+        ' The password history (비밀번호 변경 이력) reads these entries of the member log.
+        Save(WSREC.DBDir, "member", If(uInit, SaveLogKind.PasswordInit, SaveLogKind.PasswordChange), uID,
+             "AND user_id = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(uID, "")) & "'", "")
 
         uChange = True
         Me.Close()
