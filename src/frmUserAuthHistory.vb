@@ -20,7 +20,7 @@ Public Class frmUserAuthHistory
         For Each dr As DataRow In dt.Rows
             Dim ual As modBojo.userAuthRecord = modBojo.ualReadFromRs(dr)
             Dim logDate As String = ual.Ymd
-            If logDate.Length >= 14 Then logDate = Format(Val(Left(logDate, 14)), "0000-00-00 00:00:00")
+            If logDate.Length >= 14 Then logDate = Format(Val(Strings.Left(logDate, 14)), "0000-00-00 00:00:00")
 
             grdList.Rows.Add(logDate, authTypeName(Trim(dr("auth_type") & "")), ual.ProMyung, ual.ProMyung2,
                              modBojo.authGubunNameSeek(ual.Gubun), ual.Auth, ual.Search, ual.Insert, ual.Update,
