@@ -51,8 +51,9 @@ CREATE TABLE IF NOT EXISTS emr.emrusersform (
 -- and 원무과's default rights.
 INSERT IGNORE INTO cs2002.kt (kt_code, kt_myung, kt_kita) VALUES ('1901', '접수', '01'), ('1902', '수납', '01');
 INSERT IGNORE INTO cs2002.bsbase (bsb_index, bsb_station, bsb_stationname) VALUES ('1', '01', '1병동'), ('1', '02', '2병동');
-INSERT IGNORE INTO cs2002.member (user_id, user_name, user_bu, user_jinchal, user_part, user_jungji, user_ymd, user_lock)
-VALUES ('USER01', '홍길동', '01', '01', '0', '99981231', '20260101', '3');
+-- USER01's password is elvenix1! (stored as its SHA256 hex, as pelnodexClickCrypt hashes it).
+INSERT IGNORE INTO cs2002.member (user_id, user_pass, user_name, user_bu, user_jinchal, user_part, user_jungji, user_ymd, user_lock)
+VALUES ('USER01', 'b63b45da07ee0aa79a4fea2d3e2855080f244bf4a95e410211bb398a1af8aa18', '홍길동', '01', '01', '0', '99981231', '20260101', '3');
 INSERT IGNORE INTO cs2002.pronew (pro_index, pro_code, pro_myung, pro_seq, pro_group, pro_subgroup, pro_groupseq, pro_subgroupseq) VALUES
   ('2', 'A001', '접수', 1, '원무', '외래', 1, 1),
   ('2', 'A002', '수납', 1, '원무', '외래', 1, 2),
