@@ -68,3 +68,6 @@ INSERT IGNORE INTO cs2002.authnew (auth_index, auth_user, auth_procode, auth_pro
   auth_insert, auth_update, auth_delete, auth_print, auth_gubun) VALUES
   ('0', '01', 'A001', '접수', 1, '1', '0', '0', '0', '0', '0', 'A'),
   ('0', '01', 'A002', '수납', 2, '0', '1', '0', '0', '0', '1', 'A');
+-- Site settings these screens read: the manager password that unlocks 사용자관리, and the per-user
+-- certificate mode (Setup30 'Y', Setup31 '1') in which 인증서 가져오기 shows.
+INSERT IGNORE INTO cs2002.setup (setup_code, setup_value) VALUES ('PassWord', 'elvenix'), ('Setup30', 'Y'), ('Setup31', '1');
