@@ -13,7 +13,7 @@ Partial Public Class UserMS병동
         'VitalSign 참고치
         If lst.Count > 0 Then
             Dim sheet As FarPoint.Win.Spread.SheetView = Me.sprVital.Sheets(0)
-            For Each data In lst
+            For Each data As BaseListModel In lst
                 ' A bl_code must match one of these names exactly, case included. Unknown codes
                 ' are skipped, and a missing code leaves its cell unchanged. Each name ending in
                 ' Max fills the 최고 column of its row label, and each ending in Min fills 최저.

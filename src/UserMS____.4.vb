@@ -2,6 +2,7 @@ Imports System.ComponentModel
 Imports pelnodexCalculateStructure
 Imports pelnodexModCommon
 Imports FarPoint.Win.Spread
+Imports elveNix.MSLib
 
 Partial Public Class UserMS_진료실
     Inherits DevExpress.XtraEditors.XtraUserControl

@@ -1,4 +1,5 @@
 Imports pelnodexModCommon
+Imports elveNix.MSLib
 
 Public Class UserMS_공통항목
     Implements IMasterSetting
@@ -171,7 +172,7 @@ Public Class UserMS_공통항목
             If Trim(Sht.Cells(r, 3).Value) <> "" Then
                 ' Only the first character of the combo text is saved, e.g. "1 최고치 이상, 최저치 이하" →
                 ' "1".
-                chk = Left(Sht.Cells(r, 3).Value, 1)
+                chk = Strings.Left(Sht.Cells(r, 3).Value, 1)
             End If
             ' A row with a blank item name is skipped, not deleted, so a value saved earlier for
             ' that key stays.

@@ -328,7 +328,7 @@ Public Class UserMS_실손보험청구
         ' The amount is stored only in payment mode, and elsewhere 0 is written. Zero or blank
         ' becomes 10000, and "12,000" is stored as 12000.
         If chkSMSSunap.Checked = True Then
-            BasicKumak = Val(Replace(txtBasicKumak?.Text, ",", ""))
+            BasicKumak = Val(Strings.Replace(txtBasicKumak?.Text, ",", ""))
 
             If BasicKumak = 0 Then BasicKumak = 10000
         End If
@@ -516,7 +516,7 @@ Public Class UserMS_실손보험청구
         ' This strips commas and regroups the digits, so "12000" becomes "12,000". Text that is
         ' not numeric is left with its commas removed.
         If txtBasicKumak.Text <> "" Then
-            txtBasicKumak.Text = Replace(txtBasicKumak.Text, ",", "")
+            txtBasicKumak.Text = Strings.Replace(txtBasicKumak.Text, ",", "")
 
             If IsNumeric(txtBasicKumak.Text) Then
                 txtBasicKumak.Text = Format(Val(txtBasicKumak.Text), "#,###")

@@ -2,6 +2,7 @@ Imports FarPoint.Win.Spread
 Imports pelnodexModCommon
 Imports pelnodexModComSpread
 Imports ConvenientLib
+Imports elveNix.MSLib
 
 Public Class userMS_지원실
     Implements IMasterSetting

@@ -191,8 +191,8 @@ Partial Public Class userMS_연동관련
 
     Private Sub herbsTableCreate()
 
-        TableCreate(myCon, "", WSREC.DBDir, "herbscalc", "herbscd", "herbscdl", "herbsin", "herbsroom", "herbsrx", "herbsrxl")
-        TableCreate(myCon, "", WSREC.DBDir & "log", "herbscalclog", "herbscdlog", "herbscdllog", "herbsinlog", "herbsroomlog", "herbsrxlog", "herbsrxllog")
+        For Each t In {"herbscalc", "herbscd", "herbscdl", "herbsin", "herbsroom", "herbsrx", "herbsrxl"} : TableCreate(myCon, "", WSREC.DBDir, t) : Next
+        For Each t In {"herbscalclog", "herbscdlog", "herbscdllog", "herbsinlog", "herbsroomlog", "herbsrxlog", "herbsrxllog"} : TableCreate(myCon, "", WSREC.DBDir & "log", t) : Next
 
     End Sub
 
