@@ -108,7 +108,8 @@ Public Class frmDataExport
     ''' name.
     ''' </summary>
     Private Sub MakingDirectory()
-        ExpDir = WSREC.BackUpDir & "\ExportData"
+        ' Path.Combine: the folder functions take the separator of the system the program runs on.
+        ExpDir = Path.Combine(WSREC.BackUpDir, "ExportData")
         If Directory.Exists(ExpDir) = False Then
             If Directory.Exists(WSREC.BackUpDir) = False Then
                 Directory.CreateDirectory(WSREC.BackUpDir)

@@ -1,5 +1,3 @@
-Imports elveNix.SendType
-
 Imports pelnodexModCommon
 Imports pelnodexModComSpread
 Imports FarPoint.Win.Spread
@@ -283,9 +281,8 @@ Partial Public Class frmMessage
                     MultiBlockMessage("1")
             End Select
 
-            ' lastRow is read before any MessageSave call, and the row count is set back to that
-            ' value afterwards.
-            .RowCount = lastRow + 1
+            ' Trailing empty rows are cut; deleted rows were already removed by MessageSave.
+            .RowCount = .GetLastNonEmptyRow(NonEmptyItemFlag.Data) + 1
         End With
 
     End Sub
@@ -318,9 +315,9 @@ Partial Public Class frmMessage
                 End If
             End If
 
+            ' Rows are handled from the bottom up, so a removed row never shifts one still to come.
+            Array.Sort(selIndexs)
             loopIndex = UBound(selIndexs)
-            ' Rows are handled in reverse order of collection. For a selection of rows 2 to 4, the
-            ' order is 4, 3, 2.
             For index As Integer = loopIndex To 0 Step -1
                 MessageSave(selIndexs(index), DelGubun)
             Next

@@ -21,6 +21,7 @@ Partial Public Class frmMessage
         Dim ComID As String
         Dim neYmd As String
         Dim neTime As String
+        Dim susin As String = UserID
 
         With sprMe.Sheets(0)
             ComID = Trim(.Cells(Row, .Columns("발신ID").Index).Text)
@@ -30,14 +31,14 @@ Partial Public Class frmMessage
             neTime = Trim(.Cells(Row, .Columns("도착시간").Index).Text)
 
             ' Rows whose Gubun is not "1" were sent to the workstation, so the recipient key
-            ' becomes COMNAME, and UserID keeps that value afterwards.
+            ' becomes COMNAME for this row only.
             If Trim(.Cells(Row, .Columns("Gubun").Index).Text) <> "1" Then
-                UserID = COMNAME
+                susin = COMNAME
             End If
 
             If Trim(DelGubun) = "1" Then
                 nQuery = " DELETE FROM me "
-                nQuery += " WHERE me_susin= '" & EscapeSql(UserID) & "' "
+                nQuery += " WHERE me_susin= '" & EscapeSql(susin) & "' "
                 nQuery += " AND me_songsin = '" & EscapeSql(ComID) & "' "
                 nQuery += " AND me_ymd = '" & EscapeSql(neYmd) & "' "
                 ' Only the first 8 characters of the time are compared, so every note from the
@@ -52,7 +53,7 @@ Partial Public Class frmMessage
             Else
                 nQuery = " UPDATE me SET "
                 nQuery += " me_chk= '1' "
-                nQuery += " WHERE me_susin= '" & EscapeSql(UserID) & "' "
+                nQuery += " WHERE me_susin= '" & EscapeSql(susin) & "' "
                 nQuery += " AND me_songsin = '" & EscapeSql(ComID) & "' "
                 nQuery += " AND me_ymd = '" & EscapeSql(neYmd) & "' "
                 nQuery += " AND LEFT(me_time, 8)= '" & EscapeSql(neTime) & "' "
@@ -330,7 +331,7 @@ Partial Public Class frmMessage
         Dim sp As SheetView = sprMessage.Sheets(0)
         ' The active row is the one set by the right-click that opened this menu.
         Dim model = DirectCast(sp.Cells(sp.ActiveRowIndex, 0).Tag, MeModel)
-        Dim replyType = DirectCast(If(model.gubun = "1", SendType.User, SendType.Computer), SendType)
+        Dim replyType = DirectCast(If(model.gubun = "1", SendType.Id, SendType.Computer), SendType)
         ' In a sent list the reply goes to the recipient with an empty body, and in a received
         ' list it goes to the sender, quoting the note.
         Dim ID As String = If(_isSongsin, model.susin, model.songsin)
