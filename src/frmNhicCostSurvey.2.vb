@@ -70,7 +70,7 @@ Partial Public Class frmNhicCostSurvey
     ''' 한방병원, otherwise 병원. Other setups choose between 한방의원 and 의원 by the same "9" test.
     ''' </summary>
     Private Sub hospGubunSetting()
-        Dim kStr As String = Left(cmbSaup.Text, 2)
+        Dim kStr As String = Strings.Left(cmbSaup.Text, 2)
         ' Skips the lookup while the combo text does not start with a numeric key, e.g. when it is
         ' empty.
         If IsNumeric(kStr) = False Then Exit Sub

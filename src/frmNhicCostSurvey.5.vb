@@ -297,7 +297,7 @@ Partial Public Class frmNhicCostSurvey
             tmpSql = tmpSql & " AND ch_saup = '" & selR.Saup & "' "
         End If
         tmpSql = tmpSql & " AND ch_jabo < '1' "
-        tmpSql = tmpSql & " AND LEFT(it_teymd, 4) IN ( '" & Left(selR.Sym, 4) & "' ) "
+        tmpSql = tmpSql & " AND LEFT(it_teymd, 4) IN ( '" & Strings.Left(selR.Sym, 4) & "' ) "
         If Trim(selR.Chart) <> "" Then
             tmpSql = tmpSql & " AND it_chart = '" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(selR.Chart) & "' "
         End If
@@ -492,7 +492,7 @@ Partial Public Class frmNhicCostSurvey
 
         ' The business number is the first two characters of the combo text, e.g. "01 ..." selects
         ' WKSREC(1). Empty, non-numeric or "00" text gives 0, so the warning shows.
-        Saup = Left(Me.cmbSaup.Text, 2)
+        Saup = Strings.Left(Me.cmbSaup.Text, 2)
         If Val(Saup) = 0 Then
             MsgBox("사업자가 없습니다.!!", vbInformation, "샘플 시스템")
             Return ""

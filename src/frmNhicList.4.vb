@@ -27,8 +27,8 @@ Partial Public Class frmNhicList
             ' The Tag keeps the full 13-digit resident number as 6 digits, a dash and 7 digits,
             ' while the visible Value keeps only the 7th digit and masks the rest. For example,
             ' 1234561234567 is shown as 123456-1****** and tagged 123456-1234567.
-            .Cells(Row, .Columns("주민번호").Index).Tag = Left(nlR.Jumin, 6) & "-" & Mid(nlR.Jumin, 7, 7)
-            .Cells(Row, .Columns("주민번호").Index).Value = Left(nlR.Jumin, 6) & "-" & Mid(nlR.Jumin, 7, 1) & "******"
+            .Cells(Row, .Columns("주민번호").Index).Tag = Strings.Left(nlR.Jumin, 6) & "-" & Mid(nlR.Jumin, 7, 7)
+            .Cells(Row, .Columns("주민번호").Index).Value = Strings.Left(nlR.Jumin, 6) & "-" & Mid(nlR.Jumin, 7, 1) & "******"
             .Cells(Row, .Columns("입원/내원일자").Index).Value = nlR.Ymd
             .Cells(Row, .Columns("퇴원일자").Index).Value = nlR.Teymd
             .Cells(Row, .Columns("야간(공휴일)진료").Index).Value = nlR.Gonghyu
@@ -200,8 +200,8 @@ Partial Public Class frmNhicList
             .Cells(Row, .Columns("종별").Index).Value = nlR.yoyangGubun
             .Cells(Row, .Columns("서식").Index).Value = nlR.Weibgu
             .Cells(Row, .Columns("환자성명").Index).Value = nlR.Suname
-            .Cells(Row, .Columns("주민번호").Index).Tag = Left(nlR.Jumin, 6) & "-" & Mid(nlR.Jumin, 7, 7)
-            .Cells(Row, .Columns("주민번호").Index).Value = Left(nlR.Jumin, 6) & "-" & Mid(nlR.Jumin, 7, 1) & "******"
+            .Cells(Row, .Columns("주민번호").Index).Tag = Strings.Left(nlR.Jumin, 6) & "-" & Mid(nlR.Jumin, 7, 7)
+            .Cells(Row, .Columns("주민번호").Index).Value = Strings.Left(nlR.Jumin, 6) & "-" & Mid(nlR.Jumin, 7, 1) & "******"
             .Cells(Row, .Columns("입원/내원일자").Index).Value = nlR.Ymd
             .Cells(Row, .Columns("퇴원일자").Index).Value = nlR.Teymd
             .Cells(Row, .Columns("야간(공휴일)진료").Index).Value = nlR.Gonghyu
@@ -253,7 +253,7 @@ Partial Public Class frmNhicList
         Dim sRec As selectRecord
         With sRec
             .Initialize()
-            .Saup = Left(cmbSaup.Text, 2)
+            .Saup = Strings.Left(cmbSaup.Text, 2)
             ' Saup is the first two characters of the combo text. Blank, non-numeric or zero
             ' values are rejected.
             If Val(.Saup) < 1 Then
@@ -271,7 +271,7 @@ Partial Public Class frmNhicList
 
 
             .yoyangKiho = WKSREC(.Saup).Yoyangno '요양번호
-            .yoyangGubun = Left(cmbHosp.Text, 2) '병원종류 (2. 병원, 病院 28 치과구강센타 3. 의원 6. 한방병원 7. 한의원 등)
+            .yoyangGubun = Strings.Left(cmbHosp.Text, 2) '병원종류 (2. 병원, 病院 28 치과구강센타 3. 의원 6. 한방병원 7. 한의원 등)
             ' Only these five codes pass. Any other selection stops here.
             Select Case Trim(.yoyangGubun)
                 Case Is = "2", "28", "3", "6", "7"

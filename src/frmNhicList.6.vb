@@ -143,7 +143,7 @@ Partial Public Class frmNhicList
             Case "01"
                 Return "01"
             Case "02"
-                If Left(mCode, 1) = "9" Then
+                If Strings.Left(mCode, 1) = "9" Then
                     Return "03"
                 Else
                     Return "02"
@@ -162,18 +162,18 @@ Partial Public Class frmNhicList
                 If Trim(Yakgu) = "8" Then
                     Return "11"
                 Else
-                    If Left(mCode, 1) = "3" Then Return "14" Else Return "07"
+                    If Strings.Left(mCode, 1) = "3" Then Return "14" Else Return "07"
                 End If
             Case "09" ' =>신경외과
-                If Left(mCode, 1) = "3" Then Return "18" Else Return "08"
+                If Strings.Left(mCode, 1) = "3" Then Return "18" Else Return "08"
             Case "10"
-                If Left(mCode, 1) = "2" Then Return "10" Else Return "09"
+                If Strings.Left(mCode, 1) = "2" Then Return "10" Else Return "09"
             Case "11"
                 Return "15"
             Case "12"
-                If Left(mCode, 1) = "2" Then Return "17" Else Return "16"
+                If Strings.Left(mCode, 1) = "2" Then Return "17" Else Return "16"
             Case "15"
-                If Left(mCode, 1) = "6" Then Return "19" Else Return "24"
+                If Strings.Left(mCode, 1) = "6" Then Return "19" Else Return "24"
         End Select
         Return "24"
     End Function
@@ -190,7 +190,7 @@ Partial Public Class frmNhicList
             Case "01"
                 Return "01"
             Case "02"
-                If Left(mCode, 1) = "9" Then
+                If Strings.Left(mCode, 1) = "9" Then
                     Return "03"
                 Else
                     Return "02"
@@ -205,17 +205,17 @@ Partial Public Class frmNhicList
                 If Trim(Yakgu) = "8" Then
                     Return "11"
                 Else
-                    If Left(mCode, 1) = "3" Then Return "20"
+                    If Strings.Left(mCode, 1) = "3" Then Return "20"
                 End If
                 Return "07"
             Case "09" ' ->신경외과
-                If Left(mCode, 1) = "3" Then Return "17" Else Return "08"
+                If Strings.Left(mCode, 1) = "3" Then Return "17" Else Return "08"
             Case "10"
-                If Left(mCode, 1) = "2" Then Return "10" Else Return "09"
+                If Strings.Left(mCode, 1) = "2" Then Return "10" Else Return "09"
             Case "11"
                 Return "14"
             Case "12"
-                If Left(mCode, 1) = "2" Then Return "16" Else Return "15"
+                If Strings.Left(mCode, 1) = "2" Then Return "16" Else Return "15"
         End Select
         Return "20"
     End Function
@@ -227,7 +227,7 @@ Partial Public Class frmNhicList
             Case "01"
                 Return "01"
             Case "02"
-                If Left(mCode, 1) = "9" Then
+                If Strings.Left(mCode, 1) = "9" Then
                     Return "03"
                 Else
                     Return "02"
@@ -257,7 +257,7 @@ Partial Public Class frmNhicList
             Case "01"
                 Return "01"
             Case "02"
-                If Left(mCode, 1) = "9" Then
+                If Strings.Left(mCode, 1) = "9" Then
                     Return "03"
                 Else
                     Return "02"
@@ -297,7 +297,7 @@ Partial Public Class frmNhicList
         Next
         ' Returns an empty string when no item matches. Otherwise it keeps the first five
         ' characters, so "A1010xy" gives "A1010".
-        Return Left(SusulCODE, 5)
+        Return Strings.Left(SusulCODE, 5)
     End Function
     Private Function nhicYuhyungSeek(Yuhyung As String, Jongbl As String) As String
         Select Case Trim(Yuhyung)

@@ -25,7 +25,7 @@ Partial Public Class frmNhicPatientList
 
         ' The site code is the first two characters of the combo text, e.g. "03..." gives "03". A
         ' non-numeric code or one below 1 becomes "00", which means all sites.
-        sSaup = Left(Trim(cmbSaup.Text), 2)
+        sSaup = Strings.Left(Trim(cmbSaup.Text), 2)
         If Val(sSaup) < 1 Then sSaup = "00"
 
         If OptIb.Checked = True Then
@@ -132,7 +132,7 @@ Partial Public Class frmNhicPatientList
         Dim sEymd As String
         Dim sYoyangNo As String
 
-        sSaup = Left(Trim(cmbSaup.Text), 2)
+        sSaup = Strings.Left(Trim(cmbSaup.Text), 2)
         If Val(sSaup) < 1 Then sSaup = "00"
         pnlTop.Enabled = False
 
@@ -214,7 +214,7 @@ Partial Public Class frmNhicPatientList
         Dim sEymd As String
         Dim sYoyangNo As String
 
-        sSaup = Left(Trim(cmbSaup.SelectedItem), 2)
+        sSaup = Strings.Left(Trim(cmbSaup.SelectedItem), 2)
         If Val(sSaup) < 1 Then sSaup = "00"
 
 
@@ -385,20 +385,20 @@ Partial Public Class frmNhicPatientList
                 Juso = Trim(GetStr(.Cells(i, .Columns("주소").Index).Value, 0))
                 ' Coded cells keep only their leading code characters, matching the VARCHAR(2) and
                 ' VARCHAR(1) widths of the target columns.
-                Sanghae = Left(.Cells(i, .Columns("상해외인").Index).Value, 2)
+                Sanghae = Strings.Left(.Cells(i, .Columns("상해외인").Index).Value, 2)
                 JuSusul = Trim(.Cells(i, .Columns("주수술분류기호").Index).Value)
                 BuSusul = Trim(.Cells(i, .Columns("부수술분류번호").Index).Value)
-                Kyulkwa = Left(.Cells(i, .Columns("치료결과").Index).Value, 1)
-                Toyak = Left(.Cells(i, .Columns("퇴원형태").Index).Value, 1)
-                Ibwon = Left(.Cells(i, .Columns("입원경로").Index).Value, 1)
-                doYn = Left(.Cells(i, .Columns("내원경위").Index).Value, 1)
+                Kyulkwa = Strings.Left(.Cells(i, .Columns("치료결과").Index).Value, 1)
+                Toyak = Strings.Left(.Cells(i, .Columns("퇴원형태").Index).Value, 1)
+                Ibwon = Strings.Left(.Cells(i, .Columns("입원경로").Index).Value, 1)
+                doYn = Strings.Left(.Cells(i, .Columns("내원경위").Index).Value, 1)
                 [Type] = Trim(.Cells(i, .Columns("비고").Index).Value)
-                InPurpose = Left(.Cells(i, .Columns("양방협진").Index).Value, 1)
-                yconsult = Left(.Cells(i, .Columns("양방협진목적").Index).Value, 1)
-                adl1 = Left(.Cells(i, .Columns("식사하기").Index).Value, 1)
-                adl2 = Left(.Cells(i, .Columns("체위변경하기").Index).Value, 1)
-                adl3 = Left(.Cells(i, .Columns("옮겨앉기").Index).Value, 1)
-                adl4 = Left(.Cells(i, .Columns("화장실사용하기").Index).Value, 1)
+                InPurpose = Strings.Left(.Cells(i, .Columns("양방협진").Index).Value, 1)
+                yconsult = Strings.Left(.Cells(i, .Columns("양방협진목적").Index).Value, 1)
+                adl1 = Strings.Left(.Cells(i, .Columns("식사하기").Index).Value, 1)
+                adl2 = Strings.Left(.Cells(i, .Columns("체위변경하기").Index).Value, 1)
+                adl3 = Strings.Left(.Cells(i, .Columns("옮겨앉기").Index).Value, 1)
+                adl4 = Strings.Left(.Cells(i, .Columns("화장실사용하기").Index).Value, 1)
 
                 sql = " UPDATE inhiclist SET "
 
@@ -468,7 +468,7 @@ Partial Public Class frmNhicPatientList
 
                 Age = Trim(.Cells(i, .Columns("연령").Index).Value)
                 Juso = Trim(GetStr(.Cells(i, .Columns("주소").Index).Value, 0))
-                Sanghae = Left(.Cells(i, .Columns("상해외인").Index).Value, 2)
+                Sanghae = Strings.Left(.Cells(i, .Columns("상해외인").Index).Value, 2)
                 JuSusul = Trim(.Cells(i, .Columns("주수술분류기호").Index).Value)
                 BuSusul = Trim(.Cells(i, .Columns("부수술분류번호").Index).Value)
                 [Type] = GetStr(.Cells(i, .Columns("비고").Index).Value, 0)
@@ -625,7 +625,7 @@ Partial Public Class frmNhicPatientList
             For i = 0 To cmbSaup.Items.Count - 1
 
                 ReDim Preserve rData(i)
-                rData(i) = Left(cmbSaup.Items(i), 2)
+                rData(i) = Strings.Left(cmbSaup.Items(i), 2)
 
             Next
 
@@ -648,7 +648,7 @@ Partial Public Class frmNhicPatientList
             sql = " DELETE FROM inhiclist "
             ' Only rows whose discharge month equals the start month or the end month match. In a
             ' range spanning three months, the middle month is not matched.
-            sql = sql & " WHERE LEFT(nl_teymd, 6) IN ('" & SqlText(Left(Symd, 6)) & "', '" & SqlText(Left(Eymd, 6)) & "' ) "
+            sql = sql & " WHERE LEFT(nl_teymd, 6) IN ('" & SqlText(Strings.Left(Symd, 6)) & "', '" & SqlText(Strings.Left(Eymd, 6)) & "' ) "
 
             ' "00" removes the matched rows for every site.
             If Trim(Saup) <> "00" Then
@@ -690,7 +690,7 @@ Partial Public Class frmNhicPatientList
             If TableExist(myCon, "", WSREC.DBDir, "inhiclist", False) Then
 
                 sql = " SELECT * FROM inhiclist"
-                sql = sql & " WHERE LEFT(nl_teymd, 6) IN ( '" & SqlText(Left(Symd, 6)) & "', '" & SqlText(Left(Eymd, 6)) & "' ) "
+                sql = sql & " WHERE LEFT(nl_teymd, 6) IN ( '" & SqlText(Strings.Left(Symd, 6)) & "', '" & SqlText(Strings.Left(Eymd, 6)) & "' ) "
 
                 If Trim(Saup) <> "00" Then
                     sql = sql & " AND nl_saup = '" & SqlText(Saup) & "' "

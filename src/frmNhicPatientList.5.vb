@@ -566,13 +566,14 @@ Partial Public Class frmNhicPatientList
         Return Nothing
 
     End Function
-    ''' <summary>
-    ''' Null becomes an empty string, and the escaping is for MySQL string literals. The result is
-    ''' only valid inside the surrounding quotes.
-    ''' </summary>
-    Private Shared Function SqlText(value As String) As String
-        Return MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(value, ""))
-    End Function
+    ' SqlText is built once, in frmNhicPatientList.4.vb (same signature; a second copy does not compile).
+    ' ''' <summary>
+    ' ''' Null becomes an empty string, and the escaping is for MySQL string literals. The result is
+    ' ''' only valid inside the surrounding quotes.
+    ' ''' </summary>
+    ' Private Shared Function SqlText(value As String) As String
+        ' Return MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(value, ""))
+    ' End Function
 
     ''' <summary>
     ''' Scores 0–4 map to 1–5 and 8 maps to 6. Anything else, including blank, maps to 7.

@@ -632,12 +632,13 @@ NextYYMM:
         iplR.LineR = ""
     End Sub
 
-    ''' <summary>
-    ''' Escapes a value for a single-quoted MySQL literal: each backslash and each quote is doubled,
-    ''' so O'B\ becomes O''B\\. Nothing becomes an empty string.
-    ''' </summary>
-    Private Function sqlText(ByVal Value As String) As String
-        Return Replace(Replace(Value & "", "\", "\\"), "'", "''")
-    End Function
+    ' sqlText is built once, as SqlText in frmNhicPatientList.4.vb (same signature; a second copy does not compile).
+    ' ''' <summary>
+    ' ''' Escapes a value for a single-quoted MySQL literal: each backslash and each quote is doubled,
+    ' ''' so O'B\ becomes O''B\\. Nothing becomes an empty string.
+    ' ''' </summary>
+    ' Private Function sqlText(ByVal Value As String) As String
+        ' Return Replace(Replace(Value & "", "\", "\\"), "'", "''")
+    ' End Function
 
 End Class
