@@ -110,7 +110,7 @@ Public Class frmNhicBigupError
             .Cells(Row, .Columns("코드").Index).Value = obcR.ysCode
             .Cells(Row, .Columns("전산코드").Index).Value = obcR.yCode
             .Cells(Row, .Columns("명칭").Index).Value = obcR.ysName
-            .Cells(Row, .Columns("코드구분").Index).Value = obcR.Yakgu & " " & yakguNameSeek(obcR.Yakgu)
+            .Cells(Row, .Columns("코드구분").Index).Value = obcR.Yakgu & " " & byakguNameSeek(obcR.Yakgu)
             ' The exclusion box is filled only when there is no standard code. Rows with a code
             ' show the code columns instead.
             If Trim(obcR.Code) = "" Then

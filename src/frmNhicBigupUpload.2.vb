@@ -81,11 +81,11 @@ Partial Public Class frmNhicBigupUpload
         ' is always recreated empty and no row survives from a previous query.
         On Error Resume Next
 
-        Dim SqlString As String = " DROP TABLE " & errorTable & " "
+        Dim SqlString As String = " DROP TABLE `" & errorTable & "` "
 
         Call My_EXECUTE(myCon, SqlString, "test")
 
-        SqlString = " CREATE TABLE IF NOT EXISTS " & errorTable & " ( 
+        SqlString = " CREATE TABLE IF NOT EXISTS `" & errorTable & "` ( 
                 bel_yh VARCHAR(1) NOT NULL,
                 bel_yscode VARCHAR(20) NOT NULL,
                 bel_ycode VARCHAR(20) NOT NULL,

@@ -1,4 +1,3 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class frmNhicBigupUpload
     Inherits DevExpress.XtraBars.FluentDesignSystem.FluentDesignForm
 
@@ -50,7 +49,6 @@ Partial Class frmNhicBigupUpload
         CType(Me.chkReMapping.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtErrorCount.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.txtCodeCount.Properties, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.mnuEtcMenu, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pnlCenter, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.pnlCenter.SuspendLayout()
@@ -518,7 +516,6 @@ Partial Class frmNhicBigupUpload
         CType(Me.chkReMapping.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtErrorCount.Properties, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.txtCodeCount.Properties, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.mnuEtcMenu, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BarManager1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pnlCenter, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pnlCenter.ResumeLayout(False)

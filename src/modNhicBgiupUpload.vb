@@ -596,7 +596,7 @@ Module modNhicBgiupUpload
         Dim seqNumber As Long
 
         ' The error table lives in the test schema, and its name is placed into the SQL as given.
-        sql = " SELECT * FROM test." & errTable & " "
+        sql = " SELECT * FROM test.`" & errTable & "` "
         sql += vbLf & " WHERE bel_yh = '" & SqlText(YH) & "' "
         sql += vbLf & " AND bel_yscode = '" & SqlText(ysCode) & "' "
         myView = My_SELECT(myCon, sql, WSREC.DBDir)
@@ -634,7 +634,7 @@ Module modNhicBgiupUpload
         If errorCodeExist(errTable, obcR.YH, obcR.ysCode) = True Then
             errorTableInsert = False
         Else
-            sql = " REPLACE INTO test." & errTable & " "
+            sql = " REPLACE INTO test.`" & errTable & "` "
             sql += vbLf & " ( bel_yh, bel_yscode, bel_ycode, bel_ysname, bel_yakgu, bel_hmcode ) "
             sql += vbLf & " VALUES ( "
             sql += vbLf & " '" & SqlText(obcR.YH) & "', '" & SqlText(obcR.ysCode) & "', '" & SqlText(obcR.yCode) & "', '" & SqlText(obcR.ysName) & "', '" & SqlText(obcR.Yakgu) & "', '" & SqlText(obcR.hmCode) & "' ) "
@@ -808,7 +808,7 @@ Module modNhicBgiupUpload
 
     Public Sub errorTableDelete(errTbl As String, YH As String, ysCode As String)
         Dim sql As String
-        sql = " DELETE FROM test." & errTbl & " "
+        sql = " DELETE FROM test.`" & errTbl & "` "
         sql += vbLf & " WHERE bel_yh = '" & SqlText(YH) & "' "
         sql += vbLf & " AND bel_yscode = '" & SqlText(ysCode) & "' "
         Call My_EXECUTE(myCon, sql, WSREC.DBDir)
