@@ -8,10 +8,10 @@ Public Class HemoDialysisBaseRepository
 SELECT hdb_gubun, hdb_onlyday, hdb_day, hdb_workday, hdb_etc1 FROM hemodialysisbase 
 WHERE hdb_saup = @saup 
 AND hdb_year = @year 
-AND hdb_gubun IN ( @gubunQuery ) 
+AND hdb_gubun IN @gubunQuery 
 ORDER BY hdb_gubun, hdb_code 
 "
-        Return pelnodexModCommon.modCommon.DpQuery(Of pelnodexModels.Cs2002.Hemodialysisbase)(pelnodexModCommon.modCommon.myCon, sql, New With {.saup = saup, .year = year, .gubunQuery = gubunQuery}, "cs2002").ToList()
+        Return pelnodexModCommon.modCommon.DpQuery(Of pelnodexModels.Cs2002.Hemodialysisbase)(pelnodexModCommon.modCommon.myCon, sql, New With {.saup = saup, .year = year, .gubunQuery = gubunQuery.Split({"','"}, StringSplitOptions.None)}, "cs2002").ToList()
     End Function
     ''' <summary>
     ''' Rows of a single gubun, where index is matched against hdb_gubun.

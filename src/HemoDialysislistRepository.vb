@@ -67,7 +67,7 @@ Public Class HemodialysislistRepository
                     MySql.Data.MySqlClient.MySqlHelper.EscapeString(Year & ""),
                     MySql.Data.MySqlClient.MySqlHelper.EscapeString(weibgu & ""))
 
-        Using drd As MySql.Data.MySqlClient.MySqlDataReader = pelnodexModCommon.modCommon.MyReader(pelnodexModCommon.modCommon.myCon, sql, pelnodexModCommon.modCommon.WSREC.DBDir)
+        Using drd As MySql.Data.MySqlClient.MySqlDataReader = pelnodexModCommon.modCommon.My_Reader(pelnodexModCommon.modCommon.myCon, sql, pelnodexModCommon.modCommon.WSREC.DBDir)
             Dim list As New List(Of targerChartRecord)
             While drd.Read
                 Dim tc As New targerChartRecord

@@ -16,10 +16,10 @@ Public Class JsRepository
                 "ORDER BY js_ymd ASC, js_dup ASC ", jsTbl)
 
 
-        Dim jsOlist As List(Of pelnodexModels.Jinryo.Js) = pelnodexModCommon.modCommon.DpQuery(Of pelnodexModels.Jinryo.Js)(pelnodexModCommon.modCommon.myCon, sql, New With {.Saup = ohdlR.Saup, .Chart = ohdlR.Chart, .Weibgu = ohdlR.Weibgu}, "cs2002").ToList()
+        Dim jsOlist As List(Of pelnodexModels.Jinryo.Js) = pelnodexModCommon.modCommon.DpQuery(Of pelnodexModels.Jinryo.Js)(pelnodexModCommon.modCommon.myCon, sql, New With {.Saup = ohdlR.Saup, .Chart = ohdlR.Chart, .Weibgu = ohdlR.Weibgu}, jinryoDatabase).ToList()
 
         If Not jsOlist.Any Then Return False
-        Dim cnt As Integer = UBound(ohdlR.skCodes) - 1
+        Dim cnt As Integer = UBound(ohdlR.skCodes)
 
         For Each js In jsOlist
             Dim skCode As String = js.Skcode

@@ -33,7 +33,7 @@ Public Class Jyyjrepository
 
         ' GROUP BY jy_chart yields no row when nothing matches, so the caller gets Nothing rather
         ' than a zero count.
-        Using drd As MySql.Data.MySqlClient.MySqlDataReader = pelnodexModCommon.modCommon.MyReader(pelnodexModCommon.modCommon.myCon, sql, Db)
+        Using drd As MySql.Data.MySqlClient.MySqlDataReader = pelnodexModCommon.modCommon.My_Reader(pelnodexModCommon.modCommon.myCon, sql, Db)
             If drd.Read Then
                 labResult.labCode = labCode
                 labResult.labName = labName

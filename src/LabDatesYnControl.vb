@@ -470,10 +470,13 @@ Public Class LabDatesYnControl
         Dim thisMM As Integer, labCheck As Integer
         Dim dt As Date = Date.Now()
         thisMM = Integer.Parse(dt.ToString("MM"))
+        ' A past year is complete: all six months are required.
+        If Year < dt.Year Then thisMM = 12
         labCheck = 1
 
+        ' Labs is filled at slots 1 to 6 (January to June).
         For i As Integer = 0 To 5
-            If Trim(Labs(i)) <> "1" Then
+            If Trim(Labs(i + 1)) <> "1" Then
                 If i < thisMM Then
                     labCheck = 0
                 End If
@@ -493,12 +496,14 @@ Public Class LabDatesYnControl
         Dim thisMM As Integer
         Dim dt As Date = Date.Now()
         thisMM = Integer.Parse(dt.ToString("MM"))
+        If Year < dt.Year Then thisMM = 12
         threeMonthLabCheck = 0
 
+        ' Labs is filled at slots 1 to 6 (January to June).
         For i As Integer = 0 To 2
-            If Trim(Labs(i)) = "1" Then
+            If Trim(Labs(i + 1)) = "1" Then
                 If i + 3 < thisMM Then
-                    If Labs(i + 3) = "1" Then
+                    If Labs(i + 4) = "1" Then
                         threeMonthLabCheck = 1
                     End If
                     Exit For

@@ -5,6 +5,9 @@
 ''' </summary>
 Public Module ModOptEnalHemoDialysis
 
+    ' Lines up to #End If repeat HemoDialysisListRecord (HemoDialysisListRecord.vb) and LabResultRecord (racord.vb)
+    ' as nested types that would hide the top-level classes; they stay out of the build.
+#If False Then
     ''' <summary>
     ''' HemoDialysisListRecord Class
     ''' </summary>
@@ -389,6 +392,7 @@ Public Module ModOptEnalHemoDialysis
         Public Values2 As String        '13.5
         Public reultValue As String     '13.2 or 113/55 or ""
     End Class
+#End If
 
     ''' <summary>
     ''' Returns "" for Nothing, so every unset string field is stored as empty text and never as SQL
@@ -1380,7 +1384,7 @@ Public Module ModOptEnalHemoDialysis
     And hdb_gubun = '{2}' 
     And hdb_code = '{3}' ", SqlText(saup), SqlText(year), SqlText(gubun), SqlText(code))
 
-        Using rs = pelnodexModCommon.modCommon.MyReader(pelnodexModCommon.modCommon.myCon, sql, pelnodexModCommon.modCommon.WSREC.DBDir)
+        Using rs = pelnodexModCommon.modCommon.My_Reader(pelnodexModCommon.modCommon.myCon, sql, pelnodexModCommon.modCommon.WSREC.DBDir)
             If rs.Read = True Then
                 ' Only the first matching row is used.
                 ohdbR = New HemoDialysisBaseRecord(rs)

@@ -1,7 +1,7 @@
 Imports pelnodexModCommon
 
 Public Class OptEvalHemoBaseController
-	Private _isLoading As Boolean
+	Friend _isLoading As Boolean
 	Private ReadOnly _view As IHemoDialysisBase
 	Private ReadOnly _mUsrR As pelnodexVarSetup.clsVarSetup.userRecord
 
@@ -81,19 +81,19 @@ Public Class OptEvalHemoBaseController
 					EtcBuf = New String(4) {}
 
 					' Etc1 holds one flag per character; position n set to "1" ticks box n.
-					_view.ErEquip1 = Mid(.Etc1, 1, 1) = "1"
-					_view.ErEquip2 = Mid(.Etc1, 2, 1) = "1"
-					_view.ErEquip3 = Mid(.Etc1, 3, 1) = "1"
-					_view.ErEquip4 = Mid(.Etc1, 4, 1) = "1"
-					_view.ErEquip5 = Mid(.Etc1, 5, 1) = "1"
+					_view.ErEquip1 = Mid(.Etc1, 1, 1)
+					_view.ErEquip2 = Mid(.Etc1, 2, 1)
+					_view.ErEquip3 = Mid(.Etc1, 3, 1)
+					_view.ErEquip4 = Mid(.Etc1, 4, 1)
+					_view.ErEquip5 = Mid(.Etc1, 5, 1)
 
 				Case 3                                  '환자 급수체계
 					_view.Ilsu = .Day
 					_view.NightIlsu = .workDay
 
-					_view.Water1 = Mid(.Etc1, 1, 1) = "1"
-					_view.Water2 = Mid(.Etc1, 2, 1) = "1"
-					_view.Water3 = Mid(.Etc1, 3, 1) = "1"
+					_view.Water1 = Mid(.Etc1, 1, 1)
+					_view.Water2 = Mid(.Etc1, 2, 1)
+					_view.Water3 = Mid(.Etc1, 3, 1)
 			End Select
 		End With
 

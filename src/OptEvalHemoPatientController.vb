@@ -140,9 +140,8 @@ Public Class OptEvalHemoPatientController
       ' counts as no data.
       Dim jsTbl As String = "js" & Ym
       Dim jsDB As String = GetJinDBNameBySaup(ohdlR.Saup)
-      Dim tableMngr = TableManagement.Instance
 
-      If Not tableMngr.Exists(jsDB, jsTbl) Then
+      If Not TableExists(jsDB, jsTbl) Then
          Return False
       End If
 
@@ -153,11 +152,10 @@ Public Class OptEvalHemoPatientController
       Dim jrTbl As String = "jr" & Ym
       Dim jyTbl As String = "jy" & Ym
       Dim jinDB As String = GetJinDBNameBySaup(Saup)
-      Dim tableMngr = TableManagement.Instance
 
       ' The jr and jy tables must both exist for the month. Otherwise the month is skipped
       ' silently.
-      If (Not tableMngr.Exists(jinDB, jrTbl)) OrElse (Not tableMngr.Exists(jinDB, jyTbl)) Then
+      If (Not TableExists(jinDB, jrTbl)) OrElse (Not TableExists(jinDB, jyTbl)) Then
          Return
       End If
 
@@ -353,17 +351,19 @@ Public Class OptEvalHemoPatientController
       ' Only months with index below the current month number are required. In March, indexes 0
       ' to 2 (January to March) are checked.
       Dim jinchmth = Integer.Parse(Jinchedt.ToString("MM"))
+      ' A past year is complete: all six months are required.
+      If Val(ohdlR.Year) < Jinchedt.Year Then jinchmth = 12
       ' There are six fixed slots for January to June, so CaP, ca_Value and p_Value need at
       ' least six elements.
       For i = 0 To 5
-         Select Case Trim(ohdlR.CaP(i))
+         Select Case Trim(ohdlR.CaP(i + 1))
             ' A "1" month leaves both flags unchanged. A "2" month needs both values to be at
             ' least 1. Any other code in a required month clears both flags.
             Case "1"
             Case "2"
                If i < jinchmth Then
-                  If ohdlR.ca_Value(i) < 1 Then ca_Finish = 0
-                  If ohdlR.p_Value(i) < 1 Then p_Finish = 0
+                  If ohdlR.ca_Value(i + 1) < 1 Then ca_Finish = 0
+                  If ohdlR.p_Value(i + 1) < 1 Then p_Finish = 0
                End If
             Case Else
                If i < jinchmth Then

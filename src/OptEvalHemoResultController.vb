@@ -18,9 +18,9 @@ Public Class OptEvalHemoResultController
       Dim resultQuery As String
       Select Case UCase(labName)
          Case "CHESTPA"
-            resultQuery = pelnodexModels.ChyjRepository.QueryChstpaMaking(_view.Saup, _view.Chart, Fymd, Lymd, labCode, chTbl)
+            resultQuery = ChyjRepository.QueryChstpaMaking(_view.Saup, _view.Chart, labCode, Fymd, Lymd, chTbl)
          Case Else
-            resultQuery = pelnodexModels.LaysRepository.QueryMaking(_view.Saup, _view.Chart, labCode, labName, Fymd, Lymd, chTbl, laTbl)
+            resultQuery = LaysRepository.QueryMaking(_view.Saup, _view.Chart, labCode, labName, Fymd, Lymd, chTbl, laTbl)
       End Select
       Return resultQuery
    End Function
@@ -107,11 +107,11 @@ Public Class OptEvalHemoResultController
    End Function
    Private Function HemoCountLoad(ByVal labCode As String, ByVal labName As String,
                                     ByVal Ym As String, ByVal Fymd As String, ByVal Lymd As String) As Boolean
-      Dim row As Integer
-      Dim lrR = pelnodexModels.JyyjRepository.HemoCountLoad(_view.Saup, _view.Weibgu, _view.Chart, Ym, labCode, labName, Fymd, Lymd)
+      Dim lrR = Jyyjrepository.HemoCountLoad(_view.Saup, _view.Weibgu, _view.Chart, Ym, labCode, labName, Fymd, Lymd)
       If IsNothing(lrR) Then Return False
 
-      _view.SpreadInsert(lrR, row, 0)
+      ' One row per month, added below the last like the other labs.
+      _view.LabResultInsert(lrR, labName, "", True, False)
 
       Return True
    End Function

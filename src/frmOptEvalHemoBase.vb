@@ -47,7 +47,14 @@ Partial Public Class frmOptEvalHemoBase
     Friend WithEvents sprList4 As FarPoint.Win.Spread.FpSpread
     Friend WithEvents sprList4_Sheet1 As FarPoint.Win.Spread.SheetView
 
-    Private _isLoading As Boolean
+    ''' <summary>
+    ''' The controller's flag: True while it fills the fields itself (HdbDisplay, HdbClear).
+    ''' </summary>
+    Private ReadOnly Property _isLoading As Boolean
+        Get
+            Return _cont._isLoading
+        End Get
+    End Property
 
     Private _cont As OptEvalHemoBaseController
 

@@ -62,7 +62,7 @@ Public Class frmOptEvalHemoDialysis
         CellX(Sv, 6, "점수").Value = hdR.적절도충족률점수
         '칼슘인충족률
         CellX(Sv, 7, "결과값").Value = hdR.칼슘인충족률
-        CellX(Sv, 7, "점수").Value = hdR.칼슘인충족률
+        CellX(Sv, 7, "점수").Value = hdR.칼슘인충족률점수
         '격리투석기충족여부
         CellX(Sv, 8, "결과값").Value = If(hdR.격리투석기충족여부, "충족", "미충족")
         '응급장비보유여부

@@ -118,11 +118,11 @@ Partial Public Class frmOptEvalHemoPatient
 
         If optWe.Checked = True Then
             RadioTextTypes()
-            StateOpionSelector1.RadioTextType = RadioTextType.입원
+            StateOpionSelector1.RadioTextType = RadioTextType.외래
             StateOpionSelector1.RadioVisible = True
         Else
             RadioTextTypes()
-            StateOpionSelector1.RadioTextType = RadioTextType.외래
+            StateOpionSelector1.RadioTextType = RadioTextType.입원
             StateOpionSelector1.RadioVisible = False
         End If
         ' The term dates are cleared before the list reloads, so dates from the previous mode are

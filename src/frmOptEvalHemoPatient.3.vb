@@ -63,7 +63,7 @@ Partial Public Class frmOptEvalHemoPatient
         Me.Clear()
         _cont.ListLoad()
     End Sub
-    Private Sub frmOptEvalHemoPatient_Load(sender As Object, e As EventArgs)
+    Private Sub frmOptEvalHemoPatient_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Me.CmbSkcodecomboset()
 

@@ -152,7 +152,7 @@ Partial Public Class frmOptEvalHemoPatient
         cmbJinchal.Text = $"{ohdlR.Jinchal} {ohdlR.docName}"
 
         '상병 Display
-        If UBound(ohdlR.skCodes) > 0 Then
+        If UBound(ohdlR.skCodes) >= 0 Then
             Me.skDisplay(ohdlR.skCodes, ohdlR.SkNames)
         End If
 

@@ -77,6 +77,6 @@ Partial Public Class frmOptEvalHemoPatient
     ''' A VB Boolean field starts as False, so the form begins with _isLoading False until code sets
     ''' it.
     ''' </summary>
-    Private _isLoading As Boolean
+    Private _isLoading As Boolean = True
 
 End Class

@@ -132,6 +132,7 @@ Public Class frmOptEvalHemoResult
 
             If Prv <> sMD Then
                 LabResultRecords.Add(LrR)
+                Prv = sMD
             End If
 
         Next
