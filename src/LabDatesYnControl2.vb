@@ -68,8 +68,8 @@ Public Class LabDatesYnControl2
     ''' <summary>Unticks every access field; the month labels stay.</summary>
     Public Sub Clear()
         For i As Integer = 0 To 5
-            For Each tag In VasTags
-                CellX(Sv, i, tag).Value = False
+            For Each colTag In VasTags
+                CellX(Sv, i, colTag).Value = False
             Next
         Next
     End Sub

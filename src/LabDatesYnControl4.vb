@@ -151,7 +151,7 @@ Public Class LabDatesYnControl4
         ClearRow(row)
         CellX(Sv, row, "실시여부").Value = "1"
         For i As Integer = 1 To UBound(lrR)
-            Dim d As Date = getDate(Left(Trim(lrR(i).Ymd & ""), 6) & "01")
+            Dim d As Date = getDate(Strings.Left(Trim(lrR(i).Ymd & ""), 6) & "01")
             If d = Nothing Then Continue For
             Dim k As Integer = CInt(DateDiff(DateInterval.Month, WindowMonth(1), d)) + 1
             If k >= 1 AndAlso k <= 12 Then CellX(Sv, row, "m" & k).Value = True

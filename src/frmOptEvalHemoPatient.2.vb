@@ -45,7 +45,7 @@ Partial Public Class frmOptEvalHemoPatient
         Get
             ' Only the first two characters count as the site code. The setter writes the full
             ' text, so the getter may return less than was set.
-            Saup = Left(cmbSaup.Text, 2)
+            Saup = Strings.Left(cmbSaup.Text, 2)
         End Get
         Set(value As String)
             cmbSaup.Text = value
@@ -54,7 +54,7 @@ Partial Public Class frmOptEvalHemoPatient
     Private Property Year As String Implements IfrmOptEvalHemoPatient.Year
         Get
             ' Takes the first four characters as the year, so the combo text must begin with it.
-            Year = Left(cmbYear.Text, 4)
+            Year = Strings.Left(cmbYear.Text, 4)
         End Get
         Set(value As String)
             cmbYear.Text = value

@@ -128,7 +128,7 @@ Public Class frmOptEvalHemoResult
         For Row As Integer = 0 To Sv.RowCount - 1
 
             Dim LrR As LabResultRecord = SpreadToType(Row)
-            Dim sMD As String = Left(LrR.Ymd, 6)
+            Dim sMD As String = Strings.Left(LrR.Ymd, 6)
 
             If Prv <> sMD Then
                 LabResultRecords.Add(LrR)
@@ -179,7 +179,7 @@ Public Class frmOptEvalHemoResult
 
                 ' Codes beginning with D280004 fill columns 0 to 2; any other code fills columns 3
                 ' to 5 of the same row.
-                If UCase(Left(lrR.ysCode, 7)) = "D280004" Then
+                If UCase(Strings.Left(lrR.ysCode, 7)) = "D280004" Then
                     firstInsert = True
                     secondinsert = False
                 Else
