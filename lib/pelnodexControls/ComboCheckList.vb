@@ -19,15 +19,18 @@ Namespace pelnodexControls
             CheckedText
         End Enum
 
-        Private ReadOnly _list As New CheckedListBox With {.CheckOnClick = True, .BorderStyle = BorderStyle.None, .IntegralHeight = False}
-        Private ReadOnly _dropDown As New ToolStripDropDown With {.Padding = Padding.Empty}
+        Private ReadOnly _list As New CheckedListBox With {.CheckOnClick = True, .IntegralHeight = False}
+        Private ReadOnly _dropDown As New Form With {.FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False, .StartPosition = FormStartPosition.Manual}
         Private _setting As Boolean
 
         Public Event Set_SelectedIndexChanged As EventHandler
 
         Public Sub New()
             Items = New ItemCollection(_list)
-            _dropDown.Items.Add(New ToolStripControlHost(_list) With {.Margin = Padding.Empty, .Padding = Padding.Empty, .AutoSize = False})
+            _list.BorderStyle = BorderStyle.FixedSingle
+            _list.Dock = DockStyle.Fill
+            _dropDown.Controls.Add(_list)
+            AddHandler _dropDown.Deactivate, Sub() _dropDown.Hide()
             AddHandler ButtonCustomClick, AddressOf ShowDropDown
             AddHandler _list.ItemCheck, AddressOf List_ItemCheck
         End Sub
@@ -69,10 +72,11 @@ Namespace pelnodexControls
         End Property
 
         Private Sub ShowDropDown(sender As Object, e As EventArgs)
-            Dim host = _dropDown.Items(0)
-            host.Width = If(Set_DropDownWidth > 0, Set_DropDownWidth, Width)
-            host.Height = Math.Min(300, Math.Max(1, _list.Items.Count) * _list.ItemHeight + 4)
-            _dropDown.Show(Me, New Point(0, Height))
+            _list.Font = Font
+            Dim itemHeight = Math.Max(_list.ItemHeight, Font.Height + 3)
+            _dropDown.Bounds = New Rectangle(PointToScreen(New Point(0, Height)),
+                                             New Size(If(Set_DropDownWidth > 0, Set_DropDownWidth, Width), Math.Min(300, Math.Max(1, _list.Items.Count) * itemHeight + 4)))
+            _dropDown.Show(FindForm())
         End Sub
 
         ' ItemCheck comes before the tick is stored, so the change is taken up afterwards.
@@ -88,6 +92,11 @@ Namespace pelnodexControls
                 Text = String.Join(", ", _list.CheckedItems.Cast(Of ComboCheckListItem)().Select(Function(x) x.Text))
             End If
             RaiseEvent Set_SelectedIndexChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then _dropDown.Dispose()
+            MyBase.Dispose(disposing)
         End Sub
 
         ''' <summary>The items of the list.</summary>
