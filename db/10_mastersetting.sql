@@ -38,3 +38,8 @@ CREATE TABLE IF NOT EXISTS cstemplate.gumjin (
   gj_auto int NOT NULL AUTO_INCREMENT, gj_chart varchar(8) NOT NULL DEFAULT '', gj_ymd varchar(8) NOT NULL DEFAULT '',
   gj_gubun varchar(2) NOT NULL DEFAULT '', gj_result text NULL,
   PRIMARY KEY (gj_auto));
+
+-- The site's administrator password, which unlocks 관리자설정 for users other than ADMINISTRATOR.
+INSERT IGNORE INTO cs2002.setup (setup_code, setup_value) VALUES ('PassWord', 'elvenix');
+-- A computer for the per-computer lists (PDS, 음성호출, 통화매니저).
+INSERT IGNORE INTO cs2002.computer (computer_name, computer_ip) VALUES ('DESK-01', '127.0.0.1');
