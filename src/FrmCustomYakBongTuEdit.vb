@@ -35,7 +35,7 @@ Public Class FrmCustomYakBongTuEdit
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         np.text = RTrim(txt.Text)
         If np.text?.Trim = "" Then
-            np = Nothing
+            np = New CustomNamePrintModel
         Else
             np.fontSize = iiFontSize.Value
         End If
@@ -45,7 +45,7 @@ Public Class FrmCustomYakBongTuEdit
     End Sub
 
     Private Sub btnDelete_Click(sender As Object, e As EventArgs) Handles btnDelete.Click
-        np = Nothing
+        np = New CustomNamePrintModel
         np.hasEdit = True
 
         Me.Close()
