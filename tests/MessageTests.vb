@@ -1,0 +1,310 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Text
+Imports MySql.Data.MySqlClient
+Imports pelnodexModCommon
+Imports pelnodexModCommon.modCommon
+Imports pelnodexVarSetup.clsVarSetup
+Imports Xunit
+
+''' <summary>
+''' 쪽지 (frmMessage + SendView), 처방 변경내역 조회, Data Export and 인적사항출력, each opened through clsBojo
+''' as the host opens it, on rows the tests make (users MSGT01/MSGT02, workstations MSGT-PC*, charts 000970xx).
+''' </summary>
+Public Class MessageTests
+
+    ' ---- helpers ------------------------------------------------------------------------------------------
+
+    ''' <summary>
+    ''' The screens open their connection from the settings file of the program folder (BasePath =
+    ''' Application.StartupPath); under the test runner that is the runner's folder, so the file is put there
+    ''' as the host has it beside itself.
+    ''' </summary>
+    Shared Sub New()
+        Dim ini = Path.Combine(Application.StartupPath, DbConFile)
+        If Not File.Exists(ini) Then File.Copy(Path.Combine(ProgramDir(), DbConFile), ini)
+    End Sub
+
+    Private Shared Function SignIn(id As String) As userRecord
+        BasePath = ""
+        DbConLoad(True)
+        Dim user As userRecord
+        Assert.True(host.Host.SignIn(id, user))
+        Return user
+    End Function
+
+    Private Shared Sub Exec(sql As String, ParamArray args As Object())
+        Using cmd As New MySqlCommand(sql, myCon)
+            For i = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@" & i, args(i))
+            Next
+            If myCon.Database <> "cs2002" Then myCon.ChangeDatabase("cs2002")
+            cmd.ExecuteNonQuery()
+        End Using
+    End Sub
+
+    Private Shared Function Scalar(sql As String, ParamArray args As Object()) As String
+        Using cmd As New MySqlCommand(sql, myCon)
+            For i = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@" & i, args(i))
+            Next
+            If myCon.Database <> "cs2002" Then myCon.ChangeDatabase("cs2002")
+            Return CStr(If(cmd.ExecuteScalar(), "")) & ""
+        End Using
+    End Function
+
+    ''' <summary>Calls the clsBojo Show method as the host does and returns the screen it opened.</summary>
+    Private Shared Function Open(Of T As Form)(show As String, user As userRecord) As T
+        CallByName(New elveNix.clsBojo(), show, CallType.Method, user)
+        Dialogs.Pump(100)
+        Return Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
+    Private Shared Sub Invoke(target As Object, method As String, ParamArray args As Object())
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).Invoke(target, args)
+    End Sub
+
+    Private Shared Function Jumin(plain As String) As String
+        Return EncryptValue(plain)
+    End Function
+
+    ' ---- 인적사항출력 -------------------------------------------------------------------------------------
+
+    Private Shared Sub MakePatients()
+        SignIn("ADMINISTRATOR")
+        Exec("DELETE FROM bh WHERE bh_chart LIKE '000970%'")
+        Exec("DELETE FROM wj WHERE wj_chart LIKE '000970%'")
+        Exec("DELETE FROM jh WHERE jh_saupkiho = 'T9701'")
+        Dim rows = {({"00097001", "한국인", "8001011234567", "04"}), ({"00097002", "일반인", "9102022345678", "06"}), ({"00097003", "외국인", "7703035123456", "04"})}
+        For Each r In rows
+            Exec("INSERT INTO wj (wj_chart, wj_suname, wj_jumin, wj_enctype, wj_post, wj_juso, wj_fymd, wj_lymd) VALUES (@0, @1, @2, '1', '97001', '테스트시 지번동 1-1', '20240101', '20240102')",
+                 r(0), r(1), Jumin(r(2)))
+            Exec("INSERT INTO bh (bh_chart, bh_wjauto, bh_chymd, bh_yuhyung, bh_piboname, bh_saupkiho) SELECT wj_chart, wj_auto, '20240101', @1, wj_suname, 'T9701' FROM wj WHERE wj_chart = @0",
+                 r(0), r(3))
+        Next
+        Exec("INSERT INTO jh (jh_saupkiho, jh_yuhyung, jh_saupmyung) VALUES ('T9701', '04', '테스트상사')")
+    End Sub
+
+    Private Shared Function SearchPatients(f As elveNix.FrmPersonaloutput) As FarPoint.Win.Spread.SheetView
+        f.ChkChart.Checked = False
+        f.TxtStchart.Text = "00097001"
+        f.TxtEndchart.Text = "00097003"
+        f.BtnStart1.PerformClick()
+        Return f.sprList.Sheets(0)
+    End Function
+
+    <Fact>
+    Public Sub PersonalOutput_ListsPatientsWithMaskedIdsTypesAndTotals()
+        MakePatients()
+        Dim f = Open(Of elveNix.FrmPersonaloutput)("ShowPersonaloutput", SignIn("ADMINISTRATOR"))
+        Try
+            Dim sh = SearchPatients(f)
+            ' Three patients, then the 한국인 / 외국인 / 총건수 lines (the third is foreign: 7th digit 5).
+            Assert.Equal(6, sh.RowCount)
+            Assert.Equal("00097001", sh.Cells(0, 0).Text)
+            Assert.Equal("800101-1******", sh.Cells(0, 2).Text)
+            Assert.Equal("테스트상사", sh.Cells(0, 6).Text)
+            Assert.Equal("770303-5******", sh.Cells(2, 2).Text)
+            Assert.StartsWith("한국인 : 보험 1명", sh.Cells(3, 0).Text)
+            Assert.StartsWith("외국인 : 보험 1명", sh.Cells(4, 0).Text)
+            Assert.Contains("전체 3명", sh.Cells(5, 0).Text)
+
+            ' Types: 보험 only; foreigners only.
+            f.ChkType.Checked = False
+            f.ChkBoheom.Checked = True
+            Dim only04 = SearchPatients(f)
+            Assert.Equal({"00097001", "00097003"}, {only04.Cells(0, 0).Text, only04.Cells(1, 0).Text})
+            f.ChkForeigner.Checked = True
+            Dim foreign = SearchPatients(f)
+            Assert.Equal("00097003", foreign.Cells(0, 0).Text)
+            Assert.Contains("전체 1명", foreign.Cells(foreign.RowCount - 1, 0).Text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PersonalOutput_SavesTheListToExcel()
+        MakePatients()
+        Dim f = Open(Of elveNix.FrmPersonaloutput)("ShowPersonaloutput", SignIn("ADMINISTRATOR"))
+        Dim xls = Path.Combine(Path.GetTempPath(), "msgt_" & Guid.NewGuid().ToString("N") & ".xls")
+        Try
+            SearchPatients(f)
+            f.RoptExcel.Checked = True
+            Using d As New Dialogs(DialogResult.OK)
+                d.OnDialog = Sub(dlg) SaveDialogAnswer(dlg, xls)
+                f.BtnOutput1.PerformClick()
+            End Using
+            Using fs = File.OpenRead(xls)
+                Dim wb As New NPOI.HSSF.UserModel.HSSFWorkbook(fs)
+                Dim ws = wb.GetSheetAt(0)
+                Assert.Equal("00097001", ws.GetRow(0).GetCell(0).ToString())
+                Assert.Equal("800101-1******", ws.GetRow(0).GetCell(2).ToString())
+                Assert.Contains("전체 3명", ws.GetRow(5).GetCell(0).ToString())
+            End Using
+        Finally
+            f.Close()
+            File.Delete(xls)
+        End Try
+    End Sub
+
+    ''' <summary>Fills the file name of a save dialog and presses its save button.</summary>
+    Private Shared Sub SaveDialogAnswer(dlg As Form, fileName As String)
+        Dim all = AllControls(dlg).ToList()
+        ' The editable box of the dialog is the file name (the type filter is a drop-down list).
+        Dim box = all.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
+        If box Is Nothing Then Exit Sub
+        box.Text = fileName
+        all.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+    End Sub
+
+    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
+        For Each x As Control In c.Controls
+            Yield x
+            For Each y In AllControls(x)
+                Yield y
+            Next
+        Next
+    End Function
+
+    <Fact>
+    Public Sub PersonalOutput_AddressSearchFillsThePostcodeRange()
+        MakePatients()
+        Dim f = Open(Of elveNix.FrmPersonaloutput)("ShowPersonaloutput", SignIn("ADMINISTRATOR"))
+        Try
+            f.ChkPostcode.Checked = False
+            f.optjibun.Checked = True
+            f.optdoro.Checked = False
+            Using d As New Dialogs(DialogResult.OK)
+                d.OnDialog = Sub(dlg)
+                                 AllControls(dlg).OfType(Of TextBox)().First().Text = "97001"
+                                 Invoke(dlg, "RunSearch")
+                                 AllControls(dlg).OfType(Of Button)().First(Function(b) b.Text = "선택").PerformClick()
+                             End Sub
+                f.BtnWoo1.PerformClick()
+                f.BtnWoo2.PerformClick()
+            End Using
+            Assert.Equal("97001", f.txtPost1.Text)
+            Assert.Equal("97001", f.txtPost2.Text)
+            ' The range then narrows the list to those patients.
+            f.BtnStart1.PerformClick()
+            Assert.Equal("00097001", f.sprList.Sheets(0).Cells(0, 0).Text)
+            Assert.Contains("전체 3명", f.sprList.Sheets(0).Cells(f.sprList.Sheets(0).RowCount - 1, 0).Text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ' ---- Data Export ---------------------------------------------------------------------------------------
+
+    Private Shared Function ReadExport(dir As String, name As String) As String()
+        Return File.ReadAllLines(Path.Combine(dir, "backup", "ExportData", name), Encoding.GetEncoding(949))
+    End Function
+
+    ''' <summary>Opens Data Export with the backup folder under a new temporary folder and unlocks it.</summary>
+    Private Shared Function OpenExport(ByRef dir As String) As elveNix.frmDataExport
+        dir = Path.Combine(Path.GetTempPath(), "msgt_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Environment.CurrentDirectory = dir
+        Dim f = Open(Of elveNix.frmDataExport)("ShowDataExport", SignIn("ADMINISTRATOR"))
+        Assert.False(f.tabExport.Enabled)
+        f.txtPassword.Text = "%click45901%"
+        Invoke(f, "txtPassword_KeyDown", f.txtPassword, New KeyEventArgs(Keys.Enter))
+        Assert.True(f.tabExport.Enabled)
+        Return f
+    End Function
+
+    Private Shared Sub MakeVisits()
+        MakePatients()
+        Exec("DELETE FROM jinryo01.jr202311 WHERE jr_chart LIKE '000970%'")
+        Exec("DELETE FROM jinryo01.jc202311 WHERE jc_chart LIKE '000970%'")
+        Exec("DELETE FROM jinryo01.jy202311 WHERE jy_chart LIKE '000970%'")
+        Exec("INSERT INTO jinryo01.jr202311 (jr_chart, jr_ymd, jr_suname, jr_jumin, jr_enctype) VALUES ('00097001', '20231105', '한국인', @0, '1')", Jumin("8001011234567"))
+        Exec("INSERT INTO jinryo01.jc202311 (jc_chart, jc_ymd, jc_memo) VALUES ('00097001', '20231105', @0)", "첫줄" & vbCrLf & "둘째줄")
+        Exec("INSERT INTO jinryo01.jy202311 (jy_chart, jy_ymd, jy_dd, jy_yscode) VALUES ('00097001', '20231105', '05', 'T97A'), ('00097001', '20231125', '25', 'T97B')")
+    End Sub
+
+    <Fact>
+    Public Sub DataExport_WritesTheBaseTablesTabSeparatedWithPlainIds()
+        MakePatients()
+        Dim dir As String = Nothing
+        Dim cwd = Environment.CurrentDirectory
+        Dim f = OpenExport(dir)
+        Try
+            f.tabExport.SelectedTab = f.TabKicho
+            For Each c In {f.chkJh, f.chkYs, f.chkMc, f.chkWj, f.chkIt, f.chkSjc}
+                c.Checked = (c Is f.chkWj OrElse c Is f.chkJh)
+            Next
+            f.cmdStart.PerformClick()
+
+            Dim wj = ReadExport(dir, "인적사항1.txt")
+            Dim head = wj(0).Split(ControlChars.Tab)
+            Assert.Equal("wj_auto", head(0))
+            Assert.DoesNotContain("wjjumin", head)
+            Dim row = wj.First(Function(l) l.Contains("""00097003""")).Split(ControlChars.Tab)
+            Assert.Equal(head.Length, row.Length)
+            ' Strings quoted, numbers bare, the resident number decrypted.
+            Assert.Matches("^\d+$", row(0))
+            Assert.Equal("""7703035123456""", row(Array.IndexOf(head, "wj_jumin")))
+            Assert.Contains(ReadExport(dir, "사업장기호.txt"), Function(l) l = """T9701""" & vbTab & """04""" & vbTab & """테스트상사""")
+        Finally
+            f.Close()
+            Environment.CurrentDirectory = cwd
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DataExport_WritesVisitTablesPerMonthAndIntoOneFile()
+        MakeVisits()
+        Dim dir As String = Nothing
+        Dim cwd = Environment.CurrentDirectory
+        Dim f = OpenExport(dir)
+        Try
+            f.tabExport.SelectedTab = f.TabJinryo
+            f.txtSyy.Text = "2023" : f.txtSmm.Text = "11" : f.txtEyy.Text = "2023" : f.txtEmm.Text = "11"
+            f.chkMonthSlice.Checked = True
+            f.cmdStart.PerformClick()
+
+            Dim jr = ReadExport(dir, "01사업자진료명단202311.txt")
+            Assert.Contains(jr, Function(l) l.Contains("""00097001""") AndAlso l.Contains("""8001011234567"""))
+            ' A line break inside a value is written as the text \r\n.
+            Assert.Contains(ReadExport(dir, "01사업자진료참고202311.txt"), Function(l) l.Contains("""첫줄\r\n둘째줄"""))
+            ' 월분리: both halves of the month in one file, each with its header.
+            Dim jy = ReadExport(dir, "01사업자진료내역202311.txt")
+            Assert.True(jy.Count(Function(l) l.StartsWith("jy_auto")) = 2)
+            Assert.True(Array.FindIndex(jy, Function(l) l.Contains("T97A")) < Array.FindIndex(jy, Function(l) l.Contains("T97B")))
+
+            f.chkOneFile.Checked = True
+            f.cmdStart.PerformClick()
+            Assert.Contains(ReadExport(dir, "양방01사업자진료명단.txt"), Function(l) l.Contains("""8001011234567"""))
+        Finally
+            f.Close()
+            Environment.CurrentDirectory = cwd
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DataExport_WritesChartRecordsOfTheMonthRange()
+        SignIn("ADMINISTRATOR")
+        Exec("DELETE FROM progressnote WHERE prog_chart = '00097001'")
+        Exec("INSERT INTO progressnote (prog_chart, prog_ymd, prog_neyong) VALUES ('00097001', '20231105', '경과 T97'), ('00097001', '20231205', '경과 T97 다음달')")
+        Dim dir As String = Nothing
+        Dim cwd = Environment.CurrentDirectory
+        Dim f = OpenExport(dir)
+        Try
+            f.tabExport.SelectedTab = f.TabJinryo
+            f.txtSyy.Text = "2023" : f.txtSmm.Text = "11" : f.txtEyy.Text = "2023" : f.txtEmm.Text = "11"
+            f.cmdLog.PerformClick()
+            Dim lines = ReadExport(dir, "경과기록.txt")
+            Assert.Contains(lines, Function(l) l.Contains("""경과 T97"""))
+            Assert.DoesNotContain(lines, Function(l) l.Contains("다음달"))
+        Finally
+            f.Close()
+            Environment.CurrentDirectory = cwd
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+End Class
