@@ -35,10 +35,6 @@ Partial Public Class frmMessage
 
         outNames = ""
 
-        ' The six digits from position 9 of the server time are read as a number and padded, so
-        ' 93015 becomes "09:30:15".
-        strTime = Format(Val(Mid(ServerTimeSeek(), 9, 6)), "00:00:00") & " " & timeGetTime()
-
         With sprComputer.Sheets(SheetIdx)
             For Index = 0 To .GetLastNonEmptyRow(NonEmptyItemFlag.Data)
                 ' An empty check cell holds Nothing, which converts to False, so only explicitly

@@ -49,7 +49,8 @@ Public Class MessageTests
                 cmd.Parameters.AddWithValue("@" & i, args(i))
             Next
             If myCon.Database <> "cs2002" Then myCon.ChangeDatabase("cs2002")
-            Return CStr(If(cmd.ExecuteScalar(), "")) & ""
+            Dim v = cmd.ExecuteScalar()
+            Return If(v Is Nothing OrElse IsDBNull(v), "", CStr(v))
         End Using
     End Function
 
