@@ -241,6 +241,7 @@ Partial Public Class frmNhicCostSurvey
             .Cells(Row, .Columns("질병군(DRG)번호").Index).Value = nlR.DRG
             .Cells(Row, .Columns("진료과목").Index).Value = nlR.Kwamok
             .Cells(Row, .Columns("주상병명").Index).Value = nlR.fSkCode
+            .Cells(Row, .Columns("부상병명").Index).Value = nlR.lSkCode
             .Cells(Row, .Columns("주수술코드").Index).Value = nlR.SusulCode
             .Cells(Row, .Columns("산정특례진료여부").Index).Value = nlR.vCode
             .Cells(Row, .Columns("세부내역조사표 Key값").Index).Value = nlR.Ilyun
@@ -251,8 +252,8 @@ Partial Public Class frmNhicCostSurvey
             .Cells(Row, .Columns("EDI코드").Index).Value = nclR.yCode
             .Cells(Row, .Columns("EDI코드명").Index).Value = nclR.ysMyung
             .Cells(Row, .Columns("1일투여량").Index).Value = nclR.nhicHaesu
-            .Cells(Row, .Columns("총투여일수").Index).Value = nclR.Chongto
-            .Cells(Row, .Columns("1회투약량").Index).Value = nclR.hToyak
+            .Cells(Row, .Columns("총투여일수").Index).Value = nclR.nhicChongto
+            .Cells(Row, .Columns("1회투약량").Index).Value = nclR.nhicHToyak
             .Cells(Row, .Columns("본인부담금").Index).Value = nclR.bonKumak
             .Cells(Row, .Columns("공단부담금").Index).Value = nclR.chungKumak
             .Cells(Row, .Columns("전액본인부담").Index).Value = nclR.allKumak

@@ -25,6 +25,7 @@ Partial Public Class frmNhicList
             .Cells(CInt(Row), .Columns("질병군(DRG)번호").Index).Value = nlR.DRG
             .Cells(CInt(Row), .Columns("진료과목").Index).Value = nlR.Kwamok
             .Cells(CInt(Row), .Columns("주상병명").Index).Value = nlR.fSkCode
+            .Cells(CInt(Row), .Columns("부상병명").Index).Value = nlR.lSkCode
             .Cells(CInt(Row), .Columns("주수술코드").Index).Value = nlR.SusulCode
             .Cells(CInt(Row), .Columns("산정특례진료여부").Index).Value = nlR.vCode
             .Cells(CInt(Row), .Columns("세부내역조사표 Key값").Index).Value = nlR.Ilyun
