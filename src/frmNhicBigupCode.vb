@@ -99,17 +99,17 @@ Public Class frmNhicBigupCode
             spreadToType.ysName = Trim(.Cells(Row, .Columns("명칭").Index).Value)
             ' Display cells hold "code name", for example "3 약가". Left(…, 1) recovers the code, so
             ' codes must stay one character long.
-            spreadToType.Yakgu = Left(.Cells(Row, .Columns("코드구분").Index).Value, 1)
-            spreadToType.exGubun = Left(.Cells(Row, .Columns("보고여부").Index).Value, 1)
+            spreadToType.Yakgu = Strings.Left(.Cells(Row, .Columns("코드구분").Index).Value, 1)
+            spreadToType.exGubun = Strings.Left(.Cells(Row, .Columns("보고여부").Index).Value, 1)
             spreadToType.Exception = IIf(CBool(.Cells(Row, .Columns("제외").Index).Value), "1", "0")
 
             spreadToType.Code = Trim(.Cells(Row, .Columns("표준코드").Index).Value)
             spreadToType.Name = Trim(.Cells(Row, .Columns("표준코드명칭").Index).Value)
-            spreadToType.Subject = Left(.Cells(Row, .Columns("보고분야").Index).Value, 1)
+            spreadToType.Subject = Strings.Left(.Cells(Row, .Columns("보고분야").Index).Value, 1)
             ' Blank or space compares below "1", so an unset subject is saved as "0". The same
             ' applies to Gubun below.
             If Trim(spreadToType.Subject) < "1" Then spreadToType.Subject = "0"
-            spreadToType.Gubun = Left(.Cells(Row, .Columns("코드구분(진료유형)").Index).Value, 1)
+            spreadToType.Gubun = Strings.Left(.Cells(Row, .Columns("코드구분(진료유형)").Index).Value, 1)
             If Trim(spreadToType.Gubun) < "1" Then spreadToType.Gubun = "0"
         End With
     End Function
@@ -334,7 +334,7 @@ NextRow:
                 bigupR.Name = Trim(Mid(tyguName, 3))
                 ' Status "2" means excluded, so the exclude box is ticked.
                 bigupR.Exception = IIf(Trim(bigupR.exGubun) = "2", "1", "0")
-                bigupR.Subject = Left(tyguName, 1)
+                bigupR.Subject = Strings.Left(tyguName, 1)
                 bigupR.Gubun = Mid(tyguName, 2, 1)
             End If
 
