@@ -271,12 +271,12 @@ NextRow:
         End Select
         Select Case Trim(selR.Process)
             Case "1"
-                mySQL = mySQL & vbLf & " AND ys_etc23 = '1' "
+                mySQL = mySQL & vbLf & " AND s.ys_etc23 = '1' "
             Case "2"
-                mySQL = mySQL & vbLf & " AND ys_etc23 = '2' "
+                mySQL = mySQL & vbLf & " AND s.ys_etc23 = '2' "
             Case Else
                 ' "< '1'" matches both empty and "0" status, meaning not yet registered.
-                mySQL = mySQL & vbLf & " AND ys_etc23 < '1' "
+                mySQL = mySQL & vbLf & " AND s.ys_etc23 < '1' "
         End Select
 
         ' Keeps codes that are not suspended, or whose suspension date is after the reference
