@@ -1,4 +1,5 @@
 Imports FarPoint.Win.Spread
+Imports pelnodexModCommon
 
 Namespace pelnodexModComSpread
 

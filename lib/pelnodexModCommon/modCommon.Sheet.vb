@@ -1,6 +1,9 @@
+Imports System.Runtime.CompilerServices
+
 Namespace pelnodexModCommon
 
-    ' Settings pages fill and read one-column sheets (FarPoint SheetView, reached late-bound) with these.
+    ' Settings pages fill and read one-column sheets (FarPoint SheetView, reached late-bound) with these;
+    ' the survey screens print their grids with SafePrint.
     Partial Public Module modCommon
 
         ''' <summary>Clears the values of the first column of the sheet.</summary>
@@ -35,6 +38,22 @@ Namespace pelnodexModCommon
             Next
             Return list
         End Function
+
+        ''' <summary>Prints the sheet as its PrintInfo says; a printer error is shown, not thrown.</summary>
+        <Extension>
+        Public Sub SafePrint(spr As FarPoint.Win.Spread.FpSpread, sheetIndex As Integer)
+            Try
+                spr.PrintSheet(sheetIndex)
+            Catch ex As Exception
+                Msg("출력하지 못했습니다." & vbCrLf & ex.Message, MessageBoxButtons.OK, 3, "출력")
+            End Try
+        End Sub
+
+        ''' <summary>SafePrint of the sheet of printSpread.</summary>
+        <Extension>
+        Public Sub SafePrint(spr As FarPoint.Win.Spread.FpSpread, printSpread As FarPoint.Win.Spread.FpSpread, sheetIndex As Integer)
+            SafePrint(printSpread, sheetIndex)
+        End Sub
 
     End Module
 
