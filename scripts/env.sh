@@ -10,6 +10,7 @@ command -v mono >/dev/null || need="$need mono-complete"
 command -v mariadbd >/dev/null || need="$need mariadb-server"
 command -v Xvfb >/dev/null || need="$need xvfb xauth"
 [ -d /usr/share/fonts/truetype/nanum ] || need="$need fonts-nanum"
+command -v cupsd >/dev/null && [ -d /usr/share/ppd/cups-pdf ] || need="$need cups printer-driver-cups-pdf"
 if [ -n "$need" ]; then
   apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $need >/dev/null
 fi
@@ -36,6 +37,9 @@ fi
 for f in "$ROOT"/db/*.sql; do
   $SQL --default-character-set=utf8mb4 < "$f" || { echo "db: $f failed"; exit 1; }
 done
+# Printing: a virtual PDF printer (files land in ~/PDF) as the default printer.
+pgrep -x cupsd >/dev/null || { cupsd; sleep 1; }
+lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null; lpoptions -d PDF >/dev/null; }
 if [ -z "$DISPLAY" ]; then
   export DISPLAY=:99
   pgrep -f "Xvfb :99" >/dev/null || { Xvfb :99 -screen 0 1600x1000x24 >/dev/null 2>&1 & sleep 1; }
