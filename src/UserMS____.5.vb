@@ -159,7 +159,7 @@ Partial Public Class UserMS_진료실
 
     Private Sub cmbFCKwamok_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbFCJinchal.SelectedIndexChanged
         ' Selection changes during loading are ignored until the parent form marks loading done.
-        If CType(Me.ParentForm, frmMasterSetting).LoadChk = False Then Exit Sub
+        If Me.ParentForm Is Nothing OrElse CType(Me.ParentForm, frmMasterSetting).LoadChk = False Then Exit Sub
 
         '초진차트 항목 출력
         FirstChartHangmokSet()
