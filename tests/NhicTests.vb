@@ -1,0 +1,256 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Text
+Imports elveNix
+Imports pelnodexModCommon
+Imports pelnodexVarSetup.clsVarSetup
+Imports Xunit
+
+''' <summary>Opening the insurer's survey screens the way the host does (clsBojo), on db/12_nhic.sql's visits.</summary>
+Friend Module NhicScreens
+
+    Public Function SignedIn() As userRecord
+        DbConLoad(True)
+        Dim user As userRecord
+        host.Host.SignIn("ADMINISTRATOR", user)
+        Return user
+    End Function
+
+    Public Function Opened(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
+    Public Function Rows(sql As String, db As String) As DataTable
+        Return My_SELECT(myCon, sql, db)
+    End Function
+
+    Public Function Suffix() As String
+        Return Replace(COMNAME, "-", "_")
+    End Function
+
+    ''' <summary>The lines of a text file the screens write under the program folder.</summary>
+    Public Function OutputFile(folder As String, name As String) As String
+        Return Path.Combine(Application.StartupPath, folder, name)
+    End Function
+
+    ''' <summary>Removes an output file of an earlier run, so a test reads only what its job wrote.</summary>
+    Public Sub Remove(folder As String, name As String)
+        If File.Exists(OutputFile(folder, name)) Then File.Delete(OutputFile(folder, name))
+    End Sub
+
+    Public Function OutputLines(folder As String, name As String, enc As Encoding) As String()
+        Return File.ReadAllLines(OutputFile(folder, name), enc)
+    End Function
+
+    Public ReadOnly Korean As Encoding = Encoding.GetEncoding("ks_c_5601-1987")
+
+End Module
+
+''' <summary>Runs 시작 of 진료비 실태조사 once (months 2025-06 and 2025-12, every chart).</summary>
+Public Class NhicListRun
+    Public ReadOnly Seen As List(Of String)
+
+    Public Sub New()
+        Call New clsBojo().ShowNhicList(SignedIn())
+        Dim f = Opened(Of frmNhicList)()
+        f.dtpSym.Value = #6/1/2025#
+        f.dtpEym.Value = #12/1/2025#
+        Using d As New Dialogs(DialogResult.OK)
+            f.cmdStart.PerformClick()
+            Seen = d.Seen
+        End Using
+        f.Close()
+    End Sub
+End Class
+
+Public Class NhicListTests
+    Implements IClassFixture(Of NhicListRun)
+
+    Private ReadOnly run As NhicListRun
+
+    Public Sub New(run As NhicListRun)
+        Me.run = run
+    End Sub
+
+    <Fact>
+    Public Sub StartComputesEachStayAndVisitOfTheTwoMonthsAndStoresThem()
+        Assert.Contains(run.Seen, Function(s) s.Contains("조회가 완료되었습니다"))
+        Dim dt = Rows("SELECT * FROM nhiclist" & Suffix() & " WHERE nl_chart LIKE '9500000_' ORDER BY nl_ymd", "test")
+        Assert.Equal({"20250602", "20250610", "20251215"}, dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("nl_ymd"))).ToArray())
+        ' The stay: 3 days of ward fee, the operation and two ampoules, 20% of each paid by the patient.
+        Dim stay = dt.Rows(0)
+        Assert.Equal({"1", "20250605", "조사환자일", "1", "K359", "Q2860"},
+                     {stay("nl_weibgu"), stay("nl_teymd"), stay("nl_suname"), stay("nl_jakyuhyung"), stay("nl_fskcode"), stay("nl_susulcode")})
+        Assert.Equal({30000.0, 120000.0, 60000.0, 240000.0, 600.0, 2400.0, 90600.0, 362400.0, 453000.0},
+                     {stay("nl_ibwon_bon"), stay("nl_ibwon_chung"), stay("nl_susul_bon"), stay("nl_susul_chung"), stay("nl_jusa_bon"),
+                      stay("nl_jusa_chung"), stay("nl_total_bon"), stay("nl_total_chung"), stay("nl_chongkumak")})
+        ' The visit of 06-10: the examination and the tablets 30% / 70%, the ultrasound not covered.
+        Dim visit = dt.Rows(1)
+        Assert.Equal({"2", "J00", "R51"}, {visit("nl_weibgu"), visit("nl_fskcode"), visit("nl_lskcode")})
+        Assert.Equal({5283.0, 180.0, 50000.0, 5463.0, 12747.0, 50000.0, 68210.0},
+                     {visit("nl_jinchal_bon"), visit("nl_toyak_bon"), visit("nl_sono_bigup"), visit("nl_total_bon"), visit("nl_total_chung"),
+                      visit("nl_total_bigup"), visit("nl_chongkumak")})
+        ' Its code lines: the tablets ordered twice are one line with both amounts.
+        Dim codes = Rows("SELECT * FROM nhiccodelist" & Suffix() & " WHERE ncl_chart = '95000002' ORDER BY ncl_dup", "test")
+        Assert.Equal(3, codes.Rows.Count)
+        Dim tablets = codes.Select("ncl_yscode = 'NHDRUG1'").Single()
+        Assert.Equal({6.0, 600.0, 180.0, 420.0}, {CDbl(tablets("ncl_chongto")), tablets("ncl_kumak"), tablets("ncl_bonkumak"), tablets("ncl_chungkumak")})
+        Assert.Equal("4", codes.Select("ncl_yscode = 'NHSONO1'").Single()("ncl_gu"))
+    End Sub
+
+    <Fact>
+    Public Sub SeekShowsTheStoredRowsWithTheResidentNumberMasked()
+        Call New clsBojo().ShowNhicList(SignedIn())
+        Dim f = Opened(Of frmNhicList)()
+        Try
+            f.cmdSeek.PerformClick()
+            With f.sprNhicList.Sheets(0)
+                Dim row = Enumerable.Range(0, .RowCount).Single(Function(r) CStr(.Cells(r, .Columns("입원/내원일자").Index).Value) = "20250610")
+                Assert.Equal("조사환자이", .Cells(row, .Columns("환자성명").Index).Value)
+                Assert.Equal("920315-2******", .Cells(row, .Columns("주민번호").Index).Value)
+                Assert.Equal("920315-2345678", .Cells(row, .Columns("주민번호").Index).Tag)
+                Assert.Equal("R51", .Cells(row, .Columns("부상병명").Index).Value)
+                Assert.Equal(68210.0, CDbl(.Cells(row, .Columns("진료비총액").Index).Value))
+            End With
+            ' The code lines of every row are on the detail sheet, masked the same way.
+            With f.sprNhicList.Sheets(2)
+                Dim lines = Enumerable.Range(0, .RowCount).Where(Function(r) CStr(.Cells(r, .Columns("환자성명").Index).Value) = "조사환자이").ToList()
+                Assert.Equal(3, lines.Count)
+                Assert.All(lines, Sub(r) Assert.Equal("920315-2******", .Cells(r, .Columns("주민번호").Index).Value))
+            End With
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PrintWritesTheSurveyAndItsDetailAsKoreanTextFiles()
+        Remove("nhiclist", "11100001.txt")
+        Remove("nhiclist", "11100001_세부.txt")
+        Call New clsBojo().ShowNhicList(SignedIn())
+        Dim f = Opened(Of frmNhicList)()
+        Try
+            f.cmdSeek.PerformClick()
+            f.optFile.Checked = True
+            Using d As New Dialogs(DialogResult.OK)
+                f.cmdPrint.PerformClick()
+                Assert.Contains(d.Seen, Function(s) s.Contains("파일저장 작업을 완료하였습니다"))
+            End Using
+        Finally
+            f.Close()
+        End Try
+        ' One line per survey row: columns 0-113 joined by "|", the resident number unmasked.
+        Dim line = OutputLines("nhiclist", "11100001.txt", Korean).Single(Function(l) l.Contains("|20250610|"))
+        Dim fields = line.Split("|"c)
+        Assert.Equal(114, fields.Length)
+        Assert.Equal({"11100001", "3", "2", "조사환자이", "920315-2345678", "20250610", "20250610"}, fields.Take(7).ToArray())
+        Assert.Equal({"J00", "R51"}, {fields(11), fields(12)})
+        Assert.Equal({"5463", "12747", "0", "50000", "68210", "0"}, fields.Skip(108).ToArray())
+        ' The detail file: one line per code line, 29 columns; the tablets with their one dose and days.
+        Dim detail = OutputLines("nhiclist", "11100001_세부.txt", Korean).Where(Function(l) l.Contains("|20250610|")).ToList()
+        Assert.Equal(3, detail.Count)
+        Assert.All(detail, Sub(l) Assert.Equal(29, l.Split("|"c).Length))
+        Assert.EndsWith("|645301230|해열진통정|1|6|1|180|420|0|0|0", detail.Single(Function(l) l.Contains("645301230")))
+        ' Not a drug: no one dose.
+        Assert.EndsWith("|AA157|초진진찰료|1|1|0|5283|12327|0|0|0", detail.Single(Function(l) l.Contains("AA157")))
+    End Sub
+
+End Class
+
+''' <summary>The rules the survey jobs rest on.</summary>
+Public Class NhicRuleTests
+
+    Private Shared Function Invoke(target As Object, name As String, ParamArray args As Object()) As Object
+        Return target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Static).Invoke(target, args)
+    End Function
+
+    Private Shared Function NewRecord(target As Object, typeName As String) As Object
+        ' Late bound, so Initialize runs on this boxed record and not on a copy of it.
+        Dim r As Object = Activator.CreateInstance(target.GetType().GetNestedType(typeName, BindingFlags.NonPublic))
+        r.Initialize()
+        Return r
+    End Function
+
+    Private Shared Function Field(record As Object, name As String) As Object
+        Return record.GetType().GetField(name).GetValue(record)
+    End Function
+
+    <Fact>
+    Public Sub SurveyStartRefusesMonthsOutOfOrderAndAMissingHospitalType()
+        Call New clsBojo().ShowNhicList(SignedIn())
+        Dim f = Opened(Of frmNhicList)()
+        Try
+            Using d As New Dialogs(DialogResult.OK)
+                f.dtpSym.Value = #12/1/2025#
+                f.dtpEym.Value = #6/1/2025#
+                f.cmdStart.PerformClick()
+                f.dtpSym.Value = #6/1/2025#
+                f.cmbHosp.SelectedIndex = -1
+                f.cmdStart.PerformClick()
+                ' Two refusals and no run (no completion message).
+                Assert.Equal(2, d.Seen.Count)
+                Assert.Contains("첫번째달이 두번째달보다 큽니다", d.Seen(0))
+                Assert.Contains("병원종별구분을 선택하세요", d.Seen(1))
+            End Using
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SummaryAndCategoryLinesFillTheRecord()
+        Dim f As New frmNhicList
+        Try
+            Dim rec = NewRecord(f, "nhicListRecord")
+            Dim args = {rec, "0" & vbTab & "85" & vbTab & "D001" & vbTab & "1" & vbTab & "4" & vbTab & "K359"}
+            Assert.False(Invoke(f, "snLineToType", args))
+            args = {rec, String.Join(vbTab, "1", "85", "D001", "1", "4", "K359", "R51", "0", "1000", "20")}
+            Assert.True(Invoke(f, "snLineToType", args))
+            rec = args(0)
+            Assert.Equal({"1", "80", "K359", "R51"}, {Field(rec, "Gonghyu"), Field(rec, "Kwamok"), Field(rec, "fSkCode"), Field(rec, "lSkCode")})
+            Assert.Equal({4.0, 1000.0, 20.0}, {CDbl(Field(rec, "Ilsu")), Field(rec, "ChongKumak"), Field(rec, "sangKumak")})
+
+            ' Line i holds the four amounts i, 10i, 100i, 1000i: drug fee lines 4 and 5 share one slot,
+            ' surgery lines 9 and 24 another, line 30 is the total.
+            Dim st As New List(Of String) From {String.Join(vbTab, Enumerable.Repeat("x", 19))}
+            For i = 1 To 30
+                st.Add(String.Join(vbTab, i, 10 * i, 100 * i, 1000 * i, "name"))
+            Next
+            args = {rec, String.Join(vbCrLf, st)}
+            Assert.True(Invoke(f, "stLineToType", args))
+            Dim subR = CType(Field(args(0), "subR"), pelnodexCalculateStructure.clsCalculateStructure.snTotalSubRecord())
+            Assert.Equal({9.0, 90.0, 900.0, 9000.0}, {subR(4).bonKumak, subR(4).chungKumak, subR(4).allKumak, subR(4).bigupKumak})
+            Assert.Equal(9.0 + 24.0, subR(7).bonKumak)
+            Assert.Equal(20.0, subR(18).bonKumak)
+            Assert.Equal(30.0, subR(26).bonKumak)
+            args = {rec, String.Join(vbCrLf, st.Take(30))}
+            Assert.False(Invoke(f, "stLineToType", args))
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CodeLinesAreClassifiedSortedAndNotChargedOnesDropped()
+        Dim f As New frmNhicList
+        Try
+            Dim line = Function(code As String, hm As String, yakgu As String, gu As String, danga As Integer) _
+                String.Join(vbTab, "20250610", code, "E" & code, "n", yakgu, Left(hm, 2), Mid(hm, 3, 2), "", "1", gu, "", "1", "1", "3", "1",
+                            CStr(danga), CStr(3 * danga), "41", "10", "1", "30", "1", "2", "0", "0", "0", "0", "", Left(hm, 2), Mid(hm, 3, 2))
+            Dim sl = String.Join(vbCrLf, line("Z9", "1240", "1", "1", 50000), line("A1", "0101", "1", "", 17610),
+                                 line("B2", "0821", "1", "9", 300000), "too" & vbTab & "short", line("C3", "0301", "3", "3", 100))
+            Dim rec = NewRecord(f, "nhicListRecord")
+            Dim arr = Field(rec, "nclR")
+            Dim args = {arr, sl, "3"}
+            Assert.True(Invoke(f, "slLineToType", args))
+            Dim items = CType(args(0), Array).Cast(Of Object)().Skip(1).ToList()
+            Assert.Equal({"A1", "C3", "Z9"}, items.Select(Function(x) CStr(Field(x, "ysCode"))).ToArray())
+            Assert.Equal({"01", "04", "16"}, items.Select(Function(x) CStr(Field(x, "hmCode"))).ToArray())
+            Assert.Equal({"1", "3", "4"}, items.Select(Function(x) CStr(Field(x, "Gu"))).ToArray())
+            Assert.False(Invoke(f, "slLineToType", {args(0), " ", "3"}))
+        Finally
+            f.Dispose()
+        End Try
+    End Sub
+
+End Class
