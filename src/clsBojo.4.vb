@@ -11,4 +11,12 @@ Partial Public Class clsBojo
         frm.Show()
     End Sub
 
+    ''' <summary>건강보험 환자 조사표 for the signed-in user.</summary>
+    Public Sub ShowNhicPatientList(user As userRecord)
+        Dim frm As New frmNhicPatientList
+        frm.busrR = user
+        frm.firstSetting()
+        frm.Show()
+    End Sub
+
 End Class

@@ -157,6 +157,124 @@ Public Class NhicListTests
 
 End Class
 
+Public Class NhicPatientListTests
+
+    Private Const TabStandIn = "the DevComponents TabControl stand-in refuses BackColor = Color.Transparent, which frmNhicPatientList's designer sets"
+
+    Private Shared Function SeekOutpatients() As frmNhicPatientList
+        Call New clsBojo().ShowNhicPatientList(SignedIn())
+        Dim f = Opened(Of frmNhicPatientList)()
+        f.dtpSym.Value = #5/27/2025#
+        f.dtpEym.Value = #11/26/2025#
+        f.chkSecondDay.Checked = True
+        f.optWe.Checked = True
+        Using New Dialogs(DialogResult.Yes)
+            f.cmdSeek.PerformClick()
+        End Using
+        Return f
+    End Function
+
+    Private Shared Function Cell(sheet As FarPoint.Win.Spread.SheetView, chart As String, column As String) As String
+        With sheet
+            Dim row = Enumerable.Range(0, .RowCount).Single(Function(r) CStr(.Cells(r, .Columns("차트번호").Index).Value) = chart)
+            Return CStr(.Cells(row, .Columns(column).Index).Value)
+        End With
+    End Function
+
+    <Fact(Skip:=TabStandIn)>
+    Public Sub SeekGathersTheOutpatientsOfBothSampleDays()
+        Dim f = SeekOutpatients()
+        Try
+            Dim sv = f.sprWeList.Sheets(0)
+            Assert.Equal({"조사환자삼", "1", "20050707", "19", "J00", "1 원내처방", "1 주사함", "2 국민건강보험"},
+                         {Cell(sv, "95000003", "수진자명"), Cell(sv, "95000003", "성별"), Cell(sv, "95000003", "출생년월일"), Cell(sv, "95000003", "연령"),
+                          Cell(sv, "95000003", "질병분류번호"), Cell(sv, "95000003", "투약처방"), Cell(sv, "95000003", "원내주사"), Cell(sv, "95000003", "진료비지불방법")})
+            Assert.Equal({"20251126", "4 처방안함", "2 주사안함"}, {Cell(sv, "95000002", "진료일자"), Cell(sv, "95000002", "투약처방"), Cell(sv, "95000002", "원내주사")})
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact(Skip:=TabStandIn)>
+    Public Sub SeekGathersTheInpatientsDischargedInTheSampleMonths()
+        Call New clsBojo().ShowNhicPatientList(SignedIn())
+        Dim f = Opened(Of frmNhicPatientList)()
+        Try
+            f.dtpSym.Value = #5/27/2025#
+            f.dtpEym.Value = #11/26/2025#
+            f.chkSecondDay.Checked = True
+            f.OptIb.Checked = True
+            Using New Dialogs(DialogResult.Yes)
+                f.cmdSeek.PerformClick()
+            End Using
+            Dim dt = Rows("SELECT * FROM inhiclist WHERE nl_chart LIKE '9500000_'", "cs2002")
+            Dim stay = dt.Rows.Cast(Of DataRow).Single()
+            Assert.Equal({"11", "95000002", "20251120", "20251126", "33", "I10", "1", "1", "1"},
+                         {stay("nl_month"), stay("nl_chart"), stay("nl_ibymd"), stay("nl_teymd"), stay("nl_age"), stay("nl_fskcode"), stay("nl_kyulkwa"),
+                          stay("nl_ibload"), stay("nl_doload")})
+            Assert.Equal("조사환자이", Cell(f.sprIbList.Sheets(0), "95000002", "수진자명"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact(Skip:=TabStandIn)>
+    Public Sub SaveWritesTheGridEditsBack()
+        Dim f = SeekOutpatients()
+        Try
+            With f.sprWeList.Sheets(0)
+                Dim row = Enumerable.Range(0, .RowCount).Single(Function(r) CStr(.Cells(r, .Columns("차트번호").Index).Value) = "95000003")
+                .Cells(row, .Columns("비고").Index).Value = "재진확인"
+                .Cells(row, .Columns("상해외인").Index).Value = "03 운동중의 사고"
+            End With
+            Using New Dialogs(DialogResult.OK)
+                f.cmdSave.PerformClick()
+            End Using
+            Dim r0 = Rows("SELECT nl_bigo, nl_sanghae FROM wnhiclist WHERE nl_chart = '95000003'", "cs2002").Rows(0)
+            Assert.Equal({"재진확인", "03"}, {r0("nl_bigo"), r0("nl_sanghae")})
+            Assert.Equal("재진확인", Cell(f.sprWeList.Sheets(0), "95000003", "비고"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact(Skip:=TabStandIn)>
+    Public Sub SeekRefusesAFirstDayAfterTheSecond()
+        Call New clsBojo().ShowNhicPatientList(SignedIn())
+        Dim f = Opened(Of frmNhicPatientList)()
+        Try
+            Using d As New Dialogs(DialogResult.OK)
+                f.dtpSym.Value = #11/26/2025#
+                f.dtpEym.Value = #5/27/2025#
+                f.cmdSeek.PerformClick()
+                Assert.Equal(1, d.Seen.Count)
+                Assert.Contains("시작일자가 종료일자 보다 더 큽니다", d.Seen(0))
+            End Using
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact(Skip:=TabStandIn)>
+    Public Sub PrintWritesTheFixedWidthTextFile()
+        Remove("nhiclist", "O11100001.txt")
+        Dim f = SeekOutpatients()
+        Try
+            f.optFile.Checked = True
+            Using New Dialogs(DialogResult.OK)
+                f.cmdPrint.PerformClick()
+            End Using
+        Finally
+            f.Close()
+        End Try
+        Dim line = File.ReadAllLines(OutputFile("nhiclist", "O11100001.txt")).Single(Function(l) l.Contains("20050707"))
+        ' 313 columns, a Korean character taking two; the fields at their fixed places.
+        Assert.Equal(313, line.Sum(Function(c) If(AscW(c) < 128, 1, 2)))
+        Assert.StartsWith("11100001" & "0000000001" & "05" & "01" & "1" & "20050707" & "19 " & "61945 " & "광주광역시 서구 내방로 111", line)
+    End Sub
+
+End Class
+
 ''' <summary>The rules the survey jobs rest on.</summary>
 Public Class NhicRuleTests
 
