@@ -159,7 +159,6 @@ End Class
 
 Public Class NhicPatientListTests
 
-    Private Const TabStandIn = "the DevComponents TabControl stand-in refuses BackColor = Color.Transparent, which frmNhicPatientList's designer sets"
 
     Private Shared Function SeekOutpatients() As frmNhicPatientList
         Call New clsBojo().ShowNhicPatientList(SignedIn())
@@ -181,7 +180,7 @@ Public Class NhicPatientListTests
         End With
     End Function
 
-    <Fact(Skip:=TabStandIn)>
+    <Fact>
     Public Sub SeekGathersTheOutpatientsOfBothSampleDays()
         Dim f = SeekOutpatients()
         Try
@@ -195,7 +194,7 @@ Public Class NhicPatientListTests
         End Try
     End Sub
 
-    <Fact(Skip:=TabStandIn)>
+    <Fact>
     Public Sub SeekGathersTheInpatientsDischargedInTheSampleMonths()
         Call New clsBojo().ShowNhicPatientList(SignedIn())
         Dim f = Opened(Of frmNhicPatientList)()
@@ -218,7 +217,7 @@ Public Class NhicPatientListTests
         End Try
     End Sub
 
-    <Fact(Skip:=TabStandIn)>
+    <Fact>
     Public Sub SaveWritesTheGridEditsBack()
         Dim f = SeekOutpatients()
         Try
@@ -238,7 +237,7 @@ Public Class NhicPatientListTests
         End Try
     End Sub
 
-    <Fact(Skip:=TabStandIn)>
+    <Fact>
     Public Sub SeekRefusesAFirstDayAfterTheSecond()
         Call New clsBojo().ShowNhicPatientList(SignedIn())
         Dim f = Opened(Of frmNhicPatientList)()
@@ -255,7 +254,7 @@ Public Class NhicPatientListTests
         End Try
     End Sub
 
-    <Fact(Skip:=TabStandIn)>
+    <Fact>
     Public Sub PrintWritesTheFixedWidthTextFile()
         Remove("nhiclist", "O11100001.txt")
         Dim f = SeekOutpatients()

@@ -142,7 +142,7 @@ Namespace DevComponents.DotNetBar
         Private _selectedTabFont As Font
 
         Public Sub New()
-            SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
+            SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw Or ControlStyles.SupportsTransparentBackColor, True)
             Tabs = New TabsCollection(Me)
             Height = 26
         End Sub
@@ -305,6 +305,7 @@ Namespace DevComponents.DotNetBar
         Private ReadOnly _strip As New TabStrip()
 
         Public Sub New()
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             _strip.Host = Me
             _strip.TabStop = False
             Controls.Add(_strip)
