@@ -159,7 +159,6 @@ End Class
 
 Public Class NhicPatientListTests
 
-
     Private Shared Function SeekOutpatients() As frmNhicPatientList
         Call New clsBojo().ShowNhicPatientList(SignedIn())
         Dim f = Opened(Of frmNhicPatientList)()
