@@ -327,6 +327,10 @@ Public Class BigupTests
             steps.Then(Of frmNhicBigupError)(
                 Sub(er)
                     Dim sv = er.sprList.ActiveSheet
+                    Dim wait = Stopwatch.StartNew()
+                    While RowOf(sv, "코드", "BGT02") < 0 AndAlso wait.ElapsedMilliseconds < 3000
+                        Dialogs.Pump(50)                                 ' the list loads once the window is shown
+                    End While
                     Dim r = RowOf(sv, "코드", "BGT02")
                     Assert.Equal("8 재료대", Cell(sv, r, "코드구분"))
                     Assert.Equal("CZT02", Cell(sv, r, "표준코드"))
@@ -374,23 +378,27 @@ Public Class BigupTests
 
     <Fact>
     Public Sub Rule_ReportMonth_ClinicMarchOnly_HospitalMarchOrSeptember()
+        Exec("DELETE FROM nhicbiguplog WHERE nbl_ym IN ('202506', '202509') AND nbl_computer = 'BIGUP-T'")
         Dim frm = Open(False)
         Assert.Equal(New Date(Now.Year, 3, 1), frm.dtpYm.Value.Date)     ' a clinic's default month
-        Using steps As New ModalSteps
-            frm.dtpYm.Value = New Date(2025, 9, 1)
-            frm.btnSeek.PerformClick()
-            Dialogs.Pump(300)
-            Assert.Contains(steps.Seen, Function(s) s.Contains("의원급 요양기관은 3월만"))
-            modCommon.WKSREC(1).kSetup10 = "M"
-            frm.dtpYm.Value = New Date(2025, 6, 1)
-            frm.btnSeek.PerformClick()
-            Dialogs.Pump(300)
-            Assert.Contains(steps.Seen, Function(s) s.Contains("병원급 요양기관은 3월, 9월만"))
-        End Using
-        Assert.Empty(Rows("SELECT * FROM nhicbiguplog WHERE nbl_ym IN ('202506', '202509') AND nbl_computer = 'BIGUP-T'").Cast(Of DataRow))
-        frm.dtpYm.Value = New Date(2025, 3, 1)
-        frm.btnSeek.PerformClick()
-        Assert.Equal(5, frm.sprList.ActiveSheet.RowCount)
+        Try
+            Using steps As New ModalSteps
+                frm.dtpYm.Value = New Date(2025, 9, 1)
+                frm.btnSeek.PerformClick()
+                Assert.Contains(steps.Seen, Function(s) s.Contains("의원급 요양기관은 3월만"))
+                modCommon.WKSREC(1).kSetup10 = "M"
+                frm.dtpYm.Value = New Date(2025, 6, 1)
+                frm.btnSeek.PerformClick()
+                Assert.Contains(steps.Seen, Function(s) s.Contains("병원급 요양기관은 3월, 9월만"))
+                Assert.Empty(Rows("SELECT * FROM nhicbiguplog WHERE nbl_ym IN ('202506', '202509') AND nbl_computer = 'BIGUP-T'").Cast(Of DataRow))
+                frm.dtpYm.Value = New Date(2025, 9, 1)
+                frm.btnSeek.PerformClick()                                      ' a hospital may report September
+                Assert.Equal(2, steps.Seen.Count)
+            End Using
+            Assert.Single(Rows("SELECT * FROM nhicbiguplog WHERE nbl_ym = '202509' AND nbl_computer = 'BIGUP-T'").Cast(Of DataRow))
+        Finally
+            modCommon.WKSREC(1).kSetup10 = ""
+        End Try
     End Sub
 
     <Fact>
