@@ -365,11 +365,28 @@ Public Class BigupTests
         Dim frm = Build()
         frm.mnuEtc2.PerformClick()
         Dialogs.Pump(50)
-        Dim sv = Application.OpenForms.OfType(Of frmNhicBigupLog)().Last().sprList.ActiveSheet
+        Dim logForm = Application.OpenForms.OfType(Of frmNhicBigupLog)().Last()
+        Dim sv = logForm.sprList.ActiveSheet
         Assert.Equal(1, sv.RowCount)
         Assert.Equal("BIGUP-T", Cell(sv, 0, "컴퓨터이름"))
         Assert.Equal("ADMINISTRATOR", Cell(sv, 0, "사용자아이디"))
         Assert.Equal({"7", "6", "1", "1"}, {Cell(sv, 0, "전체건수"), Cell(sv, 0, "진행건수"), Cell(sv, 0, "오류건수"), Cell(sv, 0, "오류(코드)건수")})
+
+        ' Its Excel button writes the log as an .xls workbook.
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "bigup-" & Guid.NewGuid().ToString("N") & ".xls")
+        Using dlg As New Dialogs(DialogResult.OK)
+            dlg.OnDialog = Sub(f) TypeFileName(f, "비급여보고_조회로그.xls", file)
+            logForm.btnExcel.PerformClick()
+        End Using
+        Try
+            Using fs = IO.File.OpenRead(file)
+                Dim ws = New NPOI.HSSF.UserModel.HSSFWorkbook(fs).GetSheetAt(0)
+                Assert.Equal("컴퓨터이름", ws.GetRow(0).GetCell(0).ToString())
+                Assert.Equal("BIGUP-T", ws.GetRow(1).GetCell(0).ToString())
+            End Using
+        Finally
+            If IO.File.Exists(file) Then IO.File.Delete(file)
+        End Try
     End Sub
 
 #End Region
