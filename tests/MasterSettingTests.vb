@@ -105,13 +105,19 @@ Public Class MasterSettingTests
         Assert.Equal(공통항목, f.UserMS_공통항목.chkDCMsg.Checked)
         Assert.Equal(mark, f.UserMS_약봉지커스텀출력1.sprCustom.Sheets(0).Cells(1, 1).Text)
         Assert.Equal(mark, f.UserMS_네임밴드.prtSetting.sprCustom.Sheets(0).Cells(1, 1).Text)
+        ' 취소 shows the stored values again over unsaved changes.
+        f.UserMS진료실.chk환자수표시안함.Checked = Not 진료실
+        f.btnRefresh.PerformClick()
+        Assert.Equal(진료실, f.UserMS진료실.chk환자수표시안함.Checked)
         My_EXECUTE(myCon, "DELETE FROM baselist WHERE bl_gubun = 'VCall' AND bl_code = '" & mark & "'", "cs2002")
     End Sub
 
     <Fact>
     Public Sub ChangeLogListsTheRowsASaveWrote()
         Dim f = Open("ADMINISTRATOR")
-        f.UserMS진료실.chk환자수표시안함.Checked = Not f.UserMS진료실.chk환자수표시안함.Checked
+        Dim mark = "MSLOG" & Now.ToString("HHmmssfff")
+        f.UserMS_실손보험청구.chkInsUse.Checked = True
+        f.UserMS_실손보험청구.txtInsName.Text = mark
         Save(f)
         ' Ctrl+Shift+A on the form opens the log through clsBojo, loaded by file name.
         Raise(f, "frmMasterSetting_KeyDown", New KeyEventArgs(Keys.Control Or Keys.Shift Or Keys.A))
@@ -119,7 +125,8 @@ Public Class MasterSettingTests
         Dim log = Application.OpenForms.OfType(Of FrmMasterSettingLog)().Single()
         Dim sv = log.sprLog.Sheets(0)
         Dim col = Function(tag As String) sv.Columns(tag).Index
-        Assert.Contains(Enumerable.Range(0, sv.RowCount), Function(r) sv.Cells(r, col("관리구분")).Text = "진료실" AndAlso
+        Assert.Contains(Enumerable.Range(0, sv.RowCount), Function(r) sv.Cells(r, col("관리구분")).Text = "실손보험청구" AndAlso
+                                                                    sv.Cells(r, col("관리명칭")).Text.StartsWith(mark) AndAlso
                                                                     sv.Cells(r, col("수정자")).Text = "ADMINISTRATOR" AndAlso
                                                                     sv.Cells(r, col("적용일자")).Text.StartsWith(Now.ToString("yyyy-MM-dd")))
         ' 취소 empties the list without a query; 조회 fills it again.
