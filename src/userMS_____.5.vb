@@ -94,6 +94,7 @@ Partial Public Class userMS_연동관련
 
         Dim listComName As List(Of String) = ComputerSeek()
         ' The blank first item lets the computer name be left unselected.
+        cmbPDSComName.Properties.Items.Clear()
         cmbPDSComName.Properties.Items.Add("")
         ' ii is reused as a loop index here. The business count is not needed after the two
         ' business lists are filled.

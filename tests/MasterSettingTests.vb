@@ -109,6 +109,8 @@ Public Class MasterSettingTests
         f.UserMS진료실.chk환자수표시안함.Checked = Not 진료실
         f.btnRefresh.PerformClick()
         Assert.Equal(진료실, f.UserMS진료실.chk환자수표시안함.Checked)
+        Dim pcs = f.UserMS_MediTong1.cmbPDSComName.Properties.Items.Cast(Of Object).Select(Function(x) CStr(x)).ToList()
+        Assert.Equal(pcs.Distinct().Count(), pcs.Count)
         My_EXECUTE(myCon, "DELETE FROM baselist WHERE bl_gubun = 'VCall' AND bl_code = '" & mark & "'", "cs2002")
     End Sub
 
