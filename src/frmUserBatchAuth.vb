@@ -23,7 +23,7 @@ Public Class frmUserBatchAuth
         tabAuth_SelectedIndexChanged(Nothing, Nothing)
     End Sub
 
-    ''' <summary>Users in service today; those who already hold EMR forms are blue.</summary>
+    ''' <summary>Users in service today; those who held EMR forms when the window opened are blue.</summary>
     Private Sub usersLoad()
         Dim dt As DataTable = UserSelect(" SELECT user_id, user_name, user_bu FROM member WHERE user_jungji > @Today ORDER BY user_id ", WSREC.DBDir, New With {.Today = Format(Date.Today, "yyyyMMdd")})
         Dim emrUsers As List(Of String) = User서식1.ListID_EMRUserForms()
@@ -69,7 +69,6 @@ Public Class frmUserBatchAuth
                     User공통서식관리1.UserSave()
             End Select
         Next
-        usersLoad()
     End Sub
 
     ''' <summary>Withdraws the forms of the grid from each checked user (the controls ask first).</summary>
@@ -85,7 +84,6 @@ Public Class frmUserBatchAuth
             Case "공통서식권한"
                 User공통서식관리1.UserDelBatch(ids)
         End Select
-        usersLoad()
     End Sub
 
     ''' <summary>Withdraws every right of the selected kind from each checked user.</summary>
@@ -102,7 +100,6 @@ Public Class frmUserBatchAuth
             Case "공통서식권한"
                 User공통서식관리1.DeleteBatchAuth(ids)
         End Select
-        usersLoad()
     End Sub
 
     ''' <summary>Every member of 진료실 (bu 06) in service gets all built-in common forms.</summary>
