@@ -47,7 +47,7 @@ Namespace FarPoint.Win.Spread
 
         Public Sub New()
             _sheets = New SheetViewCollection(Me)
-            SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint Or ControlStyles.ResizeRedraw Or ControlStyles.Selectable, True)
+            SetStyle(ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.UserPaint Or ControlStyles.ResizeRedraw Or ControlStyles.Selectable Or ControlStyles.SupportsTransparentBackColor, True)
             BackColor = SystemColors.Window
             _h.Visible = False
             _v.Visible = False
@@ -338,6 +338,9 @@ Namespace FarPoint.Win.Spread
         End Sub
 
         Public Sub SetActiveViewport(rowViewportIndex As Integer, columnViewportIndex As Integer)
+        End Sub
+
+        Public Sub SetActiveViewport(sheetIndex As Integer, rowViewportIndex As Integer, columnViewportIndex As Integer)
         End Sub
 
         Public Function GetViewportTopRow(viewportIndex As Integer) As Integer

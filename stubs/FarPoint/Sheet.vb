@@ -665,7 +665,8 @@ Namespace FarPoint.Win.Spread
 #Region "Active cell and selections"
         Public Property ActiveRowIndex As Integer
             Get
-                Return _activeRow
+                ' A sheet without rows has no active row.
+                Return If(RowList.Count = 0, -1, _activeRow)
             End Get
             Set(value As Integer)
                 SetActiveCell(value, _activeCol)
@@ -847,9 +848,16 @@ Namespace FarPoint.Win.Spread
                 Return
             End If
             If AutoGenerateColumns Then
+                ' The designer's columns keep their Tag, width and visibility (the code reads bound cells by Tag).
+                Dim kept = ColList.ToList()
                 SetColumnCount(0)
                 SetColumnCount(t.Columns.Count)
                 For c = 0 To t.Columns.Count - 1
+                    If c < kept.Count Then
+                        ColList(c).Tag = kept(c).Tag
+                        ColList(c).Width = kept(c).Width
+                        ColList(c).Visible = kept(c).Visible
+                    End If
                     ColList(c).DataField = t.Columns(c).ColumnName
                     SetColumnLabel(c, t.Columns(c).ColumnName)
                 Next
