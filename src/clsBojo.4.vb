@@ -11,6 +11,14 @@ Partial Public Class clsBojo
         frm.Show()
     End Sub
 
+    ''' <summary>건강보험공단 의료비용 조사 for the signed-in user.</summary>
+    Public Sub ShowNhicCostSurvey(user As userRecord)
+        Dim frm As New frmNhicCostSurvey
+        frm.busrR = user
+        frm.firstSetting()
+        frm.Show()
+    End Sub
+
     ''' <summary>건강보험 환자 조사표 for the signed-in user.</summary>
     Public Sub ShowNhicPatientList(user As userRecord)
         Dim frm As New frmNhicPatientList

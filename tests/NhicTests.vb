@@ -157,6 +157,88 @@ Public Class NhicListTests
 
 End Class
 
+''' <summary>Runs 조회 of 의료비용 조사 once (year 2025, every chart).</summary>
+Public Class NhicCostRun
+    Public ReadOnly Seen As List(Of String)
+
+    Public Sub New()
+        Call New clsBojo().ShowNhicCostSurvey(SignedIn())
+        Dim f = Opened(Of frmNhicCostSurvey)()
+        f.dtpSym.Value = #6/1/2025#
+        Using d As New Dialogs(DialogResult.OK)
+            f.cmdStart.PerformClick()
+            Seen = d.Seen
+        End Using
+        f.Close()
+    End Sub
+End Class
+
+Public Class NhicCostSurveyTests
+    Implements IClassFixture(Of NhicCostRun)
+
+    Private ReadOnly run As NhicCostRun
+
+    Public Sub New(run As NhicCostRun)
+        Me.run = run
+    End Sub
+
+    <Fact>
+    Public Sub StartComputesEveryStayAndVisitOfTheYearIntoHeadersAndCodeLines()
+        Assert.Contains(run.Seen, Function(s) s.Contains("조회가 완료되었습니다"))
+        Dim dt = Rows("SELECT nl_chart, nl_ymd, nl_teymd, nl_weibgu, nl_susulcode, COUNT(ncl_auto) AS n, SUM(ncl_kumak) AS kumak FROM nhiccost" & Suffix() &
+                      " LEFT JOIN nhiccostcodes" & Suffix() & " ON ncl_nlauto = nl_auto WHERE nl_chart LIKE '9500000_' GROUP BY nl_auto ORDER BY nl_ymd", "test")
+        Assert.Equal({"20250527", "20250602", "20250610", "20251120", "20251126", "20251215"},
+                     dt.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("nl_ymd"))).ToArray())
+        Dim stay = dt.Rows(1)
+        Assert.Equal({"95000001", "20250605", "1", "Q2860"}, {stay("nl_chart"), stay("nl_teymd"), stay("nl_weibgu"), stay("nl_susulcode")})
+        Assert.Equal(3L, CLng(stay("n")))
+        Assert.Equal(453000.0, CDbl(stay("kumak")))
+        ' The tablets ordered twice on 06-10 are one code line.
+        Assert.Equal(3L, CLng(dt.Rows(2)("n")))
+        Assert.Equal(68210.0, CDbl(dt.Rows(2)("kumak")))
+    End Sub
+
+    <Fact>
+    Public Sub SeekShowsOneRowPerCodeLineWithPatientNumberAndBirthYearOnly()
+        Call New clsBojo().ShowNhicCostSurvey(SignedIn())
+        Dim f = Opened(Of frmNhicCostSurvey)()
+        Try
+            f.cmdSeek.PerformClick()
+            With f.sprNhicList.Sheets(0)
+                Dim mine = Enumerable.Range(0, .RowCount).Where(Function(r) CStr(.Cells(r, .Columns("환자번호").Index).Value).StartsWith("500000")).ToList()
+                Assert.Equal(13, mine.Count)
+                Dim r0 = mine.First(Function(r) CStr(.Cells(r, .Columns("입원/내원일자").Index).Value) = "20250527")
+                Assert.Equal({"5000003", "20053", "J00"}, {CStr(.Cells(r0, .Columns("환자번호").Index).Value), .Cells(r0, .Columns("생년성별").Index).Text,
+                                                          CStr(.Cells(r0, .Columns("주상병명").Index).Value)})
+            End With
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PrintWritesOneKoreanTextLinePerCodeLine()
+        Remove("nhicost", "11100001.txt")
+        Call New clsBojo().ShowNhicCostSurvey(SignedIn())
+        Dim f = Opened(Of frmNhicCostSurvey)()
+        Try
+            f.cmdSeek.PerformClick()
+            f.optFile.Checked = True
+            Using d As New Dialogs(DialogResult.OK)
+                f.cmdPrint.PerformClick()
+                Assert.Contains(d.Seen, Function(s) s.Contains("파일저장 작업을 완료하였습니다"))
+            End Using
+        Finally
+            f.Close()
+        End Try
+        Dim lines = OutputLines("nhicost", "11100001.txt", Korean).Where(Function(l) l.Contains("|5000001|")).ToList()
+        Assert.Equal(3, lines.Count)
+        Assert.Equal("11100001|3|1|5000001|19851|20250602|20250605|0|1||01|K359||Q2860|0|1|07|1|1|Q2860001|충수절제술|1|1|0|60000|240000|0|0|0",
+                     lines.Single(Function(l) l.Contains("Q2860001")))
+    End Sub
+
+End Class
+
 Public Class NhicPatientListTests
 
     Private Shared Function SeekOutpatients() As frmNhicPatientList
