@@ -126,9 +126,10 @@ Partial Public Class frmOptEvalHemoPatient
         _isLoading = False
 
         Me.cmbSaup.AddItemsOfSaup(False)
+        ' The business goes in first: filling the year combo selects a year, which reloads the list.
+        cmbSaup.Text = saup & " 사업자"
         Call ModOptEvaluation.YearComboSet(Me.cmbYear)
 
-        cmbSaup.Text = saup & " 사업자"
         cmbYear.SetValue(year)
 
         If cmbSaup.Properties.Items.Count = 0 Then Return False
