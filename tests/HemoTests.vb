@@ -54,7 +54,7 @@ Public Class HemoTests
 
     Private Shared Function ItemIndex(cmb As DevExpress.XtraEditors.ComboBoxEdit, match As Func(Of String, Boolean)) As Integer
         For i = 0 To cmb.Properties.Items.Count - 1
-            If match(CStr(cmb.Properties.Items(i))) Then Return i
+            If match(cmb.Properties.Items(i).ToString()) Then Return i
         Next
         Return -1
     End Function
