@@ -4,6 +4,15 @@ Imports pelnodexVarSetup.clsVarSetup
 ''' <summary>Notes and others: 쪽지, 처방 변경내역 조회, Data Export, 인적사항출력.</summary>
 Partial Public Class clsBojo
 
+    ''' <summary>쪽지 (frmMessage): the signed-in user's notes and those of this workstation.</summary>
+    Public Sub ShowMessage(user As userRecord)
+        modBojo.bUsrR = user
+
+        Dim frm As New frmMessage
+        frm.UserID = user.ID
+        frm.Show()
+    End Sub
+
     ''' <summary>Data Export (frmDataExport); its close logs the program out.</summary>
     Public Sub ShowDataExport(user As userRecord)
         modBojo.bUsrR = user

@@ -308,4 +308,256 @@ Public Class MessageTests
         End Try
     End Sub
 
+    ' ---- 쪽지 ---------------------------------------------------------------------------------------------
+
+    Private Shared ReadOnly Today8 As String = Date.Today.ToString("yyyyMMdd")
+
+    ''' <summary>Users MSGT01 (department 11, ward 97) and MSGT02 (06); workstations MSGT-PC1 (ward 97),
+    ''' MSGT-PC2 and the kiosk MSGT-PC3 left out of notes; no notes of theirs yet.</summary>
+    Private Shared Sub MakeNoteUsers()
+        SignIn("ADMINISTRATOR")
+        Exec("INSERT IGNORE INTO member (user_id, user_name, user_bu, user_jinchal, user_jungji) VALUES ('MSGT01', '테스트일', '11', '97', '99991231'), ('MSGT02', '테스트이', '06', '01', '99991231')")
+        Exec("INSERT IGNORE INTO computer (computer_name, computer_uname, computer_bigo, computer_excludingmessages) VALUES ('MSGT-PC1', 'T97 스테이션', '1197', '0'), ('MSGT-PC2', 'T97 원무', '0197', '0'), ('MSGT-PC3', 'T97 키오스크', '0197', '1')")
+        Exec("DELETE FROM me WHERE me_songsin LIKE 'MSGT%' OR me_susin LIKE 'MSGT%' OR me_neyong LIKE 'T97%'")
+    End Sub
+
+    ''' <summary>A note: gubun "1" between user IDs, "" to a workstation.</summary>
+    Private Shared Sub Note(songsin As String, susin As String, gubun As String, text As String, time As String, Optional chk As String = "0",
+                            Optional ymd As String = Nothing, Optional datagubun As String = "")
+        Exec("INSERT INTO me (me_ymd, me_gubun, me_songsin, me_susin, me_time, me_neyong, me_chk, me_datagubun) VALUES (@0, @1, @2, @3, @4, @5, @6, @7)",
+             If(ymd, Today8), gubun, songsin, susin, time, text, chk, datagubun)
+    End Sub
+
+    Private Shared Function NoteRow(f As elveNix.frmMessage, text As String) As Integer
+        Dim sh = f.sprMe.Sheets(0)
+        For r = 0 To sh.RowCount - 1
+            If sh.Cells(r, 4).Text = text Then Return r
+        Next
+        Return -1
+    End Function
+
+    Private Shared Function Chk(text As String) As String
+        Return Scalar("SELECT GROUP_CONCAT(me_chk) FROM me WHERE me_neyong = @0", text)
+    End Function
+
+    Private Shared Sub DoubleClick(f As elveNix.frmMessage, row As Integer)
+        Invoke(f, "sprMe_CellDoubleClick", f.sprMe, New FarPoint.Win.Spread.CellClickEventArgs(f.sprMe, row, 4, 0, 0, MouseButtons.Left, False, False))
+    End Sub
+
+    <Fact>
+    Public Sub Notes_ListUnreadOfUserAndWorkstation_OpeningMarksRead()
+        MakeNoteUsers()
+        Note("MSGT02", "MSGT01", "1", "T97 아이디로 온 쪽지", "10:00:01 001")
+        Note("MSGT-PC2", COMNAME, "", "T97 이 컴퓨터로 온 쪽지", "10:00:02 002")
+        Note("MSGT02", "MSGT01", "1", "T97 읽은 쪽지", "10:00:03 003", "1")
+        Note("MSGT02", "MSGT02", "1", "T97 남의 쪽지", "10:00:04 004")
+        Dim f = Open(Of elveNix.frmMessage)("ShowMessage", SignIn("MSGT01"))
+        Try
+            Dim sh = f.sprMe.Sheets(0)
+            Dim byId = NoteRow(f, "T97 아이디로 온 쪽지"), byPc = NoteRow(f, "T97 이 컴퓨터로 온 쪽지")
+            Assert.True(byId >= 0 AndAlso byPc >= 0)
+            Assert.Equal(-1, NoteRow(f, "T97 읽은 쪽지"))
+            Assert.Equal(-1, NoteRow(f, "T97 남의 쪽지"))
+            Assert.Equal("MSGT02 (테스트이)", sh.Cells(byId, 1).Text)
+            Assert.Equal("MSGT-PC2 (T97 원무)", sh.Cells(byPc, 1).Text)
+
+            ' Opening the workstation note, then the user's note: each is shown and marked read.
+            DoubleClick(f, byPc)
+            Assert.Equal("T97 이 컴퓨터로 온 쪽지", f.txtNeyong.Text)
+            Assert.Equal("MSGT-PC2", f.txtSender.Text)
+            DoubleClick(f, NoteRow(f, "T97 아이디로 온 쪽지"))
+            Assert.Equal("MSGT02", f.txtSender.Text)
+            Assert.Equal("1", Chk("T97 아이디로 온 쪽지"))
+            Assert.Equal("1", Chk("T97 이 컴퓨터로 온 쪽지"))
+
+            ' The check box marks read too; the list then shows unread notes only.
+            Note("MSGT02", "MSGT01", "1", "T97 체크할 쪽지", "10:00:05 005")
+            f.TagMessage(False)
+            Assert.Equal(-1, NoteRow(f, "T97 아이디로 온 쪽지"))
+            Dim r = NoteRow(f, "T97 체크할 쪽지")
+            Invoke(f, "sprMe_ButtonClicked", f.sprMe, New FarPoint.Win.Spread.EditorNotifyEventArgs(f.sprMe, Nothing, r, 0))
+            Assert.Equal("1", Chk("T97 체크할 쪽지"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Notes_DeleteByKeyMenuAndBlock()
+        MakeNoteUsers()
+        For i = 1 To 6
+            Note("MSGT02", "MSGT01", "1", "T97 지울 쪽지 " & i, "10:00:1" & i & " 000")
+        Next
+        Dim f = Open(Of elveNix.frmMessage)("ShowMessage", SignIn("MSGT01"))
+        Try
+            Dim sh = f.sprMe.Sheets(0)
+            Dim count = sh.RowCount
+            sh.SetActiveCell(NoteRow(f, "T97 지울 쪽지 1"), 4)
+            Invoke(f, "sprMe_KeyDown", f.sprMe, New KeyEventArgs(Keys.Delete))
+            Assert.Equal("", Chk("T97 지울 쪽지 1"))
+            Assert.Equal(count - 1, sh.RowCount)
+
+            sh.SetActiveCell(NoteRow(f, "T97 지울 쪽지 2"), 4)
+            Invoke(f, "MenuClick", f.btnSelectD, EventArgs.Empty)
+            Assert.Equal("", Chk("T97 지울 쪽지 2"))
+            Assert.Equal(count - 2, sh.RowCount)
+            Assert.Equal(-1, NoteRow(f, ""))
+
+            ' Block delete of two ranges, the lower one selected first (newest first: 6 5 4 3 …).
+            sh.ClearSelection()
+            sh.AddSelection(NoteRow(f, "T97 지울 쪽지 3"), 0, 1, 1)
+            sh.AddSelection(NoteRow(f, "T97 지울 쪽지 6"), 0, 2, 1)
+            Invoke(f, "MenuClick", f.btnBlockD, EventArgs.Empty)
+            Assert.Equal("", Chk("T97 지울 쪽지 6") & Chk("T97 지울 쪽지 5") & Chk("T97 지울 쪽지 3"))
+            Assert.Equal("0", Chk("T97 지울 쪽지 4"))
+            Assert.Equal(count - 5, sh.RowCount)
+            Assert.True(NoteRow(f, "T97 지울 쪽지 4") >= 0)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    Private Shared Function RecipientRow(sh As FarPoint.Win.Spread.SheetView, col As Integer, text As String) As Integer
+        For r = 0 To sh.RowCount - 1
+            If sh.Cells(r, col).Text = text Then Return r
+        Next
+        Return -1
+    End Function
+
+    <Fact>
+    Public Sub Notes_SendToUsersAndWorkstations()
+        MakeNoteUsers()
+        Dim f = Open(Of elveNix.frmMessage)("ShowMessage", SignIn("MSGT01"))
+        Try
+            f.tabMessage.SelectedTabIndex = 1
+            f.tabGubun.SelectedTab = f.tabiId
+            Dim users = f.sprComputer.Sheets(0)
+            ' The signed-in user is not a recipient.
+            Assert.Equal(-1, RecipientRow(users, 2, "MSGT01"))
+            users.Cells(RecipientRow(users, 2, "MSGT02"), 0).Value = True
+            f.txtNeyong1.Text = "T97 아이디로 보냄"
+            Using d As New Dialogs(DialogResult.OK)
+                f.btnOk.PerformClick()
+                Assert.Contains(d.Seen, Function(x) x.Contains("MSGT02[테스트이]"))
+            End Using
+            Assert.Equal("1|MSGT01|MSGT02|0", Scalar("SELECT CONCAT_WS('|', me_gubun, me_songsin, me_susin, me_chk) FROM me WHERE me_neyong = 'T97 아이디로 보냄'"))
+            Assert.Equal("", f.txtNeyong1.Text)
+
+            f.tabGubun.SelectedTab = f.TabItem7
+            Dim pcs = f.sprComputer.Sheets(1)
+            ' This workstation and the kiosk are not recipients.
+            Assert.Equal(-1, RecipientRow(pcs, 3, COMNAME))
+            Assert.Equal(-1, RecipientRow(pcs, 3, "MSGT-PC3"))
+            pcs.Cells(RecipientRow(pcs, 3, "MSGT-PC1"), 0).Value = True
+            pcs.Cells(RecipientRow(pcs, 3, "MSGT-PC2"), 0).Value = True
+            f.txtNeyong1.Text = "T97 컴퓨터로 보냄"
+            Using d As New Dialogs(DialogResult.OK)
+                f.btnOk.PerformClick()
+            End Using
+            Assert.Equal("|" & COMNAME & "|MSGT-PC1,|" & COMNAME & "|MSGT-PC2",
+                         Scalar("SELECT GROUP_CONCAT(CONCAT_WS('|', me_gubun, me_songsin, me_susin) ORDER BY me_susin) FROM me WHERE me_neyong = 'T97 컴퓨터로 보냄'"))
+
+            ' A department narrows the users; only department 11 has wards, and a ward narrows the workstations.
+            f.tabGubun.SelectedTab = f.tabiId
+            f.cmbBu.SelectedValue = "06"
+            Assert.True(RecipientRow(users, 2, "MSGT02") >= 0)
+            Assert.False(f.cmbsebu.Enabled)
+            f.tabGubun.SelectedTab = f.TabItem7
+            f.cmbBu.SelectedValue = "11"
+            Assert.True(f.cmbsebu.Enabled)
+            Assert.True(RecipientRow(pcs, 3, "MSGT-PC1") >= 0)
+            Assert.Equal(-1, RecipientRow(pcs, 3, "MSGT-PC2"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Notes_ReplyInPlaceGoesBackTheWayTheNoteCame()
+        MakeNoteUsers()
+        Note("MSGT02", "MSGT01", "1", "T97 아이디 쪽지", "10:00:21 000")
+        Note("MSGT-PC2", COMNAME, "", "T97 컴퓨터 쪽지", "10:00:22 000")
+        Dim f = Open(Of elveNix.frmMessage)("ShowMessage", SignIn("MSGT01"))
+        Try
+            DoubleClick(f, NoteRow(f, "T97 아이디 쪽지"))
+            f.txtNeyong.Text = "T97 아이디 답장"
+            f.BtnAnswer.PerformClick()
+            DoubleClick(f, NoteRow(f, "T97 컴퓨터 쪽지"))
+            f.txtNeyong.Text = "T97 컴퓨터 답장"
+            f.BtnAnswer.PerformClick()
+            Assert.Equal("1|MSGT01|MSGT02", Scalar("SELECT CONCAT_WS('|', me_gubun, me_songsin, me_susin) FROM me WHERE me_neyong = 'T97 아이디 답장'"))
+            Assert.Equal("|" & COMNAME & "|MSGT-PC2", Scalar("SELECT CONCAT_WS('|', me_gubun, me_songsin, me_susin) FROM me WHERE me_neyong = 'T97 컴퓨터 답장'"))
+
+            ' 전달: the note goes to the send tab with its sender's workstation ticked.
+            Note("MSGT-PC2", COMNAME, "", "T97 전달할 쪽지", "10:00:23 000")
+            f.TagMessage(False)
+            DoubleClick(f, NoteRow(f, "T97 전달할 쪽지"))
+            f.BtnDeliver.PerformClick()
+            Assert.Equal(1, f.tabMessage.SelectedTabIndex)
+            Assert.Equal("T97 전달할 쪽지", f.txtNeyong1.Text)
+            Dim pcs = f.sprComputer.Sheets(1)
+            Assert.Equal(True, pcs.Cells(RecipientRow(pcs, 3, "MSGT-PC2"), 0).Value)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Notes_HistorySearchAndReplyThroughSendView()
+        MakeNoteUsers()
+        Note("MSGT02", "MSGT01", "1", "T97 사과와 배", "10:00:31 000", "1")
+        Note("MSGT02", "MSGT01", "1", "T97 포도", "10:00:32 000")
+        Note("MSGT01", "MSGT02", "1", "T97 보낸 사과와", "10:00:33 000")
+        Dim f = Open(Of elveNix.frmMessage)("ShowMessage", SignIn("MSGT01"))
+        Try
+            f.tabMessage.SelectedTabIndex = 2
+            f.optReceive.Checked = True : f.optSend.Checked = False
+            f.optOpenAll.Checked = True : f.optOpen.Checked = False : f.optOpenNot.Checked = False
+            f.dtpSymd.Value = Date.Today.AddDays(-1) : f.dtpEymd.Value = Date.Today
+            f.txtSearchText.Text = "사과와"
+            f.btnSeek.PerformClick()
+            Dim sh = f.sprMessage.Sheets(0)
+            Assert.Equal(1, sh.RowCount)
+            Assert.Equal("MSGT02 (테스트이)", sh.Cells(0, 0).Text)
+            Assert.Equal("확인", sh.Cells(0, 4).Text)
+            ' The matched word is highlighted (rich text).
+            Assert.IsType(Of FarPoint.Win.Spread.CellType.RichTextCellType)(sh.Cells(0, 5).CellType)
+            Assert.StartsWith("{\rtf", CStr(sh.Cells(0, 5).Value))
+
+            ' Reply from the received list: SendView shows the sender and quotes the note.
+            sh.SetActiveCell(0, 5)
+            f.쪽지전송.PerformClick()
+            Dim v = Application.OpenForms.OfType(Of elveNix.SendView)().Last()
+            Assert.Equal("MSGT02 (테스트이)", v.Reciever)
+            Assert.Contains("-----Original Message-----", v.NewMessage)
+            Assert.Contains("From: MSGT02 (테스트이)", v.NewMessage)
+            Assert.EndsWith("T97 사과와 배", v.NewMessage)
+            v.NewMessage = "T97 회신" & v.NewMessage
+            v.btnSend.PerformClick()
+            Dialogs.Pump(100)
+            Assert.False(v.Visible)
+            Dim saved = Scalar("SELECT CONCAT_WS('|', me_gubun, me_songsin, me_susin, me_neyong) FROM me WHERE me_neyong LIKE 'T97 회신%'")
+            Assert.StartsWith("1|MSGT01|MSGT02|T97 회신", saved)
+            Assert.EndsWith("T97 사과와 배", saved)
+
+            ' From the sent list the reply goes to the recipient with nothing quoted; an empty one is refused.
+            f.optSend.Checked = True : f.optReceive.Checked = False
+            f.btnSeek.PerformClick()
+            Assert.Equal("MSGT02 (테스트이)", sh.Cells(0, 1).Text)
+            sh.SetActiveCell(0, 5)
+            f.쪽지전송.PerformClick()
+            Dim empty = Application.OpenForms.OfType(Of elveNix.SendView)().Last()
+            Assert.Equal("", empty.NewMessage)
+            Using d As New Dialogs(DialogResult.OK)
+                empty.btnSend.PerformClick()
+                Assert.Contains(d.Seen, Function(x) x.Contains("전송할 내용을 입력하세요"))
+            End Using
+            Assert.True(empty.Visible)
+            Assert.Equal("2", Scalar("SELECT COUNT(*) FROM me WHERE me_songsin = 'MSGT01' AND me_susin = 'MSGT02'"))
+            empty.Close()
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
 End Class
