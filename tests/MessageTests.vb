@@ -12,6 +12,24 @@ Imports Xunit
 ''' as the host opens it, on rows the tests make (users MSGT01/MSGT02, workstations MSGT-PC*, charts 000970xx).
 ''' </summary>
 Public Class MessageTests
+    Implements IDisposable
+
+    ''' <summary>Takes the rows the tests made out of the shared database again.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SignIn("ADMINISTRATOR")
+        Exec("DELETE FROM me WHERE me_songsin LIKE 'MSGT%' OR me_susin LIKE 'MSGT%' OR me_neyong LIKE 'T97%'")
+        Exec("DELETE FROM member WHERE user_id LIKE 'MSGT%'")
+        Exec("DELETE FROM computer WHERE computer_name LIKE 'MSGT-%'")
+        Exec("DELETE FROM bh WHERE bh_chart LIKE '000970%'")
+        Exec("DELETE FROM wj WHERE wj_chart LIKE '000970%'")
+        Exec("DELETE FROM jh WHERE jh_saupkiho = 'T9701'")
+        Exec("DELETE FROM addorder WHERE ad_chart LIKE '000970%'")
+        Exec("DELETE FROM bsbase WHERE bsb_station = '97'")
+        Exec("DELETE FROM progressnote WHERE prog_chart LIKE '000970%'")
+        Exec("DELETE FROM jinryo01.jr202311 WHERE jr_chart LIKE '000970%'")
+        Exec("DELETE FROM jinryo01.jc202311 WHERE jc_chart LIKE '000970%'")
+        Exec("DELETE FROM jinryo01.jy202311 WHERE jy_chart LIKE '000970%'")
+    End Sub
 
     ' ---- helpers ------------------------------------------------------------------------------------------
 
