@@ -4,7 +4,6 @@ Imports System.IO.StreamReader
 Imports System.Data.SqlClient
 Imports System.Text
 Imports pelnodexModCommon
-Imports pelnodexModComSpread.modComSpread
 Imports pelnodexCalculateStructure
 Imports FarPoint.Win.Spread
 Imports FarPoint.Win.Spread.SheetView

@@ -3,7 +3,6 @@ Imports FarPoint.Excel
 Imports FarPoint.Win.Spread
 Imports MySql.Data.MySqlClient
 Imports pelnodexModCommon
-Imports pelnodexModComSpread.modComSpread
 Imports pelnodexCalculateStructure.modTypeStructure
 Imports pelnodexModels.models.ModelCommon
 

@@ -7,7 +7,6 @@ Imports System.Windows.Forms.VisualStyles.VisualStyleElement.Tab
 Imports pelnodexVarSetup.clsVarSetup
 Imports DevExpress.Utils.VisualEffects
 Imports pelnodexModCommon.modCommon
-Imports pelnodexModComSpread.modComSpread
 Imports FarPoint.Win.Spread
 
 Partial Public Class frmNhicPatientList
