@@ -2,7 +2,9 @@
 ' PrintInfo says (header/footer codes, margins, orientation, grid, smart-print scaling, preview
 ' or printer dialog). See README.md in this folder.
 
+Imports System.Drawing.Drawing2D
 Imports System.Drawing.Printing
+Imports System.Text.RegularExpressions
 
 Namespace FarPoint.Win.Spread
 
@@ -131,6 +133,7 @@ Namespace FarPoint.Win.Spread
         Private _nextRow As Integer
         Private _page As Integer
         Private _pageCount As Integer
+        Private _landscape As Boolean
 
         Private Sub New(spread As FpSpread, sheet As SheetView)
             _sheet = sheet
@@ -145,9 +148,9 @@ Namespace FarPoint.Win.Spread
                 If p._info.Printer <> "" Then doc.PrinterSettings.PrinterName = p._info.Printer
                 Dim m = p._info.Margin
                 doc.DefaultPageSettings.Margins = New Margins(Math.Max(m.Left, 10), Math.Max(m.Right, 10), Math.Max(m.Top, 10), Math.Max(m.Bottom, 10))
-                If p._info.Orientation <> PrintOrientation.Auto Then doc.DefaultPageSettings.Landscape = p._info.Orientation = PrintOrientation.Landscape
                 AddHandler doc.BeginPrint, AddressOf p.OnBeginPrint
                 AddHandler doc.PrintPage, AddressOf p.OnPrintPage
+                AddHandler doc.EndPrint, AddressOf p.OnEndPrint
                 If p._info.ShowPrintDialog Then
                     Using dlg As New PrintDialog() With {.Document = doc, .UseEXDialog = True}
                         If dlg.ShowDialog() <> DialogResult.OK Then Return
@@ -192,6 +195,8 @@ Namespace FarPoint.Win.Spread
             _nextRow = 0
             _page = 0
             Dim doc = CType(sender, PrintDocument)
+            _landscape = doc.DefaultPageSettings.Landscape
+            If _info.Orientation <> PrintOrientation.Auto Then doc.DefaultPageSettings.Landscape = _info.Orientation = PrintOrientation.Landscape
             Dim area = doc.DefaultPageSettings.Bounds
             Dim mg = doc.DefaultPageSettings.Margins
             Dim width = RowHeadWidth() + _cols.Sum(Function(c) _sheet.Data.ColWidth(c))
@@ -215,8 +220,8 @@ Namespace FarPoint.Win.Spread
                     _scale = f
                 Next
             End If
-            ' Pages: rows are split by the page height less the header text and column header.
-            Dim bodyH = Math.Max(20, (pageH - HeaderTextHeight()) / _scale - ColHeadHeight())
+            ' Pages: rows are split by the page height less the header and footer text and column header.
+            Dim bodyH = Math.Max(20, (pageH - HeaderTextHeight() - FooterTextHeight()) / _scale - ColHeadHeight())
             _pageCount = 0
             Dim y = 0.0
             For Each r In _rows
@@ -230,45 +235,104 @@ Namespace FarPoint.Win.Spread
             _pageCount += 1
         End Sub
 
+        ''' <summary>
+        ''' Puts the page orientation back as it was before the job. Mono hands the orientation to
+        ''' the print spooler once more when the job ends, and the spooler would then turn every
+        ''' page after the first again although the pages are already drawn landscape.
+        ''' </summary>
+        Private Sub OnEndPrint(sender As Object, e As PrintEventArgs)
+            CType(sender, PrintDocument).DefaultPageSettings.Landscape = _landscape
+        End Sub
+
         Private Function HeaderTextHeight() As Single
             If _info.Header = "" Then Return 0
-            Return (PageText(_info.Header, 1, 1).Split(ChrW(10)).Length) * (_font.Height + 2) + 6
+            Return HeadLines(_info.Header, 1, 1).Sum(Function(l) l.Height) + 6
         End Function
 
-        ''' <summary>Header text with the page codes filled in (/p page, /pc count, /n new line); font and alignment codes are taken out.</summary>
-        Private Function PageText(code As String, page As Integer, count As Integer) As String
-            Dim s = code
-            s = System.Text.RegularExpressions.Regex.Replace(s, "/f[nz]""[^""]*""", "")
-            s = System.Text.RegularExpressions.Regex.Replace(s, "/f[bi][01]", "")
-            s = System.Text.RegularExpressions.Regex.Replace(s, "/f[0-9]+", "")
-            s = s.Replace("/pc", ChrW(1)).Replace("/p", CStr(page)).Replace(ChrW(1), CStr(count))
-            s = s.Replace("/n", ChrW(10))
-            s = s.Replace("//", "/")
-            Return s
+        Private Function FooterTextHeight() As Single
+            If _info.Footer = "" Then Return 0
+            Return HeadLines(_info.Footer, 1, 1).Sum(Function(l) l.Height)
         End Function
 
-        ''' <summary>Draws one header/footer line: "/l", "/c" and "/r" split it into left, centre and right parts.</summary>
-        Private Sub DrawHeaderText(g As Graphics, text As String, bounds As RectangleF)
-            Dim y = bounds.Top
-            For Each line In text.Split(ChrW(10))
-                Dim parts = System.Text.RegularExpressions.Regex.Split(line, "(/[lcr])")
-                Dim align = "c"
-                Dim segs As New Dictionary(Of String, String) From {{"l", ""}, {"c", ""}, {"r", ""}}
-                For Each p In parts
-                    If p = "/l" OrElse p = "/c" OrElse p = "/r" Then
-                        align = p.Substring(1)
+        ''' <summary>One header/footer line: its left, centre and right parts ("l", "c", "r"), each with its font.</summary>
+        Private Class HeadLine
+            Public ReadOnly Parts As New Dictionary(Of String, KeyValuePair(Of String, Font))
+            Public Height As Single
+        End Class
+
+        ''' <summary>
+        ''' Header/footer codes laid out in lines: /n breaks the line, /l, /c and /r pick the left,
+        ''' centre or right part, /fn"name" and /fz"size" set the font, /fb, /fi and /fu (1 on, 0
+        ''' off) its style (other font codes are passed over), /p is the page, /pc the page count and
+        ''' // a slash. A part prints in the font in force where its text starts; the font codes carry
+        ''' on to the following lines.
+        ''' </summary>
+        Private Function HeadLines(code As String, page As Integer, count As Integer) As List(Of HeadLine)
+            Dim name = _font.FontFamily.Name
+            Dim size = _font.SizeInPoints
+            Dim style = FontStyle.Regular
+            Dim s = code.Replace("//", ChrW(1)).Replace("/pc", CStr(count)).Replace("/p", CStr(page))
+            Dim line As New HeadLine()
+            Dim lines As New List(Of HeadLine) From {line}
+            Dim align = "c"
+            For Each t In Regex.Split(s, "(/n|/[lcr]|/f[nz]""[^""]*""|/f[a-z][01]|/f[0-9]+)")
+                If t = "/n" Then
+                    line = New HeadLine()
+                    lines.Add(line)
+                ElseIf t = "/l" OrElse t = "/c" OrElse t = "/r" Then
+                    align = t.Substring(1)
+                ElseIf t.StartsWith("/fn""") Then
+                    name = t.Substring(4, t.Length - 5)
+                ElseIf t.StartsWith("/fz""") Then
+                    Single.TryParse(t.Substring(4, t.Length - 5), size)
+                ElseIf Regex.IsMatch(t, "^/f[biu][01]$") Then
+                    Dim f = If(t(2) = "b"c, FontStyle.Bold, If(t(2) = "i"c, FontStyle.Italic, FontStyle.Underline))
+                    style = If(t(3) = "1"c, style Or f, style And Not f)
+                ElseIf t <> "" AndAlso Not Regex.IsMatch(t, "^/f([a-z][01]|[0-9]+)$") Then
+                    Dim text = t.Replace(ChrW(1), "/")
+                    If line.Parts.ContainsKey(align) Then
+                        line.Parts(align) = New KeyValuePair(Of String, Font)(line.Parts(align).Key & text, line.Parts(align).Value)
                     Else
-                        segs(align) &= p
+                        line.Parts(align) = New KeyValuePair(Of String, Font)(text, New Font(name, Math.Max(1, size), style))
                     End If
-                Next
-                Using sfL As New StringFormat() With {.Alignment = StringAlignment.Near}, sfC As New StringFormat() With {.Alignment = StringAlignment.Center}, sfR As New StringFormat() With {.Alignment = StringAlignment.Far}
-                    Dim rc As New RectangleF(bounds.Left, y, bounds.Width, _font.Height + 2)
-                    g.DrawString(segs("l"), _font, Brushes.Black, rc, sfL)
-                    g.DrawString(segs("c"), _font, Brushes.Black, rc, sfC)
-                    g.DrawString(segs("r"), _font, Brushes.Black, rc, sfR)
-                End Using
-                y += _font.Height + 2
+                End If
             Next
+            For Each l In lines
+                l.Height = If(l.Parts.Count = 0, _font.GetHeight(100), l.Parts.Values.Max(Function(p) p.Value.GetHeight(100))) + 2
+            Next
+            Return lines
+        End Function
+
+        ''' <summary>Draws header/footer lines from the top of bounds down.</summary>
+        Private Sub DrawHeadLines(g As Graphics, lines As List(Of HeadLine), bounds As RectangleF)
+            Dim y = bounds.Top
+            For Each l In lines
+                For Each p In l.Parts
+                    Using sf As New StringFormat() With {.LineAlignment = StringAlignment.Center}
+                        sf.Alignment = If(p.Key = "l", StringAlignment.Near, If(p.Key = "r", StringAlignment.Far, StringAlignment.Center))
+                        DrawText(g, p.Value.Key, p.Value.Value, Color.Black, New RectangleF(bounds.Left, y, bounds.Width, l.Height), sf)
+                    End Using
+                Next
+                y += l.Height
+            Next
+        End Sub
+
+        ''' <summary>
+        ''' Draws text as glyph outlines, clipped to box. A printer page under Mono places text
+        ''' drawn into a box wrongly and rounds outline points to whole page units when drawn at
+        ''' scale 1, so the outlines are laid out ten times larger and drawn scaled down. (A
+        ''' printed page counts in hundredths of an inch.)
+        ''' </summary>
+        Private Shared Sub DrawText(g As Graphics, text As String, font As Font, color As Color, box As RectangleF, sf As StringFormat)
+            If String.IsNullOrEmpty(text) Then Return
+            Using gp As New GraphicsPath(), b As New SolidBrush(color)
+                gp.AddString(text, font.FontFamily, CInt(font.Style), font.SizeInPoints * 100 / 72 * 10, New RectangleF(box.X * 10, box.Y * 10, box.Width * 10, box.Height * 10), sf)
+                Dim st = g.Save()
+                g.IntersectClip(box)
+                g.ScaleTransform(0.1F, 0.1F)
+                g.FillPath(b, gp)
+                g.Restore(st)
+            End Using
         End Sub
 
         Private Sub OnPrintPage(sender As Object, e As PrintPageEventArgs)
@@ -277,13 +341,13 @@ Namespace FarPoint.Win.Spread
             Dim mb = e.MarginBounds
             Dim pageNo = _info.FirstPageNumber + _page - 1
             Dim top As Single = mb.Top
+            Dim pageCount = _pageCount + _info.FirstPageNumber - 1
             If _info.Header <> "" Then
-                DrawHeaderText(g, PageText(_info.Header, pageNo, _pageCount + _info.FirstPageNumber - 1), New RectangleF(mb.Left, mb.Top, mb.Width, HeaderTextHeight()))
+                DrawHeadLines(g, HeadLines(_info.Header, pageNo, pageCount), New RectangleF(mb.Left, mb.Top, mb.Width, HeaderTextHeight()))
                 top += HeaderTextHeight()
             End If
             If _info.Footer <> "" Then
-                Dim ft = PageText(_info.Footer, pageNo, _pageCount + _info.FirstPageNumber - 1)
-                DrawHeaderText(g, ft, New RectangleF(mb.Left, mb.Bottom - (ft.Split(ChrW(10)).Length) * (_font.Height + 2), mb.Width, _font.Height * 4))
+                DrawHeadLines(g, HeadLines(_info.Footer, pageNo, pageCount), New RectangleF(mb.Left, mb.Bottom - FooterTextHeight(), mb.Width, FooterTextHeight()))
             End If
             Dim width = (RowHeadWidth() + _cols.Sum(Function(c) _sheet.Data.ColWidth(c))) * _scale
             Dim left As Single = mb.Left
@@ -291,7 +355,7 @@ Namespace FarPoint.Win.Spread
             Dim st = g.Save()
             g.TranslateTransform(left, top)
             g.ScaleTransform(_scale, _scale)
-            Dim bodyH = (mb.Bottom - top) / _scale - ColHeadHeight()
+            Dim bodyH = (mb.Bottom - top - FooterTextHeight()) / _scale - ColHeadHeight()
             Dim x0 = RowHeadWidth()
             Dim y = 0
             ' Column header rows.
@@ -326,7 +390,11 @@ Namespace FarPoint.Win.Spread
                         Dim back = If(_info.ShowColor, _sheet.Data.EffBack(r, c), Color.Empty)
                         Dim fore = If(_info.ShowColor, _sheet.Data.EffFore(r, c), Color.Empty)
                         Dim ct = _sheet.Data.EffCellType(r, c)
-                        DrawCell(g, New Rectangle(x, y, sw, h), ct.Format(_sheet.Data.GetValue(r, c)), _sheet.Data.EffFont(r, c), fore, back, _sheet.Data.EffHAlign(r, c))
+                        Dim value = _sheet.Data.GetValue(r, c)
+                        Dim ha = _sheet.Data.EffHAlign(r, c)
+                        ' As on the screen: numbers in General cells go to the right.
+                        If ha = CellHorizontalAlignment.General AndAlso (TypeOf value Is Double OrElse TypeOf value Is Integer OrElse TypeOf value Is Decimal OrElse TypeOf value Is Long OrElse TypeOf value Is Single) Then ha = CellHorizontalAlignment.Right
+                        DrawCell(g, New Rectangle(x, y, sw, h), ct.Format(value), _sheet.Data.EffFont(r, c), fore, back, ha)
                     End If
                     x += w
                 Next
@@ -347,9 +415,7 @@ Namespace FarPoint.Win.Spread
             If _info.ShowGrid OrElse _info.ShowBorder Then g.DrawRectangle(Pens.Gray, r)
             Using sf As New StringFormat() With {.LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisCharacter}
                 sf.Alignment = If(h = CellHorizontalAlignment.Center, StringAlignment.Center, If(h = CellHorizontalAlignment.Right, StringAlignment.Far, StringAlignment.Near))
-                Using b As New SolidBrush(If(fore.IsEmpty, Color.Black, fore))
-                    g.DrawString(text, If(font, _font), b, RectangleF.Inflate(r, -2, 0), sf)
-                End Using
+                DrawText(g, text, If(font, _font), If(fore.IsEmpty, Color.Black, fore), RectangleF.Inflate(r, -2, 0), sf)
             End Using
         End Sub
     End Class
