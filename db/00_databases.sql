@@ -4,3 +4,5 @@ CREATE DATABASE IF NOT EXISTS cs2002log CHARACTER SET utf8mb4 COLLATE utf8mb4_ge
 CREATE DATABASE IF NOT EXISTS emr CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;
 CREATE DATABASE IF NOT EXISTS emrlog CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;
 CREATE DATABASE IF NOT EXISTS test CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;
+-- A server that made `test` itself at installation gave it latin1, where Korean names become '?'.
+ALTER DATABASE test CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;

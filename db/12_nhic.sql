@@ -5,9 +5,6 @@
 -- days 05-27 and 11-26). The work tables (test.nhiclist*, nhiccost*, cs2002.inhiclist/wnhiclist) are made
 -- by the screens themselves.
 
--- The screens make their work tables in `test` with the database's default character set; a server that made
--- `test` itself at installation gave it latin1, where Korean names become '?'.
-ALTER DATABASE test CHARACTER SET utf8mb4 COLLATE utf8mb4_general_ci;
 
 ALTER TABLE cs2002.bsh ADD COLUMN IF NOT EXISTS bsh_sayu varchar(2) NOT NULL DEFAULT '';
 
