@@ -394,7 +394,13 @@ Namespace FarPoint.Win.Spread
                         Dim ha = _sheet.Data.EffHAlign(r, c)
                         ' As on the screen: numbers in General cells go to the right.
                         If ha = CellHorizontalAlignment.General AndAlso (TypeOf value Is Double OrElse TypeOf value Is Integer OrElse TypeOf value Is Decimal OrElse TypeOf value Is Long OrElse TypeOf value Is Single) Then ha = CellHorizontalAlignment.Right
-                        DrawCell(g, New Rectangle(x, y, sw, h), ct.Format(value), _sheet.Data.EffFont(r, c), fore, back, ha)
+                        If TypeOf ct Is CellType.CheckBoxCellType Then
+                            ' A check box prints as its box, as on the screen.
+                            DrawCell(g, New Rectangle(x, y, sw, h), "", Nothing, fore, back, ha)
+                            ct.Paint(g, New Rectangle(x, y, sw, h), value, "", If(_sheet.Data.EffFont(r, c), _font), fore, ha, CellVerticalAlignment.Center, False)
+                        Else
+                            DrawCell(g, New Rectangle(x, y, sw, h), ct.Format(value), _sheet.Data.EffFont(r, c), fore, back, ha)
+                        End If
                     End If
                     x += w
                 Next
