@@ -1311,21 +1311,21 @@ Public Module ModOptEnalHemoDialysis
     End Sub
 
     ''' <summary>
-    ''' Finds the hdl_auto of a row whose hdl_dc is not '1' for the given saup, weibgu and chart.
-    ''' The year is not part of the filter and there is no ORDER BY, so when several such rows exist
-    ''' for one chart, this query does not decide which id comes back. The three values are passed
-    ''' as parameters, not put into the text.
+    ''' Finds the hdl_auto of a row whose hdl_dc is not '1' for the given saup, weibgu, chart and year
+    ''' (a survey of another year is not this year's). The values are passed as parameters, not put
+    ''' into the text.
     ''' </summary>
-    Public Function hdlAutoSeek(saup As String, weibgu As String, chart As String) As Double
+    Public Function hdlAutoSeek(saup As String, weibgu As String, chart As String, year As String) As Double
         Dim sql As String
         sql = " SELECT hdl_auto FROM hemodialysislist 
     WHERE hdl_saup = @Saup 
     AND hdl_weibgu = @Weibgu 
     AND hdl_chart = @Chart 
+    AND hdl_year = @Year 
     AND hdl_dc <> '1' "
-        ' The anonymous object supplies properties named saup, weibgu and chart, which are bound
-        ' to @Saup, @Weibgu and @Chart.
-        Return pelnodexModCommon.modCommon.DpQueryFirst(Of Double)(pelnodexModCommon.modCommon.myCon, sql, New With {saup, weibgu, chart}, "cs2002")
+        ' The anonymous object supplies properties named saup, weibgu, chart and year, which are bound
+        ' to @Saup, @Weibgu, @Chart and @Year.
+        Return pelnodexModCommon.modCommon.DpQueryFirst(Of Double)(pelnodexModCommon.modCommon.myCon, sql, New With {saup, weibgu, chart, year}, "cs2002")
     End Function
 
 

@@ -167,7 +167,7 @@ Public Class OptEvalHemoPatientController
    End Sub
    Private Sub JinryoDataTclist(ByVal tcList As List(Of targerChartRecord), ByVal Fymd As String, ByVal Lymd As String)
       For Each tcR In tcList
-         tcR.hdlAuto = ModOptEnalHemoDialysis.hdlAutoSeek(tcR.Saup, tcR.Weibgu, tcR.Chart)
+         tcR.hdlAuto = ModOptEnalHemoDialysis.hdlAutoSeek(tcR.Saup, tcR.Weibgu, tcR.Chart, Left(Fymd, 4))
          tcR.docName = ModOptEvaluation.doctorNameSeek(tcR.Jinchal, Fymd, Lymd, tcR.docMeonheo)
       Next
    End Sub

@@ -209,10 +209,12 @@ Public Class HemoTests
 
 #Region "patient survey"
 
-    ''' <summary>Visits, diagnoses and Hb results of 2017: 91700001 outpatient every month (8 days in January),
-    ''' 91700002 inpatient in March.</summary>
+    ''' <summary>Visits, diagnoses and Hb results of 2017: 91700001 outpatient every month (8 days in January,
+    ''' surveyed in 2016), 91700002 inpatient in March.</summary>
     Private Shared Sub PatientRows()
-        Exec("DELETE FROM hemodialysislist WHERE hdl_saup = '01' AND hdl_year = '2017'")
+        Exec("DELETE FROM hemodialysislist WHERE hdl_saup = '01' AND hdl_year IN ('2016', '2017')")
+        ' Last year's survey of the outpatient: not this year's.
+        Exec("INSERT INTO hemodialysislist (hdl_saup, hdl_year, hdl_weibgu, hdl_chart, hdl_dc) VALUES ('01', '2016', '2', '91700001', '0')")
         Exec("CREATE DATABASE IF NOT EXISTS jinryo01")
         For m = 1 To 6
             Dim ym = "2017" & Format(m, "00")
@@ -262,6 +264,7 @@ Public Class HemoTests
                 Dim sv = frm.sprList_Sheet1
                 ' 외래 (the default) lists the outpatient, 입원 the inpatient.
                 Assert.True(RowOf(sv, "차트번호", "91700001") >= 0)
+                Assert.Equal(0.0, Val(Cell(sv, RowOf(sv, "차트번호", "91700001"), "Auto")))
                 Assert.Equal(-1, RowOf(sv, "차트번호", "91700002"))
                 frm.optIb.Checked = True
                 Assert.True(RowOf(sv, "차트번호", "91700002") >= 0)
