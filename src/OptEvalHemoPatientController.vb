@@ -183,7 +183,7 @@ Public Class OptEvalHemoPatientController
          JinryoDataCheck(tcList, Saup, Ym, Symd, Eymd, Weibgu)
       Next
 
-      tcList = tcList.OrderBy(Function(x) x.Chart).ToList
+      tcList.Sort(Function(x, y) String.CompareOrdinal(x.Chart, y.Chart))
    End Sub
    Public Function HdlRecordSettingChart(ByVal otcR As targerChartRecord, ByVal Year As String) As HemoDialysisListRecord
       Dim ohdlR As New HemoDialysisListRecord

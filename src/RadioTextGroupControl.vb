@@ -162,6 +162,8 @@ Public Class RadioTextGroupControl
 
     Public Property Ymd() As String
         Get
+            ' An empty date gives "", so a start date left out is asked for.
+            If Me.dte0.EditValue Is Nothing Then Return ""
             Return Me.dte0.DateTime.ToString("yyyyMMdd")
         End Get
         Set(Value As String)

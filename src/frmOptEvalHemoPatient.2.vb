@@ -147,7 +147,7 @@ Partial Public Class frmOptEvalHemoPatient
                 skNames = If(Trim(skNames) = "", skName, $"{skNames}{vbTab}{skName}")
             End If
         Next
-        spreadToSkCode = Not IsNothing(Trim(skCodes))
+        spreadToSkCode = Trim(skCodes) <> ""
     End Function
     ''' <summary>
     ''' Replaces all rows with one row per code. skNames must have at least as many items as
