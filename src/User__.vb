@@ -620,7 +620,7 @@ auth_inuser, auth_etc1, auth_etc2, auth_etc3, auth_gubun
         End Select
 
     End Sub
-    Private Sub 삭제ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 삭제ToolStripMenuItem.Click
+    Friend Sub 삭제ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 삭제ToolStripMenuItem.Click
         SelectedAllDelete()
     End Sub
     ''' <summary>

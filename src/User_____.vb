@@ -941,7 +941,7 @@ nexterTab:
         Next
         Return 0
     End Function
-    Private Sub 삭제ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 삭제ToolStripMenuItem.Click
+    Friend Sub 삭제ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 삭제ToolStripMenuItem.Click
         If Sv.GetLastNonEmptyRow(NonEmptyItemFlag.Data) = -1 Then Return
         SelectedAllVisible()
     End Sub

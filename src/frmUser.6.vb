@@ -471,7 +471,7 @@ Partial Public Class frmUser
         End If
 
         If Val(BuCode) >= 1 And Val(BuCode) <= 99 Then
-            If newID Then userAuthLoad("0", BuCode)
+            userAuthLoad("0", BuCode, True)
         End If
     End Sub
 
@@ -485,7 +485,7 @@ Partial Public Class frmUser
 
     Private Sub GetAllCustomHeaderButton(sender As Object, e As DevExpress.XtraTab.ViewInfo.CustomHeaderButtonEventArgs)
         If e.Button.Caption = "전체기본권한적용" Then
-            userAuthLoad("0", BuCode, True)
+            btn기본권한_Click(sender, e)
         End If
     End Sub
 
@@ -496,6 +496,12 @@ Partial Public Class frmUser
             User서식1.위로이동ToolStripMenuItem_Click(sender, e)
         ElseIf e.Button.Caption = "↓" Then
             User서식1.아래로이동ToolStripMenuItem_Click(sender, e)
+        ElseIf e.Button.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete Then
+            Select Case Xtab3
+                Case "서식권한" : User서식1.삭제ToolStripMenuItem_Click(sender, e)
+                Case "제증명권한" : User제증명관리1.삭제ToolStripMenuItem_Click(sender, e)
+                Case "공통서식권한" : User공통서식관리1.삭제ToolStripMenuItem_Click(sender, e)
+            End Select
         End If
     End Sub
 

@@ -588,7 +588,6 @@ Module modBojo
                 If UCase(Trim(.Cells(i, .Columns("부서코드").Index).Text)) <> UCase(seekBu) Then Exit For
 
                 .Rows(i).Visible = nChecked
-                .Cells(i, .Columns("부서코드").Index).Value = Not nChecked
             Next
 
         End With

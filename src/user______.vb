@@ -1005,7 +1005,7 @@ NextStep:
         DList_KeyDown(sender, e)
 
     End Sub
-    Private Sub 삭제ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 삭제ToolStripMenuItem.Click
+    Friend Sub 삭제ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 삭제ToolStripMenuItem.Click
         SelectedAllVisible()
     End Sub
 
