@@ -387,6 +387,13 @@ Namespace FarPoint.Win.Spread
             MyBase.Add(sheet)
             Return sheet
         End Function
+
+        ' The sheet of that name (Nothing when none).
+        Default Public Overloads ReadOnly Property Item(name As String) As SheetView
+            Get
+                Return Me.FirstOrDefault(Function(s) String.Equals(s.SheetName, name, StringComparison.OrdinalIgnoreCase))
+            End Get
+        End Property
     End Class
 
 End Namespace
