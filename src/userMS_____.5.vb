@@ -127,7 +127,7 @@ Partial Public Class userMS_연동관련
         chkNoUse.Checked = BaseListR.마약류투약내역사용여부.NoUse
 
         Dim sheetPDS As FarPoint.Win.Spread.SheetView = sprPDS.Sheets(0)
-        If BaseListR.마약류투약내역조회 Is Nothing = False Then
+        If BaseListR.마약류투약내역조회?.Count > 0 Then
             sheetPDS.RowCount = BaseListR.마약류투약내역조회.Count()
 
             For i = 0 To sheetPDS.RowCount - 1

@@ -330,7 +330,7 @@ Partial Public Class userMS_연동관련
 
         Dim saup = CInt(Val(Me.cmbPDSSaup.SelectedItem) - 1)
 
-        If pelnodexModCommon.modCommon.BaseListR.마약류투약내역조회 Is Nothing Then Exit Sub
+        If (pelnodexModCommon.modCommon.BaseListR.마약류투약내역조회?.Count).GetValueOrDefault() <= saup Then Exit Sub
 
         For jj As Integer = 0 To Me.cmbPDSComName.Properties.Items.Count - 1
             If Me.cmbPDSComName.Properties.Items(jj) = pelnodexModCommon.modCommon.BaseListR.마약류투약내역조회(saup).컴퓨터명 Then
