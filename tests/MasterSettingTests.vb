@@ -62,17 +62,20 @@ Public Class MasterSettingTests
         Dim 개발 = Not f.UserMS기타.chkEMR인증.Checked : f.UserMS기타.chkEMR인증.Checked = 개발
         Dim emr = Not f.UserMS_EMR서식.chk서식등록출력시저장.Checked : f.UserMS_EMR서식.chk서식등록출력시저장.Checked = emr
         Dim 청구 = Not f.UserMS_청구.chkMaxIlto.Checked : f.UserMS_청구.chkMaxIlto.Checked = 청구
+        Dim 실손0 = (f.UserMS_실손보험청구.chkInsUse.Checked, f.UserMS_실손보험청구.txtInsName.Text)
         f.UserMS_실손보험청구.chkInsUse.Checked = True : f.UserMS_실손보험청구.txtInsName.Text = mark
         Dim 공통서식 = Not f.UserMS_공통서식.chkSignPad.Checked : f.UserMS_공통서식.chkSignPad.Checked = 공통서식
         f.UserMS_음성호출.txtComNum.Text = "1" : Raise(f.UserMS_음성호출, "btnComAdd_Click")
         Dim vc = f.UserMS_음성호출.sprVoiceCall.Sheets(0)
         vc.Cells(0, vc.Columns("설정컴퓨터").Index).Value = mark : vc.Cells(0, vc.Columns("진료실").Index).Value = "01"
         Dim 정신과 = Not f.UserMS_정신과.chkNSsendY.Checked : If 정신과 Then f.UserMS_정신과.chkNSsendY.Checked = True Else f.UserMS_정신과.chkNSsendN.Checked = True
-        Dim 기간 = If(f.UserMS_기간설정1.ii치매검사결과개월.Value = 7, 8, 7) : f.UserMS_기간설정1.ii치매검사결과개월.Value = 기간
+        Dim 기간0 = f.UserMS_기간설정1.ii치매검사결과개월.Value
+        Dim 기간 = If(기간0 = 7, 8, 7) : f.UserMS_기간설정1.ii치매검사결과개월.Value = 기간
         Dim 출력 = Not f.userMS_출력.chk직인출력.Checked : f.userMS_출력.chk직인출력.Checked = 출력
         Dim 연동 = Not f.UserMS_MediTong1.chkUseB2N.Checked : f.UserMS_MediTong1.chkUseB2N.Checked = 연동
         Dim 통화 = Not f.UserMS_통화매니저.rbServer0.Checked : If 통화 Then f.UserMS_통화매니저.rbServer0.Checked = True Else f.UserMS_통화매니저.rbServer1.Checked = True
         Dim bar = f.UserMS_처방바코드1.sprBarCustom.Sheets(0)
+        Dim 바코드0 = bar.Cells(1, 1).Value
         Dim 바코드 = If(Val(bar.Cells(1, 1).Text) = 9, 10, 9) : bar.Cells(1, 1).Value = 바코드
         Dim 공통항목 = Not f.UserMS_공통항목.chkDCMsg.Checked : f.UserMS_공통항목.chkDCMsg.Checked = 공통항목
         Dim yak = f.UserMS_약봉지커스텀출력1.sprCustom.Sheets(0)
@@ -111,6 +114,27 @@ Public Class MasterSettingTests
         Assert.Equal(진료실, f.UserMS진료실.chk환자수표시안함.Checked)
         Dim pcs = f.UserMS_MediTong1.cmbPDSComName.Properties.Items.Cast(Of Object).Select(Function(x) CStr(x)).ToList()
         Assert.Equal(pcs.Distinct().Count(), pcs.Count)
+
+        ' The settings back as they were, for the other tests on this database.
+        f.UserMS진료실.chk환자수표시안함.Checked = Not 진료실
+        f.UserMS_원무과.chk통장수납분리표시.Checked = Not 원무과
+        f.UserMS병동.chk병동_NDE.Checked = Not 병동
+        f.UserMS지원실.chk주사실.Checked = Not 지원실
+        f.UserMS기타.chkEMR인증.Checked = Not 개발
+        f.UserMS_EMR서식.chk서식등록출력시저장.Checked = Not emr
+        f.UserMS_청구.chkMaxIlto.Checked = Not 청구
+        f.UserMS_실손보험청구.txtInsName.Text = 실손0.Item2 : f.UserMS_실손보험청구.chkInsUse.Checked = 실손0.Item1
+        f.UserMS_공통서식.chkSignPad.Checked = Not 공통서식
+        If 정신과 Then f.UserMS_정신과.chkNSsendN.Checked = True Else f.UserMS_정신과.chkNSsendY.Checked = True
+        f.UserMS_기간설정1.ii치매검사결과개월.Value = 기간0
+        f.userMS_출력.chk직인출력.Checked = Not 출력
+        f.UserMS_MediTong1.chkUseB2N.Checked = Not 연동
+        If 통화 Then f.UserMS_통화매니저.rbServer1.Checked = True Else f.UserMS_통화매니저.rbServer0.Checked = True
+        f.UserMS_처방바코드1.sprBarCustom.Sheets(0).Cells(1, 1).Value = 바코드0
+        f.UserMS_공통항목.chkDCMsg.Checked = Not 공통항목
+        f.UserMS_약봉지커스텀출력1.sprCustom.Sheets(0).Cells(1, 1).Tag = Nothing
+        f.UserMS_네임밴드.prtSetting.sprCustom.Sheets(0).Cells(1, 1).Tag = Nothing
+        Save(f)
         My_EXECUTE(myCon, "DELETE FROM baselist WHERE bl_gubun = 'VCall' AND bl_code = '" & mark & "'", "cs2002")
     End Sub
 
@@ -136,6 +160,7 @@ Public Class MasterSettingTests
         Assert.Equal(0, sv.RowCount)
         log.btnSearch.PerformClick()
         Assert.True(sv.RowCount > 0)
+        clsBaseList.Delete("실손보험청구", "CInsurance")
     End Sub
 
     <Fact>
@@ -177,6 +202,7 @@ Public Class MasterSettingTests
         Save(f)
         Assert.Contains("{차트번호}", clsBaseList.Seeks("CustomNameBandPrint", "P2", "bl_etc1"))
         Assert.Contains("{바코드},10,0,11,1", clsBaseList.Seeks("CustomNameBandPrint", "P2", "bl_etc1"))
+        clsBaseList.Delete("CustomNameBandPrint", "P2")
     End Sub
 
     <Fact>
