@@ -164,6 +164,14 @@ Public Class UserTests
         Dim row = ListIds(sv, idCol).IndexOf("UT_UD2")
         Assert.Equal(row, sv.ActiveRowIndex)
         Assert.True(sv.Rows(row).Visible)
+
+        ' The group the search opened folds again from its header.
+        Dim head = row
+        While sv.Cells(head, idCol).Text <> "" : head -= 1 : End While
+        Assert.Equal("01", sv.Cells(head, sv.Columns("부서코드").Index).Text)
+        sv.Cells(head, 0).Value = True
+        Raise(frm, "sprUserList_ButtonClicked", frm.sprUserList2, New FarPoint.Win.Spread.EditorNotifyEventArgs(frm.sprUserList2, Nothing, head, 0))
+        Assert.False(sv.Rows(row).Visible)
     End Sub
 
     <Fact>
@@ -314,6 +322,12 @@ Public Class UserTests
         Raise(frm, "XTabUser3_CustoxtmHeaderButtonClick", frm.XTabUser3, New DevExpress.XtraTab.ViewInfo.CustomHeaderButtonEventArgs(up))
         Assert.Equal("M002", forms.Cells(0, 1).Text)
         Assert.Equal("M001", forms.Cells(1, 1).Text)
+        ' × takes the selected form off the tab's grid.
+        forms.SetActiveCell(0, 0)
+        Dim del = frm.XTabUser3.CustomHeaderButtons.Cast(Of DevExpress.XtraTab.Buttons.CustomHeaderButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)
+        Raise(frm, "XTabUser3_CustoxtmHeaderButtonClick", frm.XTabUser3, New DevExpress.XtraTab.ViewInfo.CustomHeaderButtonEventArgs(del))
+        Assert.Equal(1, forms.RowCount)
+        Assert.Equal("M001", forms.Cells(0, 1).Text)
 
         ' 기본권한적용 on 일반권한 puts the department's defaults (db/11_user.sql: 원무과 접수 전체) in the grid.
         frm.XTabUser3.SelectedTabPageIndex = 0
@@ -321,6 +335,14 @@ Public Class UserTests
         Dim apply = frm.XTabUser3.CustomHeaderButtons.Cast(Of DevExpress.XtraTab.Buttons.CustomHeaderButton)().First(Function(b) b.Caption = "기본권한적용")
         Raise(frm, "XTabUser3_CustoxtmHeaderButtonClick", frm.XTabUser3, New DevExpress.XtraTab.ViewInfo.CustomHeaderButtonEventArgs(apply))
         Assert.True(frm.sprUserAuth.Sheets(0).Cells(ProgramRow(frm, "접수"), 1).Value = True)
+
+        ' 전체기본권한적용 asks for a user first.
+        frm.cmdCancel.PerformClick()
+        Dim applyAll = frm.XTabUser1.CustomHeaderButtons.Cast(Of DevExpress.XtraTab.Buttons.CustomHeaderButton)().First()
+        Using d As New Dialogs(DialogResult.OK)
+            Raise(frm, "XTabUser1_CustomHeaderButtonClick", frm.XTabUser1, New DevExpress.XtraTab.ViewInfo.CustomHeaderButtonEventArgs(applyAll))
+            Assert.Contains(d.Seen, Function(s) s.Contains("사용자를 선택해주세요"))
+        End Using
     End Sub
 
     <Fact>
