@@ -52,7 +52,7 @@ Public Class EmployeeRepository
             ' Dates are yyyyMMdd text, so a string comparison orders them correctly.
             If Trim(Ymd) < Trim(ohdbR.Symd) Then Ymd = ohdbR.Symd
             Dim Eymd As String = Trim(emp.Eymd & "")
-            If Trim(Eymd) = "" Then Eymd = ohdbR.Eymd
+            If Trim(Eymd) = "" Or Trim(Eymd) > Trim(ohdbR.Eymd) Then Eymd = ohdbR.Eymd
             Dim Etc1 As String = Trim(emp.Etc1 & "")
 
             Dim stDt As Date

@@ -516,4 +516,14 @@ Public Class UserTests
         Assert.Equal("D", Scalar("SELECT auth_gubun FROM cs2002.authlog WHERE auth_user = 'UT_UB' AND auth_type = 'C' ORDER BY auth_auto DESC LIMIT 1"))
     End Sub
 
+    <Fact>
+    Public Sub OpenEndedNurseCountsOnlyThePeriodsDays()
+        ' 처리자등록 writes open-ended rows (99981231); a dialysis-room nurse counts only Jan–Jun's 181 days.
+        Exec("REPLACE INTO cs2002.employee (emp_code, emp_name, emp_bcode, emp_ymd, emp_eymd, emp_dc, emp_etc1) VALUES ('UT_UN', '이UT_UN', '20', '20260101', '99981231', '0', '1')")
+        Dim r As New HemoDialysisBaseRecord With {.Code = "UT_UN", .Symd = "20260101", .Eymd = "20260630"}
+        Assert.True(EmployeeRepository.NurseIlsuCheck(r))
+        Assert.Equal(181.0, r.Day)
+        Assert.Equal(181.0, r.onlyDay)
+    End Sub
+
 End Class
