@@ -518,6 +518,7 @@ CONTINUE_1:
 
                 sql = " SELECT * FROM authnew "
                 sql = sql & vbLf & " WHERE auth_index = '1' "
+                sql = sql & vbLf & " AND auth_gubun = 'A' "
                 sql = sql & vbLf & " AND auth_user = '" & SqlText(uRecord) & "' "
 
                 ' The existing rights are read first so each one can be logged before it is

@@ -25,6 +25,7 @@ Public Class UserTests
         Exec("DELETE FROM cs2002.fixedformauth WHERE ffa_id LIKE 'UT\_U%'")
         Exec("DELETE FROM emr.emrusersform WHERE euf_user LIKE 'UT\_U%'")
         Exec("DELETE FROM cs2002.employee WHERE emp_code LIKE 'UT\_U%'")
+        Exec("DELETE FROM cs2002log.cslog WHERE cl_table = 'member' AND cl_key LIKE 'UT\_U%'")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -282,7 +283,8 @@ Public Class UserTests
     <Fact>
     Public Sub DeletesAUserWithItsRights()
         AddUser("UT_U5")
-        Exec("REPLACE INTO cs2002.authnew (auth_index, auth_user, auth_procode, auth_promyung, auth_auth, auth_gubun) VALUES ('1', 'UT_U5', 'A001', '접수', '1', 'A')")
+        Exec("REPLACE INTO cs2002.authnew (auth_index, auth_user, auth_procode, auth_promyung, auth_auth, auth_gubun) VALUES ('1', 'UT_U5', 'A001', '접수', '1', 'A'), ('1', 'UT_U5', 'M001', '입원기록지', '1', 'E')")
+        Exec("REPLACE INTO emr.emrusersform (euf_user, euf_seq, euf_mrfcode, euf_mrfname) VALUES ('UT_U5', 1, 'M001', '입원기록지')")
         Dim frm = Open()
         TypeUser(frm, "UT_U5")
         Using d As New Dialogs(DialogResult.Yes)
@@ -292,7 +294,9 @@ Public Class UserTests
 
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM cs2002.member WHERE user_id = 'UT_U5'")))
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM cs2002.authnew WHERE auth_user = 'UT_U5'")))
-        Assert.Equal("A001", Scalar("SELECT auth_pro FROM cs2002.authlog WHERE auth_user = 'UT_U5' AND auth_gubun = 'D' AND auth_type = 'A'"))
+        ' Each right is logged once, under its own kind.
+        Assert.Equal("A001", Scalar("SELECT GROUP_CONCAT(auth_pro) FROM cs2002.authlog WHERE auth_user = 'UT_U5' AND auth_gubun = 'D' AND auth_type = 'A'"))
+        Assert.Equal("M001", Scalar("SELECT GROUP_CONCAT(auth_pro) FROM cs2002.authlog WHERE auth_user = 'UT_U5' AND auth_gubun = 'D' AND auth_type = 'E'"))
         Assert.Equal("ADMINISTRATOR", Scalar("SELECT auth_inuser FROM cs2002.authlog WHERE auth_user = 'UT_U5' AND auth_type = 'ID'"))
     End Sub
 
