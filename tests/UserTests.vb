@@ -25,6 +25,7 @@ Public Class UserTests
         Exec("DELETE FROM cs2002.fixedformauth WHERE ffa_id LIKE 'UT\_U%'")
         Exec("DELETE FROM emr.emrusersform WHERE euf_user LIKE 'UT\_U%'")
         Exec("DELETE FROM cs2002.employee WHERE emp_code LIKE 'UT\_U%'")
+        Exec("DELETE FROM cs2002log.cslog WHERE cl_table = 'member' AND cl_key LIKE 'UT\_U%'")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -164,6 +165,14 @@ Public Class UserTests
         Dim row = ListIds(sv, idCol).IndexOf("UT_UD2")
         Assert.Equal(row, sv.ActiveRowIndex)
         Assert.True(sv.Rows(row).Visible)
+
+        ' The group the search opened folds again from its header.
+        Dim head = row
+        While sv.Cells(head, idCol).Text <> "" : head -= 1 : End While
+        Assert.Equal("01", sv.Cells(head, sv.Columns("부서코드").Index).Text)
+        sv.Cells(head, 0).Value = True
+        Raise(frm, "sprUserList_ButtonClicked", frm.sprUserList2, New FarPoint.Win.Spread.EditorNotifyEventArgs(frm.sprUserList2, Nothing, head, 0))
+        Assert.False(sv.Rows(row).Visible)
     End Sub
 
     <Fact>
@@ -274,7 +283,8 @@ Public Class UserTests
     <Fact>
     Public Sub DeletesAUserWithItsRights()
         AddUser("UT_U5")
-        Exec("REPLACE INTO cs2002.authnew (auth_index, auth_user, auth_procode, auth_promyung, auth_auth, auth_gubun) VALUES ('1', 'UT_U5', 'A001', '접수', '1', 'A')")
+        Exec("REPLACE INTO cs2002.authnew (auth_index, auth_user, auth_procode, auth_promyung, auth_auth, auth_gubun) VALUES ('1', 'UT_U5', 'A001', '접수', '1', 'A'), ('1', 'UT_U5', 'M001', '입원기록지', '1', 'E')")
+        Exec("REPLACE INTO emr.emrusersform (euf_user, euf_seq, euf_mrfcode, euf_mrfname) VALUES ('UT_U5', 1, 'M001', '입원기록지')")
         Dim frm = Open()
         TypeUser(frm, "UT_U5")
         Using d As New Dialogs(DialogResult.Yes)
@@ -284,7 +294,9 @@ Public Class UserTests
 
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM cs2002.member WHERE user_id = 'UT_U5'")))
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM cs2002.authnew WHERE auth_user = 'UT_U5'")))
-        Assert.Equal("A001", Scalar("SELECT auth_pro FROM cs2002.authlog WHERE auth_user = 'UT_U5' AND auth_gubun = 'D' AND auth_type = 'A'"))
+        ' Each right is logged once, under its own kind.
+        Assert.Equal("A001", Scalar("SELECT GROUP_CONCAT(auth_pro) FROM cs2002.authlog WHERE auth_user = 'UT_U5' AND auth_gubun = 'D' AND auth_type = 'A'"))
+        Assert.Equal("M001", Scalar("SELECT GROUP_CONCAT(auth_pro) FROM cs2002.authlog WHERE auth_user = 'UT_U5' AND auth_gubun = 'D' AND auth_type = 'E'"))
         Assert.Equal("ADMINISTRATOR", Scalar("SELECT auth_inuser FROM cs2002.authlog WHERE auth_user = 'UT_U5' AND auth_type = 'ID'"))
     End Sub
 
@@ -314,6 +326,12 @@ Public Class UserTests
         Raise(frm, "XTabUser3_CustoxtmHeaderButtonClick", frm.XTabUser3, New DevExpress.XtraTab.ViewInfo.CustomHeaderButtonEventArgs(up))
         Assert.Equal("M002", forms.Cells(0, 1).Text)
         Assert.Equal("M001", forms.Cells(1, 1).Text)
+        ' × takes the selected form off the tab's grid.
+        forms.SetActiveCell(0, 0)
+        Dim del = frm.XTabUser3.CustomHeaderButtons.Cast(Of DevExpress.XtraTab.Buttons.CustomHeaderButton)().First(Function(b) b.Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Delete)
+        Raise(frm, "XTabUser3_CustoxtmHeaderButtonClick", frm.XTabUser3, New DevExpress.XtraTab.ViewInfo.CustomHeaderButtonEventArgs(del))
+        Assert.Equal(1, forms.RowCount)
+        Assert.Equal("M001", forms.Cells(0, 1).Text)
 
         ' 기본권한적용 on 일반권한 puts the department's defaults (db/11_user.sql: 원무과 접수 전체) in the grid.
         frm.XTabUser3.SelectedTabPageIndex = 0
@@ -321,6 +339,14 @@ Public Class UserTests
         Dim apply = frm.XTabUser3.CustomHeaderButtons.Cast(Of DevExpress.XtraTab.Buttons.CustomHeaderButton)().First(Function(b) b.Caption = "기본권한적용")
         Raise(frm, "XTabUser3_CustoxtmHeaderButtonClick", frm.XTabUser3, New DevExpress.XtraTab.ViewInfo.CustomHeaderButtonEventArgs(apply))
         Assert.True(frm.sprUserAuth.Sheets(0).Cells(ProgramRow(frm, "접수"), 1).Value = True)
+
+        ' 전체기본권한적용 asks for a user first.
+        frm.cmdCancel.PerformClick()
+        Dim applyAll = frm.XTabUser1.CustomHeaderButtons.Cast(Of DevExpress.XtraTab.Buttons.CustomHeaderButton)().First()
+        Using d As New Dialogs(DialogResult.OK)
+            Raise(frm, "XTabUser1_CustomHeaderButtonClick", frm.XTabUser1, New DevExpress.XtraTab.ViewInfo.CustomHeaderButtonEventArgs(applyAll))
+            Assert.Contains(d.Seen, Function(s) s.Contains("사용자를 선택해주세요"))
+        End Using
     End Sub
 
     <Fact>
@@ -492,6 +518,16 @@ Public Class UserTests
         Assert.Equal("1", Scalar("SELECT cua_dc FROM cs2002.ceruserauth WHERE cua_id = 'UT_UB' AND cua_form = 'C02'"))
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM cs2002.authnew WHERE auth_user = 'UT_UB' AND auth_gubun = 'C'")))
         Assert.Equal("D", Scalar("SELECT auth_gubun FROM cs2002.authlog WHERE auth_user = 'UT_UB' AND auth_type = 'C' ORDER BY auth_auto DESC LIMIT 1"))
+    End Sub
+
+    <Fact>
+    Public Sub OpenEndedNurseCountsOnlyThePeriodsDays()
+        ' 처리자등록 writes open-ended rows (99981231); a dialysis-room nurse counts only Jan–Jun's 181 days.
+        Exec("REPLACE INTO cs2002.employee (emp_code, emp_name, emp_bcode, emp_ymd, emp_eymd, emp_dc, emp_etc1) VALUES ('UT_UN', '이UT_UN', '20', '20260101', '99981231', '0', '1')")
+        Dim r As New HemoDialysisBaseRecord With {.Code = "UT_UN", .Symd = "20260101", .Eymd = "20260630"}
+        Assert.True(EmployeeRepository.NurseIlsuCheck(r))
+        Assert.Equal(181.0, r.Day)
+        Assert.Equal(181.0, r.onlyDay)
     End Sub
 
 End Class
