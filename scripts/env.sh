@@ -20,7 +20,7 @@ if ! mariadb-admin -h127.0.0.1 -P3306 -uelvenix -pelvenix ping >/dev/null 2>&1; 
   fresh=0
   if [ ! -d "$DATA/mysql" ]; then
     mkdir -p "$DATA"
-    mariadb-install-db --no-defaults --user=root --datadir="$DATA" --lower-case-table-names=1 >/dev/null
+    mariadb-install-db --no-defaults --user=root --datadir="$DATA" --lower-case-table-names=1 >/dev/null 2>&1
     fresh=1
   fi
   mariadbd --no-defaults --user=root --datadir="$DATA" --bind-address=127.0.0.1 --port=3306 \
