@@ -45,8 +45,8 @@ CREATE TABLE IF NOT EXISTS cs2002.baselist (
 );
 CREATE TABLE IF NOT EXISTS cs2002log.baselistlog (
   bl_auto int NOT NULL AUTO_INCREMENT,
-  bl_logdatetime varchar(14) NOT NULL DEFAULT '',
-  bl_loggubun varchar(10) NOT NULL DEFAULT '',
+  bl_logdatetime varchar(19) NOT NULL DEFAULT '',
+  bl_loggubun char(1) NOT NULL DEFAULT '',
   bl_loguser varchar(20) NOT NULL DEFAULT '',
   bl_logcomputer varchar(100) NOT NULL DEFAULT '',
   bl_logsign varchar(100) NOT NULL DEFAULT '',

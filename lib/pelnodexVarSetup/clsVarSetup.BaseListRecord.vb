@@ -346,13 +346,14 @@ Namespace pelnodexVarSetup
                 Return Rows(gubun).FirstOrDefault(Function(r) String.Equals(r("bl_code").ToString(), code, StringComparison.OrdinalIgnoreCase))
             End Function
 
-            Private Sub Fill(group As Object, gubun As String)
+            ' A group keyed by (gubun, code) reads its plain fields from that one row.
+            Private Sub Fill(group As Object, gubun As String, Optional code As String = Nothing)
                 For Each f In group.GetType().GetFields(BindingFlags.Public Or BindingFlags.Instance)
                     Dim key = f.GetCustomAttribute(Of BaseListKey)()
                     Dim ft = f.FieldType
                     If ft Is GetType(Boolean) OrElse ft Is GetType(String) OrElse ft Is GetType(Integer) OrElse ft Is GetType(Double) Then
                         Dim g = If(key Is Nothing, gubun, key.Gubun)
-                        Dim r = Row(g, If(key Is Nothing OrElse key.Code Is Nothing, f.Name, key.Code))
+                        Dim r = Row(g, If(key Is Nothing OrElse key.Code Is Nothing, If(code, f.Name), key.Code))
                         Dim col = If(key Is Nothing, "bl_myung", key.Column)
                         Dim v = If(r Is Nothing, "", r(col).ToString())
                         If col = "bl_encdata" Then v = DecryptValue(v, "1")
@@ -366,7 +367,7 @@ Namespace pelnodexVarSetup
                             f.SetValue(group, Val(v))
                         End If
                     ElseIf ft.Name.EndsWith("Group") Then
-                        Fill(f.GetValue(group), If(key Is Nothing, f.Name, key.Gubun))
+                        Fill(f.GetValue(group), If(key Is Nothing, f.Name, key.Gubun), key?.Code)
                     End If
                 Next
             End Sub
