@@ -493,7 +493,7 @@ Public Class UserMS_실손보험청구
 
             Dim strPath As String = String.Format("{0}/[메디홈] 설치 및 사용방법.pptx", folderPath)
 
-            modCommon.IxneNex_HTTPDownLoad(String.Format("{0}/manual/{1}", "http://www.downloads.example/EMR/InstallProgram", FileName), strPath)
+            modCommon.IxneNex_HTTPDownLoad(String.Format("{0}/manual/{1}", My.Settings.DownloadUrl, FileName), strPath)
 
         Catch ex As Exception
             Call modCommon.Msg("★★★ 해당 파일이 존재하지않아 불러올수 없습니다 ★★★", MessageBoxButtons.OK, 1, "")

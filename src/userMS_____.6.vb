@@ -250,7 +250,7 @@ Partial Public Class userMS_연동관련
 
             Dim 설정방법파일명 = "[감염병자동신고지원시스템] 설정 및 신고방법.pptx"
             '다운로드
-            Dim 다운로드주소 = String.Format("{0}/manual/{1}", "http://downloads.example/EMR/InstallProgram",
+            Dim 다운로드주소 = String.Format("{0}/manual/{1}", My.Settings.DownloadUrl,
                                         설정방법파일명)
             Dim sfd = New SaveFileDialog()
             sfd.Filter = "(*.*)|*.pptx"

@@ -7,14 +7,13 @@ Imports pelnodexModCommon
 ''' </summary>
 Partial Public Class userMS_통화매니저
 
-    Private Const KT_DOWN_URL As String = "http://www.downloads.example/EMR/InstallProgram/KT/"
     Private ReadOnly KT_FILES As String() = {"KTCallManager.exe"}
 
     ''' <summary>Downloads the call-manager files beside the program; False when any of them fails.</summary>
     Private Function KTFilesDownload() As Boolean
         Try
             For Each f In KT_FILES
-                modCommon.IxneNex_HTTPDownLoad(KT_DOWN_URL & f, Path.Combine(Application.StartupPath, f))
+                modCommon.IxneNex_HTTPDownLoad(My.Settings.DownloadUrl & "/KT/" & f, Path.Combine(Application.StartupPath, f))
             Next
             Return KT_FILES.All(Function(f) File.Exists(Path.Combine(Application.StartupPath, f)))
         Catch ex As Exception

@@ -24,6 +24,15 @@ Namespace My
             End Get
         End Property
 
+        ' Where the install programs and manuals are downloaded from (this machine here).
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1/EMR/InstallProgram")>
+        Public ReadOnly Property DownloadUrl() As String
+            Get
+                Return CType(Me("DownloadUrl"), String)
+            End Get
+        End Property
+
         ' The departments last chosen as note recipients (frmMessage).
         <Global.System.Configuration.UserScopedSettingAttribute()>
         Public Property 쪽지_부서항목() As Global.System.Collections.Specialized.StringCollection
