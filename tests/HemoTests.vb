@@ -11,11 +11,10 @@ Imports Xunit
 Public Class HemoTests
 
     ''' <summary>
-    ''' Set to Nothing once the stand-ins have FpSpread.Sheets("name") (SheetViewCollection.Item(String)) and a
-    ''' LabelControl that paints its left image without resetting Image (it repaints without end, so Dialogs.Pump
-    ''' never returns): until then these tests would fail or hang.
+    ''' Set to Nothing once the DevExpress stand-in's LabelControl paints its left image without resetting Image
+    ''' (as it is, it repaints without end, so Dialogs.Pump never returns): until then these tests would hang.
     ''' </summary>
-    Private Const Waiting As String = "waits for FarPoint Sheets(name) and the LabelControl repaint fix"
+    Private Const Waiting As String = "waits for the LabelControl repaint fix in the DevExpress stand-in"
 
     Public Sub New()
         DbConLoad(True)
