@@ -10,12 +10,6 @@ Imports Xunit
 ''' </summary>
 Public Class HemoTests
 
-    ''' <summary>
-    ''' Set to Nothing once the DevExpress stand-in's LabelControl paints its left image without resetting Image
-    ''' (as it is, it repaints without end, so Dialogs.Pump never returns): until then these tests would hang.
-    ''' </summary>
-    Private Const Waiting As String = "waits for the LabelControl repaint fix in the DevExpress stand-in"
-
     Public Sub New()
         DbConLoad(True)
     End Sub
@@ -103,7 +97,7 @@ Public Class HemoTests
               ('01', '2019', '2', '91800003', 999, 1, '1', '1', '1', '1', '1', '1')")
     End Sub
 
-    <Fact(Skip:=Waiting)>
+    <Fact>
     Public Sub Summary_SeekShowsTheStaffAndTheEvaluationOfTheYear()
         Try
             Dim frm = OpenSummary(2019)
@@ -120,7 +114,7 @@ Public Class HemoTests
         End Try
     End Sub
 
-    <Fact(Skip:=Waiting)>
+    <Fact>
     Public Sub Summary_RatiosAndScores()
         Try
             Dim frm = OpenSummary(2019)
@@ -150,7 +144,7 @@ Public Class HemoTests
 
 #Region "facility data"
 
-    <Fact(Skip:=Waiting)>
+    <Fact>
     Public Sub Facility_PickADoctorSaveAndDelete()
         Try
             Dim summary = OpenSummary(2018)
@@ -254,7 +248,7 @@ Public Class HemoTests
                      End Sub
     End Sub
 
-    <Fact(Skip:=Waiting)>
+    <Fact>
     Public Sub Survey_ListOpenSaveReloadAndDelete()
         Try
             PatientRows()
@@ -318,7 +312,7 @@ Public Class HemoTests
         End Try
     End Sub
 
-    <Fact(Skip:=Waiting)>
+    <Fact>
     Public Sub LabPicker_ListsTheMonthsResultsAndDialysisDays()
         Try
             PatientRows()
@@ -355,7 +349,7 @@ Public Class HemoTests
         End Try
     End Sub
 
-    <Fact(Skip:=Waiting)>
+    <Fact>
     Public Sub Survey_LabCompletenessOverTheMonths()
         Try
             PatientRows()

@@ -126,15 +126,20 @@ Namespace DevExpress.XtraEditors
 
         ''' <summary>A picture beside the text is put at the side ImageAlignToText names, the text after it.</summary>
         Private Sub ShowImage()
-            Image = _imageOptions.Picture()
-            If Image Is Nothing Then Return
-            If _imageAlignToText = ImageAlignToText.LeftCenter Then
-                ImageAlign = ContentAlignment.MiddleLeft
-                Padding = New Padding(Image.Width + 3, Padding.Top, Padding.Right, Padding.Bottom)
+            Dim pic = _imageOptions.Picture()
+            _leftImage = Nothing
+            If pic IsNot Nothing AndAlso _imageAlignToText = ImageAlignToText.LeftCenter Then
+                ' Label would draw the picture inside the padding: it is drawn at the edge in OnPaint instead.
+                _leftImage = pic
+                Image = Nothing
+                Padding = New Padding(pic.Width + 3, Padding.Top, Padding.Right, Padding.Bottom)
             Else
-                ImageAlign = _imageOptions.Alignment
+                Image = pic
+                If pic IsNot Nothing Then ImageAlign = _imageOptions.Alignment
             End If
+            Invalidate()
         End Sub
+        Private _leftImage As Image
 
         Private Sub FitHeight()
             If _autoSizeMode <> LabelAutoSizeMode.Vertical OrElse Width <= 0 Then Return
@@ -148,16 +153,8 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            If Image IsNot Nothing AndAlso Padding.Left > 0 AndAlso ImageAlign = ContentAlignment.MiddleLeft Then
-                ' Label draws the picture inside the padding; draw it at the edge instead.
-                Dim img = Image
-                Image = Nothing
-                MyBase.OnPaint(e)
-                e.Graphics.DrawImage(img, 0, (Height - img.Height) \ 2, img.Width, img.Height)
-                Image = img
-            Else
-                MyBase.OnPaint(e)
-            End If
+            MyBase.OnPaint(e)
+            If _leftImage IsNot Nothing Then e.Graphics.DrawImage(_leftImage, 0, (Height - _leftImage.Height) \ 2, _leftImage.Width, _leftImage.Height)
             If _lineVisible Then
                 ' A horizontal line through the middle, after the text.
                 Dim x0 = Math.Min(Width, TextRenderer.MeasureText(Text, Font).Width + 4)
