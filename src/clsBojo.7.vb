@@ -13,6 +13,21 @@ Partial Public Class clsBojo
         frm.Show()
     End Sub
 
+    ' Out until frmOrderChang builds (it needs FarPoint SheetView.GetPreferredRowHeight(row, Boolean, Boolean)):
+    ' drop the #If lines and the two <Compile Remove> lines of frmOrderChang in elveNix.vbproj.
+#If False Then
+    ''' <summary>처방 변경내역 조회 (frmOrderChang), filtered by the user's department and ward.</summary>
+    Public Sub ShowOrderChang(user As userRecord)
+        modBojo.bUsrR = user
+
+        ' No loading window is open here, so LoadingHwnd stays 0 and closing sends nothing.
+        Dim frm As New frmOrderChang
+        frm.Bu = user.Bu
+        frm.Jinchal = user.Jinchal
+        frm.Show()
+    End Sub
+#End If
+
     ''' <summary>Data Export (frmDataExport); its close logs the program out.</summary>
     Public Sub ShowDataExport(user As userRecord)
         modBojo.bUsrR = user

@@ -578,4 +578,65 @@ Public Class MessageTests
         End Try
     End Sub
 
+    ' Out until frmOrderChang builds (see clsBojo.7.vb).
+#If False Then
+    ' ---- 처방 변경내역 조회 -----------------------------------------------------------------------------
+
+    <Fact>
+    Public Sub OrderChanges_SearchAddedDcAndProgressNotesByDateAndWard()
+        MakeNoteUsers()
+        Exec("INSERT IGNORE INTO bsbase (bsb_index, bsb_station, bsb_stationname, bsb_ward) VALUES ('2', '97', 'T97병동', '971'), ('2', '97', 'T97병동', '972')")
+        Exec("DELETE FROM addorder WHERE ad_chart LIKE '000970%'")
+        Exec("INSERT INTO addorder (ad_index, ad_bscode, ad_ymd, ad_chart, ad_suname, ad_message, ad_indate, ad_etc2) VALUES " &
+             "('00', '971010101', '20231105', '00097001', '한국인', 'T97 수액', '20231105093000', '약제과/'), " &
+             "('10', '972020201', '20231105', '00097002', '일반인', 'T97 PRN', '20231105100000', '약제과/임상병리과/'), " &
+             "('01', '971010101', '20231105', '00097001', '한국인', 'T97 약국', '20231105110000', '약제과/'), " &
+             "('00', '501010101', '20231105', '00097003', '외국인', 'T97 다른병동', '20231105120000', '약제과/'), " &
+             "('00', '971010101', '20231106', '00097001', '한국인', 'T97 다음날', '20231106090000', '약제과/')")
+        Note("MSGT-PC1", COMNAME, "", "T97 차트번호 : 00097001 한국인 처방 삭제", "11:00:01 000", "1", "20231105")
+        Note("MSGT-PC2", COMNAME, "", "T97 차트번호 : 00097002 일반인 처방 삭제", "11:00:02 000", "1", "20231105")
+        Note("MSGT-PC1", COMNAME, "", "T97 경과기록 알림", "11:00:03 000", "1", "20231105", "A")
+        Note("MSGT-PC1", COMNAME, "", "T97 의사지시 알림", "11:00:04 000", "1", "20231105", "B")
+
+        Dim f = Open(Of elveNix.frmOrderChang)("ShowOrderChang", SignIn("MSGT01"))
+        Try
+            f.dtiSymd.Value = New Date(2023, 11, 5) : f.dtiEymd.Value = New Date(2023, 11, 5)
+            Invoke(f, "cmbBs_Enter", f.cmbBs, EventArgs.Empty)
+            f.cmbBs.SelectedItem = f.cmbBs.Items.Cast(Of Object).First(Function(x) CStr(x).StartsWith("97 "))
+            f.btnSearch.PerformClick()
+            ' Department 11 sees added and PRN orders of the chosen ward's rooms.
+            Dim add = f.sprAdd.Sheets(0)
+            Assert.Equal(2, add.RowCount)
+            Assert.Equal({"2023-11-05", "00097001", "971/0101/01", "처방추가", "약제과", "T97 수액"},
+                         {add.Cells(0, 0).Text, add.Cells(0, 1).Text, add.Cells(0, 3).Text, add.Cells(0, 4).Text, add.Cells(0, 5).Text, add.Cells(0, 6).Text})
+            Assert.Equal({"PRN추가", "약제과/임상병리과"}, {add.Cells(1, 4).Text, add.Cells(1, 5).Text})
+
+            f.tab.SelectedTab = f.tabiDC처방
+            f.btnSearch.PerformClick()
+            Dim dc = f.sprDC.Sheets(0)
+            Assert.Contains("T97 차트번호 : 00097001 한국인 처방 삭제", Enumerable.Range(0, dc.RowCount).Select(Function(r) dc.Cells(r, 2).Text))
+            Assert.Contains("T97 차트번호 : 00097002 일반인 처방 삭제", Enumerable.Range(0, dc.RowCount).Select(Function(r) dc.Cells(r, 2).Text))
+            ' A chart number narrows the D/C notices.
+            f.txtChart.Text = "00097002"
+            f.btnSearch.PerformClick()
+            Assert.Equal(1, dc.RowCount)
+            f.txtChart.Text = ""
+
+            f.tab.SelectedTab = f.tabi경과기록
+            f.btnSearch.PerformClick()
+            Assert.Contains("T97 경과기록 알림", Enumerable.Range(0, f.sprProgA.Sheets(0).RowCount).Select(Function(r) f.sprProgA.Sheets(0).Cells(r, 2).Text))
+            Assert.DoesNotContain("T97 의사지시 알림", Enumerable.Range(0, f.sprProgA.Sheets(0).RowCount).Select(Function(r) f.sprProgA.Sheets(0).Cells(r, 2).Text))
+            f.tab.SelectedTab = f.tabi의사지시기록
+            f.btnSearch.PerformClick()
+            Assert.Contains("T97 의사지시 알림", Enumerable.Range(0, f.sprProgB.Sheets(0).RowCount).Select(Function(r) f.sprProgB.Sheets(0).Cells(r, 2).Text))
+
+            f.btnCancel.PerformClick()
+            Assert.Equal(0, add.RowCount)
+            Assert.Equal(0, dc.RowCount)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+#End If
+
 End Class
