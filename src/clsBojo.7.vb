@@ -13,9 +13,6 @@ Partial Public Class clsBojo
         frm.Show()
     End Sub
 
-    ' Out until frmOrderChang builds (it needs FarPoint SheetView.GetPreferredRowHeight(row, Boolean, Boolean)):
-    ' drop the #If lines and the two <Compile Remove> lines of frmOrderChang in elveNix.vbproj.
-#If False Then
     ''' <summary>처방 변경내역 조회 (frmOrderChang), filtered by the user's department and ward.</summary>
     Public Sub ShowOrderChang(user As userRecord)
         modBojo.bUsrR = user
@@ -26,7 +23,6 @@ Partial Public Class clsBojo
         frm.Jinchal = user.Jinchal
         frm.Show()
     End Sub
-#End If
 
     ''' <summary>Data Export (frmDataExport); its close logs the program out.</summary>
     Public Sub ShowDataExport(user As userRecord)

@@ -578,8 +578,6 @@ Public Class MessageTests
         End Try
     End Sub
 
-    ' Out until frmOrderChang builds (see clsBojo.7.vb).
-#If False Then
     ' ---- 처방 변경내역 조회 -----------------------------------------------------------------------------
 
     <Fact>
@@ -637,6 +635,5 @@ Public Class MessageTests
             f.Close()
         End Try
     End Sub
-#End If
 
 End Class

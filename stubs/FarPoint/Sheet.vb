@@ -907,6 +907,10 @@ Namespace FarPoint.Win.Spread
         End Function
 
         ''' <summary>The height that shows every line of the row's (wrapped) text.</summary>
+        Public Function GetPreferredRowHeight(row As Integer, ignoreMergedCells As Boolean, ignoreHiddenColumns As Boolean) As Single
+            Return GetPreferredRowHeight(row)
+        End Function
+
         Public Function GetPreferredRowHeight(row As Integer) As Single
             If row < 0 OrElse row >= RowList.Count Then Return DefaultRowHeight
             Dim h = CInt(DefaultRowHeight)
