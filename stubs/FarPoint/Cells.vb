@@ -250,25 +250,128 @@ Namespace FarPoint.Win.Spread
         End Function
     End Class
 
-    ''' <summary>One column (or the area's default column when Index is -1).</summary>
-    Public Class Column
+    ''' <summary>What a column and a row share: the look their cells take, kept in the column's or row's own data.</summary>
+    Public MustInherit Class SheetLine
         Friend ReadOnly A As CellArea
-        Private ReadOnly _i As Integer
+        Protected ReadOnly _i As Integer
 
         Friend Sub New(area As CellArea, index As Integer)
             A = area
             _i = index
         End Sub
 
-        Friend ReadOnly Property D As ColumnData
-            Get
-                Return If(_i < 0, A.DefaultCol, A.ColAt(_i))
-            End Get
-        End Property
+        Friend MustOverride ReadOnly Property Style As StyleData
 
         Public ReadOnly Property Index As Integer
             Get
                 Return _i
+            End Get
+        End Property
+
+        Public Property Locked As Boolean
+            Get
+                Return Style.Locked.GetValueOrDefault(False)
+            End Get
+            Set(value As Boolean)
+                Style.Locked = value
+            End Set
+        End Property
+
+        Public Property CellType As BaseCellType
+            Get
+                Return Style.CellType
+            End Get
+            Set(value As BaseCellType)
+                Style.CellType = value
+                A.Sheet.Changed()
+            End Set
+        End Property
+
+        Public Property BackColor As Color
+            Get
+                Return Style.BackColor
+            End Get
+            Set(value As Color)
+                Style.BackColor = value
+                A.Sheet.Changed()
+            End Set
+        End Property
+
+        Public Property ForeColor As Color
+            Get
+                Return Style.ForeColor
+            End Get
+            Set(value As Color)
+                Style.ForeColor = value
+                A.Sheet.Changed()
+            End Set
+        End Property
+
+        Public Property Font As Font
+            Get
+                Return Style.Font
+            End Get
+            Set(value As Font)
+                Style.Font = value
+                A.Sheet.Changed()
+            End Set
+        End Property
+
+        Public Property HorizontalAlignment As CellHorizontalAlignment
+            Get
+                Return Style.HAlign
+            End Get
+            Set(value As CellHorizontalAlignment)
+                Style.HAlign = value
+            End Set
+        End Property
+
+        Public Property VerticalAlignment As CellVerticalAlignment
+            Get
+                Return Style.VAlign
+            End Get
+            Set(value As CellVerticalAlignment)
+                Style.VAlign = value
+            End Set
+        End Property
+
+        Public Property VisualStyles As VisualStyles
+            Get
+                Return Style.VisualStyles
+            End Get
+            Set(value As VisualStyles)
+                Style.VisualStyles = value
+            End Set
+        End Property
+
+        Public Property StyleName As String
+            Get
+                Return Style.StyleName
+            End Get
+            Set(value As String)
+                Style.StyleName = If(value, "")
+                A.Sheet.Changed()
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>One column (or the area's default column when Index is -1).</summary>
+    Public Class Column
+        Inherits SheetLine
+
+        Friend Sub New(area As CellArea, index As Integer)
+            MyBase.New(area, index)
+        End Sub
+
+        Friend Overrides ReadOnly Property Style As StyleData
+            Get
+                Return D
+            End Get
+        End Property
+
+        Friend ReadOnly Property D As ColumnData
+            Get
+                Return If(_i < 0, A.DefaultCol, A.ColAt(_i))
             End Get
         End Property
 
@@ -322,15 +425,6 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
 
-        Public Property Locked As Boolean
-            Get
-                Return D.Locked.GetValueOrDefault(False)
-            End Get
-            Set(value As Boolean)
-                D.Locked = value
-            End Set
-        End Property
-
         Public Property CanFocus As Boolean
             Get
                 Return D.CanFocus.GetValueOrDefault(True)
@@ -340,90 +434,12 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
 
-        Public Property CellType As BaseCellType
-            Get
-                Return D.CellType
-            End Get
-            Set(value As BaseCellType)
-                D.CellType = value
-                A.Sheet.Changed()
-            End Set
-        End Property
-
-        Public Property BackColor As Color
-            Get
-                Return D.BackColor
-            End Get
-            Set(value As Color)
-                D.BackColor = value
-                A.Sheet.Changed()
-            End Set
-        End Property
-
-        Public Property ForeColor As Color
-            Get
-                Return D.ForeColor
-            End Get
-            Set(value As Color)
-                D.ForeColor = value
-                A.Sheet.Changed()
-            End Set
-        End Property
-
-        Public Property Font As Font
-            Get
-                Return D.Font
-            End Get
-            Set(value As Font)
-                D.Font = value
-                A.Sheet.Changed()
-            End Set
-        End Property
-
-        Public Property HorizontalAlignment As CellHorizontalAlignment
-            Get
-                Return D.HAlign
-            End Get
-            Set(value As CellHorizontalAlignment)
-                D.HAlign = value
-            End Set
-        End Property
-
-        Public Property VerticalAlignment As CellVerticalAlignment
-            Get
-                Return D.VAlign
-            End Get
-            Set(value As CellVerticalAlignment)
-                D.VAlign = value
-            End Set
-        End Property
-
-        Public Property VisualStyles As VisualStyles
-            Get
-                Return D.VisualStyles
-            End Get
-            Set(value As VisualStyles)
-                D.VisualStyles = value
-            End Set
-        End Property
-
         Public Property Border As Border
             Get
                 Return D.Border
             End Get
             Set(value As Border)
                 D.Border = value
-            End Set
-        End Property
-
-        ''' <summary>The named style (of the sheet or grid) the column's cells take their look from.</summary>
-        Public Property StyleName As String
-            Get
-                Return D.StyleName
-            End Get
-            Set(value As String)
-                D.StyleName = If(value, "")
-                A.Sheet.Changed()
             End Set
         End Property
 
@@ -510,23 +526,21 @@ Namespace FarPoint.Win.Spread
 
     ''' <summary>One row (or the area's default row when Index is -1).</summary>
     Public Class Row
-        Friend ReadOnly A As CellArea
-        Private ReadOnly _i As Integer
+        Inherits SheetLine
 
         Friend Sub New(area As CellArea, index As Integer)
-            A = area
-            _i = index
+            MyBase.New(area, index)
         End Sub
+
+        Friend Overrides ReadOnly Property Style As StyleData
+            Get
+                Return D
+            End Get
+        End Property
 
         Friend ReadOnly Property D As RowData
             Get
                 Return If(_i < 0, A.DefaultRow, A.RowAt(_i))
-            End Get
-        End Property
-
-        Public ReadOnly Property Index As Integer
-            Get
-                Return _i
             End Get
         End Property
 
@@ -570,98 +584,12 @@ Namespace FarPoint.Win.Spread
             End Set
         End Property
 
-        Public Property Locked As Boolean
-            Get
-                Return D.Locked.GetValueOrDefault(False)
-            End Get
-            Set(value As Boolean)
-                D.Locked = value
-            End Set
-        End Property
-
-        Public Property CellType As BaseCellType
-            Get
-                Return D.CellType
-            End Get
-            Set(value As BaseCellType)
-                D.CellType = value
-                A.Sheet.Changed()
-            End Set
-        End Property
-
-        Public Property BackColor As Color
-            Get
-                Return D.BackColor
-            End Get
-            Set(value As Color)
-                D.BackColor = value
-                A.Sheet.Changed()
-            End Set
-        End Property
-
-        Public Property ForeColor As Color
-            Get
-                Return D.ForeColor
-            End Get
-            Set(value As Color)
-                D.ForeColor = value
-                A.Sheet.Changed()
-            End Set
-        End Property
-
-        Public Property Font As Font
-            Get
-                Return D.Font
-            End Get
-            Set(value As Font)
-                D.Font = value
-                A.Sheet.Changed()
-            End Set
-        End Property
-
-        Public Property HorizontalAlignment As CellHorizontalAlignment
-            Get
-                Return D.HAlign
-            End Get
-            Set(value As CellHorizontalAlignment)
-                D.HAlign = value
-            End Set
-        End Property
-
-        Public Property VerticalAlignment As CellVerticalAlignment
-            Get
-                Return D.VAlign
-            End Get
-            Set(value As CellVerticalAlignment)
-                D.VAlign = value
-            End Set
-        End Property
-
-        Public Property VisualStyles As VisualStyles
-            Get
-                Return D.VisualStyles
-            End Get
-            Set(value As VisualStyles)
-                D.VisualStyles = value
-            End Set
-        End Property
-
         Public Property Resizable As Boolean
             Get
                 Return D.Resizable
             End Get
             Set(value As Boolean)
                 D.Resizable = value
-            End Set
-        End Property
-
-        Public Property StyleName As String
-            Get
-                Return D.StyleName
-            End Get
-            Set(value As String)
-                D.StyleName = If(value, "")
-                A.Sheet.Changed()
             End Set
         End Property
 
