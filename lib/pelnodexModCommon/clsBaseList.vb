@@ -49,12 +49,12 @@ Namespace pelnodexModCommon
 
         Private Shared Sub Write(gubun As String, code As String, myung As Object, etc1 As Object, etc2 As Object, etc3 As Object,
                                  etc4 As Object, etc5 As Object, encData As String, blob As Byte())
-            Dim logGubun = If(Exists(Text(gubun), Text(code)), "U", "A")
-            Exec("REPLACE INTO cs2002.baselist (bl_gubun, bl_code, bl_myung, bl_user, bl_etc1, bl_etc2, bl_etc3, bl_etc4, bl_etc5, bl_encdata, bl_blob)
+            ' REPLACE counts 2 rows when it replaced one (logged as a change), 1 when the row is new.
+            Dim replaced = Exec("REPLACE INTO cs2002.baselist (bl_gubun, bl_code, bl_myung, bl_user, bl_etc1, bl_etc2, bl_etc3, bl_etc4, bl_etc5, bl_encdata, bl_blob)
                   VALUES (@g, @c, @m, @u, @e1, @e2, @e3, @e4, @e5, @enc, @blob)",
                  "@g", Text(gubun), "@c", Text(code), "@m", Text(myung), "@u", If(_mUsrR.ID, ""), "@e1", Text(etc1), "@e2", Text(etc2),
                  "@e3", Text(etc3), "@e4", Text(etc4), "@e5", Text(etc5), "@enc", If(encData, ""), "@blob", blob)
-            Log(logGubun, "bl_gubun = @g AND bl_code = @c", "@g", Text(gubun), "@c", Text(code))
+            Log(If(replaced > 1, "U", "A"), "bl_gubun = @g AND bl_code = @c", "@g", Text(gubun), "@c", Text(code))
         End Sub
 
         ''' <summary>Deletes the rows of gubun; with code only that row; with myung only when its bl_myung matches.</summary>
