@@ -433,14 +433,15 @@ Namespace pelnodexVarSetup
 
                 ' One record per business (the settings page reads the chosen business's record), filled from its PDS row.
                 Dim businesses = Enumerable.Range(1, WKSREC.Length - 1).Where(Function(i) WKSREC(i) IsNot Nothing AndAlso WKSREC(i).Yoyangno <> "").DefaultIfEmpty(0).Max()
-                For Each r In b.Rows("PDS").Where(Function(x) Val(x("bl_code")) >= 1)
-                    businesses = Math.Max(businesses, CInt(Val(r("bl_code"))))
-                Next
-                While b.마약류투약내역조회.Count < businesses
-                    b.마약류투약내역조회.Add(New PDSRecord With {.사업자 = Format(b.마약류투약내역조회.Count + 1, "00")})
-                End While
+                Dim pad = Sub(n As Integer)
+                              While b.마약류투약내역조회.Count < n
+                                  b.마약류투약내역조회.Add(New PDSRecord With {.사업자 = Format(b.마약류투약내역조회.Count + 1, "00")})
+                              End While
+                          End Sub
+                pad(businesses)
                 For Each r In b.Rows("PDS").Where(Function(x) Val(x("bl_code")) >= 1).OrderBy(Function(x) Val(x("bl_code")))
                     Dim idx = CInt(Val(r("bl_code"))) - 1
+                    pad(idx + 1)
                     b.마약류투약내역조회(idx) = New PDSRecord With {.사업자 = r("bl_code").ToString(), .컴퓨터명 = r("bl_myung").ToString(),
                         .인증키 = r("bl_etc1").ToString(), .IP주소 = r("bl_etc2").ToString(), .암호화키 = r("bl_etc3").ToString(), .Test = r("bl_etc4").ToString()}
                 Next
