@@ -220,15 +220,6 @@ Namespace pelnodexModCommon
             End Get
         End Property
 
-        ''' <summary>Stores a check box in baselist: checked writes the row (gubun, code), unchecked deletes it.</summary>
-        Public Sub SaveCheckBox(chkBox As Object, gubun As String, code As String)
-            If chkBox.Checked Then
-                clsBaseList.Replace(gubun, code)
-            Else
-                clsBaseList.Delete(gubun, code)
-            End If
-        End Sub
-
         <DllImport("user32.dll", CharSet:=CharSet.Auto)>
         Public Function SendMessage(hWnd As IntPtr, msg As Integer, wParam As IntPtr, lParam As IntPtr) As IntPtr
         End Function
