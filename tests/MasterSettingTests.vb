@@ -56,6 +56,10 @@ Public Class MasterSettingTests
         Dim mark = "MS" & Now.ToString("HHmmssfff")
         ' One value per page, each the opposite of what the page shows now.
         Dim 진료실 = Not f.UserMS진료실.chk환자수표시안함.Checked : f.UserMS진료실.chk환자수표시안함.Checked = 진료실
+        ' The ten 초진차트 titles of the item shown first, 00 공통 (kept as they were only where it has a row of its own).
+        Dim 초진 = Function(p As UserMS_진료실) New Control() {p.txtCC, p.txtPI, p.txtPHx, p.txtSHx, p.txtFHx, p.txtROS, p.txtPLAN, p.txtSE, p.txtLAB, p.txtDIAG}
+        Dim 초진0 = If(clsBaseList.Exists("초진차트항목이름", "00"), 초진(f.UserMS진료실).Select(Function(t) t.Text).ToArray(), New String(9) {})
+        For i = 0 To 9 : 초진(f.UserMS진료실)(i).Text = mark & i : Next
         Dim 원무과 = Not f.UserMS_원무과.chk통장수납분리표시.Checked : f.UserMS_원무과.chk통장수납분리표시.Checked = 원무과
         Dim 병동 = Not f.UserMS병동.chk병동_NDE.Checked : f.UserMS병동.chk병동_NDE.Checked = 병동
         Dim 지원실 = Not f.UserMS지원실.chk주사실.Checked : f.UserMS지원실.chk주사실.Checked = 지원실
@@ -89,6 +93,11 @@ Public Class MasterSettingTests
         f = Reopen(f)
 
         Assert.Equal(진료실, f.UserMS진료실.chk환자수표시안함.Checked)
+        Assert.Equal(Enumerable.Range(0, 10).Select(Function(i) mark & i), 초진(f.UserMS진료실).Select(Function(t) t.Text))
+        ' Another item, with no titles of its own, shows the global ones.
+        f.UserMS진료실.cmbFCJinchal.SelectedIndex = 1
+        Assert.Equal(clsBaseList.Seeks("초진차트항목이름", "CC", "bl_myung"), f.UserMS진료실.txtCC.Text)
+        f.UserMS진료실.cmbFCJinchal.SelectedIndex = 0
         Assert.Equal(원무과, f.UserMS_원무과.chk통장수납분리표시.Checked)
         Assert.Equal(병동, f.UserMS병동.chk병동_NDE.Checked)
         Assert.Equal(지원실, f.UserMS지원실.chk주사실.Checked)
@@ -117,6 +126,7 @@ Public Class MasterSettingTests
 
         ' The settings back as they were, for the other tests on this database.
         f.UserMS진료실.chk환자수표시안함.Checked = Not 진료실
+        For i = 0 To 9 : 초진(f.UserMS진료실)(i).Text = 초진0(i) : Next
         f.UserMS_원무과.chk통장수납분리표시.Checked = Not 원무과
         f.UserMS병동.chk병동_NDE.Checked = Not 병동
         f.UserMS지원실.chk주사실.Checked = Not 지원실

@@ -286,12 +286,14 @@ Namespace pelnodexVarSetup
             Public Class 초진차트항목
                 Public CC, PI, PHx, SHx, FHx, ROS, PLAN, Se, Lab, Diag As String
             End Class
-            ''' <summary>The first-visit chart section names (rows of gubun 초진차트항목이름) for a fee type.</summary>
+            ''' <summary>The first-visit chart section names for a fee type: its own row (gubun 초진차트항목이름, code jcode, the ten
+            ''' names joined by "|" in the order below) where it exists, otherwise the global rows (one per section code).</summary>
             Public Function 초진차트H(jcode As String) As 초진차트항목
                 Dim names = Rows("초진차트항목이름").ToDictionary(Function(r) r("bl_code").ToString().ToUpper(), Function(r) r("bl_myung").ToString())
-                Dim nm = Function(k As String) If(names.ContainsKey(k), names(k), "")
-                Return New 초진차트항목 With {.CC = nm("CC"), .PI = nm("PI"), .PHx = nm("PHX"), .SHx = nm("SHX"), .FHx = nm("FHX"),
-                                           .ROS = nm("ROS"), .PLAN = nm("PLAN"), .Se = nm("SE"), .Lab = nm("LAB"), .Diag = nm("DIAG")}
+                Dim own = If(jcode <> "" AndAlso names.ContainsKey(jcode.ToUpper()), names(jcode.ToUpper()).Split("|"c), Nothing)
+                Dim nm = Function(i As Integer, k As String) If(own IsNot Nothing, own(i), If(names.ContainsKey(k), names(k), ""))
+                Return New 초진차트항목 With {.CC = nm(0, "CC"), .PI = nm(1, "PI"), .PHx = nm(2, "PHX"), .SHx = nm(3, "SHX"), .FHx = nm(4, "FHX"),
+                                           .ROS = nm(5, "ROS"), .PLAN = nm(6, "PLAN"), .Se = nm(7, "SE"), .Lab = nm(8, "LAB"), .Diag = nm(9, "DIAG")}
             End Function
 
             Public Class MediTongGroup
