@@ -89,12 +89,13 @@ INSERT IGNORE INTO cs2002.ich (ch_chart, ch_ibymd, ch_startymd, ch_yuhyung, ch_s
 INSERT IGNORE INTO cs2002.bsh (bsh_chart, bsh_ibymd, bsh_ymd, bsh_jinchal) VALUES ('95000001', '20250602', '20250602', '41');
 
 -- Outpatient visits: 95000003 on 05-27 (sample day), 95000002 on 06-10, 95000002 on 11-26 (sample day),
--- 95000003 on 12-15; the stays' first days are in jr too (weibgu 1).
+-- 95000003 on 12-15; the stays' first days are in jr too (weibgu 1). The tablets
+-- of 05-27 are 2 a dose, 3 doses a day, for 5 days.
 INSERT IGNORE INTO jinryo01.jr202505 (jr_auto, jr_saup, jr_weibgu, jr_chart, jr_yuhyung, jr_jinchal, jr_kwamok, jr_ymd, jr_dd, jr_suname) VALUES
   (950001, '01', '2', '95000003', '04', '41', '01', '20250527', '27', '조사환자삼');
 INSERT IGNORE INTO jinryo01.jy202505 (jy_auto, jy_saup, jy_weibgu, jy_chart, jy_yuhyung, jy_jinchal, jy_ymd, jy_dd, jy_dup, jy_yscode, jy_hcode, jy_mcode, jy_gu, jy_wecode, jy_danga, jy_ilto, jy_haesu, jy_chongto) VALUES
   (950001, '01', '2', '95000003', '04', '41', '20250527', '27', 1, 'NHAA157', '01', '01', '', '', 17610, 1, 1, 1),
-  (950002, '01', '2', '95000003', '04', '41', '20250527', '27', 2, 'NHDRUG1', '03', '01', '', '1', 100, 1, 1, 3),
+  (950002, '01', '2', '95000003', '04', '41', '20250527', '27', 2, 'NHDRUG1', '03', '01', '', '1', 100, 2, 3, 5),
   (950003, '01', '2', '95000003', '04', '41', '20250527', '27', 3, 'NHINJ1', '04', '01', '', '', 1500, 1, 1, 1);
 INSERT IGNORE INTO jinryo01.js202505 (js_auto, js_saup, js_weibgu, js_chart, js_yuhyung, js_ymd, js_dd, js_dup, js_skcode) VALUES
   (950001, '01', '2', '95000003', '04', '20250527', '27', 1, 'J00');

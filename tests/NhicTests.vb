@@ -235,6 +235,9 @@ Public Class NhicCostSurveyTests
         Assert.Equal(3, lines.Count)
         Assert.Equal("11100001|3|1|5000001|19851|20250602|20250605|0|1||01|K359||Q2860|0|1|07|1|1|Q2860001|충수절제술|1|1|0|60000|240000|0|0|0",
                      lines.Single(Function(l) l.Contains("Q2860001")))
+        ' The tablets of 05-27: 3 doses a day for 5 days, 2 a dose (100 won × 2 × 3 × 5).
+        Assert.EndsWith("|645301230|해열진통정|3|5|2|900|2100|0|0|0",
+                        OutputLines("nhicost", "11100001.txt", Korean).Single(Function(l) l.Contains("|20250527|") AndAlso l.Contains("645301230")))
     End Sub
 
 End Class

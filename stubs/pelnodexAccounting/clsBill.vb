@@ -11,8 +11,9 @@
 ' Rows: the monthly tables jr<yyyymm>, jy<yyyymm>, js<yyyymm> of the visit database
 ' (WSREC.JinryoDir or, for Hanbang, WSREC.MisDir, followed by the business number), orders with
 ' jy_dc <> '1'; code records ys/jk (hys/hjk for Hanbang) of the main database WSREC.DBDir.
-' Amounts: unit price jy_danga (or, when 0, the jk price in effect on the day) × jy_ilto ×
-' jy_haesu (1 where the table has no such column) × jy_chongto, rounded half up to the won.
+' Amounts: unit price jy_danga (or, when 0, the jk price in effect on the day) × jy_ilto (the
+' quantity of one dose) × jy_haesu (doses a day; 1 where the table has no such column) ×
+' jy_chongto (days), rounded half up to the won.
 ' By jy_gu: 8 and 9 are not charged; 1, 2, 5 and 6 are non-covered (bigup); 3 is paid in full by
 ' the patient (100/100); anything else is covered and split into the patient's share (20% of an
 ' inpatient stay, 30% of an outpatient visit, won fractions dropped) and the insurer's share.
@@ -27,7 +28,7 @@
 '   categories in LineNames (line 30 = total).
 ' slLine (a line per order, CRLF, 30 tab fields): 0 date, 1 code, 2 claim code (jk_ycode), 3 name,
 '   4 yakgu, 5 hcode, 6 mcode, 7 night/holiday flag (jy_simya), 8 category line, 9 jy_gu,
-'   10 jy_wecode, 11 ilto, 12 haesu, 13 chongto, 14 one dose (ilto / haesu), 15 unit price,
+'   10 jy_wecode, 11 ilto, 12 haesu, 13 chongto, 14 one dose (ilto), 15 unit price,
 '   16 amount, 17 jinchal, 18 jy_dd, 19 jy_dup, 20 patient share rate (%), 21 patient share,
 '   22 insurer share, 23 100/100, 24 selected-benefit amount (0), 25 non-covered, 26 Hanbang
 '   "1"/"0", 27 share index (""), 28-29 the code record's hcode and mcode (ys_hmcode).
@@ -135,7 +136,7 @@ Public Class clsBill
                 Next
             End If
             codeLines.Add(String.Join(vbTab, ymd, code, yCode, name, yakgu, hCode, mCode, Col(r, "jy_simya"), CStr(line), gu,
-                Col(r, "jy_wecode"), CStr(ilto), CStr(haesu), CStr(chongto), CStr(If(haesu = 0, ilto, ilto / haesu)), CStr(danga),
+                Col(r, "jy_wecode"), CStr(ilto), CStr(haesu), CStr(chongto), CStr(ilto), CStr(danga),
                 CStr(kumak), Col(r, "jy_jinchal"), Col(r, "jy_dd"), Col(r, "jy_dup"), CStr(rate * 100), CStr(bon), CStr(chung),
                 CStr(full), "0", CStr(bigup), If(Hanbang, "1", "0"), "", Left(ysHm, 2), Mid(ysHm, 3, 2)))
         Next
