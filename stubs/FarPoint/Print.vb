@@ -1,6 +1,6 @@
 ' Stand-in for the Spread grid control: printing a sheet through System.Drawing.Printing as its
-' PrintInfo says (header/footer codes, margins, orientation, grid, smart-print scaling, preview
-' or printer dialog). See README.md in this folder.
+' PrintInfo says (header/footer codes, margins, orientation, grid, smart-print rules, pages by
+' rows and columns, preview or printer dialog). See README.md in this folder.
 
 Imports System.Drawing.Drawing2D
 Imports System.Drawing.Printing
@@ -130,9 +130,8 @@ Namespace FarPoint.Win.Spread
         Private _rows As List(Of Integer)
         Private _cols As List(Of Integer)
         Private _scale As Single = 1
-        Private _nextRow As Integer
+        Private _rowPages, _colPages As List(Of List(Of Integer))
         Private _page As Integer
-        Private _pageCount As Integer
         Private _landscape As Boolean
 
         Private Sub New(spread As FpSpread, sheet As SheetView)
@@ -158,6 +157,15 @@ Namespace FarPoint.Win.Spread
                 End If
                 If p._info.Preview Then
                     Using pv As New PrintPreviewDialog() With {.Document = doc, .WindowState = FormWindowState.Maximized}
+                        ' Mono's preview only writes "do print here" for its print button (the tool bar
+                        ' button tagged 0) and leaves its preview controller on the document.
+                        For Each tb In pv.Controls.OfType(Of ToolBar)()
+                            AddHandler tb.ButtonClick, Sub(s, e)
+                                                           If Not Equals(e.Button.Tag, 0) Then Return
+                                                           doc.PrintController = New StandardPrintController()
+                                                           doc.Print()
+                                                       End Sub
+                        Next
                         pv.ShowDialog()
                     End Using
                 Else
@@ -192,48 +200,65 @@ Namespace FarPoint.Win.Spread
             Dim last = _sheet.GetLastNonEmptyRow(NonEmptyItemFlag.Data)
             _rows = Enumerable.Range(0, Math.Max(0, last + 1)).Where(Function(r) _sheet.Data.RowShown(r)).ToList()
             _cols = Enumerable.Range(0, _sheet.ColumnCount).Where(Function(c) _sheet.Data.ColShown(c)).ToList()
-            _nextRow = 0
             _page = 0
-            Dim doc = CType(sender, PrintDocument)
-            _landscape = doc.DefaultPageSettings.Landscape
-            If _info.Orientation <> PrintOrientation.Auto Then doc.DefaultPageSettings.Landscape = _info.Orientation = PrintOrientation.Landscape
-            Dim area = doc.DefaultPageSettings.Bounds
-            Dim mg = doc.DefaultPageSettings.Margins
-            Dim width = RowHeadWidth() + _cols.Sum(Function(c) _sheet.Data.ColWidth(c))
-            ' Landscape rule: turn the page when the sheet does not fit a portrait page across.
-            If _info.UseSmartPrint AndAlso _info.Orientation = PrintOrientation.Auto AndAlso _info.SmartPrintRules.OfType(Of LandscapeRule).Any() Then
-                If width > area.Width - mg.Left - mg.Right Then doc.DefaultPageSettings.Landscape = True
-                area = doc.DefaultPageSettings.Bounds
-            End If
-            Dim pageW = If(doc.DefaultPageSettings.Landscape, Math.Max(area.Width, area.Height), Math.Min(area.Width, area.Height)) - mg.Left - mg.Right
-            Dim pageH = If(doc.DefaultPageSettings.Landscape, Math.Min(area.Width, area.Height), Math.Max(area.Width, area.Height)) - mg.Top - mg.Bottom
+            Dim ps = CType(sender, PrintDocument).DefaultPageSettings
+            _landscape = ps.Landscape
+            If _info.Orientation <> PrintOrientation.Auto Then ps.Landscape = _info.Orientation = PrintOrientation.Landscape
             _scale = _info.ZoomFactor
-            ' Scale rule: from its start factor down to its end factor until the sheet fits the pages wide.
+            ' Smart print: the rules in turn until the sheet fits the pages wide and tall. A rule
+            ' that does not make it fit puts back its own change (Current) or every rule's (All).
             If _info.UseSmartPrint Then
-                For Each sr In _info.SmartPrintRules.OfType(Of ScaleRule)()
-                    Dim f = sr.StartFactor
-                    Dim stepSize = Math.Max(0.001F, Math.Abs(sr.Interval))
-                    Dim fits = Function(k As Single) width * k <= pageW * Math.Max(1, _info.SmartPrintPagesWide)
-                    While Not fits(f) AndAlso f - stepSize >= Math.Min(sr.StartFactor, sr.EndFactor) - 0.0001
-                        f -= stepSize
-                    End While
-                    _scale = f
+                Dim land0 = ps.Landscape, scale0 = _scale
+                For Each rule In _info.SmartPrintRules
+                    If Paginate(ps) Then Exit For
+                    Dim land = ps.Landscape, scale = _scale
+                    If TypeOf rule Is LandscapeRule AndAlso _info.Orientation = PrintOrientation.Auto Then ps.Landscape = True
+                    Dim sr = TryCast(rule, ScaleRule)
+                    If sr IsNot Nothing Then
+                        ' From the start factor towards the end factor in Interval steps.
+                        Dim stepSize = Math.Max(0.001F, Math.Abs(sr.Interval)) * Math.Sign(sr.EndFactor - sr.StartFactor)
+                        _scale = sr.StartFactor
+                        While Not Paginate(ps) AndAlso Math.Abs(sr.EndFactor - _scale) > 0.0001 AndAlso stepSize <> 0
+                            _scale = If(Math.Abs(sr.EndFactor - _scale) < Math.Abs(stepSize), sr.EndFactor, _scale + stepSize)
+                        End While
+                    End If
+                    If Paginate(ps) OrElse rule.ResetOption = ResetOption.None Then Continue For
+                    ps.Landscape = If(rule.ResetOption = ResetOption.All, land0, land)
+                    _scale = If(rule.ResetOption = ResetOption.All, scale0, scale)
                 Next
             End If
-            ' Pages: rows are split by the page height less the header and footer text and column header.
-            Dim bodyH = Math.Max(20, (pageH - HeaderTextHeight() - FooterTextHeight()) / _scale - ColHeadHeight())
-            _pageCount = 0
-            Dim y = 0.0
-            For Each r In _rows
-                Dim h = _sheet.Data.RowHeight(r)
-                If y + h > bodyH AndAlso y > 0 Then
-                    _pageCount += 1
-                    y = 0
-                End If
-                y += h
-            Next
-            _pageCount += 1
+            Paginate(ps)
         End Sub
+
+        ''' <summary>
+        ''' Splits the rows by the page height (less the header and footer text and the column
+        ''' header) and the columns by the page width (less the row header) at the current scale;
+        ''' true when they fit the smart-print pages wide and tall.
+        ''' </summary>
+        Private Function Paginate(ps As PageSettings) As Boolean
+            Dim area = ps.Bounds
+            Dim mg = ps.Margins
+            Dim pageW = If(ps.Landscape, Math.Max(area.Width, area.Height), Math.Min(area.Width, area.Height)) - mg.Left - mg.Right
+            Dim pageH = If(ps.Landscape, Math.Min(area.Width, area.Height), Math.Max(area.Width, area.Height)) - mg.Top - mg.Bottom
+            _rowPages = Split(_rows, Function(r) _sheet.Data.RowHeight(r), (pageH - HeaderTextHeight() - FooterTextHeight()) / _scale - ColHeadHeight())
+            _colPages = Split(_cols, Function(c) _sheet.Data.ColWidth(c), pageW / _scale - RowHeadWidth())
+            Return _colPages.Count <= Math.Max(1, _info.SmartPrintPagesWide) AndAlso _rowPages.Count <= Math.Max(1, _info.SmartPrintPagesTall)
+        End Function
+
+        ''' <summary>Items (rows or columns) in pages of at most room; an item larger than room has a page of its own.</summary>
+        Private Shared Function Split(items As List(Of Integer), size As Func(Of Integer, Integer), room As Double) As List(Of List(Of Integer))
+            Dim pages As New List(Of List(Of Integer)) From {New List(Of Integer)}
+            Dim used = 0
+            For Each i In items
+                If used + size(i) > room AndAlso used > 0 Then
+                    pages.Add(New List(Of Integer))
+                    used = 0
+                End If
+                pages.Last().Add(i)
+                used += size(i)
+            Next
+            Return pages
+        End Function
 
         ''' <summary>
         ''' Puts the page orientation back as it was before the job. Mono hands the orientation to
@@ -262,20 +287,24 @@ Namespace FarPoint.Win.Spread
 
         ''' <summary>
         ''' Header/footer codes laid out in lines: /n breaks the line, /l, /c and /r pick the left,
-        ''' centre or right part, /fn"name" and /fz"size" set the font, /fb, /fi and /fu (1 on, 0
-        ''' off) its style (other font codes are passed over), /p is the page, /pc the page count and
-        ''' // a slash. A part prints in the font in force where its text starts; the font codes carry
-        ''' on to the following lines.
+        ''' centre or right part; /fn"name" and /fz"size" set the font, /fb, /fi, /fu and /fk (1 on,
+        ''' 0 off) bold, italic, underline and strikeout; /fs"n" saves the font as n and /f"n" takes
+        ''' it back (a font never saved is the grid's); /cl"n" picks colour n of a colour list that
+        ''' no screen gives, so text stays black. /p is the page, /pc the page count, /ds and /dl the
+        ''' short and long date, /ts and /tl the short and long time, // a slash. Quotes around
+        ''' numbers are optional. A part prints in the font in force where its text starts; the font
+        ''' codes carry on to the following lines.
         ''' </summary>
         Private Function HeadLines(code As String, page As Integer, count As Integer) As List(Of HeadLine)
             Dim name = _font.FontFamily.Name
             Dim size = _font.SizeInPoints
             Dim style = FontStyle.Regular
-            Dim s = code.Replace("//", ChrW(1)).Replace("/pc", CStr(count)).Replace("/p", CStr(page))
+            Dim saved As New Dictionary(Of String, Font)
             Dim line As New HeadLine()
             Dim lines As New List(Of HeadLine) From {line}
             Dim align = "c"
-            For Each t In Regex.Split(s, "(/n|/[lcr]|/f[nz]""[^""]*""|/f[a-z][01]|/f[0-9]+)")
+            For Each t In Regex.Split(code, "(//|/n|/cl""?\d+""?|/[lcr]|/fn""[^""]*""|/fz""?[\d.]+""?|/f[biuk][01]|/fs""?\d+""?|/f""?\d+""?|/pc|/p|/[dt][sl])")
+                Dim n = Regex.Match(t, "\d+").Value
                 If t = "/n" Then
                     line = New HeadLine()
                     lines.Add(line)
@@ -283,13 +312,30 @@ Namespace FarPoint.Win.Spread
                     align = t.Substring(1)
                 ElseIf t.StartsWith("/fn""") Then
                     name = t.Substring(4, t.Length - 5)
-                ElseIf t.StartsWith("/fz""") Then
-                    Single.TryParse(t.Substring(4, t.Length - 5), size)
-                ElseIf Regex.IsMatch(t, "^/f[biu][01]$") Then
-                    Dim f = If(t(2) = "b"c, FontStyle.Bold, If(t(2) = "i"c, FontStyle.Italic, FontStyle.Underline))
+                ElseIf t.StartsWith("/fz") Then
+                    Single.TryParse(t.Substring(3).Trim(""""c), size)
+                ElseIf Regex.IsMatch(t, "^/f[biuk][01]$") Then
+                    Dim f = If(t(2) = "b"c, FontStyle.Bold, If(t(2) = "i"c, FontStyle.Italic, If(t(2) = "u"c, FontStyle.Underline, FontStyle.Strikeout)))
                     style = If(t(3) = "1"c, style Or f, style And Not f)
-                ElseIf t <> "" AndAlso Not Regex.IsMatch(t, "^/f([a-z][01]|[0-9]+)$") Then
-                    Dim text = t.Replace(ChrW(1), "/")
+                ElseIf t.StartsWith("/fs") Then
+                    saved(n) = New Font(name, Math.Max(1, size), style)
+                ElseIf Regex.IsMatch(t, "^/f""?\d") Then
+                    Dim f As Font = Nothing
+                    If Not saved.TryGetValue(n, f) Then f = New Font(_font, FontStyle.Regular)
+                    name = f.FontFamily.Name
+                    size = f.SizeInPoints
+                    style = f.Style
+                ElseIf t <> "" AndAlso Not t.StartsWith("/cl") Then
+                    Dim text = t
+                    Select Case t
+                        Case "//" : text = "/"
+                        Case "/p" : text = CStr(page)
+                        Case "/pc" : text = CStr(count)
+                        Case "/ds" : text = Now.ToShortDateString()
+                        Case "/dl" : text = Now.ToLongDateString()
+                        Case "/ts" : text = Now.ToShortTimeString()
+                        Case "/tl" : text = Now.ToLongTimeString()
+                    End Select
                     If line.Parts.ContainsKey(align) Then
                         line.Parts(align) = New KeyValuePair(Of String, Font)(line.Parts(align).Key & text, line.Parts(align).Value)
                     Else
@@ -336,12 +382,16 @@ Namespace FarPoint.Win.Spread
         End Sub
 
         Private Sub OnPrintPage(sender As Object, e As PrintPageEventArgs)
+            ' Pages run down the rows of the first columns, then over to the next columns (the
+            ' grid's page order Auto leaves the order to the grid).
+            Dim rows = _rowPages(_page Mod _rowPages.Count)
+            Dim cols = _colPages(_page \ _rowPages.Count)
             _page += 1
             Dim g = e.Graphics
             Dim mb = e.MarginBounds
             Dim pageNo = _info.FirstPageNumber + _page - 1
             Dim top As Single = mb.Top
-            Dim pageCount = _pageCount + _info.FirstPageNumber - 1
+            Dim pageCount = _rowPages.Count * _colPages.Count + _info.FirstPageNumber - 1
             If _info.Header <> "" Then
                 DrawHeadLines(g, HeadLines(_info.Header, pageNo, pageCount), New RectangleF(mb.Left, mb.Top, mb.Width, HeaderTextHeight()))
                 top += HeaderTextHeight()
@@ -349,13 +399,12 @@ Namespace FarPoint.Win.Spread
             If _info.Footer <> "" Then
                 DrawHeadLines(g, HeadLines(_info.Footer, pageNo, pageCount), New RectangleF(mb.Left, mb.Bottom - FooterTextHeight(), mb.Width, FooterTextHeight()))
             End If
-            Dim width = (RowHeadWidth() + _cols.Sum(Function(c) _sheet.Data.ColWidth(c))) * _scale
+            Dim width = (RowHeadWidth() + cols.Sum(Function(c) _sheet.Data.ColWidth(c))) * _scale
             Dim left As Single = mb.Left
             If (_info.Centering And Centering.Horizontal) <> 0 AndAlso width < mb.Width Then left += (mb.Width - width) / 2
             Dim st = g.Save()
             g.TranslateTransform(left, top)
             g.ScaleTransform(_scale, _scale)
-            Dim bodyH = (mb.Bottom - top - FooterTextHeight()) / _scale - ColHeadHeight()
             Dim x0 = RowHeadWidth()
             Dim y = 0
             ' Column header rows.
@@ -364,7 +413,7 @@ Namespace FarPoint.Win.Spread
                     If Not _sheet.ColHead.RowShown(hr) Then Continue For
                     Dim h = _sheet.ColHead.RowHeight(hr)
                     Dim x = x0
-                    For Each c In _cols
+                    For Each c In cols
                         Dim w = _sheet.Data.ColWidth(c)
                         Dim text = If(hr = _sheet.ColHead.RowTotal - 1, _sheet.ColumnLabel(c), _sheet.ColHead.GetText(hr, c))
                         DrawCell(g, New Rectangle(x, y, w, h), text, _sheet.ColHead.EffFont(hr, c), Color.Empty, Color.FromArgb(236, 236, 236), CellHorizontalAlignment.Center)
@@ -374,19 +423,17 @@ Namespace FarPoint.Win.Spread
                 Next
             End If
             ' Rows of this page.
-            Dim used = 0
-            While _nextRow < _rows.Count
-                Dim r = _rows(_nextRow)
+            For Each r In rows
                 Dim h = _sheet.Data.RowHeight(r)
-                If used + h > bodyH AndAlso used > 0 Then Exit While
                 If RowHeadShown Then DrawCell(g, New Rectangle(0, y, x0, h), _sheet.RowLabel(r), Nothing, Color.Empty, Color.FromArgb(236, 236, 236), CellHorizontalAlignment.Center)
                 Dim x = x0
-                For Each c In _cols
+                For Each c In cols
                     Dim w = _sheet.Data.ColWidth(c)
                     Dim sp = _sheet.Data.SpanAt(r, c)
-                    If sp Is Nothing OrElse (sp.Row = r AndAlso sp.Col = c) Then
+                    ' A span prints over its columns on this page, from the first of them.
+                    If sp Is Nothing OrElse (sp.Row = r AndAlso (sp.Col = c OrElse c = cols(0))) Then
                         Dim sw = w
-                        If sp IsNot Nothing Then sw = Enumerable.Range(c, sp.ColCount).Where(Function(i) i < _sheet.ColumnCount AndAlso _sheet.Data.ColShown(i)).Sum(Function(i) _sheet.Data.ColWidth(i))
+                        If sp IsNot Nothing Then sw = cols.Where(Function(i) i >= c AndAlso i < sp.Col + sp.ColCount).Sum(Function(i) _sheet.Data.ColWidth(i))
                         Dim back = If(_info.ShowColor, _sheet.Data.EffBack(r, c), Color.Empty)
                         Dim fore = If(_info.ShowColor, _sheet.Data.EffFore(r, c), Color.Empty)
                         Dim ct = _sheet.Data.EffCellType(r, c)
@@ -405,11 +452,9 @@ Namespace FarPoint.Win.Spread
                     x += w
                 Next
                 y += h
-                used += h
-                _nextRow += 1
-            End While
+            Next
             g.Restore(st)
-            e.HasMorePages = _nextRow < _rows.Count AndAlso _info.PrintType <> PrintType.CurrentPage
+            e.HasMorePages = _page < _rowPages.Count * _colPages.Count AndAlso _info.PrintType <> PrintType.CurrentPage
         End Sub
 
         Private Sub DrawCell(g As Graphics, r As Rectangle, text As String, font As Font, fore As Color, back As Color, h As CellHorizontalAlignment)
