@@ -62,10 +62,10 @@ optional gubun as string="")
         SELECT * From authNew
         WHERE auth_index = '1' 
         AND auth_user = @Uid
-        AND auth_procode IN (@Procodes)
+        AND auth_procode IN @Procodes
         AND auth_gubun = @Gubun "
 
-        Dim items = DpQuery(Of Authnew)(myCon, q, New With {.uid = uid, .Procodes = Join(procode.ToArray, "', '"), .gubun = gubun}, "cs2002").ToList
+        Dim items = DpQuery(Of Authnew)(myCon, q, New With {.uid = uid, .Procodes = procode, .gubun = gubun}, "cs2002").ToList
         Return If(items Is Nothing, Nothing, AutoMapperConfig.MapEnumerable(Of Authnew, userAuthRecord)(items))
     End Function
 
