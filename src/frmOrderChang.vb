@@ -276,6 +276,7 @@ Public Class frmOrderChang
     End Function
 
     Private Sub ProgressMessageLoad(sv As FarPoint.Win.Spread.SheetView, sDate As String, eDate As String, gubun As String)
+        SearchCancel = False
         sv.RowCount = 0
 
         Dim sql As String = "SELECT me_ymd, me_songsin, me_neyong, me_time FROM me 
