@@ -177,29 +177,29 @@ Partial Public Class frmNhicPatientList
                 FileN = FreeFile()
                 ' Output mode replaces any earlier file of the same name. A missing nhiclist
                 ' folder makes the open throw, which ends in the cancel message.
-                FileOpen(CInt(FileN), fName, OpenMode.Output, OpenAccess.Write)
+                Dim sw As New System.IO.StreamWriter(fName, False, System.Text.Encoding.GetEncoding("ks_c_5601-1987"))
                 With sprIbList.Sheets(0)
                     For i = 0 To .RowCount - 1
                         OutRec = ""
                         ' Line breaks inside a cell are removed so each sheet row becomes exactly
                         ' one line of the file.
                         OutRec = Replace(.Cells(i, .Columns("Text Format").Index).Value, vbCrLf, "") & vbCrLf
-                        Print(CInt(FileN), OutRec)
+                        sw.Write(OutRec)
                     Next
                 End With
-                FileClose(CInt(FileN))
+                sw.Close()
             Else
                 fName = ListDir & "\O" & WKSREC(CInt(Saup)).Yoyangno & ".txt"
                 FileN = FreeFile()
-                FileOpen(CInt(FileN), fName, OpenMode.Output, OpenAccess.Write)
+                Dim sw As New System.IO.StreamWriter(fName, False, System.Text.Encoding.GetEncoding("ks_c_5601-1987"))
                 With sprWeList.Sheets(0)
                     For i = 0 To .RowCount - 1
                         OutRec = ""
                         OutRec = Replace(.Cells(i, .Columns("Text Format").Index).Value, vbCrLf, "") & vbCrLf
-                        Print(CInt(FileN), OutRec)
+                        sw.Write(OutRec)
                     Next
                 End With
-                FileClose(CInt(FileN))
+                sw.Close()
             End If
 
             Msg(ListDir & "에 저장되었습니다.")
