@@ -242,6 +242,38 @@ Public Class BigupTests
         Assert.Equal({"Y", "BGT02", "BGT02A01", "8"}, {errors(0)("bel_yh"), errors(0)("bel_yscode"), errors(0)("bel_ycode"), errors(0)("bel_yakgu")})
         Assert.Equal("1", frm.txtErrorCount.Text)
         Assert.Equal("1", frm.txtCodeCount.Text)
+
+        ' Mapped codes are listed, unmapped ones go to the errors, the excluded BGT03 is left out.
+        Dim codes = Rows("SELECT DISTINCT nbl_yscode, nbl_code FROM nhicbiguplist WHERE nbl_ym = '" & Ym & "' AND nbl_yoyangkiho = '11100001'")
+        Assert.Equal({"BGT01:CZT01"}, codes.Cast(Of DataRow).Select(Function(r) r(0) & ":" & r(1)).ToArray())
+        Assert.Equal({"BGT02"}, Rows("SELECT bel_yscode FROM test.`biguperrorbigup-t`").Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
+
+        ' Repeated items are summed, visits numbered, stays given their days.
+        Dim items = Rows("SELECT nbl_seqnumber, nbl_chart, nbl_inymd, nbl_weibgu, nbl_quantity, nbl_kumak, nbl_ibdays FROM nhicbiguplist
+                          WHERE nbl_ym = '" & Ym & "' AND nbl_yoyangkiho = '11100001' ORDER BY nbl_seqnumber")
+        Dim got = items.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(v) CStr(v)))).ToArray()
+        Assert.Equal({
+            "1 91300001 20250305 2 3 150000 0",       ' two rows of BGT01 on one visit (2 + 1)
+            "2 91300001 20250312 2 1 50000 0",        ' the next visit of the same patient
+            "3 91300002 20250310 1 2 100000 6",       ' two days of one stay, in and out in March
+            "4 91300003 20250320 1 1 50000 9999",     ' admitted in March, not discharged
+            "5 91300004 20250215 1 1 50000 8888"}, got) ' neither admitted nor discharged in March
+
+        ' A rebuild (예) replaces the month: the same numbers and amounts, nothing added twice.
+        Using steps As New ModalSteps
+            frm.btnSeek.PerformClick()
+        End Using
+        Dim again = Rows("SELECT nbl_seqnumber, nbl_chart, nbl_inymd, nbl_weibgu, nbl_quantity, nbl_kumak, nbl_ibdays FROM nhicbiguplist
+                          WHERE nbl_ym = '" & Ym & "' AND nbl_yoyangkiho = '11100001' ORDER BY nbl_seqnumber")
+        Assert.Equal(got, again.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(v) CStr(v)))).ToArray())
+
+        ' With 재매핑 the excluded code is read again and, having no standard code, is listed as unmapped.
+        frm.chkReMapping.Checked = True
+        Using steps As New ModalSteps
+            frm.btnSeek.PerformClick()                                  ' the month exists: Yes rebuilds it
+            Assert.Contains(steps.Seen, Function(s) s.Contains("재조회하시겠습니까"))
+        End Using
+        Assert.Equal({"BGT02", "BGT03"}, Rows("SELECT bel_yscode FROM test.`biguperrorbigup-t` ORDER BY bel_yscode").Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
     End Sub
 
     <Fact>
@@ -416,45 +448,6 @@ Public Class BigupTests
         Finally
             modCommon.WKSREC(1).kSetup10 = ""
         End Try
-    End Sub
-
-    <Fact>
-    Public Sub Rule_MappedCodesAreListed_UnmappedGoToErrors_ExcludedAreLeftOut_UnlessRemapping()
-        Build()
-        Dim codes = Rows("SELECT DISTINCT nbl_yscode, nbl_code FROM nhicbiguplist WHERE nbl_ym = '" & Ym & "' AND nbl_yoyangkiho = '11100001'")
-        Assert.Equal({"BGT01:CZT01"}, codes.Cast(Of DataRow).Select(Function(r) r(0) & ":" & r(1)).ToArray())
-        Assert.Equal({"BGT02"}, Rows("SELECT bel_yscode FROM test.`biguperrorbigup-t`").Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
-
-        ' With 재매핑 the excluded code is read again and, having no standard code, is listed as unmapped.
-        Dim frm = Open()
-        frm.chkReMapping.Checked = True
-        Using steps As New ModalSteps
-            frm.btnSeek.PerformClick()                                  ' the month exists: Yes rebuilds it
-            Assert.Contains(steps.Seen, Function(s) s.Contains("재조회하시겠습니까"))
-        End Using
-        Assert.Equal({"BGT02", "BGT03"}, Rows("SELECT bel_yscode FROM test.`biguperrorbigup-t` ORDER BY bel_yscode").Cast(Of DataRow).Select(Function(r) CStr(r(0))).ToArray())
-    End Sub
-
-    <Fact>
-    Public Sub Rule_RepeatedItemsAreSummed_VisitsAreNumbered_StayDays()
-        Dim frm = Build()
-        Dim list = Rows("SELECT nbl_seqnumber, nbl_chart, nbl_inymd, nbl_weibgu, nbl_quantity, nbl_kumak, nbl_ibdays FROM nhicbiguplist
-                         WHERE nbl_ym = '" & Ym & "' AND nbl_yoyangkiho = '11100001' ORDER BY nbl_seqnumber")
-        Dim got = list.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(v) CStr(v)))).ToArray()
-        Assert.Equal({
-            "1 91300001 20250305 2 3 150000 0",       ' two rows of BGT01 on one visit (2 + 1)
-            "2 91300001 20250312 2 1 50000 0",        ' the next visit of the same patient
-            "3 91300002 20250310 1 2 100000 6",       ' two days of one stay, in and out in March
-            "4 91300003 20250320 1 1 50000 9999",     ' admitted in March, not discharged
-            "5 91300004 20250215 1 1 50000 8888"}, got) ' neither admitted nor discharged in March
-
-        ' A rebuild (예) replaces the month: the same numbers and amounts, nothing added twice.
-        Using steps As New ModalSteps
-            frm.btnSeek.PerformClick()
-        End Using
-        Dim again = Rows("SELECT nbl_seqnumber, nbl_chart, nbl_inymd, nbl_weibgu, nbl_quantity, nbl_kumak, nbl_ibdays FROM nhicbiguplist
-                          WHERE nbl_ym = '" & Ym & "' AND nbl_yoyangkiho = '11100001' ORDER BY nbl_seqnumber")
-        Assert.Equal(got, again.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray.Select(Function(v) CStr(v)))).ToArray())
     End Sub
 
 #End Region

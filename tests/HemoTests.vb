@@ -109,17 +109,6 @@ Public Class HemoTests
             Assert.Equal("271", frm.txtNurInDay.Text)
             Assert.Equal("150", frm.txt총투석건수.Text)   ' the deleted survey (hdl_dc 1) is left out
             Assert.Equal("2", frm.txt총투석인원수.Text)
-        Finally
-            CloseAll()
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub Summary_RatiosAndScores()
-        Try
-            Dim frm = OpenSummary(2019)
-            SummaryRows()
-            frm.btnSeek.PerformClick()
             Dim sv = frm.Sv
             ' {row, result, score}: specialist days 181/362, treatments per doctor working day 150/310,
             ' experienced nurse days 181/271, per nurse working day 150/193, water tests 2 of 3, regular tests

@@ -631,6 +631,10 @@ Public Class MessageTests
             f.btnCancel.PerformClick()
             Assert.Equal(0, add.RowCount)
             Assert.Equal(0, dc.RowCount)
+            ' A search after 취소 lists the notes again.
+            f.tab.SelectedTab = f.tabi경과기록
+            f.btnSearch.PerformClick()
+            Assert.Contains("T97 경과기록 알림", Enumerable.Range(0, f.sprProgA.Sheets(0).RowCount).Select(Function(r) f.sprProgA.Sheets(0).Cells(r, 2).Text))
         Finally
             f.Close()
         End Try

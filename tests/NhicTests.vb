@@ -338,18 +338,26 @@ Public Class NhicPatientListTests
     <Fact>
     Public Sub PrintWritesTheFixedWidthTextFile()
         Remove("nhiclist", "O11100001.txt")
+        Remove("nhiclist", "D11100001.txt")
         Dim f = SeekOutpatients()
         Try
             f.optFile.Checked = True
             Using New Dialogs(DialogResult.OK)
                 f.cmdPrint.PerformClick()
+                f.OptIb.Checked = True
+                f.cmdSeek.PerformClick()
+                f.cmdPrint.PerformClick()
             End Using
         Finally
             f.Close()
         End Try
-        Dim line = File.ReadAllLines(OutputFile("nhiclist", "O11100001.txt")).Single(Function(l) l.Contains("20050707"))
-        ' 313 columns, a Korean character taking two; the fields at their fixed places.
-        Assert.Equal(313, line.Sum(Function(c) If(AscW(c) < 128, 1, 2)))
+        ' Each line 313 (외래 O) or 344 (입원 D) bytes of the Korean code page; the fields at their fixed places.
+        Dim outLines = OutputLines("nhiclist", "O11100001.txt", Korean)
+        Dim inLines = OutputLines("nhiclist", "D11100001.txt", Korean)
+        Assert.NotEmpty(inLines)
+        Assert.All(outLines, Sub(l) Assert.Equal(313, Korean.GetByteCount(l)))
+        Assert.All(inLines, Sub(l) Assert.Equal(344, Korean.GetByteCount(l)))
+        Dim line = outLines.Single(Function(l) l.Contains("20050707"))
         Assert.StartsWith("11100001" & "0000000001" & "05" & "01" & "1" & "20050707" & "19 " & "61945 " & "광주광역시 서구 내방로 111", line)
     End Sub
 

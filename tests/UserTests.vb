@@ -18,6 +18,11 @@ Public Class UserTests
     Public Sub New()
         DbConLoad(True)
         host.Host.SignIn("ADMINISTRATOR", _admin)
+        Clean()
+    End Sub
+
+    ''' <summary>Takes out the rows of the test users (UT_U*), before and after each test.</summary>
+    Private Shared Sub Clean()
         Exec("DELETE FROM cs2002.member WHERE user_id LIKE 'UT\_U%'")
         Exec("DELETE FROM cs2002.authnew WHERE auth_user LIKE 'UT\_U%'")
         Exec("DELETE FROM cs2002.authlog WHERE auth_user LIKE 'UT\_U%'")
@@ -33,6 +38,7 @@ Public Class UserTests
             f.Close()
         Next
         Dialogs.Pump(50)
+        Clean()
     End Sub
 
 #Region "helpers"
@@ -255,6 +261,71 @@ Public Class UserTests
         Assert.Equal("김저장", frm.txtName.Text)
         Assert.True(frm.sprUserAuth.Sheets(0).Cells(ProgramRow(frm, "입원수속"), 1).Value = True)
         Assert.Equal("A1", frm.User공통서식관리1.sprList.ActiveSheet.Cells(0, 1).Text)
+
+        ' 사용자관리 granted, changed and taken away is logged as add, change and delete.
+        Dim setRow = Sub(flags As Boolean())
+                         TypeUser(frm, "UT_U4")
+                         Dim row = ProgramRow(frm, "사용자관리")
+                         For c = 0 To 5
+                             frm.sprUserAuth.Sheets(0).Cells(row, c + 1).Value = flags(c)
+                         Next
+                         Save(frm)
+                     End Sub
+        setRow({False, True, False, False, False, False})
+        setRow({False, True, True, False, False, False})
+        setRow({False, False, False, False, False, False})
+        Dim kinds = Dapper.SqlMapper.Query(Of String)(myCon, "SELECT auth_gubun FROM cs2002.authlog WHERE auth_user = 'UT_U4' AND auth_pro = 'B001' ORDER BY auth_auto").ToList()
+        Assert.Equal({"A", "U", "D"}, kinds)
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM cs2002.authnew WHERE auth_user = 'UT_U4' AND auth_procode = 'B001'")))
+
+        ' A certificate form taken off the list is withdrawn on save.
+        TypeUser(frm, "UT_U4")
+        frm.User제증명관리1.sprList.ActiveSheet.Rows(0).Visible = False
+        Save(frm)
+        Assert.Equal("1", Scalar("SELECT cua_dc FROM cs2002.ceruserauth WHERE cua_id = 'UT_U4' AND cua_form = 'C01'"))
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM cs2002.authnew WHERE auth_user = 'UT_U4' AND auth_gubun = 'C'")))
+        Assert.Equal("D", Scalar("SELECT auth_gubun FROM cs2002.authlog WHERE auth_user = 'UT_U4' AND auth_type = 'C' ORDER BY auth_auto DESC LIMIT 1"))
+    End Sub
+
+    ''' <summary>Types a file name into the open dialog and presses its 열기, as the operator picks a file.</summary>
+    Private Shared Sub PickFile(f As Form, file As String)
+        Dim all As New List(Of Control)
+        Dim walk As Action(Of Control) = Sub(c)
+                                             all.Add(c)
+                                             For Each k As Control In c.Controls
+                                                 walk(k)
+                                             Next
+                                         End Sub
+        walk(f)
+        all.First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = "").Text = file
+        CType(f.AcceptButton, Button).PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub CertificateFileFillsIdAndDnThatSaveStores()
+        AddUser("UT_UK")
+        Dim frm = Open()
+        TypeUser(frm, "UT_UK")
+        ' tests/UT_UCERT.der: a DER certificate made once with openssl (serial 1A2B3C4D).
+        Dim der = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "tests", "UT_UCERT.der")
+        Using d As New Dialogs(DialogResult.OK) With {.OnDialog = Sub(f) If f.Text = "인증서 가져오기" Then PickFile(f, der)}
+            frm.cmdCert.PerformClick()
+        End Using
+        Assert.Equal("1A2B3C4D", frm.txtCertId.Text)
+        Assert.Equal("CN=UT_UCERT, O=elveNix", frm.txtCertDN.Text)
+        Save(frm)
+        Assert.Equal("1A2B3C4D|CN=UT_UCERT, O=elveNix", Scalar("SELECT CONCAT(user_certid, '|', user_certdn) FROM cs2002.member WHERE user_id = 'UT_UK'"))
+
+        Dim text = IO.Path.Combine(IO.Path.GetTempPath(), "UT_UK.der")
+        IO.File.WriteAllText(text, "not a certificate")
+        Try
+            Using d As New Dialogs(DialogResult.OK) With {.OnDialog = Sub(f) If f.Text = "인증서 가져오기" Then PickFile(f, text)}
+                frm.cmdCert.PerformClick()
+                Assert.Contains(d.Seen, Function(x) x.Contains("인증서를 읽을 수 없습니다"))
+            End Using
+        Finally
+            IO.File.Delete(text)
+        End Try
     End Sub
 
     <Fact>
@@ -301,18 +372,6 @@ Public Class UserTests
     End Sub
 
     <Fact>
-    Public Sub NewUserTakesItsDepartmentsDefaultRights()
-        Dim frm = Open()
-        TypeUser(frm, "UT_U6")
-        frm.cmbBuCode.SelectedValue = "01"
-        frm.XTabUser1.SelectedTabPageIndex = 1
-        Dialogs.Pump(50)
-        ' db/11_user.sql: 원무과 (01) defaults 접수 전체, 수납 조회+인쇄.
-        Assert.True(frm.sprUserAuth.Sheets(0).Cells(ProgramRow(frm, "접수"), 1).Value = True)
-        Assert.True(frm.sprUserAuth.Sheets(0).Cells(ProgramRow(frm, "수납"), 6).Value = True)
-    End Sub
-
-    <Fact>
     Public Sub HeaderButtonsReorderFormsAndApplyDefaults()
         AddUser("UT_UG")
         Exec("REPLACE INTO emr.emrusersform (euf_user, euf_seq, euf_mrfcode, euf_mrfname) VALUES ('UT_UG', 1, 'M001', '입원기록지'), ('UT_UG', 2, 'M002', '경과기록지')")
@@ -333,12 +392,13 @@ Public Class UserTests
         Assert.Equal(1, forms.RowCount)
         Assert.Equal("M001", forms.Cells(0, 1).Text)
 
-        ' 기본권한적용 on 일반권한 puts the department's defaults (db/11_user.sql: 원무과 접수 전체) in the grid.
+        ' 기본권한적용 on 일반권한 puts the department's defaults (db/11_user.sql: 원무과 접수 전체, 수납 조회+인쇄) in the grid.
         frm.XTabUser3.SelectedTabPageIndex = 0
         frm.cmbBuCode.SelectedValue = "01"
         Dim apply = frm.XTabUser3.CustomHeaderButtons.Cast(Of DevExpress.XtraTab.Buttons.CustomHeaderButton)().First(Function(b) b.Caption = "기본권한적용")
         Raise(frm, "XTabUser3_CustoxtmHeaderButtonClick", frm.XTabUser3, New DevExpress.XtraTab.ViewInfo.CustomHeaderButtonEventArgs(apply))
         Assert.True(frm.sprUserAuth.Sheets(0).Cells(ProgramRow(frm, "접수"), 1).Value = True)
+        Assert.True(frm.sprUserAuth.Sheets(0).Cells(ProgramRow(frm, "수납"), 6).Value = True)
 
         ' 전체기본권한적용 asks for a user first.
         frm.cmdCancel.PerformClick()
@@ -371,25 +431,30 @@ Public Class UserTests
     Public Sub BatchRightsAreGrantedAndWithdrawnForCheckedUsers()
         AddUser("UT_UH1")
         AddUser("UT_UH2")
-        Dim usr As userRecord = _admin
-        Dim batch As New frmUserBatchAuth
-        batch.firstSetting(usr)
-        batch.Show()
-        For Each r As DataGridViewRow In batch.grdUsers.Rows
-            If CStr(r.Cells(1).Value).StartsWith("UT_UH") Then r.Cells(0).Value = True
-        Next
-        batch.tabAuth.SelectedTab = batch.Tab제증명권한
-        batch.User제증명관리1.InsertRow("C02", "소견서")
-        Using d As New Dialogs(DialogResult.Yes)
-            batch.btnGrant.PerformClick()
+        Dim frm = Open()
+        Dim granted As Long
+        ' 기타 ▸ 권한일괄: two certificate forms granted to the two checked users, then withdrawn.
+        Using d As New Dialogs(DialogResult.Yes) With {.OnDialog = Sub(f)
+                                                                       Dim batch = TryCast(f, frmUserBatchAuth)
+                                                                       If batch Is Nothing Then Return
+                                                                       For Each r As DataGridViewRow In batch.grdUsers.Rows
+                                                                           If CStr(r.Cells(1).Value).StartsWith("UT_UH") Then r.Cells(0).Value = True
+                                                                       Next
+                                                                       batch.tabAuth.SelectedTab = batch.Tab제증명권한
+                                                                       batch.User제증명관리1.InsertRow("C01", "진단서")
+                                                                       batch.User제증명관리1.InsertRow("C02", "소견서")
+                                                                       Using New Dialogs(DialogResult.Yes)
+                                                                           batch.btnGrant.PerformClick()
+                                                                           granted = CLng(Scalar("SELECT COUNT(*) FROM cs2002.authnew WHERE auth_user LIKE 'UT\_UH%' AND auth_gubun = 'C'"))
+                                                                           batch.btnRevoke.PerformClick()
+                                                                       End Using
+                                                                   End Sub}
+            Raise(frm, "mnuButtonClick", frm.mnuButton2, EventArgs.Empty)
         End Using
-        Assert.Equal(2L, CLng(Scalar("SELECT COUNT(*) FROM cs2002.ceruserauth WHERE cua_id LIKE 'UT\_UH%' AND cua_form = 'C02' AND cua_dc <> '1'")))
-
-        Using d As New Dialogs(DialogResult.Yes)
-            batch.btnRevoke.PerformClick()
-        End Using
-        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM cs2002.ceruserauth WHERE cua_id LIKE 'UT\_UH%' AND cua_form = 'C02' AND cua_dc <> '1'")))
-        batch.Close()
+        Assert.Equal(4L, granted)
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM cs2002.ceruserauth WHERE cua_id LIKE 'UT\_UH%' AND cua_dc <> '1'")))
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM cs2002.authnew WHERE auth_user LIKE 'UT\_UH%'")))
+        Assert.Equal("UT_UH1 C01,UT_UH1 C02,UT_UH2 C01,UT_UH2 C02", Scalar("SELECT GROUP_CONCAT(CONCAT(auth_user, ' ', auth_pro) ORDER BY auth_user, auth_pro) FROM cs2002.authlog WHERE auth_user LIKE 'UT\_UH%' AND auth_gubun = 'D' AND auth_type = 'C'"))
     End Sub
 
     <Fact>
@@ -481,43 +546,6 @@ Public Class UserTests
         Assert.True(modUser.passwordValidate("abcdefghij1"))
         Assert.Equal(Hash("pw"), modUser.passwordEncryption("SHA256", "pw"))
         Assert.Equal("pw", modUser.passwordEncryption("PLAIN", "pw"))
-    End Sub
-
-    <Fact>
-    Public Sub RightsChangesAreLoggedAsAddChangeDelete()
-        AddUser("UT_UA")
-        Dim frm = Open()
-        Dim setRow = Sub(flags As Boolean())
-                         TypeUser(frm, "UT_UA")
-                         Dim r = ProgramRow(frm, "수납")
-                         For c = 0 To 5
-                             frm.sprUserAuth.Sheets(0).Cells(r, c + 1).Value = flags(c)
-                         Next
-                         Save(frm)
-                     End Sub
-        setRow({False, True, False, False, False, False})
-        setRow({False, True, True, False, False, False})
-        setRow({False, False, False, False, False, False})
-        Dim kinds = Dapper.SqlMapper.Query(Of String)(myCon, "SELECT auth_gubun FROM cs2002.authlog WHERE auth_user = 'UT_UA' AND auth_pro = 'A002' ORDER BY auth_auto").ToList()
-        Assert.Equal({"A", "U", "D"}, kinds)
-        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM cs2002.authnew WHERE auth_user = 'UT_UA'")))
-    End Sub
-
-    <Fact>
-    Public Sub RemovedCertificateRightsAreWithdrawnOnSave()
-        AddUser("UT_UB")
-        Dim frm = Open()
-        TypeUser(frm, "UT_UB")
-        frm.User제증명관리1.InsertRow("C02", "소견서")
-        Save(frm)
-        Assert.Equal("0", Scalar("SELECT cua_dc FROM cs2002.ceruserauth WHERE cua_id = 'UT_UB' AND cua_form = 'C02'"))
-
-        TypeUser(frm, "UT_UB")
-        frm.User제증명관리1.sprList.ActiveSheet.Rows(0).Visible = False
-        Save(frm)
-        Assert.Equal("1", Scalar("SELECT cua_dc FROM cs2002.ceruserauth WHERE cua_id = 'UT_UB' AND cua_form = 'C02'"))
-        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM cs2002.authnew WHERE auth_user = 'UT_UB' AND auth_gubun = 'C'")))
-        Assert.Equal("D", Scalar("SELECT auth_gubun FROM cs2002.authlog WHERE auth_user = 'UT_UB' AND auth_type = 'C' ORDER BY auth_auto DESC LIMIT 1"))
     End Sub
 
     <Fact>
