@@ -217,6 +217,32 @@ Public Class NhicCostSurveyTests
     End Sub
 
     <Fact>
+    Public Sub ExcelWritesTheColumnHeadersAboveTheRows()
+        Dim xls = Path.Combine(Path.GetTempPath(), "nhict_" & Guid.NewGuid().ToString("N") & ".xls")
+        Call New clsBojo().ShowNhicCostSurvey(SignedIn())
+        Dim f = Opened(Of frmNhicCostSurvey)()
+        Try
+            f.cmdSeek.PerformClick()
+            f.optExcel.Checked = True
+            Using d As New Dialogs(DialogResult.OK)
+                d.OnDialog = Sub(dlg) MessageTests.SaveDialogAnswer(dlg, xls)
+                f.cmdPrint.PerformClick()
+                Assert.Contains(d.Seen, Function(s) s.Contains("엑셀저장 작업을 완료하였습니다"))
+            End Using
+            Using fs = File.OpenRead(xls)
+                ' The three header rows of the grid come first, its joined header cells joined.
+                Dim ws = New NPOI.HSSF.UserModel.HSSFWorkbook(fs).GetSheetAt(0)
+                Assert.Equal({"일반적사항", "항목구분", "EDI코드"}, {0, 16, 19}.Select(Function(c) ws.GetRow(0).GetCell(c).ToString()).ToArray())
+                Assert.Equal({"요양기관기호", "환자번호"}, {0, 3}.Select(Function(c) ws.GetRow(2).GetCell(c).ToString()).ToArray())
+                Assert.Contains(Enumerable.Range(0, ws.NumMergedRegions), Function(i) ws.GetMergedRegion(i).FormatAsString() = "A1:P2")
+            End Using
+        Finally
+            f.Close()
+            File.Delete(xls)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PrintWritesOneKoreanTextLinePerCodeLine()
         Remove("nhicost", "11100001.txt")
         Call New clsBojo().ShowNhicCostSurvey(SignedIn())

@@ -7,23 +7,22 @@ Imports NPOI.SS.Util
 
 Namespace FarPoint.Excel
 
-    ''' <summary>What SaveExcel writes besides the cells, and in which format.</summary>
+    ''' <summary>What SaveExcel writes besides the cells, and in which format (the grid's documented values).</summary>
     <Flags>
     Public Enum ExcelSaveFlags
         NoFlagsSet = 0
         ''' <summary>The row header columns are written left of the cells.</summary>
-        SaveCustomRowHeaders = 1
+        SaveCustomRowHeaders = 2
         ''' <summary>The column header rows are written above the cells.</summary>
-        SaveCustomColumnHeaders = 2
-        SaveBothCustomRowAndColumnHeaders = 3
-        ''' <summary>Hidden rows are left out.</summary>
-        SaveAsFiltered = 4
-        ''' <summary>Hidden rows and columns are left out.</summary>
-        SaveAsViewed = 8
-        ''' <summary>Values only, no cell colours or fonts.</summary>
-        DataOnly = 16
+        SaveCustomColumnHeaders = 4
+        ''' <summary>Hidden (filtered out) rows are left out.</summary>
+        SaveAsFiltered = 8
         ''' <summary>The .xlsx (Office Open XML) format instead of .xls.</summary>
-        UseOOXMLFormat = 32
+        UseOOXMLFormat = 16
+        ''' <summary>Values only, no cell colours or fonts.</summary>
+        DataOnly = 32
+        ''' <summary>As on the screen: hidden rows and hidden columns are left out (includes SaveAsFiltered).</summary>
+        SaveAsViewed = 136
     End Enum
 
 End Namespace
@@ -52,8 +51,8 @@ Namespace FarPoint.Win.Spread
         End Function
 
         Private Sub WriteSheet(wb As IWorkbook, ws As ISheet, sv As SheetView, flags As FarPoint.Excel.ExcelSaveFlags)
-            Dim skipRows = (flags And (FarPoint.Excel.ExcelSaveFlags.SaveAsFiltered Or FarPoint.Excel.ExcelSaveFlags.SaveAsViewed)) <> 0
-            Dim skipCols = (flags And FarPoint.Excel.ExcelSaveFlags.SaveAsViewed) <> 0
+            Dim skipRows = (flags And FarPoint.Excel.ExcelSaveFlags.SaveAsFiltered) <> 0
+            Dim skipCols = (flags And FarPoint.Excel.ExcelSaveFlags.SaveAsViewed) = FarPoint.Excel.ExcelSaveFlags.SaveAsViewed
             Dim withColHead = (flags And FarPoint.Excel.ExcelSaveFlags.SaveCustomColumnHeaders) <> 0
             Dim withRowHead = (flags And FarPoint.Excel.ExcelSaveFlags.SaveCustomRowHeaders) <> 0
             Dim styled = (flags And FarPoint.Excel.ExcelSaveFlags.DataOnly) = 0
@@ -103,17 +102,23 @@ Namespace FarPoint.Win.Spread
                     End If
                 Next
             Next
-            ' Joined cells and column widths.
-            For Each sp In sv.Data.Spans
+            ' Joined cells (of the column header rows and of the cells) and column widths.
+            Merge(ws, sv.ColHead.Spans, headRows, cols, 0, colOff)
+            Merge(ws, sv.Data.Spans, rows, cols, rowOff, colOff)
+            For ci = 0 To cols.Count - 1
+                Dim px = If(sv.Data.ColShown(cols(ci)), sv.Data.ColWidth(cols(ci)), 0)
+                ws.SetColumnWidth(colOff + ci, Math.Min(255 * 256, Math.Max(0, px * 256 \ 7)))
+            Next
+        End Sub
+
+        ''' <summary>Each span whose ends are written becomes a merged region.</summary>
+        Private Sub Merge(ws As ISheet, spans As List(Of SpanData), rows As List(Of Integer), cols As List(Of Integer), rowOff As Integer, colOff As Integer)
+            For Each sp In spans
                 Dim r1 = rows.IndexOf(sp.Row), c1 = cols.IndexOf(sp.Col)
                 Dim r2 = rows.IndexOf(sp.Row + sp.RowCount - 1), c2 = cols.IndexOf(sp.Col + sp.ColCount - 1)
                 If r1 >= 0 AndAlso c1 >= 0 AndAlso r2 >= r1 AndAlso c2 >= c1 AndAlso (r2 > r1 OrElse c2 > c1) Then
                     ws.AddMergedRegion(New CellRangeAddress(rowOff + r1, rowOff + r2, colOff + c1, colOff + c2))
                 End If
-            Next
-            For ci = 0 To cols.Count - 1
-                Dim px = If(sv.Data.ColShown(cols(ci)), sv.Data.ColWidth(cols(ci)), 0)
-                ws.SetColumnWidth(colOff + ci, Math.Min(255 * 256, Math.Max(0, px * 256 \ 7)))
             Next
         End Sub
 
