@@ -520,6 +520,15 @@ Public Class MessageTests
         End Try
     End Sub
 
+    ''' <summary>How many separate stretches of yellow highlight (from left to right) the grid shows.</summary>
+    Private Shared Function HighlightedRuns(spr As Control) As Integer
+        Using bmp As New Bitmap(spr.Width, spr.Height)
+            spr.DrawToBitmap(bmp, New Rectangle(0, 0, spr.Width, spr.Height))
+            Dim yellow = Enumerable.Range(0, bmp.Width).Select(Function(x) Enumerable.Range(0, bmp.Height).Any(Function(y) bmp.GetPixel(x, y).ToArgb() = Color.Yellow.ToArgb())).ToList()
+            Return Enumerable.Range(0, yellow.Count).Count(Function(x) yellow(x) AndAlso (x = 0 OrElse Not yellow(x - 1)))
+        End Using
+    End Function
+
     <Fact>
     Public Sub Notes_HistorySearchAndReplyThroughSendView()
         MakeNoteUsers()
@@ -532,15 +541,20 @@ Public Class MessageTests
             f.optReceive.Checked = True : f.optSend.Checked = False
             f.optOpenAll.Checked = True : f.optOpen.Checked = False : f.optOpenNot.Checked = False
             f.dtpSymd.Value = Date.Today.AddDays(-1) : f.dtpEymd.Value = Date.Today
-            f.txtSearchText.Text = "사과와"
+            f.txtSearchText.Text = "사과와 배"
             f.btnSeek.PerformClick()
             Dim sh = f.sprMessage.Sheets(0)
             Assert.Equal(1, sh.RowCount)
             Assert.Equal("MSGT02 (테스트이)", sh.Cells(0, 0).Text)
             Assert.Equal("확인", sh.Cells(0, 4).Text)
-            ' The matched word is highlighted (rich text).
+            ' The matched words are highlighted (rich text): the note's Korean reads back from the RTF, and the
+            ' grid shows the two words each on its yellow highlight.
             Assert.IsType(Of FarPoint.Win.Spread.CellType.RichTextCellType)(sh.Cells(0, 5).CellType)
-            Assert.StartsWith("{\rtf", CStr(sh.Cells(0, 5).Value))
+            Using rtb As New RichTextBox
+                rtb.Rtf = CStr(sh.Cells(0, 5).Value)
+                Assert.Equal("T97 사과와 배", rtb.Text.TrimEnd())
+            End Using
+            Assert.Equal(2, HighlightedRuns(f.sprMessage))
 
             ' Reply from the received list: SendView shows the sender and quotes the note.
             sh.SetActiveCell(0, 5)

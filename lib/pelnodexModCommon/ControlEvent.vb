@@ -19,23 +19,43 @@ Namespace pelnodexModCommon
     End Module
 
     Public Class clsSelectionTextColor
-        ''' <summary>The text as RTF with every occurrence of the words coloured (fore default red, back default yellow).</summary>
+        ''' <summary>
+        ''' The text as RTF with every occurrence of the words coloured (fore default red, back default yellow).
+        ''' Characters past ASCII are written as \uN? escapes, so Korean reads back in any reader.
+        ''' </summary>
         Public Shared Function GetRTF_Text(text As String, words As String(), foreColor As Object, backColor As Object, matchCase As Boolean) As String
-            Using rtb As New RichTextBox
-                rtb.Text = If(text, "")
-                Dim cmp = If(matchCase, StringComparison.Ordinal, StringComparison.OrdinalIgnoreCase)
-                For Each w In If(words, {})
-                    If String.IsNullOrEmpty(w) Then Continue For
-                    Dim i = rtb.Text.IndexOf(w, cmp)
-                    While i >= 0
-                        rtb.Select(i, w.Length)
-                        rtb.SelectionColor = If(foreColor Is Nothing, Color.Red, CType(foreColor, Color))
-                        rtb.SelectionBackColor = If(backColor Is Nothing, Color.Yellow, CType(backColor, Color))
-                        i = rtb.Text.IndexOf(w, i + w.Length, cmp)
-                    End While
-                Next
-                Return rtb.Rtf
-            End Using
+            text = If(text, "").Replace(vbCrLf, vbLf).Replace(vbCr, vbLf)
+            Dim found(text.Length - 1) As Boolean
+            Dim cmp = If(matchCase, StringComparison.Ordinal, StringComparison.OrdinalIgnoreCase)
+            For Each w In If(words, {})
+                If String.IsNullOrEmpty(w) Then Continue For
+                Dim i = text.IndexOf(w, cmp)
+                While i >= 0
+                    For k = i To i + w.Length - 1
+                        found(k) = True
+                    Next
+                    i = text.IndexOf(w, i + w.Length, cmp)
+                End While
+            Next
+            Dim fore = If(foreColor Is Nothing, Color.Red, CType(foreColor, Color))
+            Dim back = If(backColor Is Nothing, Color.Yellow, CType(backColor, Color))
+            Dim rtf As New Text.StringBuilder("{\rtf1\ansi\uc1")
+            rtf.AppendFormat("{{\colortbl ;\red{0}\green{1}\blue{2};\red{3}\green{4}\blue{5};}}", fore.R, fore.G, fore.B, back.R, back.G, back.B)
+            For i = 0 To text.Length - 1
+                If found(i) AndAlso (i = 0 OrElse Not found(i - 1)) Then rtf.Append("{\cf1\highlight2 ")
+                Dim ch = text(i)
+                If ch = vbLf Then
+                    rtf.Append("\par ")
+                ElseIf ch = "\"c OrElse ch = "{"c OrElse ch = "}"c Then
+                    rtf.Append("\"c).Append(ch)
+                ElseIf AscW(ch) < 128 Then
+                    rtf.Append(ch)
+                Else
+                    rtf.Append("\u").Append(If(AscW(ch) > 32767, AscW(ch) - 65536, AscW(ch))).Append("?"c)
+                End If
+                If found(i) AndAlso (i = text.Length - 1 OrElse Not found(i + 1)) Then rtf.Append("}"c)
+            Next
+            Return rtf.Append("}"c).ToString()
         End Function
     End Class
 

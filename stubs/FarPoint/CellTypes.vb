@@ -3,6 +3,7 @@
 ' the designers set. See README.md in this folder.
 
 Imports System.Globalization
+Imports System.Text.RegularExpressions
 
 Namespace FarPoint.Win
 
@@ -137,9 +138,175 @@ Namespace FarPoint.Win.Spread.CellType
         End Function
     End Class
 
-    ''' <summary>Rich text: the plain text of the value is shown.</summary>
+    ''' <summary>Rich text: the value is RTF; the cell shows its text, each run in its own text and highlight colours.</summary>
     Public Class RichTextCellType
         Inherits TextCellType
+
+        ''' <summary>A piece of the text with its colours (Empty: the cell's own).</summary>
+        Private Class Run
+            Public Text As String
+            Public Fore As Color
+            Public Back As Color
+        End Class
+
+        Friend Overrides Function Format(value As Object) As String
+            Dim s = MyBase.Format(value)
+            If Not s.StartsWith("{\rtf") Then Return s
+            Return String.Concat(Runs(s).Select(Function(x) x.Text))
+        End Function
+
+        ''' <summary>Lays the runs out word by word (wrapping when asked), fills each highlight and draws each run in its colour.</summary>
+        Friend Overrides Sub Paint(g As Graphics, r As Rectangle, value As Object, text As String, font As Font, fore As Color, h As CellHorizontalAlignment, v As CellVerticalAlignment, wrap As Boolean)
+            Dim s = MyBase.Format(value)
+            If Not s.StartsWith("{\rtf") Then
+                MyBase.Paint(g, r, value, text, font, fore, h, v, wrap)
+                Return
+            End If
+            Const flags = TextFormatFlags.NoPrefix Or TextFormatFlags.NoPadding Or TextFormatFlags.SingleLine Or TextFormatFlags.PreserveGraphicsClipping
+            Dim inner = Rectangle.Inflate(r, -2, 0)
+            Dim lineH = TextRenderer.MeasureText(g, "가", font, Size.Empty, flags).Height
+            ' Each line is a list of (x, width, piece, run).
+            Dim lines As New List(Of List(Of Tuple(Of Integer, Integer, String, Run))) From {New List(Of Tuple(Of Integer, Integer, String, Run))}
+            Dim x = 0
+            For Each run In Runs(s)
+                For Each piece In Regex.Split(run.Text, "(\n| +)").Where(Function(p) p <> "")
+                    If piece = vbLf Then
+                        lines.Add(New List(Of Tuple(Of Integer, Integer, String, Run)))
+                        x = 0
+                        Continue For
+                    End If
+                    Dim w = TextRenderer.MeasureText(g, piece, font, Size.Empty, flags).Width
+                    If wrap AndAlso x > 0 AndAlso x + w > inner.Width AndAlso piece.Trim() <> "" Then
+                        lines.Add(New List(Of Tuple(Of Integer, Integer, String, Run)))
+                        x = 0
+                    End If
+                    lines.Last().Add(Tuple.Create(x, w, piece, run))
+                    x += w
+                Next
+            Next
+            Dim y = inner.Top
+            If v = CellVerticalAlignment.Center OrElse v = CellVerticalAlignment.General Then y += (inner.Height - lines.Count * lineH) \ 2
+            If v = CellVerticalAlignment.Bottom Then y = inner.Bottom - lines.Count * lineH
+            For Each line In lines
+                Dim width = If(line.Count = 0, 0, line.Last().Item1 + line.Last().Item2)
+                Dim left = inner.Left + If(h = CellHorizontalAlignment.Center, (inner.Width - width) \ 2, If(h = CellHorizontalAlignment.Right, inner.Width - width, 0))
+                For Each p In line
+                    Dim box As New Rectangle(left + p.Item1, y, p.Item2, lineH)
+                    If Not p.Item4.Back.IsEmpty Then
+                        Using b As New SolidBrush(p.Item4.Back)
+                            g.FillRectangle(b, box)
+                        End Using
+                    End If
+                    TextRenderer.DrawText(g, p.Item3, font, box, If(p.Item4.Fore.IsEmpty, fore, p.Item4.Fore), flags)
+                Next
+                y += lineH
+            Next
+        End Sub
+
+        Private Shared ReadOnly ControlWord As New Regex("\G\\([a-z]+)(-?\d+)? ?")
+
+        ''' <summary>
+        ''' The text of RTF in runs of one text colour (\cf) and one highlight (\highlight, \cb): groups, \uN with \ucN,
+        ''' \'hh bytes in the \ansicpg code page, \par \line \tab and escaped characters; other destinations are skipped.
+        ''' </summary>
+        Private Shared Function Runs(rtf As String) As List(Of Run)
+            Dim result As New List(Of Run)
+            Dim table As New List(Of Color)
+            Dim entry = Color.Empty
+            Dim codePage = 1252
+            Dim bytes As New List(Of Byte)
+            ' The state of each open group: text colour, highlight, skipped, in the colour table, characters after \u.
+            Dim stack As New Stack(Of Integer())
+            Dim st = {0, 0, 0, 0, 1}
+            Dim skipChars = 0
+            Dim add = Sub(t As String)
+                          If skipChars > 0 Then
+                              skipChars -= 1
+                              Return
+                          End If
+                          If st(2) = 1 Then Return
+                          Dim f = If(st(0) > 0 AndAlso st(0) < table.Count, table(st(0)), Color.Empty)
+                          Dim b = If(st(1) > 0 AndAlso st(1) < table.Count, table(st(1)), Color.Empty)
+                          If result.Count > 0 AndAlso result.Last().Fore = f AndAlso result.Last().Back = b Then
+                              result.Last().Text &= t
+                          Else
+                              result.Add(New Run With {.Text = t, .Fore = f, .Back = b})
+                          End If
+                      End Sub
+            Dim flush = Sub()
+                            If bytes.Count = 0 Then Return
+                            Dim t = System.Text.Encoding.GetEncoding(codePage).GetString(bytes.ToArray())
+                            bytes.Clear()
+                            For Each c In t
+                                add(c)
+                            Next
+                        End Sub
+            Dim i = 0
+            While i < rtf.Length
+                Dim ch = rtf(i)
+                If ch = "\"c AndAlso i + 3 < rtf.Length AndAlso rtf(i + 1) = "'"c Then
+                    If skipChars > 0 Then
+                        skipChars -= 1
+                    ElseIf st(2) = 0 Then
+                        bytes.Add(Convert.ToByte(rtf.Substring(i + 2, 2), 16))
+                    End If
+                    i += 4
+                    Continue While
+                End If
+                flush()
+                If ch = "{"c Then
+                    stack.Push(CType(st.Clone(), Integer()))
+                    i += 1
+                ElseIf ch = "}"c Then
+                    If stack.Count > 0 Then st = stack.Pop()
+                    i += 1
+                ElseIf ch = vbCr OrElse ch = vbLf Then
+                    i += 1
+                ElseIf ch = "\"c AndAlso i + 1 < rtf.Length AndAlso Not Char.IsLetter(rtf(i + 1)) Then
+                    Dim c = rtf(i + 1)
+                    If c = "*"c Then
+                        st(2) = 1
+                    ElseIf c = "~"c Then
+                        add(ChrW(160))
+                    ElseIf c = "\"c OrElse c = "{"c OrElse c = "}"c Then
+                        add(c)
+                    End If
+                    i += 2
+                ElseIf ch = "\"c Then
+                    Dim m = ControlWord.Match(rtf, i)
+                    Dim word = m.Groups(1).Value
+                    Dim n = If(m.Groups(2).Success, CInt(m.Groups(2).Value), -1)
+                    i += m.Length
+                    Select Case word
+                        Case "u"
+                            add(ChrW(If(n < 0, n + 65536, n)))
+                            skipChars = st(4)
+                        Case "uc" : st(4) = Math.Max(0, n)
+                        Case "ansicpg" : codePage = n
+                        Case "par", "line" : add(vbLf)
+                        Case "tab" : add(vbTab)
+                        Case "cf" : st(0) = Math.Max(0, n)
+                        Case "highlight", "cb" : st(1) = Math.Max(0, n)
+                        Case "plain" : st(0) = 0 : st(1) = 0
+                        Case "colortbl" : st(3) = 1 : st(2) = 1
+                        Case "red" : If st(3) = 1 Then entry = Color.FromArgb(n, entry.G, entry.B)
+                        Case "green" : If st(3) = 1 Then entry = Color.FromArgb(entry.R, n, entry.B)
+                        Case "blue" : If st(3) = 1 Then entry = Color.FromArgb(entry.R, entry.G, n)
+                        Case "fonttbl", "stylesheet", "info", "pict", "header", "footer", "generator" : st(2) = 1
+                    End Select
+                Else
+                    If st(3) = 1 AndAlso ch = ";"c Then
+                        table.Add(entry)
+                        entry = Color.Empty
+                    Else
+                        add(ch)
+                    End If
+                    i += 1
+                End If
+            End While
+            flush()
+            Return result
+        End Function
     End Class
 
     ''' <summary>A number; typed text becomes a Double within the limits.</summary>
