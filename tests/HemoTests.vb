@@ -269,6 +269,8 @@ Public Class HemoTests
                 ' Open the patient: the claim diagnoses of the half year, once each.
                 DoubleClickCell(frm.sprList, RowOf(sv, "차트번호", "91700001"), 0)
                 Assert.Equal("91700001", frm.txtChart.Text)
+                ' The 진료실 box shows the patient's doctor.
+                Assert.Equal("T7 조사의사", frm.cmbJinchal.Text)
                 Dim sk = frm.sprSk_Sheet1
                 Assert.True(RowOf(sk, "상병코드", "N185") >= 0)
                 Assert.True(RowOf(sk, "상병코드", "E112") >= 0)

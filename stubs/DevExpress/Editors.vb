@@ -306,7 +306,7 @@ Namespace DevExpress.XtraEditors
 
     ''' <summary>
     ''' Drop-down list: Properties.Items is its list, EditValue the chosen item (or the typed text);
-    ''' TextEditStyle DisableTextEditor makes it a pick-only list.
+    ''' TextEditStyle DisableTextEditor makes it a pick-only list, which still shows any text that code gives it.
     ''' </summary>
     Public Class ComboBoxEdit
         Inherits ComboBox
@@ -314,9 +314,27 @@ Namespace DevExpress.XtraEditors
         Public Event EditValueChanged As EventHandler
         Private WithEvents _properties As RepositoryItemComboBox
 
+        Private _givenText As String = ""
+
         Public Sub New()
             _properties = New RepositoryItemComboBox(Items)
         End Sub
+
+        ' A pick-only list keeps a text that is none of its items, as DevExpress does.
+        Public Overrides Property Text As String
+            Get
+                If SelectedIndex < 0 AndAlso DropDownStyle = ComboBoxStyle.DropDownList Then Return _givenText
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+                If DropDownStyle <> ComboBoxStyle.DropDownList OrElse FindStringExact(value) >= 0 Then Return
+                SelectedIndex = -1
+                _givenText = If(value, "")
+                Invalidate()
+                OnTextChanged(EventArgs.Empty)
+            End Set
+        End Property
 
         Public ReadOnly Property Properties As RepositoryItemComboBox
             Get
@@ -333,14 +351,14 @@ Namespace DevExpress.XtraEditors
             Set(value As Object)
                 If value Is Nothing OrElse IsDBNull(value) Then
                     SelectedIndex = -1
-                    If DropDownStyle <> ComboBoxStyle.DropDownList Then Text = ""
+                    Text = ""
                     Return
                 End If
                 Dim i = Items.IndexOf(value)
                 If i < 0 Then i = FindStringExact(value.ToString())
                 If i >= 0 Then
                     SelectedIndex = i
-                ElseIf DropDownStyle <> ComboBoxStyle.DropDownList Then
+                Else
                     SelectedIndex = -1
                     Text = value.ToString()
                 End If
@@ -348,6 +366,7 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            If SelectedIndex >= 0 Then _givenText = ""
             MyBase.OnSelectedIndexChanged(e)
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
@@ -365,6 +384,15 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnDropDown(e As EventArgs)
             MyBase.OnDropDown(e)
             If _properties.ReadOnly Then DroppedDown = False
+        End Sub
+
+        ' The list draws only its chosen item; a given text is drawn here.
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If SelectedIndex >= 0 OrElse _givenText = "" Then Return
+            Dim area = New Rectangle(3, 0, Width - SystemInformation.VerticalScrollBarWidth - 6, Height)
+            TextRenderer.DrawText(e.Graphics, _givenText, Font, area, If(Focused, SystemColors.HighlightText, ForeColor),
+                                  TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
         End Sub
 
         Private Sub PropertiesChanged(name As String) Handles _properties.Changed
