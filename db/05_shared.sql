@@ -73,4 +73,4 @@ CREATE TABLE IF NOT EXISTS cs2002.jk (
 CREATE OR REPLACE VIEW cs2002.yj AS
   SELECT ys.*, jk.* FROM cs2002.ys ys JOIN cs2002.jk jk ON jk.jk_code = ys.ys_code
   AND jk.jk_ymd = (SELECT MAX(j2.jk_ymd) FROM cs2002.jk j2 WHERE j2.jk_code = ys.ys_code);
-INSERT IGNORE INTO cs2002.kt (kt_code, kt_myung) VALUES ('1800', '부서'), ('1801', '원무과'), ('1806', '진료실'), ('1811', '병동');
+INSERT IGNORE INTO cs2002.kt (kt_code, kt_myung) VALUES ('1800', '부서'), ('1801', '원무과'), ('1806', '진료실'), ('1811', '병동'), ('1899', '전부서');

@@ -450,6 +450,9 @@ Public Class MessageTests
             f.tabMessage.SelectedTabIndex = 1
             f.tabGubun.SelectedTab = f.tabiId
             Dim users = f.sprComputer.Sheets(0)
+            ' The department combo opens on 99, all departments: users of departments 01 and 06 are listed.
+            Assert.Equal("99  전부서", f.cmbBu.Text)
+            Assert.True(RecipientRow(users, 2, "ADMINISTRATOR") >= 0 AndAlso RecipientRow(users, 2, "MSGT02") >= 0)
             ' The signed-in user is not a recipient.
             Assert.Equal(-1, RecipientRow(users, 2, "MSGT01"))
             users.Cells(RecipientRow(users, 2, "MSGT02"), 0).Value = True
