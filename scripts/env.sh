@@ -1,6 +1,6 @@
 # Sourced by scripts/test.sh and scripts/start.sh: installs what is missing from Debian's packages,
-# starts MariaDB on 127.0.0.1 with its data folder inside the checkout, loads db/, and starts Xvfb
-# when there is no display.
+# starts MariaDB on 127.0.0.1 with its data folder inside the checkout, loads db/, serves stubs/download and
+# starts Xvfb when there is no display.
 ROOT="$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)"
 export MONO_IOMAP=all
 # The program runs on Korean Windows: Korean culture (dates as yyyy-MM-dd) and Korean fonts.
@@ -40,6 +40,13 @@ done
 # Printing: a virtual PDF printer (files land in ~/PDF) as the default printer.
 pgrep -x cupsd >/dev/null || { cupsd; sleep 1; }
 lpstat -p PDF >/dev/null 2>&1 || { lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null; lpoptions -d PDF >/dev/null; }
+# Downloads (the setting DownloadUrl): stubs/download served on 127.0.0.1:18080 when nothing answers there.
+if ! (exec 3<>/dev/tcp/127.0.0.1/18080) 2>/dev/null; then
+  python3 -m http.server 18080 --bind 127.0.0.1 --directory "$ROOT/stubs/download" </dev/null >/dev/null 2>&1 &
+  for i in $(seq 50); do (exec 3<>/dev/tcp/127.0.0.1/18080) 2>/dev/null && break; sleep 0.1; done
+fi
+# Manuals are saved to the Desktop, which Windows always has.
+mkdir -p "$HOME/Desktop"
 if [ -z "$DISPLAY" ]; then
   export DISPLAY=:99
   pgrep -f "Xvfb :99" >/dev/null || { Xvfb :99 -screen 0 1600x1000x24 >/dev/null 2>&1 & sleep 1; }

@@ -5,7 +5,7 @@ Imports Xunit
 ''' <summary>
 ''' 관리자설정 opened as the host opens it (clsBojo.ShowMasterSetting): every page saved by 저장 and read back in a new
 ''' window, the change log (Ctrl+Shift+A), the print-layout editors; then the rules the pages rest on (the unlock,
-''' one transaction per 저장, the search and its colouring).
+''' one transaction per 저장, the search and its colouring), and the downloads of the 연동관련 pages.
 ''' </summary>
 Public Class MasterSettingTests
     Implements IDisposable
@@ -265,6 +265,30 @@ Public Class MasterSettingTests
         f.txtSearch.Text = ""
         Raise(f, "txtSearch_KeyDown", New KeyEventArgs(Keys.Enter), f.txtSearch)
         Assert.Equal(0, f.tabMaster.SelectedTabIndex)
+    End Sub
+
+    <Fact>
+    Public Sub DownloadButtonsFetchTheirFilesFromTheSetting()
+        Dim f = Open("ADMINISTRATOR")
+        Dim kt = IO.Path.Combine(Application.StartupPath, "KTCallManager.exe")
+        Dim mediHome = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "[메디홈] 설치 및 사용방법.pptx")
+        Dim infect = IO.Path.Combine(IO.Path.GetTempPath(), "infect_" & Guid.NewGuid().ToString("N") & ".pptx")
+        Dim run = "Software\Microsoft\Windows\CurrentVersion\Run"
+        Try
+            Using d As New Dialogs(DialogResult.OK)
+                d.OnDialog = Sub(dlg) MessageTests.SaveDialogAnswer(dlg, infect)
+                Raise(f.UserMS_통화매니저, "btnDownload_Click")
+                Raise(f.UserMS_실손보험청구, "btnManual_Click")
+                Raise(f.UserMS_MediTong1, "btnManual_Click")
+            End Using
+            Assert.True(IO.File.Exists(kt) AndAlso IO.File.Exists(mediHome) AndAlso IO.File.Exists(infect))
+            Assert.Equal("""" & kt & """", Microsoft.Win32.Registry.CurrentUser.OpenSubKey(run).GetValue("KTCallManager"))
+        Finally
+            Microsoft.Win32.Registry.CurrentUser.OpenSubKey(run, True)?.DeleteValue("KTCallManager", False)
+            For Each file In {kt, mediHome, infect}
+                IO.File.Delete(file)
+            Next
+        End Try
     End Sub
 
 End Class

@@ -168,7 +168,7 @@ Public Class MessageTests
     End Sub
 
     ''' <summary>Fills the file name of a save dialog and presses its save button.</summary>
-    Private Shared Sub SaveDialogAnswer(dlg As Form, fileName As String)
+    Friend Shared Sub SaveDialogAnswer(dlg As Form, fileName As String)
         Dim all = AllControls(dlg).ToList()
         ' The editable box of the dialog is the file name (the type filter is a drop-down list).
         Dim box = all.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)

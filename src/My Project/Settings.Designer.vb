@@ -24,9 +24,9 @@ Namespace My
             End Get
         End Property
 
-        ' Where the install programs and manuals are downloaded from (this machine here).
+        ' Where the install programs and manuals are downloaded from: this machine, where scripts/env.sh serves stubs/download.
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1/EMR/InstallProgram")>
+         Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:18080")>
         Public ReadOnly Property DownloadUrl() As String
             Get
                 Return CType(Me("DownloadUrl"), String)
