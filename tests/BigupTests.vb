@@ -281,7 +281,7 @@ Public Class BigupTests
         Dim frm = Build()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "bigup-" & Guid.NewGuid().ToString("N") & ".xlsx")
         Using dlg As New Dialogs(DialogResult.OK)
-            dlg.OnDialog = Sub(f) TypeFileName(f, "건강보험공단비급여보고.xlsx", file)
+            dlg.OnDialog = Sub(f) Dialogs.TypeFileName(f, file, "건강보험공단비급여보고.xlsx")
             frm.btnExcel.PerformClick()
         End Using
         Try
@@ -300,22 +300,6 @@ Public Class BigupTests
         Finally
             If IO.File.Exists(file) Then IO.File.Delete(file)
         End Try
-    End Sub
-
-    ''' <summary>Types the file name into the save dialog, as a person would.</summary>
-    Private Shared Sub TypeFileName(f As Form, offered As String, file As String)
-        Dim all As New List(Of Control)
-        Dim walk As Action(Of Control) = Sub(c)
-                                             all.Add(c)
-                                             For Each k As Control In c.Controls
-                                                 walk(k)
-                                             Next
-                                         End Sub
-        walk(f)
-        Dim box = all.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.Text = offered)
-        If box Is Nothing Then Return
-        box.Text = file
-        CType(f.AcceptButton, Button).PerformClick()
     End Sub
 
     <Fact>
@@ -407,7 +391,7 @@ Public Class BigupTests
         ' Its Excel button writes the log as an .xls workbook.
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "bigup-" & Guid.NewGuid().ToString("N") & ".xls")
         Using dlg As New Dialogs(DialogResult.OK)
-            dlg.OnDialog = Sub(f) TypeFileName(f, "비급여보고_조회로그.xls", file)
+            dlg.OnDialog = Sub(f) Dialogs.TypeFileName(f, file, "비급여보고_조회로그.xls")
             logForm.btnExcel.PerformClick()
         End Using
         Try

@@ -38,6 +38,28 @@ Public Class Dialogs
         End While
     End Sub
 
+    ''' <summary>Every control inside c, at any depth.</summary>
+    Public Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
+        For Each x As Control In c.Controls
+            Yield x
+            For Each y In AllControls(x)
+                Yield y
+            Next
+        Next
+    End Function
+
+    ''' <summary>
+    ''' Types a file name into a file dialog, as a person would, and presses its Save or Open. The file name is the
+    ''' dialog's editable box (the type filter is a drop-down list); with offered, only a box that offers that name.
+    ''' </summary>
+    Public Shared Sub TypeFileName(dlg As Form, fileName As String, Optional offered As String = Nothing)
+        Dim box = AllControls(dlg).OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso
+            c.DropDownStyle = ComboBoxStyle.DropDown AndAlso (offered Is Nothing OrElse c.Text = offered))
+        If box Is Nothing Then Return
+        box.Text = fileName
+        CType(dlg.AcceptButton, Button).PerformClick()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         _timer.Stop()
         _timer.Dispose()

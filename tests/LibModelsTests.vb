@@ -85,7 +85,7 @@ Public Class LibModelsTests
         If IO.File.Exists(file) Then IO.File.Delete(file)
         Dim spr = Grid()
         Using dlg As New Dialogs(DialogResult.OK)
-            dlg.OnDialog = Sub(f) TypeDialogFileName(f, file)
+            dlg.OnDialog = Sub(f) Dialogs.TypeFileName(f, file, "목록.xls")
             Assert.True(SaveExcel("목록", spr, False, True, True))
         End Using
         Using fs = IO.File.OpenRead(file)
@@ -95,20 +95,6 @@ Public Class LibModelsTests
             Assert.Equal(27.0, ws.GetRow(3).GetCell(2).NumericCellValue)
         End Using
         IO.File.Delete(file)
-    End Sub
-
-    ''' <summary>Types the file name into the save dialog, as a person would.</summary>
-    Private Shared Sub TypeDialogFileName(f As Form, file As String)
-        Dim all = New List(Of Control)
-        Dim walk As Action(Of Control) = Sub(c)
-                                              all.Add(c)
-                                              For Each k As Control In c.Controls
-                                                  walk(k)
-                                              Next
-                                          End Sub
-        walk(f)
-        all.OfType(Of ComboBox)().Single(Function(c) c.Text = "목록.xls").Text = file
-        CType(f.AcceptButton, Button).PerformClick()
     End Sub
 
 End Class

@@ -286,7 +286,7 @@ Public Class MasterSettingTests
         Dim run = "Software\Microsoft\Windows\CurrentVersion\Run"
         Try
             Using d As New Dialogs(DialogResult.OK)
-                d.OnDialog = Sub(dlg) MessageTests.SaveDialogAnswer(dlg, infect)
+                d.OnDialog = Sub(dlg) Dialogs.TypeFileName(dlg, infect)
                 Raise(f.UserMS_통화매니저, "btnDownload_Click")
                 Raise(f.UserMS_실손보험청구, "btnManual_Click")
                 Raise(f.UserMS_MediTong1, "btnManual_Click")

@@ -151,7 +151,7 @@ Public Class MessageTests
             SearchPatients(f)
             f.RoptExcel.Checked = True
             Using d As New Dialogs(DialogResult.OK)
-                d.OnDialog = Sub(dlg) SaveDialogAnswer(dlg, xls)
+                d.OnDialog = Sub(dlg) Dialogs.TypeFileName(dlg, xls)
                 f.BtnOutput1.PerformClick()
             End Using
             Using fs = File.OpenRead(xls)
@@ -167,25 +167,6 @@ Public Class MessageTests
         End Try
     End Sub
 
-    ''' <summary>Fills the file name of a save dialog and presses its save button.</summary>
-    Friend Shared Sub SaveDialogAnswer(dlg As Form, fileName As String)
-        Dim all = AllControls(dlg).ToList()
-        ' The editable box of the dialog is the file name (the type filter is a drop-down list).
-        Dim box = all.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown)
-        If box Is Nothing Then Exit Sub
-        box.Text = fileName
-        all.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
-    End Sub
-
-    Private Shared Iterator Function AllControls(c As Control) As IEnumerable(Of Control)
-        For Each x As Control In c.Controls
-            Yield x
-            For Each y In AllControls(x)
-                Yield y
-            Next
-        Next
-    End Function
-
     <Fact>
     Public Sub PersonalOutput_AddressSearchFillsThePostcodeRange()
         MakePatients()
@@ -196,9 +177,9 @@ Public Class MessageTests
             f.optdoro.Checked = False
             Using d As New Dialogs(DialogResult.OK)
                 d.OnDialog = Sub(dlg)
-                                 AllControls(dlg).OfType(Of TextBox)().First().Text = "97001"
+                                 Dialogs.AllControls(dlg).OfType(Of TextBox)().First().Text = "97001"
                                  Invoke(dlg, "RunSearch")
-                                 AllControls(dlg).OfType(Of Button)().First(Function(b) b.Text = "선택").PerformClick()
+                                 Dialogs.AllControls(dlg).OfType(Of Button)().First(Function(b) b.Text = "선택").PerformClick()
                              End Sub
                 f.BtnWoo1.PerformClick()
                 f.BtnWoo2.PerformClick()

@@ -225,7 +225,7 @@ Public Class NhicCostSurveyTests
             f.cmdSeek.PerformClick()
             f.optExcel.Checked = True
             Using d As New Dialogs(DialogResult.OK)
-                d.OnDialog = Sub(dlg) MessageTests.SaveDialogAnswer(dlg, xls)
+                d.OnDialog = Sub(dlg) Dialogs.TypeFileName(dlg, xls)
                 f.cmdPrint.PerformClick()
                 Assert.Contains(d.Seen, Function(s) s.Contains("엑셀저장 작업을 완료하였습니다"))
             End Using

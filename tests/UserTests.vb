@@ -287,20 +287,6 @@ Public Class UserTests
         Assert.Equal("D", Scalar("SELECT auth_gubun FROM cs2002.authlog WHERE auth_user = 'UT_U4' AND auth_type = 'C' ORDER BY auth_auto DESC LIMIT 1"))
     End Sub
 
-    ''' <summary>Types a file name into the open dialog and presses its 열기, as the operator picks a file.</summary>
-    Private Shared Sub PickFile(f As Form, file As String)
-        Dim all As New List(Of Control)
-        Dim walk As Action(Of Control) = Sub(c)
-                                             all.Add(c)
-                                             For Each k As Control In c.Controls
-                                                 walk(k)
-                                             Next
-                                         End Sub
-        walk(f)
-        all.First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = "").Text = file
-        CType(f.AcceptButton, Button).PerformClick()
-    End Sub
-
     <Fact>
     Public Sub CertificateFileFillsIdAndDnThatSaveStores()
         AddUser("UT_UK")
@@ -308,7 +294,7 @@ Public Class UserTests
         TypeUser(frm, "UT_UK")
         ' tests/UT_UCERT.der: a DER certificate made once with openssl (serial 1A2B3C4D).
         Dim der = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "tests", "UT_UCERT.der")
-        Using d As New Dialogs(DialogResult.OK) With {.OnDialog = Sub(f) If f.Text = "인증서 가져오기" Then PickFile(f, der)}
+        Using d As New Dialogs(DialogResult.OK) With {.OnDialog = Sub(f) If f.Text = "인증서 가져오기" Then Dialogs.TypeFileName(f, der)}
             frm.cmdCert.PerformClick()
         End Using
         Assert.Equal("1A2B3C4D", frm.txtCertId.Text)
@@ -319,7 +305,7 @@ Public Class UserTests
         Dim text = IO.Path.Combine(IO.Path.GetTempPath(), "UT_UK.der")
         IO.File.WriteAllText(text, "not a certificate")
         Try
-            Using d As New Dialogs(DialogResult.OK) With {.OnDialog = Sub(f) If f.Text = "인증서 가져오기" Then PickFile(f, text)}
+            Using d As New Dialogs(DialogResult.OK) With {.OnDialog = Sub(f) If f.Text = "인증서 가져오기" Then Dialogs.TypeFileName(f, text)}
                 frm.cmdCert.PerformClick()
                 Assert.Contains(d.Seen, Function(x) x.Contains("인증서를 읽을 수 없습니다"))
             End Using
