@@ -279,7 +279,7 @@ Partial Public Class frmNhicPatientList
             ' In the header, /c centres the title, /r right-aligns the page text and /n adds blank
             ' lines under the title.
             tTitle = "/c" & tTitleF & "환자(입원) 조사표 /n /n"
-            tPage = "/r" & tPageF & "page: /pc///p"
+            tPage = "/r" & tPageF & "page: /p///pc"
             sheetV = sprIbList
         Else
             If sprWeList.Sheets(0).RowCount = 0 Then
@@ -287,7 +287,7 @@ Partial Public Class frmNhicPatientList
                 Exit Sub
             End If
             tTitle = "/c" & tTitleF & "환자(외래) 조사표 /n /n"
-            tPage = "/r" & tPageF & "page: /pc///p"
+            tPage = "/r" & tPageF & "page: /p///pc"
             sheetV = sprWeList
         End If
 
