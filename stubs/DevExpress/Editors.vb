@@ -1058,7 +1058,7 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             Dim g = e.Graphics
-            g.Clear(BackColor)
+            g.Clear(AppearanceObject.ShownBackColor(Me))
             Dim border = SystemColors.ControlDark
             If _showCaption Then
                 Dim bar As New Rectangle(0, 0, Width - 1, CaptionHeight)

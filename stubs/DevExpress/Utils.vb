@@ -168,6 +168,14 @@ Namespace DevExpress.Utils
             End If
         End Sub
 
+        ''' <summary>The colour a control shows: its own, or where that is transparent the first opaque parent's (else SystemColors.Control).</summary>
+        Friend Shared Function ShownBackColor(c As Control) As Color
+            Do While c IsNot Nothing AndAlso c.BackColor.A < 255
+                c = c.Parent
+            Loop
+            Return If(c Is Nothing, SystemColors.Control, c.BackColor)
+        End Function
+
         Friend Shared Function ToHorizontal(a As HorzAlignment) As HorizontalAlignment
             Select Case a
                 Case HorzAlignment.Center : Return HorizontalAlignment.Center
