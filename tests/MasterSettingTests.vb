@@ -56,9 +56,12 @@ Public Class MasterSettingTests
         Dim mark = "MS" & Now.ToString("HHmmssfff")
         ' One value per page, each the opposite of what the page shows now.
         Dim 진료실 = Not f.UserMS진료실.chk환자수표시안함.Checked : f.UserMS진료실.chk환자수표시안함.Checked = 진료실
-        ' The ten 초진차트 titles of the item shown first, 00 공통 (kept as they were only where it has a row of its own).
+        ' The ten 초진차트 titles of the item shown first, 00 공통: the global titles. Two other items of the combo without
+        ' titles of their own; the second is given its own row for this test.
         Dim 초진 = Function(p As UserMS_진료실) New Control() {p.txtCC, p.txtPI, p.txtPHx, p.txtSHx, p.txtFHx, p.txtROS, p.txtPLAN, p.txtSE, p.txtLAB, p.txtDIAG}
-        Dim 초진0 = If(clsBaseList.Exists("초진차트항목이름", "00"), 초진(f.UserMS진료실).Select(Function(t) t.Text).ToArray(), New String(9) {})
+        Dim 초진0 = 초진(f.UserMS진료실).Select(Function(t) t.Text).ToArray()
+        Dim 항목 = f.UserMS진료실.cmbFCJinchal.Items.Cast(Of csCombo.Item)().Select(Function(x) x.Values(0)).Skip(1).Where(Function(c) Not clsBaseList.Exists("초진차트항목이름", c)).Take(2).ToArray()
+        clsBaseList.Replace("초진차트항목이름", 항목(1), String.Join("|", Enumerable.Range(0, 10).Select(Function(i) mark & "own" & i)))
         For i = 0 To 9 : 초진(f.UserMS진료실)(i).Text = mark & i : Next
         Dim 원무과 = Not f.UserMS_원무과.chk통장수납분리표시.Checked : f.UserMS_원무과.chk통장수납분리표시.Checked = 원무과
         Dim 병동 = Not f.UserMS병동.chk병동_NDE.Checked : f.UserMS병동.chk병동_NDE.Checked = 병동
@@ -94,10 +97,17 @@ Public Class MasterSettingTests
 
         Assert.Equal(진료실, f.UserMS진료실.chk환자수표시안함.Checked)
         Assert.Equal(Enumerable.Range(0, 10).Select(Function(i) mark & i), 초진(f.UserMS진료실).Select(Function(t) t.Text))
-        ' Another item, with no titles of its own, shows the global ones.
-        f.UserMS진료실.cmbFCJinchal.SelectedIndex = 1
-        Assert.Equal(clsBaseList.Seeks("초진차트항목이름", "CC", "bl_myung"), f.UserMS진료실.txtCC.Text)
+        ' Those of 00 공통 are the global rows (no row "00"), shown for an item without titles of its own; an item with its
+        ' own keeps them.
+        Dim g = modCommon.BaseListR.초진차트H("")
+        Assert.Equal(Enumerable.Range(0, 10).Select(Function(i) mark & i), {g.CC, g.PI, g.PHx, g.SHx, g.FHx, g.ROS, g.PLAN, g.Se, g.Lab, g.Diag})
+        Assert.False(clsBaseList.Exists("초진차트항목이름", "00"))
+        csCombo.SelectedValue(f.UserMS진료실.cmbFCJinchal) = 항목(0)
+        Assert.Equal(Enumerable.Range(0, 10).Select(Function(i) mark & i), 초진(f.UserMS진료실).Select(Function(t) t.Text))
+        csCombo.SelectedValue(f.UserMS진료실.cmbFCJinchal) = 항목(1)
+        Assert.Equal(Enumerable.Range(0, 10).Select(Function(i) mark & "own" & i), 초진(f.UserMS진료실).Select(Function(t) t.Text))
         f.UserMS진료실.cmbFCJinchal.SelectedIndex = 0
+        clsBaseList.Delete("초진차트항목이름", 항목(1))
         Assert.Equal(원무과, f.UserMS_원무과.chk통장수납분리표시.Checked)
         Assert.Equal(병동, f.UserMS병동.chk병동_NDE.Checked)
         Assert.Equal(지원실, f.UserMS지원실.chk주사실.Checked)

@@ -46,10 +46,10 @@ Namespace pelnodexModCommon
     Partial Public Module modCommon
 
         ''' <summary>Fills the combo with the doctors (진찰 codes) in office on ymd, "code name" showing, the code as value:
-        ''' withCommon first adds "00 공통", selectFirst selects the first item, withStopped also lists doctors no longer in office.</summary>
+        ''' withCommon first adds "00 공통" (value "", no doctor), selectFirst selects the first item, withStopped also lists doctors no longer in office.</summary>
         Public Sub ComboSet_Doctor(cmb As ComboBox, ymd As String, withCommon As Boolean, selectFirst As Boolean, withStopped As Boolean)
             cmb.Items.Clear()
-            If withCommon Then csCombo.ItemsAdd(cmb, "00 공통", "00")
+            If withCommon Then csCombo.ItemsAdd(cmb, "00 공통", "")
             Dim where = If(withStopped, "", DoctorData.GetWhereSql_InDoctor(ymd, Nothing))
             For Each d In DoctorData.GetList("DISTINCT doctor_code AS code, doctor_myung AS myung", where & " ORDER BY doctor_code")
                 csCombo.ItemsAdd(cmb, d.code & " " & d.myung, d.code)
