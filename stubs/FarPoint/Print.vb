@@ -415,8 +415,16 @@ Namespace FarPoint.Win.Spread
                     Dim x = x0
                     For Each c In cols
                         Dim w = _sheet.Data.ColWidth(c)
-                        Dim text = If(hr = _sheet.ColHead.RowTotal - 1, _sheet.ColumnLabel(c), _sheet.ColHead.GetText(hr, c))
-                        DrawCell(g, New Rectangle(x, y, w, h), text, _sheet.ColHead.EffFont(hr, c), Color.Empty, Color.FromArgb(236, 236, 236), CellHorizontalAlignment.Center)
+                        Dim sp = _sheet.ColHead.SpanAt(hr, c)
+                        ' A span prints once over its rows and over its columns on this page, from the
+                        ' first of them, with the text of its first cell.
+                        If sp Is Nothing OrElse (sp.Row = hr AndAlso c = cols.First(Function(i) i >= sp.Col)) Then
+                            Dim c0 = If(sp Is Nothing, c, sp.Col)
+                            Dim sw = If(sp Is Nothing, w, cols.Where(Function(i) i >= c AndAlso i < sp.Col + sp.ColCount).Sum(Function(i) _sheet.Data.ColWidth(i)))
+                            Dim sh = If(sp Is Nothing, h, Enumerable.Range(hr, Math.Min(sp.RowCount, _sheet.ColHead.RowTotal - hr)).Where(Function(i) _sheet.ColHead.RowShown(i)).Sum(Function(i) _sheet.ColHead.RowHeight(i)))
+                            Dim text = If(hr = _sheet.ColHead.RowTotal - 1, _sheet.ColumnLabel(c0), _sheet.ColHead.GetText(hr, c0))
+                            DrawCell(g, New Rectangle(x, y, sw, sh), text, _sheet.ColHead.EffFont(hr, c0), Color.Empty, Color.FromArgb(236, 236, 236), CellHorizontalAlignment.Center)
+                        End If
                         x += w
                     Next
                     y += h
