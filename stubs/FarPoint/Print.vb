@@ -150,6 +150,13 @@ Namespace FarPoint.Win.Spread
                 AddHandler doc.BeginPrint, AddressOf p.OnBeginPrint
                 AddHandler doc.PrintPage, AddressOf p.OnPrintPage
                 AddHandler doc.EndPrint, AddressOf p.OnEndPrint
+                ' Mono's preview draws every page on an upright sheet of the paper size: a landscape
+                ' page gets the sheet turned instead, so that the preview shows it as it prints.
+                AddHandler doc.QueryPageSettings, Sub(s, e)
+                                                      If Not e.PageSettings.Landscape OrElse Not doc.PrintController.IsPreview Then Return
+                                                      e.PageSettings.PaperSize = New PaperSize(e.PageSettings.PaperSize.PaperName, e.PageSettings.PaperSize.Height, e.PageSettings.PaperSize.Width)
+                                                      e.PageSettings.Landscape = False
+                                                  End Sub
                 If p._info.ShowPrintDialog Then
                     Using dlg As New PrintDialog() With {.Document = doc, .UseEXDialog = True}
                         If dlg.ShowDialog() <> DialogResult.OK Then Return
