@@ -475,7 +475,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Sub OnPaint(pevent As PaintEventArgs)
             If InRadioGroup OrElse _properties.CheckBoxOptions.Style = CheckBoxStyle.SvgRadioButton1 Then
                 ' Radio-style check edits show a round glyph.
-                pevent.Graphics.Clear(If(BackColor.A = 255, BackColor, If(Parent IsNot Nothing, Parent.BackColor, SystemColors.Control)))
+                pevent.Graphics.Clear(AppearanceObject.ShownBackColor(Me))
                 Dim glyph = RadioButtonRenderer.GetGlyphSize(pevent.Graphics, VisualStyles.RadioButtonState.CheckedNormal)
                 Dim top = (Height - glyph.Height) \ 2
                 RadioButtonRenderer.DrawRadioButton(pevent.Graphics, New Point(0, top),
