@@ -9,6 +9,7 @@ Public Class FindTab
     Private _tabItems As New List(Of DevComponents.DotNetBar.TabItem)
     Private _Controls As New List(Of Windows.Forms.Control)
     Private _findTab As FindTab
+    Private ReadOnly _nestedFindTabs As New Dictionary(Of DevComponents.DotNetBar.TabControl, FindTab)
     Public Property SearchKey As New SearchKey
     Public Sub New(tab As DevComponents.DotNetBar.TabControl)
         For Each tabItem As DevComponents.DotNetBar.TabItem In tab.Tabs
@@ -82,7 +83,13 @@ Public Class FindTab
             Dim usernControlTab As DevComponents.DotNetBar.TabControl = Me.tab.Tabs(nextIndex).AttachedControl.Controls.OfType(Of DevComponents.DotNetBar.TabControl)().First()
 
             ' Each nested FindTab subscribes to its own tab control's SelectedTabChanged event.
-            _findTab = New FindTab(usernControlTab)
+            If Not _nestedFindTabs.TryGetValue(usernControlTab, _findTab) Then
+                _findTab = New FindTab(usernControlTab)
+                _nestedFindTabs.Add(usernControlTab, _findTab)
+            Else
+                _findTab.SearchKey = New SearchKey
+                _findTab._findTab = Nothing
+            End If
             _findTab.FindText(text, comboIndex)
 
             If _findTab.SearchKey.Success Then
@@ -265,7 +272,7 @@ Public Class MSLib
         ListLoad_Spread_FromList(sv, list)
     End Sub
     Public Shared Sub SpreadClear(sv As FarPoint.Win.Spread.SheetView)
-        sv.ClearRange(0, 0, sv.RowCount - 1, 1, True)
+        sv.ClearRange(0, 0, sv.RowCount, 1, True)
     End Sub
     Public Shared Sub SaveCheckBox(chkBox As Object, Code As String, Myung As String)
         ' Late-bound, so any object with a Checked property is accepted.
