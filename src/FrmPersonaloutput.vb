@@ -704,12 +704,17 @@ End1:
 
             'Spread에 데이터가 있는지 체크
             With sprList.Sheets.Item(0)
+                Dim hasData As Boolean = False
                 For i As Integer = 0 To .RowCount - 1
-                    If .Cells(0, 0).Value = 0 Then
-                        MsgBox("검색된 인적사항 데이터가 없습니다.")
-                        Exit Sub
+                    If Trim(.Cells(i, 4).Value & "") <> "" Then
+                        hasData = True
+                        Exit For
                     End If
                 Next
+                If hasData = False Then
+                    MsgBox("검색된 인적사항 데이터가 없습니다.")
+                    Exit Sub
+                End If
                 If sprList.GetRowViewportCount > 0 Then
                     export2XLS(Me.sprList)
                 End If
