@@ -14,7 +14,7 @@ Public Class Jyyjrepository
         Tbl = Db & ".jy" & ym
         sql = String.Format(" SELECT COUNT(DISTINCT jy_ymd) AS cnt FROM  {0} AS jy, {1}.yj
     WHERE jy_yscode = ys_code 
-    And jy_saup = '{2} ' 
+    And jy_saup = '{2}' 
     And jy_weibgu = '{3}' 
     And jy_chart = '{4}' 
     And jy_ymd >= '{5}' 
