@@ -412,7 +412,7 @@ Public Class LabDatesYnControl
                 Dim spr_row As Integer
                 spr_row = spreadRowSeek(.Ymd)
 
-                If spr_row >= 0 Then
+                If spr_row >= 0 AndAlso spr_row <= 5 Then
                     pelnodexModComSpread.CellX(Sv, spr_row, "실시여부").Value = True
 
                     Select Case UCase(labName)
