@@ -203,6 +203,7 @@ Public Module ModOptEvaluation
         cmbObj.Properties.Items.Clear()
         cmbObj.EditValue = Nothing
         cmbObj.Text = cmbText
+        If Trim(Eymd) = "" Then Eymd = Symd
         Dim sql As String = " SELECT doctor_code, doctor_name FROM doctor "
         sql += " WHERE doctor_ymd <= @Eymd "
         sql += " AND ( doctor_jungji = '' OR ( doctor_jungji <> '' AND doctor_jungji > @Symd )) "
