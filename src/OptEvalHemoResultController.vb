@@ -64,7 +64,7 @@ Public Class OptEvalHemoResultController
                      End If
                   End If
 
-                  If LabResultLoad(labCode, labName, Ym, Fymd, Lymd, chTbl, laTbl) Then
+                  If LabResultLoad(labCode, labName, Ym, Fymd.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture), Lymd.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture), chTbl, laTbl) Then
                      rtBool = True
                   End If
                End If
@@ -80,8 +80,7 @@ Public Class OptEvalHemoResultController
                                     ByVal Ym As String, ByVal Fymd As String, ByVal Lymd As String, ByVal chTbl As String, ByVal laTbl As String) As Boolean
       Dim lrR As New LabResultRecord
       Dim DelResultDate As String = ""
-      ' The Date values turn into strings here. Removing dashes gives yyyyMMdd only when the
-      ' date converts in a yyyy-MM-dd form.
+      ' The dates come as yyyy-MM-dd; removing the dashes gives yyyyMMdd.
       Dim FsDate As String = Replace(Fymd, "-", "")
       Dim LsDate As String = Replace(Lymd, "-", "")
 
