@@ -466,7 +466,7 @@ Partial Public Class UserMS_진료실
                 End If
             Else
                 ' Moving down stops at the last item.
-                If .SelectedIndex < .ItemCount - 1 Then 'DOWN은 마지막목록이 아닐때만 실행
+                If .SelectedIndex >= 0 AndAlso .SelectedIndex < .ItemCount - 1 Then 'DOWN은 마지막목록이 아닐때만 실행
                     resultword = arr(.SelectedIndex + 1)
                     selectword = arr(.SelectedIndex)
 
