@@ -80,7 +80,9 @@ Public Class UserMS_공통항목
             clsBaseList.Replace("병동표시설정", cIndex.ToString())
         End If
 
-        BaseListData.환자특정정보.현재입원일자기준 = If(chk환자특정정보현재입원자기준.Checked, "1", "0")
+        If WSREC.환자특정정보사용여부 = True Then
+            BaseListData.환자특정정보.현재입원일자기준 = If(chk환자특정정보현재입원자기준.Checked, "1", "0")
+        End If
         BaseListData.식이표시.마지막식이자동입력 = If(Chk마지막식이자동입력.Checked, "1", "0")
 
         KichoGumsaSetSave()
@@ -105,8 +107,11 @@ Public Class UserMS_공통항목
                 dia.RestoreDirectory = True
 
                 If dia.ShowDialog() = DialogResult.OK Then
-                    Dim icon As Icon = New Icon(dia.FileName)
-                    pbIcon.Image = icon.ToBitmap()
+                    Using icon As Icon = New Icon(dia.FileName)
+                        Dim oldImage = pbIcon.Image
+                        pbIcon.Image = icon.ToBitmap()
+                        If oldImage IsNot Nothing Then oldImage.Dispose()
+                    End Using
                 End If
             End Using
 
