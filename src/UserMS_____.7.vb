@@ -183,8 +183,9 @@ Public Class UserMS_음성호출
         Dim sheet As SheetView = sprVoiceCall.Sheets(0)
 
         If e.Button = MouseButtons.Right AndAlso sheet.RowCount <> 0 Then
-            ' Deletion acts on the current active row, not necessarily the right-clicked one.
-            sheet.SetActiveCell(sheet.ActiveRowIndex, sheet.ActiveColumnIndex)
+            ' The right-clicked cell becomes active, so deletion acts on that row. A column header
+            ' keeps the active row.
+            If Not e.ColumnHeader Then sheet.SetActiveCell(e.Row, e.Column)
             ContextMenuStrip1.Show(Cursor.Position)
 
         End If
