@@ -255,14 +255,15 @@ Public Class UserMS_공통서식 : Implements IMasterSetting
     ''' Values are unique because codes come from GROUP BY mff_code.
     ''' </summary>
     Private Sub BtnUpDown(Up As Boolean)
-        Dim tf As Boolean
         Dim UseCFCnt As Integer = 0
         Dim newList As New List(Of String)
         Dim oldList As New List(Of String)
+        Dim checkedList As New List(Of String)
 
         With ChkListBox
             For i As Integer = 0 To .ItemCount - 1
                 newList.Add(.Items(i).Value)
+                If .Items(i).CheckState = CheckState.Checked Then checkedList.Add(.Items(i).Value)
             Next
 
             If Up = True Then
@@ -278,8 +279,8 @@ Public Class UserMS_공통서식 : Implements IMasterSetting
                             oldList.Add(newList(j))
                         End If
                     Next
-                    ' Clearing drops all check marks. They are reapplied below from the saved
-                    ' settings in BaseListR.
+                    ' Clearing drops all check marks. They are reapplied below from the check
+                    ' marks held before the move.
                     .Items.Clear()
                     For k As Integer = 0 To oldList.Count - 1
                         .Items.Add(oldList(k))
@@ -312,33 +313,17 @@ Public Class UserMS_공통서식 : Implements IMasterSetting
                 End If
             End If
         End With
-        If Not BaseListR.공통서식사용여부.cfAddForm Is Nothing Then
-            For i As Integer = 0 To BaseListR.공통서식사용여부.cfAddForm.Count - 1
-                For idx As Integer = 0 To ChkListBox.ItemCount - 1
-                    Dim FormID As String = BaseListR.공통서식사용여부.cfAddForm(i)
-
-                    If BaseListR.공통서식사용여부.cfAddUse(i) = "1" Then
-                        tf = True
-                    Else
-                        tf = False
-                    End If
-
-                    Dim splitdata() As String
-                    splitdata = Split(ChkListBox.Items(idx).Value, " - ")
-
-                    If FormID = splitdata(1) And tf = True Then
-                        ChkListBox.Items(idx).CheckState = CheckState.Checked
-                        UseCFCnt += 1
-                        Exit For
-                    End If
-                Next
-            Next
-
-            If ChkListBox.ItemCount = UseCFCnt Then
-                chkAdCfAll.Checked = True
-            Else
-                chkAdCfAll.Checked = False
+        For idx As Integer = 0 To ChkListBox.ItemCount - 1
+            If checkedList.Contains(ChkListBox.Items(idx).Value) Then
+                ChkListBox.Items(idx).CheckState = CheckState.Checked
+                UseCFCnt += 1
             End If
+        Next
+
+        If ChkListBox.ItemCount = UseCFCnt Then
+            chkAdCfAll.Checked = True
+        Else
+            chkAdCfAll.Checked = False
         End If
     End Sub
     Private Sub ChkListBox_ItemCheck(sender As Object, e As DevExpress.XtraEditors.Controls.ItemCheckEventArgs) Handles ChkListBox.ItemCheck
