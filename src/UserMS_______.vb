@@ -307,7 +307,7 @@ Public Class UserMS_실손보험청구
         If txtSocketPort.Text = "" Then
             SocketPort = Val(txtSocketPort.Text)
         Else
-            SocketPort = txtSocketPort.Text
+            SocketPort = Val(txtSocketPort.Text)
         End If
         ' The order of these tests matters. Direct is tested before the with-button cases, and its
         ' handler always clears the button option, so code 3 never carries the button.
