@@ -292,7 +292,7 @@ Public Class UserMS_약봉지커스텀출력
     Private Sub LoadData()
         Clear()
 
-        Dim mdl = BaseListData.GetModel("bl_etc1, bl_etc2, bl_etc3, bl_etc4, bl_etc5" _
+        Dim mdl = BaseListData.GetModel("bl_myung, bl_etc1, bl_etc2, bl_etc3, bl_etc4, bl_etc5" _
                                        , "AND bl_gubun = 'CustomYakBongTuPrint'")
         Dim XY_Attr As String = mdl.etc1?.Trim
         Dim Setting As String = mdl.etc2?.Trim
@@ -324,8 +324,8 @@ Public Class UserMS_약봉지커스텀출력
             txtLineCnt.Text = addCnt
         End If
 
-        If addPrint = "1" Then
-            chkAddPrint.Checked = True
+        If addPrint = "0" Then
+            chkAddPrint.Checked = False
         Else
             chkAddPrint.Checked = True
         End If
