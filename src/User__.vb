@@ -215,6 +215,7 @@ AND auth_procode = @mrfCode "
         If WSREC.Setup153 = "N" Then Exit Sub
         If sprList.ActiveSheet.GetLastNonEmptyRow(NonEmptyItemFlag.Data) = -1 Then
             Delete()
+            _DelUser.Clear()
             Exit Sub
         End If
         If Trim(Me.uID) = "" Then Exit Sub
@@ -426,7 +427,7 @@ auth_inuser, auth_etc1, auth_etc2, auth_etc3, auth_gubun
         Catch ex As Exception
             ErrLog2(sql, True)
         End Try
-        If rs.Rows.Count = 0 Then Return 0
+        If rs Is Nothing OrElse rs.Rows.Count = 0 Then Return 0
         maxSeqSeek = rs.Rows(0)!maxseq
         rs = Nothing
     End Function
@@ -558,7 +559,7 @@ auth_inuser, auth_etc1, auth_etc2, auth_etc3, auth_gubun
         Catch ex As Exception
             ErrLog2(sql, True)
         End Try
-        If rs.Rows.Count = 0 Then Return False
+        If rs Is Nothing OrElse rs.Rows.Count = 0 Then Return False
         Return True
     End Function
 
