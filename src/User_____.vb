@@ -239,7 +239,7 @@ NextPhase: Next i
 
         Catch ex As Exception
             modCommon.ErrLog2(sql, True)
-
+            Return False
         End Try
         ' When the user has no live forms, this returns False and leaves the grid as it was.
         ' Callers that need an empty grid must call UserClear.
@@ -255,6 +255,7 @@ NextPhase: Next i
         Dim Chk5 As String
 
         UserFormsLoad = True
+        Sv.RowCount = 0
         Sv.RowCount = rs.Rows.Count
 
         For Each Row As DataRow In rs.Rows
@@ -324,6 +325,7 @@ NextPhase: Next i
 
         Catch ex As Exception
             modCommon.ErrLog("csp제증명", "mod제증명.ktSeek()", sql, True)
+            Return ""
 
         End Try
         If rs.Rows.Count = 0 Then
@@ -379,6 +381,7 @@ NextPhase: Next i
             rs = modCommon.My_SELECT(myCon, sql, WSREC.DBDir)
         Catch ex As Exception
             modCommon.ErrLog2(sql, True)
+            Return False
         End Try
         If rs.Rows.Count = 0 Then
             UserExist = False
@@ -849,7 +852,7 @@ nexterTab:
                 If ReMove Then
                     ' Rows removed here leave no hidden row behind, so UsersSave does not withdraw
                     ' those forms.
-                    Sv.RemoveRows(Sv.ActiveRowIndex, 1)
+                    Sv.RemoveRows(sRow, 1)
                 Else
                     Dim lastNum As Integer = GetTrueLastData()
                     Sv.Rows(sRow).Visible = False
@@ -992,7 +995,7 @@ nexterTab:
                 Sql = Sql & " auth_etc1, auth_etc2, auth_etc3, auth_gubun)  "
                 Sql = Sql & " VALUES ( "
                 Sql = Sql & " '0', '" & SqlText(buCode) & "', '" & SqlText(Code) & "', '" & SqlText(Form) & "', " & mSeq & ", '" & Auths(1) & "', '" & Auths(2) & "', '" & Auths(3) & "', "
-                Sql = Sql & " '" & Auths(4) & "', '" & Auths(5) & "', '" & SqlText(mUsrR.ID) & "', '', '', '','C') "
+                Sql = Sql & " '" & Auths(4) & "', '" & Auths(5) & "', '" & SqlText(mUsrR.ID) & "', '', '', '','" & SqlText(gubun) & "') "
 
                 modCommon.My_EXECUTE(myCon, Sql, WSREC.DBDir)
 
