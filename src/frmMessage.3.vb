@@ -40,7 +40,6 @@ Partial Public Class frmMessage
                 ' An empty check cell holds Nothing, which converts to False, so only explicitly
                 ' checked rows are sent.
                 If .Cells(Index, 0).Value <> False Then
-                    nowExecNo = nowExecNo + 1
                     ' The ID tab (sheet 0) keeps the ID in column 2 and the name in column 3. The
                     ' other sheet has them the other way round.
                     If SheetIdx = CDbl("0") Then
@@ -52,6 +51,7 @@ Partial Public Class frmMessage
                         If Trim(inID) = "" Then Continue For
                         inNames = Trim(.Cells(Index, 2).Text)
                     End If
+                    nowExecNo = nowExecNo + 1
 
                     If Trim(outNames) = "" Then
                         outNames = inID
