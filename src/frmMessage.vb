@@ -61,5 +61,5 @@ Partial Public Class frmMessage
     ''' Win32 timer from winmm giving milliseconds since Windows started. The count wraps to zero
     ''' about every 49.7 days, so only the difference between two close readings is meaningful.
     ''' </summary>
-    Private Declare Function timeGetTime Lib "winmm.dll" () As Long
+    Private Declare Function timeGetTime Lib "winmm.dll" () As UInteger
 End Class
