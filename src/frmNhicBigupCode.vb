@@ -154,6 +154,8 @@ NextRow:
     End Function
 
     Private Sub buttonEnabled(nEnabled As Boolean)
+        btnSeek.Enabled = nEnabled
+        btnExit.Enabled = nEnabled
         btnSave.Enabled = nEnabled
         btnPrint.Enabled = nEnabled
         btnExcel.Enabled = nEnabled
