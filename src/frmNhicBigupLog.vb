@@ -43,6 +43,7 @@ Public Class frmNhicBigupLog
     Private Sub buttonEnabled(ByVal nEnabled As Boolean)
         btnPrint.Enabled = nEnabled
         btnExcel.Enabled = nEnabled
+        btnSeek.Enabled = nEnabled
         cmbSaup.Enabled = nEnabled
         '
         dtpYm.Enabled = nEnabled
