@@ -97,14 +97,6 @@ Partial Public Class frmNhicBigupUpload
             Return False
         End If
 
-        ' Counts each ysCode once per month, yoyangKiho and YH; a code already stored does not
-        ' raise the counters.
-        If nblCodeExist(onblR.Ym, onblR.yoyangKiho, onblR.YH, onblR.ysCode) = False Then
-            codeCountAdding()
-            nlogR.bigupCodeCount += 1
-        End If
-
-
         If Trim(onblR.Weibgu) = "1" Then
             If ibwonCheck(onblR.Chart, onblR.Ymd, onblR.Ibymd, onblR.Teymd, onblR.Startymd, onblR.Endymd, onblR.highRisk, tHanbang) = False Then
                 Return False
@@ -162,6 +154,13 @@ Partial Public Class frmNhicBigupUpload
             onblR.sEymd = onblR.Ymd
             onblR.ibDays = 0
             onblR.Inymd = onblR.Ymd
+        End If
+
+        ' Counts each ysCode once per month, yoyangKiho and YH; a code already stored does not
+        ' raise the counters.
+        If nblCodeExist(onblR.Ym, onblR.yoyangKiho, onblR.YH, onblR.ysCode) = False Then
+            codeCountAdding()
+            nlogR.bigupCodeCount += 1
         End If
 
         '비급여단가계산
