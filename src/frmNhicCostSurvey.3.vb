@@ -59,18 +59,20 @@ Partial Public Class frmNhicCostSurvey
 
         '연령 및 본인부담율 작성.
         Dim rtn As Boolean
-        rtn = nhicCalculate(SR)
+        Try
+            rtn = nhicCalculate(SR)
+        Finally
+            ' The helper is disposed whatever nhicCalculate returned, before any display.
+            Call SR.clsYongsu.billNhicDispose()
+            SR.clsYongsu = Nothing
 
-        ' The helper is disposed whatever nhicCalculate returned, before any display.
-        Call SR.clsYongsu.billNhicDispose()
-        SR.clsYongsu = Nothing
+            If rtn = True Then
+                nhicDisplayStart()
+            End If
 
-        If rtn = True Then
-            nhicDisplayStart()
-        End If
-
-        Call buttonEnabled(True)
-        LogoutTimerMessageList.Remove(msg)
+            Call buttonEnabled(True)
+            LogoutTimerMessageList.Remove(msg)
+        End Try
 
         ' This message appears only after the controls are re-enabled and the progress message is
         ' removed, so a failed run shows nothing here.
@@ -294,8 +296,8 @@ Partial Public Class frmNhicCostSurvey
 
         For i = 0 To UBound(spLine)
             CodeSp = Split(spLine(i), vbTab)
-            ' Lines with fewer than 21 tab fields are skipped without notice.
-            If UBound(CodeSp) >= 20 Then
+            ' Lines with fewer than 30 tab fields are skipped without notice.
+            If UBound(CodeSp) >= 29 Then
                 slLineR.Initialize()
                 slLineR.inKey = ""
                 slLineR.ysCode = Trim(CodeSp(1))       '연산표코드
