@@ -271,7 +271,8 @@ Partial Public Class frmNhicCostSurvey
         If dt.Rows.Count < 1 Then
             Return 0
         Else
-            ' If several rows match, only the first one's nl_auto is used.
+            ' If several rows match, only the first one's nl_auto and nl_ilyun are used.
+            Ilyun = dt.Rows(0)("nl_ilyun")
             Return dt.Rows(0)("nl_auto")
         End If
     End Function
