@@ -234,8 +234,7 @@ Partial Public Class frmNhicCostSurvey
         nRec = comDt.Rows.Count
         Dim wRec As Integer = 0
 
-        ' Each row overwrites wasCalculate, so the return value reflects the last chart processed,
-        ' not any earlier one.
+        ' Once any chart calculates, wasCalculate stays True for the rest of the run.
         For Each comRow As DataRow In comDt.Rows
             ' Lets the label and progress bar repaint between rows of a long loop.
             Application.DoEvents()
@@ -254,7 +253,7 @@ Partial Public Class frmNhicCostSurvey
             Dim Suname As String = Trim(comRow!jr_suname & "")
             lblInfo.Text = "외래데이터 집계중(" & wRec & "/" & nRec & ") 차트번호:" & Chart & " 수진자명:" & Suname & " 진료일자:" & Format(Val(Ymd), "0000년 00월 00일")
 
-            wasCalculate = wereChartCalculate(selR, Saup, Weibgu, Chart, Yuhyung, Ymd, Jinchal, Hanbang)
+            If wereChartCalculate(selR, Saup, Weibgu, Chart, Yuhyung, Ymd, Jinchal, Hanbang) = True Then wasCalculate = True
 
             ' Percentage assigned to an Integer property with rounding, e.g. 1 of 3 rows gives
             ' 33.33, shown as 33. The last row always gives 100.
@@ -332,7 +331,7 @@ Partial Public Class frmNhicCostSurvey
 
             lblInfo.Text = "입원데이터 집계중(" & wRec & "/" & nRec & ")   차트번호:" & Chart & "   수진자명:" & Suname & "   입원일자:" & Format(Val(Ymd), "0000년 00월 00일") & "   퇴원일자:" & Format(Val(Teymd), "0000년 00월 00일")
 
-            ' Unlike the outpatient loop, this result is sticky: one successful chart makes the
+            ' As in the outpatient loop, the result is sticky: one successful chart makes the
             ' whole run return True.
             If ibwonChartCalculate(selR, Saup, Weibgu, Chart, Yuhyung, Ymd, Teymd, Jinchal, Drg, Sanggubun) = True Then Calculate = True
 
@@ -513,13 +512,16 @@ Partial Public Class frmNhicCostSurvey
         Dim printFile As String = Application.StartupPath & "\nhicost\" & Filename & ".txt"
 
         ' Always writes sheet 0, whatever nSheet was passed.
-        Call textPrintFromSpread(0, printFile)
+        If Not textPrintFromSpread(0, printFile) Then
+            MsgBox("파일저장 작업이 실패하였습니다.!!", vbInformation, "샘플 시스템")
+            Exit Sub
+        End If
 
         MsgBox("파일저장 작업을 완료하였습니다.!!" & vbCrLf & vbCrLf & "저장위치:" & printFile, vbInformation, "샘플 시스템")
     End Sub
 
     Private Function textPrintFromSpread(nSheet As Integer, textFile As String) As Boolean
-        Dim oStreamWriter As StreamWriter
+        Dim oStreamWriter As StreamWriter = Nothing
         Dim lCount As Long
         Dim strLine As String
 
@@ -542,6 +544,8 @@ Partial Public Class frmNhicCostSurvey
             Return True
         Catch ex As Exception
             Return False
+        Finally
+            If oStreamWriter IsNot Nothing Then oStreamWriter.Close()
         End Try
     End Function
 
