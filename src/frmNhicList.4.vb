@@ -307,18 +307,24 @@ Partial Public Class frmNhicList
             ' The same string is removed afterwards.
             LogoutTimerMessageList.Add(nMsg)
 
-            Dim nRtn As Boolean = nhicCalculate(sRec)
-            .clsYongsu.billNhicDispose()
-            .clsYongsu = Nothing
+            Dim nRtn As Boolean = False
+            Try
+                Try
+                    nRtn = nhicCalculate(sRec)
+                Finally
+                    .clsYongsu.billNhicDispose()
+                    .clsYongsu = Nothing
+                End Try
 
-            ' The display runs only when the calculation returned True.
-            If nRtn = True Then Call nhicDisplayStart()
-
-            LogoutTimerMessageList.Remove(nMsg)
-            ' The completion message appears only on success. The controls are re-enabled in both
-            ' cases.
+                ' The display runs only when the calculation returned True.
+                If nRtn = True Then Call nhicDisplayStart()
+            Finally
+                LogoutTimerMessageList.Remove(nMsg)
+                ' The controls are re-enabled in every case.
+                Call buttonEnabled(True)
+            End Try
+            ' The completion message appears only on success.
             If nRtn = True Then MsgBox("건강보험 진료비실태조사 조회가 완료되었습니다.!!", MsgBoxStyle.OkOnly)
-            Call buttonEnabled(True)
             Return nRtn
         End With
     End Function
