@@ -22,9 +22,9 @@ Partial Public Class frmNhicList
         str = Split(slbLine, vbCrLf)
         For i = 0 To UBound(str)
             Sl = Split(str(i), vbTab)
-            ' Lines with fewer than 21 tab fields are skipped. This includes the empty piece after
+            ' Lines with fewer than 30 tab fields are skipped. This includes the empty piece after
             ' a trailing CRLF.
-            If UBound(Sl) < 20 Then Continue For
+            If UBound(Sl) < 29 Then Continue For
             RR.Initialize()
             RR.inKey = ""
             RR.ysCode = Trim(Sl(1))
