@@ -294,7 +294,7 @@ Partial Public Class frmNhicList
             Suname = Trim(Item("jr_suname") & "")
 
             lblInfo.Text = "외래데이터 집계중(" & curRec & "/" & totRec & ") 차트번호:" & nChart & " 수진자명:" & Suname & " 진료일자:" & Format(Val(nYmd), "0000년 00월 00일")
-            Were = wereChartCalculate(selR, Saup, nWeibgu, nChart, nYuhyung, nYmd, nJinchal, Hanbang)
+            If wereChartCalculate(selR, Saup, nWeibgu, nChart, nYuhyung, nYmd, nJinchal, Hanbang) = True Then Were = True
             ' 1 of 3 rows gives 33.33, which the bar stores as 33.
             barMain.Value = curRec / totRec * 100
             barMain.Text = barMain.Value & " %"
@@ -405,6 +405,7 @@ Partial Public Class frmNhicList
 
             Case Else
                 MsgBox("병원종별구분을 선택하세요.!!", MsgBoxStyle.Information, "예 시 정 보 (주)")
+                Exit Sub
 
         End Select
 
