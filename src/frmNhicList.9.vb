@@ -27,17 +27,21 @@ Partial Public Class frmNhicList
         Else
             Dim fileName2 As String = System.Windows.Forms.Application.StartupPath + "\nhiclist\" & nlFileName & "_세부.txt"
             ' The detail file always comes from sheet 2, whatever sheet was passed in. It is
-            ' written only after the main file saved, and its own success is not checked, so the
-            ' completion message can appear even if this second save fails.
-            Call textPrintFromSpread(2, fileName2)
-            MsgBox("파일저장 작업을 완료하였습니다.!!" + vbCrLf & vbCrLf & "저장위치:" & fileName, vbInformation + vbOKOnly, "가 람 정 보 (주)")
+            ' written only after the main file saved, and if this second save fails the failure
+            ' message is shown instead of the completion message.
+            If textPrintFromSpread(2, fileName2) = False Then
+                MsgBox("파일저장 작업이 실패하였습니다.!!", vbInformation + vbOKOnly, "가 람 정 보 (주)")
+            Else
+                MsgBox("파일저장 작업을 완료하였습니다.!!" + vbCrLf & vbCrLf & "저장위치:" & fileName, vbInformation + vbOKOnly, "가 람 정 보 (주)")
+            End If
         End If
     End Sub
     Private Function textPrintFromSpread(nSheet As Integer, textFile As String) As Boolean
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
             ' False means truncate, so an existing file of the same name is replaced rather than
             ' appended to. Text is written in the Korean ks_c_5601-1987 code page, not UTF-8.
-            Dim sw As New System.IO.StreamWriter(textFile, False, System.Text.Encoding.GetEncoding("ks_c_5601-1987"))
+            sw = New System.IO.StreamWriter(textFile, False, System.Text.Encoding.GetEncoding("ks_c_5601-1987"))
             With sprNhicList.Sheets(nSheet)
                 ' Rows run from 0 through the last row holding data. A blank row in between still
                 ' produces a line, so line positions in the file match sheet rows.
@@ -52,6 +56,7 @@ Partial Public Class frmNhicList
             Return True
 
         Catch ex As Exception
+            If sw IsNot Nothing Then sw.Close()
             Return False
 
         End Try
