@@ -10,7 +10,7 @@ Partial Public Class frmNhicPatientList
         SpreadSetCursor(Me)
         SaupComboAdd(cmbSaup)
         ' Index 0 is "00 전체사업자" when several registrations exist, otherwise the only registration.
-        cmbSaup.SelectedIndex = 0
+        If cmbSaup.Items.Count > 0 Then cmbSaup.SelectedIndex = 0
 
         ' Defaults the range to the fixed month-day pair of the previous calendar year; the year
         ' is padded to four digits before being joined to the date text.
