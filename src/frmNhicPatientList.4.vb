@@ -46,9 +46,11 @@ Partial Public Class frmNhicPatientList
 
         Else
 
-            ' The summary table for the chosen patient type is dropped and rebuilt here, before
-            ' any existence check or delete below.
-            Call nhicTableCreate(sWeibgu)
+            ' The summary table for the chosen patient type is created here only when it does not
+            ' exist yet, before any existence check or delete below.
+            If Not TableExist(myCon, "", WSREC.DBDir, If(Trim(sWeibgu) = "1", "inhiclist", "wnhiclist"), False) Then
+                Call nhicTableCreate(sWeibgu)
+            End If
             pnlTop.Enabled = False
 
             sYoyangNo = ""
@@ -145,8 +147,8 @@ Partial Public Class frmNhicPatientList
             End If
 
 
-            sSymd = Replace(dtpSym.Value, "-", "")
-            sEymd = Replace(dtpEym.Value, "-", "")
+            sSymd = Format(dtpSym.Value, "yyyyMMdd")
+            sEymd = Format(dtpEym.Value, "yyyyMMdd")
 
             If Trim(sSymd) > Trim(sEymd) Then
 
@@ -196,6 +198,7 @@ Partial Public Class frmNhicPatientList
 
         Catch ex As Exception
 
+            Msg(ex.Message, MessageBoxButtons.OK, 1, "")
             pnlTop.Enabled = True
 
         End Try
@@ -225,8 +228,8 @@ Partial Public Class frmNhicPatientList
         End If
 
 
-        sSymd = Replace(dtpSym.Value, "-", "")
-        sEymd = Replace(dtpEym.Value, "-", "")
+        sSymd = Format(dtpSym.Value, "yyyyMMdd")
+        sEymd = Format(dtpEym.Value, "yyyyMMdd")
 
         If Trim(sSymd) > Trim(sEymd) Then
 
