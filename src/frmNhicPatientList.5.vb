@@ -168,6 +168,7 @@ Partial Public Class frmNhicPatientList
 
                             .Sanghae = ""
                             .Bigo = ""
+                            .hosType = Trim(hosType)
 
                             '구분 : 1) 입원(신규)  2) 입원(연속)  3) 재원  4) 퇴원  5) 취소
                             Select Case Trim(.Yuhyung)
