@@ -162,6 +162,7 @@ Partial Public Class frmNhicPatientList
     ''' to D or O plus Yoyangno plus .txt in nhiclist under the startup folder.
     ''' </summary>
     Private Sub TextPrint(ByVal Saup As String, ByVal Weibgu As String, ByVal Symd As String, ByVal Eymd As String)
+        Dim sw As System.IO.StreamWriter = Nothing
         Try
             ' A blank, non-numeric or zero business code falls back to "01", so WKSREC is never
             ' indexed below 1.
@@ -177,7 +178,7 @@ Partial Public Class frmNhicPatientList
                 FileN = FreeFile()
                 ' Output mode replaces any earlier file of the same name. A missing nhiclist
                 ' folder makes the open throw, which ends in the cancel message.
-                Dim sw As New System.IO.StreamWriter(fName, False, System.Text.Encoding.GetEncoding("ks_c_5601-1987"))
+                sw = New System.IO.StreamWriter(fName, False, System.Text.Encoding.GetEncoding("ks_c_5601-1987"))
                 With sprIbList.Sheets(0)
                     For i = 0 To .RowCount - 1
                         OutRec = ""
@@ -191,7 +192,7 @@ Partial Public Class frmNhicPatientList
             Else
                 fName = ListDir & "\O" & WKSREC(CInt(Saup)).Yoyangno & ".txt"
                 FileN = FreeFile()
-                Dim sw As New System.IO.StreamWriter(fName, False, System.Text.Encoding.GetEncoding("ks_c_5601-1987"))
+                sw = New System.IO.StreamWriter(fName, False, System.Text.Encoding.GetEncoding("ks_c_5601-1987"))
                 With sprWeList.Sheets(0)
                     For i = 0 To .RowCount - 1
                         OutRec = ""
@@ -205,6 +206,7 @@ Partial Public Class frmNhicPatientList
             Msg(ListDir & "에 저장되었습니다.")
 
         Catch E As Exception
+            If sw IsNot Nothing Then sw.Close()
             Msg("저장이 취소되었습니다.")
             Exit Sub
         End Try
