@@ -123,8 +123,8 @@ Partial Public Class frmOptEvalHemoPatient
         CellX(Sv, row, "수진자명").Value = otcR.Suname
         CellX(Sv, row, "성").Value = otcR.Sex
         CellX(Sv, row, "생년월일").Value = sFormat(otcR.birthDay, "0000-00-00")
-        ' The admission date is written only when 외/입 is "1". Otherwise the cell is not touched.
-        If Trim(otcR.Weibgu) = "1" Then CellX(Sv, row, "입원일자").Value = sFormat(otcR.Ibymd, "0000-00-00")
+        ' The admission date is written only when 외/입 is "1". Otherwise the cell is cleared.
+        If Trim(otcR.Weibgu) = "1" Then CellX(Sv, row, "입원일자").Value = sFormat(otcR.Ibymd, "0000-00-00") Else CellX(Sv, row, "입원일자").Value = ""
 
         CellX(Sv, row, "Auto").Value = otcR.hdlAuto
         CellX(Sv, row, "사업").Value = otcR.Saup
