@@ -113,7 +113,7 @@ Public Class frmOptEvalHemoResult
     End Sub
 
     Private Sub cmdOk_Click() Implements IfrmOptEvalHemoResult.CmdOk_Click
-        If Sv.RowCount < 0 Then
+        If Sv.RowCount <= 0 Then
             modCommon.Msg("조회된 검사결과가 없습니다.!!")
             Return
 
