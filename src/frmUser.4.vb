@@ -91,7 +91,7 @@ Partial Public Class frmUser
         Dim frmBaseAuth As New frmUserBase
 
         If FormActing("frmUserBase") Then
-            frmBaseAuth.Close()
+            Application.OpenForms("frmUserBase")?.Close()
         End If
 
         frmBaseAuth.Left = 0
@@ -108,7 +108,7 @@ Partial Public Class frmUser
         Dim frmUserAuthBatch As New frmUserBatchAuth
 
         If FormActing("frmUserBatchAuth") Then
-            frmUserAuthBatch.Close()
+            Application.OpenForms("frmUserBatchAuth")?.Close()
         End If
 
         frmUserAuthBatch.SetDesktopLocation(0, 0)
@@ -145,12 +145,16 @@ Partial Public Class frmUser
                 .Filter = "Picture (*.jpg, *.jpeg, *.png)|*.jpg;*.jpeg;*.png"
                 .FileName = "등록할 사인을 선택하세요.!!"
 
-                ' If the dialog is cancelled, FileName keeps the placeholder text, so FromFile
+                ' If the dialog is cancelled, FileName keeps the placeholder text, so reading it
                 ' throws and the empty Catch leaves the current sign image unchanged.
                 .ShowDialog()
 
-                ' Image.FromFile keeps the chosen file locked until this image is disposed.
-                imgSign.Image = Image.FromFile(.FileName)
+                ' The chosen file is read into memory, so it is not kept open by the image.
+                Dim newSign As Image = Image.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(.FileName)))
+                Dim oldSign As Image = imgSign.Image
+                imgSign.Image = newSign
+                ' A drawn sign is the drawing surface img.bit, which stays in use.
+                If oldSign IsNot Nothing AndAlso oldSign IsNot img.bit Then oldSign.Dispose()
                 imgSign.SizeMode = PictureBoxSizeMode.StretchImage
                 imgSign.Refresh()
 
@@ -340,7 +344,11 @@ Partial Public Class frmUser
     End Sub
     Private Sub imgReset()
         Try
+            Dim oldSign As Image = imgSign.Image
             imgSign.Image = Nothing
+            If img.g IsNot Nothing Then img.g.Dispose()
+            If img.bit IsNot Nothing Then img.bit.Dispose()
+            If oldSign IsNot Nothing AndAlso oldSign IsNot img.bit Then oldSign.Dispose()
             img.bit = Nothing
             ' The bitmap matches the picture box size. A zero-size box makes the Bitmap
             ' constructor throw, which the empty Catch ignores.
