@@ -287,6 +287,7 @@ Partial Public Class frmUser
         Else
             img.point2 = e.Location
         End If
+        pen.Dispose()
     End Sub
     Private Sub ListLoad()
         Dim Symd As String '기준일자
@@ -413,7 +414,7 @@ FROM member                        "
 
 
 
-                        jungji = "99981231"
+                        jungji = Replace(jungji, "-", "")
                         ' The part column from the query starts with the code digit, for example
                         ' "8일반관리자". Only values starting with 8 or 9 are kept, and everything else
                         ' is shown as "0".
