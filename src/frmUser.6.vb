@@ -94,6 +94,10 @@ Partial Public Class frmUser
 
             If TypeOf arr(0)("user_sign") Is DBNull = False Then
                 img1 = ImgLoad(arr(0)("user_sign"))
+                If imgSign.Image IsNot Nothing Then
+                    imgSign.Image.Dispose()
+                    imgSign.Image = Nothing
+                End If
                 imgSign.Image = img1
             Else
                 imgReset()
@@ -117,7 +121,9 @@ Partial Public Class frmUser
             If ImageByteArray.Length > 0 Then
                 Using ms As New System.IO.MemoryStream(ImageByteArray, True)
                     ms.Write(ImageByteArray, 0, ImageByteArray.Length)
-                    img = New Bitmap(ms)
+                    Using tmp As New Bitmap(ms)
+                        img = New Bitmap(tmp)
+                    End Using
                     ms.Close()
 
                 End Using
@@ -387,7 +393,7 @@ Partial Public Class frmUser
     Friend Function passwordChange(ByVal uID As String, ByVal uPass As String) As Boolean
         Dim mForm As New frmPassChange
 
-        If FormActing("frmPassChange") Then mForm.Close()
+        If FormActing("frmPassChange") Then Application.OpenForms("frmPassChange")?.Close()
 
         mForm.uID = uID
         mForm.uPass = uPass
@@ -398,6 +404,7 @@ Partial Public Class frmUser
             .firstSetting()
             .ShowDialog()
             passwordChange = .uChange
+            .Dispose()
         End With
         mForm = Nothing
     End Function
