@@ -30,10 +30,9 @@ Module modBojo
 
 
     ''' <summary>
-    ''' Every SetWindowPos argument is declared As Long, so the declaration's parameter types must
-    ''' match what user32 expects before calls are changed.
+    ''' The parameter types are those user32 expects: handles as IntPtr, the rest 32-bit.
     ''' </summary>
-    Private Declare Function SetWindowPos Lib "user32" (ByVal hWnd As Long, ByVal hWndInsertAfter As Long, ByVal X As Long, ByVal Y As Long, ByVal cx As Long, ByVal cy As Long, ByVal wFlags As Long) As Long
+    Private Declare Function SetWindowPos Lib "user32" (ByVal hWnd As IntPtr, ByVal hWndInsertAfter As IntPtr, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal wFlags As Integer) As Integer
 
     Private Function SqlEscape(value As String) As String
         ' & "" turns Nothing into "" before escaping. Callers still add the surrounding quotes.
@@ -117,7 +116,7 @@ Module modBojo
         Const SWP_NOSIZE As Long = &H1
         ' SWP_NOSIZE keeps the size, so the 1x1 values are ignored. SWP_NOMOVE is not set, so the
         ' window also moves to 0,0.
-        FormToTop = SetWindowPos(hWnd, HWND_TOPMOST, 0, 0, 1, 1, SWP_NOSIZE)
+        FormToTop = SetWindowPos(New IntPtr(hWnd), New IntPtr(HWND_TOPMOST), 0, 0, 1, 1, CInt(SWP_NOSIZE))
 
     End Function
 
@@ -338,6 +337,7 @@ Module modBojo
             dTable = My_SELECT(myCon, SQL, WSREC.DBDir)
         Catch ex As Exception
             ErrLog2(SQL, True)
+            Return False
         End Try
 
         If dTable.Rows.Count = 0 Then
