@@ -140,12 +140,11 @@ Module modNhicBgiupUpload
         Dim SqlErr As Boolean, sql As String, myView As DataTable
         Dim Auto As Integer
 
-        ' Rows are grouped per Y/H flag and internal code, and only the count of the first group
-        ' returned is read.
-        sql = " SELECT IFNULL(COUNT(*), 0) AS codecount FROM nhicbiguplist
+        ' Rows are grouped per Y/H flag and internal code, and the number of groups is read.
+        sql = " SELECT COUNT(*) AS codecount FROM ( SELECT nbl_yh, nbl_yscode FROM nhicbiguplist
                 WHERE nbl_ym = '" & SqlText(Ym) & "'
                 AND nbl_yoyangkiho = '" & SqlText(yoyangKiho) & "'
-                GROUP BY nbl_yh, nbl_yscode "
+                GROUP BY nbl_yh, nbl_yscode ) AS codegroups "
         myView = My_SELECT(myCon, sql, WSREC.DBDir)
         If myView.Rows.Count < 1 Then
             nblCodeCount = 0
