@@ -323,7 +323,7 @@ Module modNhicBigupStructure
     ''' False means no row covers that date. Code or Ymd may be Nothing, because appending "" turns
     ''' them into empty strings before escaping.
     ''' </summary>
-    Public Function bbReadFromCode(ByVal obbR As bigupBaseRecord, ByVal Code As String, ByVal Ymd As String) As Boolean
+    Public Function bbReadFromCode(ByRef obbR As bigupBaseRecord, ByVal Code As String, ByVal Ymd As String) As Boolean
         ' obbR is cleared before the query runs, so on a False return it holds empty strings and a
         ' zero Seq.
         obbR.Initialize()
