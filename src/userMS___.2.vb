@@ -119,24 +119,30 @@ Public Class userMS_청구
         MSLib.SaveCheckBox(chk퇴원심사청구자료이동, "퇴원심사", "청구자료이동안함")
         MSLib.SaveCheckBox(chk퇴원심사마감사용여부, "퇴원심사", "마감사용")
 
-        BaseListData.산재API연동.사용 = chk산재API연동사용.Checked
+        BaseListData.약수가등록.보험100 = chk보험100.Checked
 
-        ' Exit Sub here leaves 보험100 and the 100/100 fee setting below unsaved, while 사용 (and the
-        ' PIN, if the key is the empty one) is already set. Keep steps that must always run above
-        ' this block.
-        If BaseListData.산재API연동.사용 = True Then
-            BaseListData.산재API연동.테스트여부 = chk산재API연동테스트여부.Checked
-            BaseListData.산재API연동.핀코드 = Trim(txt산재API핀코드.Text)
-            If Trim(BaseListData.산재API연동.핀코드) = "" Then
+        '계산 설정
+        BaseListData.계산.수기료산정안함_100 = chk100수기료산정안함.Checked
+
+        ' Exit Sub here leaves the API settings below unsaved, so nothing of the API block is set
+        ' unless the PIN and key are both entered. Keep steps that must always run above this block.
+        If chk산재API연동사용.Checked = True Then
+            If Trim(txt산재API핀코드.Text) = "" Then
                 Msg("산재API연동시에는 핀코드를 입력하여야합니다.!!", MessageBoxButtons.OK, 1, "")
                 Exit Sub
             End If
-
-            BaseListData.산재API연동.인증키 = Trim(txt산재API인증키.Text)
-            If Trim(BaseListData.산재API연동.인증키) = "" Then
+            If Trim(txt산재API인증키.Text) = "" Then
                 Msg("산재API연동시에는 인증키를 입력하여야합니다.!!", MessageBoxButtons.OK, 1, "")
                 Exit Sub
             End If
+        End If
+
+        BaseListData.산재API연동.사용 = chk산재API연동사용.Checked
+
+        If BaseListData.산재API연동.사용 = True Then
+            BaseListData.산재API연동.테스트여부 = chk산재API연동테스트여부.Checked
+            BaseListData.산재API연동.핀코드 = Trim(txt산재API핀코드.Text)
+            BaseListData.산재API연동.인증키 = Trim(txt산재API인증키.Text)
         Else
             ' Turning API use off deletes the stored test flag, PIN and key, so turning it back on
             ' means entering them again.
@@ -144,11 +150,6 @@ Public Class userMS_청구
             clsBaseList.Delete("산재API연동", "핀코드")
             clsBaseList.Delete("산재API연동", "인증키")
         End If
-
-        BaseListData.약수가등록.보험100 = chk보험100.Checked
-
-        '계산 설정
-        BaseListData.계산.수기료산정안함_100 = chk100수기료산정안함.Checked
 
 
     End Sub
