@@ -39,7 +39,7 @@ Public Class userMS_개발
     End Sub
 
     Private Sub btnBackupIconAdd_Click(sender As Object, e As EventArgs) Handles btnBackupIconAdd.Click
-        If System.IO.File.Exists(Environment.GetFolderPath(Environment.SpecialFolder.CommonDesktopDirectory) & "pelnodexBackup.lnk") = False Then
+        If System.IO.File.Exists(System.IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Desktop), "eClick백업.lnk")) = False Then
             'Keep in mind that a shortcut name CANNOT contain the following caracters \ , / : * ? " < > |
             modCommon.CreateShortcut(Application.StartupPath, "pelnodexBackUp.exe", "eClick백업.lnk", Environment.SpecialFolder.Desktop, "A1")
         End If
