@@ -118,7 +118,7 @@ Public Class userMS_원무과
         clsBaseList.Replace("접수실", "예약현황시간간격", CStr(cmbYeyakTerm.SelectedItem))
         clsBaseList.Replace("접수실", "보훈아이디", txtBohunID.Text)
         clsBaseList.Replace("접수실", "보훈패스워드", txtBohunPW.Text)
-        clsBaseList.Replace("접수실", "접수구분사용", txtBohunID.Text)
+        clsBaseList.Replace("접수실", "접수구분사용", If(chk접수구분사용.Checked, "1", ""))
         clsBaseList.Replace("접수실", "certCode", cmbCertCode.Text.Trim)
         clsBaseList.Replace2("접수실", "certPwd", "", "", "", "", "", "", txtCertPwd.Text)
         BaseListData.접수실.QR사용여부 = chkQRCode.Checked
@@ -149,20 +149,24 @@ Public Class userMS_원무과
 
     Private Sub btnHiraCertImage_Click(sender As Object, e As EventArgs) Handles btnHiraCertImage.Click
         ' 파일 업로드 대화상자 열기
-        Dim openFileDialog As New OpenFileDialog()
-        If openFileDialog.ShowDialog() = DialogResult.OK Then
-            Try
-                ' 선택한 이미지를 picHiraCertImage 픽처 박스에 표시
-                picHiraCertImage.Image = Image.FromFile(openFileDialog.FileName)
+        Using openFileDialog As New OpenFileDialog()
+            If openFileDialog.ShowDialog() = DialogResult.OK Then
+                Try
+                    ' 선택한 이미지를 picHiraCertImage 픽처 박스에 표시
+                    Dim 새이미지 As Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(openFileDialog.FileName)))
+                    Dim 이전이미지 As Image = picHiraCertImage.Image
+                    picHiraCertImage.Image = 새이미지
+                    이전이미지?.Dispose()
 
-                ' The bytes are replaced only after the file loads. On failure, the previously
-                ' stored image bytes stay.
-                SettingsBytes.Hira공인인증이미지 = picHiraCertImage.Image.ToBytes(Nothing)
-            Catch ex As Exception
-                ' 파일 로드 중에 오류 발생 시 처리
-                Msg("이미지 등록 오류가 발생하였습니다.", MessageBoxButtons.OK, 1, "")
-            End Try
-        End If
+                    ' The bytes are replaced only after the file loads. On failure, the previously
+                    ' stored image bytes stay.
+                    SettingsBytes.Hira공인인증이미지 = picHiraCertImage.Image.ToBytes(Nothing)
+                Catch ex As Exception
+                    ' 파일 로드 중에 오류 발생 시 처리
+                    Msg("이미지 등록 오류가 발생하였습니다.", MessageBoxButtons.OK, 1, "")
+                End Try
+            End If
+        End Using
     End Sub
 
     Private Sub btnHiraCertImageDel_Click(sender As Object, e As EventArgs) Handles btnHiraCertImageDel.Click
