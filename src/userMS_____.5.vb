@@ -106,7 +106,7 @@ Partial Public Class userMS_연동관련
 
         For idx As Integer? = 0 To BaseListR.마약류투약내역조회?.Count - 1 STEP 1
             If String.IsNullOrWhiteSpace(BaseListR.마약류투약내역조회(idx).컴퓨터명) Then Continue For
-            If cmbPDSComName.Properties.Items(idx) = BaseListR.마약류투약내역조회(idx).컴퓨터명 Then
+            If cmbPDSComName.Properties.Items.Contains(BaseListR.마약류투약내역조회(idx).컴퓨터명) Then
                 cmbPDSComName.SelectedItem = BaseListR.마약류투약내역조회(idx).컴퓨터명
                 Exit For
             End If

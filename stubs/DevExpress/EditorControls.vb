@@ -284,6 +284,10 @@ Namespace DevExpress.XtraEditors.Controls
             Return _list.Add(value)
         End Function
 
+        Public Function Contains(value As Object) As Boolean
+            Return _list.Contains(value)
+        End Function
+
         Public Sub AddRange(values As ICollection)
             Dim all(values.Count - 1) As Object
             values.CopyTo(all, 0)
