@@ -71,8 +71,10 @@ Partial Public Class userMS_연동관련
 
             'test 프로그램에 백신이나 그런거때문에 잘 안깔릴경우가 있음(nims-proxy) 컴퓨터 ip를 Test에 입력하는것보다 test모드일경우 조건부 변경으로 변경
             If PdsDelcode <> "" Then
-                pelnodexModCommon.clsBaseList.Delete("PDS", PdsDelcode)
-                BaseListR.마약류투약내역조회(Val(PdsDelcode) - 1) = Nothing
+                For Each delCode As String In PdsDelcode.Split(","c)
+                    pelnodexModCommon.clsBaseList.Delete("PDS", delCode)
+                    BaseListR.마약류투약내역조회(Val(delCode) - 1) = Nothing
+                Next
             End If
             PdsDelcode = ""
 
@@ -210,15 +212,11 @@ Partial Public Class userMS_연동관련
 
         With Me
 
-            If .txtInfectToken.Text <> "" AndAlso .txtInfectTokenPW.Text <> "" Then
+            Dim ret As DialogResult = Msg("토큰신청은 질병관리청 사이트에서 직접 받으셔야 합니다. 연결하시겠습니까?",
+                                          MessageBoxButtons.YesNo, 1, "")
 
-                Dim ret As DialogResult = Msg("토큰신청은 질병관리청 사이트에서 직접 받으셔야 합니다. 연결하시겠습니까?",
-                                              MessageBoxButtons.YesNo, 1, "")
-
-                If ret = Windows.Forms.DialogResult.Yes Then
-                    browserStart("https://eid.kdca.go.kr/")
-                End If
-
+            If ret = Windows.Forms.DialogResult.Yes Then
+                browserStart("https://eid.kdca.go.kr/")
             End If
 
         End With
@@ -375,15 +373,15 @@ Partial Public Class userMS_연동관련
 
         Dim sp As SheetView = Me.sprPDS.Sheets(0)
 
-        PdsDelcode = CellX(sp, sp.ActiveRowIndex, "사업자").Value '업데이트를 하지 않았기 때문에 바로 지워도 무방하지만... 일단 이런식으로 처리....
+        PdsDelcode = If(PdsDelcode = "", "", PdsDelcode & ",") & CellX(sp, sp.ActiveRowIndex, "사업자").Value '업데이트를 하지 않았기 때문에 바로 지워도 무방하지만... 일단 이런식으로 처리....
         sp.Rows(sp.ActiveRowIndex).Remove()
         sp = Nothing
 
+        Me.cmbPDSSaup.SelectedIndex = 0
         Me.cmbPDSComName.SelectedIndex = 0
         Me.txtPDSip.Text = ""
         Me.txtPDSCertified.Text = ""
         Me.txtPDSCertified2.Text = ""
-        Me.cmbSaup.SelectedIndex = 0
         Msg("저장을 눌러야 최종 삭제됩니다.", MessageBoxButtons.OK, 1, "")
     End Sub
 
