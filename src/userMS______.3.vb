@@ -418,7 +418,7 @@ ORDER BY bl_gubun ", My.Settings.ENC_PWD, TonghwaStr, Tongsinsa)
 
             For Each row As DataRow In rtn.Rows
 
-                If CmbCell.Items.Count > 0 Then
+                If CmbCell.Items IsNot Nothing AndAlso CmbCell.Items.Count > 0 Then
                     sv.Cells(i, sv.Columns("컴퓨터").Index).CellType = CmbCell
                 End If
 
@@ -535,7 +535,7 @@ SELECT bl_gubun, bl_code, bl_myung FROM baselist
 WHERE bl_gubun = '통화매니저구분' 
 AND bl_code <> ''
 AND bl_myung <> ''
-ORDER BY bl_myung "
+ORDER BY CAST(bl_myung AS UNSIGNED) "
 
         rtn = My_SELECT(myCon, SqlStr, WSREC.DBDir)
 
@@ -607,7 +607,7 @@ ORDER BY bl_myung "
             sv.RowCount += 1
             Dim ComputerNameCell As New FarPoint.Win.Spread.CellType.ComboBoxCellType
             ComputerNameCell.Items = CcomSet()
-            If ComputerNameCell.Items.Count > 0 AndAlso sv.Columns("컴퓨터") IsNot Nothing Then
+            If ComputerNameCell.Items IsNot Nothing AndAlso ComputerNameCell.Items.Count > 0 AndAlso sv.Columns("컴퓨터") IsNot Nothing Then
                 sv.Cells(sv.RowCount - 1, sv.Columns("컴퓨터").Index).CellType = ComputerNameCell
             End If
         ElseIf e.KeyCode = Keys.Enter Then
@@ -700,9 +700,8 @@ ORDER BY bl_myung "
             ' Registry setup runs only when the file download reports success.
             If KTFilesDownload() Then
                 KTRegistRun()
+                Msg("설치를 완료하였습니다", MessageBoxButtons.OK, 1, "")
             End If
-
-            Msg("설치를 완료하였습니다", MessageBoxButtons.OK, 1, "")
 
             DownBool = False
         End If
