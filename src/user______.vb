@@ -116,8 +116,11 @@ NextStep:
         sQry = String.Format(" SELECT * FROM fixedformauth WHERE ffa_id = '{0}' AND ffa_dc <> '1' ORDER BY ffa_formcode ", SqlText(UserID))
         Dim rs As DataTable = My_SELECT(myCon, sQry, WSREC.DBDir)
 
-        ' With no rows the grid is left as it was, not cleared.
-        If rs.Rows.Count = 0 Then Exit Sub
+        ' With no rows the grid is emptied.
+        If rs.Rows.Count = 0 Then
+            sv.RowCount = 0
+            Exit Sub
+        End If
 
         With sv
 
@@ -137,6 +140,7 @@ NextStep:
                 _CFAuthModel.Delete = dr("ffa_delete")
                 _CFAuthModel.Print = dr("ffa_print")
 
+                .Rows(mRow).Visible = True
                 CellX(sv, mRow, "서식명칭").Value = _CFAuthModel.FormName
                 CellX(sv, mRow, "서식코드").Value = _CFAuthModel.Form
                 ' A full right ticks all four boxes, whatever the single flags in the record say.
@@ -1064,9 +1068,9 @@ NextStep:
         For Each row In listSelectedRow
 
 
-            ' With ReMove set, the active row is removed once for each selected row.
+            ' With ReMove set, each selected row is removed, from the bottom up.
             If ReMove Then
-                Sv.RemoveRows(Sv.ActiveRowIndex, 1)
+                Sv.RemoveRows(row, 1)
             Else
                 ' The last visible row is taken before hiding, so the code can tell whether the
                 ' row just hidden was the last one.
@@ -1150,6 +1154,7 @@ NextStep:
         With Sv
             For i As Integer = 0 To .RowCount - 1
 
+                If .Rows(i).Visible = False Then Continue For
                 Dim ProMyung As String = Trim(CellX(Sv, i, "서식명칭").Value)
                 If Trim(ProMyung) = "" Then Continue For
 
@@ -1157,7 +1162,7 @@ NextStep:
                 Dim Seq As String = "0"
                 modBojo.progAuthClear(ProAuth)
 
-                ' Hidden rows are included here, unlike in UserSave.
+                ' Hidden rows are skipped above, as in UserSave.
                 For jx As Integer = 2 To 6
 
                     If Me.Sv.Cells(i, jx).Value = True Then ProAuth(jx - 1) = "1"
