@@ -290,7 +290,7 @@ Public Class UserMS_공통서식 : Implements IMasterSetting
                     Next
                 End If
             Else
-                If .SelectedIndex < .ItemCount - 1 Then
+                If .SelectedIndex >= 0 AndAlso .SelectedIndex < .ItemCount - 1 Then
                     Dim downfirst As String = newList(.SelectedIndex + 1)
                     Dim second As String = newList(.SelectedIndex)
                     For j As Integer = 0 To .ItemCount - 1
