@@ -431,10 +431,12 @@ Partial Public Class UserMS_진료실
     Private Sub BtnUpDown(Up As Boolean)
         Dim arr As New List(Of String)
         Dim newarr As New List(Of String)
+        Dim checkedList As New List(Of String)
 
         With ChkListBox
             For m = 0 To .ItemCount - 1
                 arr.Add(.Items(m).Value)
+                If .Items(m).CheckState = CheckState.Checked Then checkedList.Add(.Items(m).Value)
             Next
 
             Dim resultword As String
@@ -489,6 +491,10 @@ Partial Public Class UserMS_진료실
                     Next
                 End If
             End If
+            ' The rebuilt list starts unticked, so the ticks held before the move are put back.
+            For m = 0 To .ItemCount - 1
+                If checkedList.Contains(.Items(m).Value) Then .Items(m).CheckState = CheckState.Checked
+            Next
         End With
     End Sub
 
