@@ -259,12 +259,98 @@ Public Class MasterSettingTests
         Dim f = Open("ADMINISTRATOR")
         Dim before = f.UserMS진료실.chk환자수표시안함.Checked
         f.UserMS진료실.chk환자수표시안함.Checked = Not before
-        ' 실손보험청구 saves after 진료실 and fails on a port that is not a number.
+        ' 실손보험청구 saves after 진료실 and fails on a port too large for a number.
         f.UserMS_실손보험청구.chkInsUse.Checked = True
         f.UserMS_실손보험청구.txtInsName.Text = "MS보험"
-        f.UserMS_실손보험청구.txtSocketPort.Text = "port"
+        f.UserMS_실손보험청구.txtSocketPort.Text = "99999999999"
         Save(f)
         Assert.Equal(before, clsBaseList.Exists("진료실", "환자수표시안함"))
+    End Sub
+
+    <Fact>
+    Public Sub APortThatIsNotANumberDoesNotStopTheSave()
+        Dim f = Open("ADMINISTRATOR")
+        Dim mark = "MSPORT" & Now.ToString("HHmmssfff")
+        f.UserMS_실손보험청구.chkInsUse.Checked = True
+        f.UserMS_실손보험청구.txtInsName.Text = mark
+        f.UserMS_실손보험청구.txtSocketPort.Text = "port"
+        Save(f)
+        Assert.StartsWith(mark, clsBaseList.Seeks("실손보험청구", "CInsurance", "bl_myung"))
+        clsBaseList.Delete("실손보험청구", "CInsurance")
+    End Sub
+
+    <Fact>
+    Public Sub CancelEmptiesTheLastRowOfAList()
+        Dim f = Open("ADMINISTRATOR")
+        Dim sv = f.UserMS진료실.spr진료실_구분.Sheets(0)
+        sv.Cells(sv.RowCount - 1, 0).Value = "MS구분"
+        f.btnRefresh.PerformClick()
+        Assert.Equal("", sv.Cells(sv.RowCount - 1, 0).Text)
+    End Sub
+
+    <Fact>
+    Public Sub UpAndDownKeepTheTicksAndWantASelectedItem()
+        Dim f = Open("ADMINISTRATOR")
+        For Each page As Control In {f.UserMS진료실, f.UserMS_공통서식}
+            Dim list = CType(page.Controls.Find("ChkListBox", True).Single(), DevExpress.XtraEditors.CheckedListBoxControl)
+            list.SelectedIndex = -1
+            Raise(page, "btnDown_Click")
+            For i = 0 To list.ItemCount - 1 : list.Items(i).CheckState = If(i = 0, CheckState.Checked, CheckState.Unchecked) : Next
+            Dim ticked = list.Items(0).Value
+            list.SelectedIndex = 0
+            Raise(page, "btnDown_Click")
+            Assert.Equal({ticked}, list.CheckedItems.Select(Function(x) x.Value))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AHiddenPatientInfoFlagKeepsItsStoredValue()
+        Dim use = WSREC.환자특정정보사용여부
+        Try
+            WSREC.환자특정정보사용여부 = False
+            clsBaseList.Replace("환자특정정보", "현재입원일자기준")
+            Save(Open("ADMINISTRATOR"))
+            Assert.True(clsBaseList.Exists("환자특정정보", "현재입원일자기준"))
+        Finally
+            WSREC.환자특정정보사용여부 = use
+            clsBaseList.Delete("환자특정정보", "현재입원일자기준")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RightClickDeletesTheClickedComputersRow()
+        Dim mark = "MSVC" & Now.ToString("HHmmssfff")
+        clsBaseList.Replace("VCall", mark & "A", "01")
+        clsBaseList.Replace("VCall", mark & "B", "02")
+        Try
+            Dim page = Open("ADMINISTRATOR").UserMS_음성호출
+            Dim vc = page.sprVoiceCall.Sheets(0)
+            Dim row = Function(code As String) Enumerable.Range(0, vc.RowCount).Single(Function(r) vc.Cells(r, vc.Columns("설정컴퓨터").Index).Text = code)
+            vc.SetActiveCell(row(mark & "A"), 0)
+            Raise(page, "sprVoiceCall_CellClick", New CellClickEventArgs(Nothing, row(mark & "B"), 0, 0, 0, MouseButtons.Right, False, False))
+            page.ContextMenuStrip1.Close()
+            Using New Dialogs(DialogResult.OK)
+                page.줄삭제ToolStripMenuItem.PerformClick()
+            End Using
+            Assert.True(clsBaseList.Exists("VCall", mark & "A"))
+            Assert.False(clsBaseList.Exists("VCall", mark & "B"))
+        Finally
+            clsBaseList.Delete("VCall", mark & "A")
+            clsBaseList.Delete("VCall", mark & "B")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub AStoredEnvelopeLayoutWithoutAddPrintStaysWithout()
+        clsBaseList.Replace("CustomYakBongTuPrint", "", "0", "MS,10,5,9", "0", 1, 1, 10, Nothing)
+        Try
+            Dim f = Open("ADMINISTRATOR")
+            Assert.False(f.UserMS_약봉지커스텀출력1.chkAddPrint.Checked)
+            Save(f)
+            Assert.Equal("0", clsBaseList.Seeks("CustomYakBongTuPrint", "", "bl_myung"))
+        Finally
+            clsBaseList.Delete("CustomYakBongTuPrint")
+        End Try
     End Sub
 
     <Fact>
