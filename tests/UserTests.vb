@@ -544,4 +544,16 @@ Public Class UserTests
         Assert.Equal(181.0, r.onlyDay)
     End Sub
 
+    <Fact>
+    Public Sub PermissionTabListShowsEachUsersStopDate()
+        AddUser("UT_UL", "20991231")
+        Dim frm = Open()
+        TypeUser(frm, "UT_UL")
+        frm.XTabUser1.SelectedTabPageIndex = 1
+        frm.XTabUser3.SelectedTabPageIndex = 1
+        frm.XTabUser2.SelectedTabPageIndex = 0
+        Dim sv = frm.sprUserList1.ActiveSheet
+        Assert.Equal("2099-12-31", sv.Cells(ListIds(sv).IndexOf("UT_UL"), sv.Columns("중지일자").Index).Text)
+    End Sub
+
 End Class
