@@ -556,4 +556,27 @@ Public Class UserTests
         Assert.Equal("2099-12-31", sv.Cells(ListIds(sv).IndexOf("UT_UL"), sv.Columns("중지일자").Index).Text)
     End Sub
 
+    <Fact>
+    Public Sub DeleteKeyTakesTheSelectedDefaultFormsOff()
+        Dim base As New frmUserBase
+        base.Show()
+        base.User제증명관리1.InsertRow("C01", "진단서")
+        base.User제증명관리1.InsertRow("C02", "소견서")
+        base.User제증명관리1.InsertRow("C03", "진료확인서")
+        base.User공통서식관리1.InserRow("A1", "낙상위험도평가")
+        base.User공통서식관리1.InserRow("A2", "욕창위험도평가")
+        base.User공통서식관리1.InserRow("A3", "통증평가")
+        ' Rows 0 and 2 selected, the active row on top: the Delete key takes both off (ReMove), row 1 stays.
+        Dim delete = Sub(ctl As Object, spr As FarPoint.Win.Spread.FpSpread)
+                         spr.ActiveSheet.SetActiveCell(0, 0)
+                         spr.ActiveSheet.AddSelection(0, 0, 1, 1)
+                         spr.ActiveSheet.AddSelection(2, 0, 1, 1)
+                         Raise(ctl, "sprList_KeyDown", spr, New KeyEventArgs(Keys.Delete))
+                     End Sub
+        delete(base.User제증명관리1, base.User제증명관리1.sprList)
+        Assert.Equal({"C02"}, ListIds(base.User제증명관리1.sprList.ActiveSheet, 1))
+        delete(base.User공통서식관리1, base.User공통서식관리1.sprList)
+        Assert.Equal({"A2"}, ListIds(base.User공통서식관리1.sprList.ActiveSheet, 1))
+    End Sub
+
 End Class
