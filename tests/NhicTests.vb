@@ -155,6 +155,50 @@ Public Class NhicListTests
         Assert.EndsWith("|AA157|초진진찰료|1|1|0|5283|12327|0|0|0", detail.Single(Function(l) l.Contains("AA157")))
     End Sub
 
+    <Fact>
+    Public Sub StartOfOneChartWhoseLastVisitHasNoOrdersStillCompletes()
+        Call New clsBojo().ShowNhicList(SignedIn())
+        Dim f = Opened(Of frmNhicList)()
+        TwoDoctorDay.Add()
+        Try
+            f.dtpSym.Value = #12/1/2025#
+            f.dtpEym.Value = #12/1/2025#
+            f.txtChart.Text = "95000071"
+            Using d As New Dialogs(DialogResult.OK)
+                f.cmdStart.PerformClick()
+                Assert.Contains(d.Seen, Function(s) s.Contains("조회가 완료되었습니다"))
+            End Using
+            Assert.Equal(1, Rows("SELECT * FROM nhiclist" & Suffix() & " WHERE nl_chart = '95000071'", "test").Rows.Count)
+        Finally
+            f.Close()
+            TwoDoctorDay.Remove()
+            ' Restores the work tables of the class's run.
+            Dim rerun As New NhicListRun()
+        End Try
+    End Sub
+
+End Class
+
+''' <summary>Chart 95000071: on 2025-12-10 seen by doctor 41 (examination) and doctor 42 (test and ultrasound),
+''' on 12-20 registered again without orders.</summary>
+Friend Class TwoDoctorDay
+
+    Public Shared Sub Add()
+        Remove()
+        My_EXECUTE(myCon, "INSERT INTO jr202512 (jr_auto, jr_saup, jr_weibgu, jr_chart, jr_yuhyung, jr_jinchal, jr_kwamok, jr_ymd, jr_dd, jr_suname) VALUES " &
+                   "(957101, '01', '2', '95000071', '04', '41', '01', '20251210', '10', '조사환자칠'), (957102, '01', '2', '95000071', '04', '42', '01', '20251210', '10', '조사환자칠'), " &
+                   "(957103, '01', '2', '95000071', '04', '41', '01', '20251220', '20', '조사환자칠')", "jinryo01")
+        My_EXECUTE(myCon, "INSERT INTO jy202512 (jy_auto, jy_saup, jy_weibgu, jy_chart, jy_yuhyung, jy_jinchal, jy_ymd, jy_dd, jy_dup, jy_yscode, jy_hcode, jy_mcode, jy_danga, jy_ilto, jy_haesu, jy_chongto) VALUES " &
+                   "(957101, '01', '2', '95000071', '04', '41', '20251210', '10', 1, 'NHAA157', '01', '01', 17610, 1, 1, 1), " &
+                   "(957102, '01', '2', '95000071', '04', '42', '20251210', '10', 2, 'NHLAB1', '09', '01', 3000, 1, 1, 1), " &
+                   "(957103, '01', '2', '95000071', '04', '42', '20251210', '10', 3, 'NHSONO1', '12', '40', 50000, 1, 1, 1)", "jinryo01")
+    End Sub
+
+    Public Shared Sub Remove()
+        My_EXECUTE(myCon, "DELETE FROM jr202512 WHERE jr_chart = '95000071'", "jinryo01")
+        My_EXECUTE(myCon, "DELETE FROM jy202512 WHERE jy_chart = '95000071'", "jinryo01")
+    End Sub
+
 End Class
 
 ''' <summary>Runs 조회 of 의료비용 조사 once (year 2025, every chart).</summary>
@@ -264,6 +308,32 @@ Public Class NhicCostSurveyTests
         ' The tablets of 05-27: 3 doses a day for 5 days, 2 a dose (100 won × 2 × 3 × 5).
         Assert.EndsWith("|645301230|해열진통정|3|5|2|900|2100|0|0|0",
                         OutputLines("nhicost", "11100001.txt", Korean).Single(Function(l) l.Contains("|20250527|") AndAlso l.Contains("645301230")))
+    End Sub
+
+    <Fact>
+    Public Sub StartOfOneChartSeenByTwoDoctorsNumbersTheSecondOnesLinesUnderTheVisit()
+        Call New clsBojo().ShowNhicCostSurvey(SignedIn())
+        Dim f = Opened(Of frmNhicCostSurvey)()
+        TwoDoctorDay.Add()
+        Try
+            ' Visits are told apart by doctor, so the two of 12-10 share one header.
+            WKSREC(1).kSetup28 = "Y"
+            f.dtpSym.Value = #6/1/2025#
+            f.txtChart.Text = "95000071"
+            Using d As New Dialogs(DialogResult.OK)
+                f.cmdStart.PerformClick()
+                Assert.Contains(d.Seen, Function(s) s.Contains("조회가 완료되었습니다"))
+            End Using
+            ' Every code line carries the header's ilyun, and dup runs on.
+            Dim dt = Rows("SELECT nl_ilyun, ncl_ilyun, ncl_dup FROM nhiccost" & Suffix() & " JOIN nhiccostcodes" & Suffix() &
+                          " ON ncl_nlauto = nl_auto WHERE nl_chart = '95000071' ORDER BY ncl_auto", "test")
+            Assert.Equal({"1 1 1", "1 1 2", "1 1 3"}, dt.Rows.Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1) & " " & r(2)).ToArray())
+        Finally
+            f.Close()
+            TwoDoctorDay.Remove()
+            ' Restores the work tables (and the setting) of the class's run.
+            Dim rerun As New NhicCostRun()
+        End Try
     End Sub
 
 End Class
