@@ -78,7 +78,7 @@ Partial Public Class frmNhicPatientList
 
                 ' Starts at 1. For a single site, saupSeek puts the code at index 1. For all
                 ' sites, index 0 holds the first combo item, so that item is skipped.
-                For i = 1 To UBound(rData)
+                For i = 1 To If(rData Is Nothing, 0, UBound(rData))
 
                     gSaup = rData(i)
 
