@@ -369,6 +369,7 @@ Public Class NhicPatientListTests
                          {Cell(sv, "95000003", "수진자명"), Cell(sv, "95000003", "성별"), Cell(sv, "95000003", "출생년월일"), Cell(sv, "95000003", "연령"),
                           Cell(sv, "95000003", "질병분류번호"), Cell(sv, "95000003", "투약처방"), Cell(sv, "95000003", "원내주사"), Cell(sv, "95000003", "진료비지불방법")})
             Assert.Equal({"20251126", "4 처방안함", "2 주사안함"}, {Cell(sv, "95000002", "진료일자"), Cell(sv, "95000002", "투약처방"), Cell(sv, "95000002", "원내주사")})
+            Assert.Equal("0", Rows("SELECT nl_hostype FROM wnhiclist WHERE nl_chart = '95000003'", "cs2002").Rows(0)("nl_hostype"))
         Finally
             f.Close()
         End Try
@@ -412,6 +413,27 @@ Public Class NhicPatientListTests
             Dim r0 = Rows("SELECT nl_bigo, nl_sanghae FROM wnhiclist WHERE nl_chart = '95000003'", "cs2002").Rows(0)
             Assert.Equal({"재진확인", "03"}, {r0("nl_bigo"), r0("nl_sanghae")})
             Assert.Equal("재진확인", Cell(f.sprWeList.Sheets(0), "95000003", "비고"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SeekKeepsTheSavedEditsWhenNotGatheredAgain()
+        Dim f = SeekOutpatients()
+        Try
+            With f.sprWeList.Sheets(0)
+                Dim row = Enumerable.Range(0, .RowCount).Single(Function(r) CStr(.Cells(r, .Columns("차트번호").Index).Value) = "95000003")
+                .Cells(row, .Columns("비고").Index).Value = "보호자동반"
+            End With
+            Using New Dialogs(DialogResult.OK)
+                f.cmdSave.PerformClick()
+            End Using
+            Using d As New Dialogs(DialogResult.No)
+                f.cmdSeek.PerformClick()
+                Assert.Contains(d.Seen, Function(s) s.Contains("재 집계 하시겠습니까"))
+            End Using
+            Assert.Equal("보호자동반", Cell(f.sprWeList.Sheets(0), "95000003", "비고"))
         Finally
             f.Close()
         End Try
