@@ -49,7 +49,7 @@ Public Class OptEvalHemoResultController
             ' UCase leaves this Korean label unchanged. Counts come from the repository, not
             ' from the ch or la tables.
             Case "투석일수"
-               If HemoCountLoad(labCode, labName, Ym, Fymd, Lymd) Then
+               If HemoCountLoad(labCode, labName, Ym, Fymd.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture), Lymd.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture)) Then
                   rtBool = True
                End If
             Case Else
