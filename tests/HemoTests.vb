@@ -341,6 +341,37 @@ Public Class HemoTests
     End Sub
 
     <Fact>
+    Public Sub LabPicker_FindsTheMonthsUnderADottedDateFormat()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            PatientRows()
+            ' Korean Windows set to short dates like 2017.01.09.
+            Dim dotted = CType(culture.Clone(), Globalization.CultureInfo)
+            dotted.DateTimeFormat.ShortDatePattern = "yyyy.MM.dd"
+            Threading.Thread.CurrentThread.CurrentCulture = dotted
+            Using d As New Dialogs(DialogResult.Yes)
+                Dim frm = OpenSurvey()
+                DoubleClickCell(frm.sprList, RowOf(frm.sprList_Sheet1, "차트번호", "91700001"), 0)
+                Dim picked As List(Of LabResultRecord) = Nothing
+                d.OnDialog = Sub(f)
+                                 If TypeOf f Is frmOptEvalHemoResult Then
+                                     CType(f, frmOptEvalHemoResult).cmdOk.PerformClick()
+                                     picked = CType(f, frmOptEvalHemoResult).LrList
+                                 End If
+                             End Sub
+                Press(frm.sprHb.btnSearch)
+                Assert.Equal(7, If(picked?.Count, 0))
+                picked = Nothing
+                Press(frm.btnDIlsu)
+                Assert.Equal({"8", "1"}, If(picked, New List(Of LabResultRecord)).Skip(1).Take(2).Select(Function(x) Trim(x.Values)).ToArray())
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+            CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Survey_LabCompletenessOverTheMonths()
         Try
             PatientRows()
