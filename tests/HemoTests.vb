@@ -372,6 +372,29 @@ Public Class HemoTests
     End Sub
 
     <Fact>
+    Public Sub Survey_CompletedOutpatientShowsNoAdmissionDate()
+        Try
+            PatientRows()
+            Exec("INSERT INTO hemodialysislist (hdl_saup, hdl_year, hdl_weibgu, hdl_chart, hdl_ibymd, hdl_dc) VALUES
+                  ('01', '2017', '1', '91700002', '20170315', '0'), ('01', '2017', '2', '91700001', '', '0')")
+            Using d As New Dialogs(DialogResult.Yes)
+                Dim frm = OpenSurvey()
+                frm.tabList.SelectedTabPageIndex = 1
+                frm.optIb.Checked = True
+                Dim done = frm.sprListComplete_Sheet1
+                Assert.Equal("2017-03-15", Cell(done, 0, "입원일자"))
+                ' 외래 lists the outpatient on the same grid row.
+                frm.optWe.Checked = True
+                Assert.Equal("91700001", Cell(done, 0, "차트번호"))
+                Assert.Equal("", Cell(done, 0, "입원일자") & "")
+            End Using
+        Finally
+            Exec("DELETE FROM hemodialysislist WHERE hdl_saup = '01' AND hdl_year = '2017'")
+            CloseAll()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Survey_LabCompletenessOverTheMonths()
         Try
             PatientRows()
