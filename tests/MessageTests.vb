@@ -161,6 +161,15 @@ Public Class MessageTests
                 Assert.Equal("800101-1******", ws.GetRow(0).GetCell(2).ToString())
                 Assert.Contains("전체 3명", ws.GetRow(5).GetCell(0).ToString())
             End Using
+
+            ' A search that finds no one leaves only the total line: saving says there is nothing to save.
+            f.ChkType.Checked = False
+            f.ChkHundred.Checked = True
+            Assert.Equal(1, SearchPatients(f).RowCount)
+            Using d As New Dialogs(DialogResult.OK)
+                f.BtnOutput1.PerformClick()
+                Assert.Contains(d.Seen, Function(x) x.Contains("검색된 인적사항 데이터가 없습니다"))
+            End Using
         Finally
             f.Close()
             File.Delete(xls)
