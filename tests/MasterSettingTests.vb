@@ -354,6 +354,56 @@ Public Class MasterSettingTests
     End Sub
 
     <Fact>
+    Public Sub 청구SavesItsOtherBoxesAndNotAPIUseWhenThePinIsBlank()
+        Dim f = Open("ADMINISTRATOR")
+        Dim api = BaseListData.산재API연동.사용
+        Dim 보험100 = Not f.UserMS_청구.chk보험100.Checked
+        Try
+            f.UserMS_청구.chk보험100.Checked = 보험100
+            f.UserMS_청구.chk산재API연동사용.Checked = True
+            f.UserMS_청구.txt산재API핀코드.Text = "" : f.UserMS_청구.txt산재API인증키.Text = "MSB"
+            Assert.Contains(Save(f), Function(s) s.Contains("핀코드"))
+            Assert.Equal(보험100, BaseListData.약수가등록.보험100)
+            Assert.Equal(api, BaseListData.산재API연동.사용)
+        Finally
+            f.UserMS_청구.chk보험100.Checked = Not 보험100 : f.UserMS_청구.chk산재API연동사용.Checked = api
+            Save(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 원무과Saves접수구분사용AsItsBoxNotTheBohunID()
+        Dim f = Open("ADMINISTRATOR")
+        Dim id = f.UserMS_원무과.txtBohunID.Text
+        Try
+            f.UserMS_원무과.txtBohunID.Text = "MSBOHUN"
+            Save(f)
+            Assert.Equal(If(f.UserMS_원무과.chk접수구분사용.Checked, "1", ""), clsBaseList.Seeks("접수실", "접수구분사용", "bl_myung"))
+        Finally
+            f.UserMS_원무과.txtBohunID.Text = id
+            Save(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 통화매니저KeepsTenOrMoreCategoriesInTheirOrder()
+        Dim f = Open("ADMINISTRATOR")
+        Dim sv = f.UserMS_통화매니저.sprGubun.Sheets(0)
+        Dim before = Enumerable.Range(0, sv.RowCount).Select(Function(r) sv.Cells(r, 0).Text).ToArray()
+        Dim names = Enumerable.Range(1, 11).Select(Function(i) "MSB" & i).ToArray()
+        Try
+            For r = 0 To sv.RowCount - 1 : sv.Cells(r, 0).Value = If(r < names.Length, names(r), "") : Next
+            Save(f)
+            f = Reopen(f)
+            sv = f.UserMS_통화매니저.sprGubun.Sheets(0)
+            Assert.Equal(names, Enumerable.Range(0, names.Length).Select(Function(r) sv.Cells(r, 0).Text))
+        Finally
+            For r = 0 To sv.RowCount - 1 : sv.Cells(r, 0).Value = If(r < before.Length, before(r), "") : Next
+            Save(f)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SearchSelectsTheTabWithTheWordAndColoursItsHits()
         Dim f = Open("ADMINISTRATOR")
         f.txtSearch.Text = "통장수납"
