@@ -230,7 +230,7 @@ Public Class OptEvalHemoPatientController
       Dim frm As New frmOptEvalHemoResult
       Dim cont As New OptEvalHemoResultController(frm, _mUsrR)
       If FormActing("frmOptEvalHemoResult") Then
-         frm.Close()
+         Application.OpenForms("frmOptEvalHemoResult")?.Close()
       End If
 
       frm.ReturnValue = ""
