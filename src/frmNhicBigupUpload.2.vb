@@ -254,6 +254,7 @@ Partial Public Class frmNhicBigupUpload
         btnExcel.Enabled = nEnabled
         btnPrint.Enabled = nEnabled
         btnEtc.Enabled = nEnabled
+        btnExit.Enabled = nEnabled
 
     End Sub
     '=============================================================================
