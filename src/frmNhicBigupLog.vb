@@ -44,6 +44,7 @@ Public Class frmNhicBigupLog
         btnPrint.Enabled = nEnabled
         btnExcel.Enabled = nEnabled
         btnSeek.Enabled = nEnabled
+        btnExit.Enabled = nEnabled
         cmbSaup.Enabled = nEnabled
         '
         dtpYm.Enabled = nEnabled
