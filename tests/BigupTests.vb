@@ -174,6 +174,7 @@ Public Class BigupTests
             _busy = True
             Try
                 If _steps.Count > 0 AndAlso _steps.Peek().Key Is top.GetType() Then
+                    If InProgramCode() Then Return                 ' a load that pumps messages (DoEvents) is still running
                     Dialogs.Pump(200)                              ' lets the window finish loading (Shown)
                     Try
                         _steps.Dequeue().Value.Invoke(top)
@@ -192,6 +193,16 @@ Public Class BigupTests
                 _busy = False
             End Try
         End Sub
+
+        ''' <summary>True when this tick runs inside the program's own code (below the window's message loop).</summary>
+        Private Shared Function InProgramCode() As Boolean
+            For Each f In New StackTrace().GetFrames()
+                Dim m = f.GetMethod()
+                If m.DeclaringType Is GetType(Application) AndAlso m.Name = "RunLoop" Then Return False
+                If m.DeclaringType?.Assembly Is GetType(clsBojo).Assembly Then Return True
+            Next
+            Return False
+        End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
             _timer.Stop()
