@@ -288,6 +288,20 @@ Public Class BigupTests
     End Sub
 
     <Fact>
+    Public Sub Seek_CountsNoCodeForAnInpatientChargeWithoutAStay()
+        ' BGT04, mapped, is charged only on an inpatient visit of 91300009, who has no stay: nothing is stored for it.
+        Exec("UPDATE ys SET ys_etc23 = '1', ys_etc24 = 'CZT04', ys_etc25 = '61체외충격파T 치료' WHERE ys_code = 'BGT04'")
+        Exec("INSERT INTO jr" & Ym & " (jr_auto, jr_chart, jr_ymd, jr_saup, jr_weibgu, jr_jinchal, jr_suname, jr_yuhyung, jr_chojae, jr_age, jr_jumin,
+              jr_enctype, jr_kwamok, jr_toyak, jr_gongsang, jr_dc) VALUES (9, '91300009', '20250306', '01', '1', '01', '환자', '04', '1', 40, " &
+              Encryptsql("8501011234567") & ", '1', '01', 0, '0', '0')", "jinryo01")
+        Exec("INSERT INTO jy" & Ym & " (jy_jrauto, jy_chart, jy_ymd, jy_saup, jy_weibgu, jy_yuhyung, jy_yscode, jy_myung, jy_danga, jy_ilto, jy_chongto,
+              jy_gu, jy_hcode, jy_mcode, jy_dc) VALUES (9, '91300009', '20250306', '01', '1', '04', 'BGT04', 'BGT04', 70000, 1, 1, '2', '01', '01', '0')", "jinryo01")
+        Dim frm = Build()
+        Assert.Equal(5, frm.sprList.ActiveSheet.RowCount)
+        Assert.Equal("1", frm.txtCodeCount.Text)                        ' BGT01 only
+    End Sub
+
+    <Fact>
     Public Sub Excel_WritesTheListAsA20ColumnWorkbook()
         Dim frm = Build()
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "bigup-" & Guid.NewGuid().ToString("N") & ".xlsx")
