@@ -129,6 +129,7 @@ Public Class frmNhicBigupError
         Me.btnSave.Enabled = nEnabled
         Me.btnPrint.Enabled = nEnabled
         Me.btnExcel.Enabled = nEnabled
+        Me.btnExit.Enabled = nEnabled
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click, btnExcel.Click, btnPrint.Click

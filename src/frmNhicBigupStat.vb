@@ -75,6 +75,8 @@ Public Class frmNhicBigupStat
     Private Sub buttonEnabled(nEnabled As Boolean)
         btnPrint.Enabled = nEnabled
         btnExcel.Enabled = nEnabled
+        btnSeek.Enabled = nEnabled
+        btnExit.Enabled = nEnabled
         cmbSaup.Enabled = nEnabled
         dtpYm.Enabled = nEnabled
     End Sub
