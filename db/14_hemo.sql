@@ -1,4 +1,4 @@
--- Dialysis adequacy evaluation (frmOptEvalHemoDialysis and its screens, G5).
+-- Dialysis adequacy evaluation (frmOptEvalHemoDialysis and its screens).
 -- The controller makes cs2002.hemodialysislist/hemodialysisbase from their templates (modCommon.TableCreate);
 -- the monthly tables follow the same convention: cstemplate.ch/la for cs2002.chYYYYMM/laYYYYMM and
 -- cstemplate.jinryo_jr/jy/js for the per-business visit database (WSREC.JinryoDir & "01" = jinryo01).

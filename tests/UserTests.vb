@@ -6,7 +6,7 @@ Imports Xunit
 Imports elveNix
 
 ''' <summary>
-''' 사용자관리 (issue 10): each job run from clsBojo.ShowUser through the screen's own handlers, on users the
+''' 사용자관리: each job run from clsBojo.ShowUser through the screen's own handlers, on users the
 ''' tests make (IDs UT_U*), then the rules the jobs rest on.
 ''' </summary>
 Public Class UserTests
