@@ -1,5 +1,5 @@
 ' Stand-in for the hospital program's K-Health daemon (pelnodexKHealth.exe), which the 연동관련
-' settings page starts by path (userMS_연동관련.6.vb btnStartKHealth_Click). The daemon itself is not
+' settings page starts by path (userMS_연동관련.Save.vb btnStartKHealth_Click). The daemon itself is not
 ' part of this project: this program opens a plain window that says what it stands in for, and
 ' ends when the window is closed.
 Public Module KHealth

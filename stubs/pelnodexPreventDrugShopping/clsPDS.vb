@@ -1,5 +1,5 @@
 ' Stand-in for the hospital program's drug-shopping prevention (PDS) module
-' pelnodexPreventDrugShopping.dll, which the 연동관련 settings page (userMS_연동관련.6.vb) loads by file
+' pelnodexPreventDrugShopping.dll, which the 연동관련 settings page (userMS_연동관련.Save.vb) loads by file
 ' name and calls late-bound on 저장. It keeps the user's PDS flags in the table pdsuser of the main
 ' database (db/04_modules.sql): pu_nouse "1" when PDS is switched off, pu_test "1" in test mode.
 '   PDSNoUseStatus(userId): reads the user's row and sets the no-use flag; True when it changed.
