@@ -632,7 +632,7 @@ NextYYMM:
         iplR.LineR = ""
     End Sub
 
-    ' sqlText is built once, as SqlText in frmNhicPatientList.4.vb (same signature; a second copy does not compile).
+    ' sqlText is built once, as SqlText in frmNhicPatientList.LoadSave.vb (same signature; a second copy does not compile).
     ' ''' <summary>
     ' ''' Escapes a value for a single-quoted MySQL literal: each backslash and each quote is doubled,
     ' ''' so O'B\ becomes O''B\\. Nothing becomes an empty string.

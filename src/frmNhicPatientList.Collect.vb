@@ -567,7 +567,7 @@ Partial Public Class frmNhicPatientList
         Return Nothing
 
     End Function
-    ' SqlText is built once, in frmNhicPatientList.4.vb (same signature; a second copy does not compile).
+    ' SqlText is built once, in frmNhicPatientList.LoadSave.vb (same signature; a second copy does not compile).
     ' ''' <summary>
     ' ''' Null becomes an empty string, and the escaping is for MySQL string literals. The result is
     ' ''' only valid inside the surrounding quotes.
