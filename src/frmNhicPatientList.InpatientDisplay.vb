@@ -116,8 +116,8 @@ Partial Public Class frmNhicPatientList
         ' The grid is cleared before the query, so an empty result leaves it empty as well.
         sprIbList.Sheets(0).RowCount = 0
 
-        ' Only the start month and the end month match, not the months between them; a range
-        ' spanning three months leaves the middle one out.
+        ' Symd and Eymd are the two sample days of the survey, not a range: the list takes the
+        ' discharges of those two days' months.
         SQL = " SELECT * FROM inhiclist "
         ' A Saup value above zero limits the list to the given Yoyangkiho; otherwise any record
         ' with a non-empty Yoyangkiho is taken.
