@@ -42,6 +42,9 @@ Public Class OptEvalHemoResultController
 
       Dim Fymd As Date = modCommon.getDate(Symd)
       Dim Lymd As Date = modCommon.getDate(Eymd)
+      ' The queries take the bounds as yyyy-MM-dd, whatever the machine's date format.
+      Dim FromYmd As String = Fymd.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture)
+      Dim ToYmd As String = Lymd.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture)
 
       For Each dt In DateUtils.LoopMonthRange(Fymd, Lymd)
          Dim Ym = dt.ToString("yyyyMM")
@@ -49,7 +52,7 @@ Public Class OptEvalHemoResultController
             ' UCase leaves this Korean label unchanged. Counts come from the repository, not
             ' from the ch or la tables.
             Case "투석일수"
-               If HemoCountLoad(labCode, labName, Ym, Fymd.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture), Lymd.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture)) Then
+               If HemoCountLoad(labCode, labName, Ym, FromYmd, ToYmd) Then
                   rtBool = True
                End If
             Case Else
@@ -64,7 +67,7 @@ Public Class OptEvalHemoResultController
                      End If
                   End If
 
-                  If LabResultLoad(labCode, labName, Ym, Fymd.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture), Lymd.ToString("yyyy-MM-dd", System.Globalization.CultureInfo.InvariantCulture), chTbl, laTbl) Then
+                  If LabResultLoad(labCode, labName, Ym, FromYmd, ToYmd, chTbl, laTbl) Then
                      rtBool = True
                   End If
                End If
