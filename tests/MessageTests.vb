@@ -597,7 +597,8 @@ Public Class MessageTests
              "('10', '972020201', '20231105', '00097002', '일반인', 'T97 PRN', '20231105100000', '약제과/임상병리과/'), " &
              "('01', '971010101', '20231105', '00097001', '한국인', 'T97 약국', '20231105110000', '약제과/'), " &
              "('00', '501010101', '20231105', '00097003', '외국인', 'T97 다른병동', '20231105120000', '약제과/'), " &
-             "('00', '971010101', '20231106', '00097001', '한국인', 'T97 다음날', '20231106090000', '약제과/')")
+             "('00', '971010101', '20231106', '00097001', '한국인', 'T97 다음날', '20231106090000', '약제과/'), " &
+             "('00', '971010101', '20231105', '00097004', '무구분', 'T97 구분없음', '20231105130000', NULL)")
         Note("MSGT-PC1", COMNAME, "", "T97 차트번호 : 00097001 한국인 처방 삭제", "11:00:01 000", "1", "20231105")
         Note("MSGT-PC2", COMNAME, "", "T97 차트번호 : 00097002 일반인 처방 삭제", "11:00:02 000", "1", "20231105")
         Note("MSGT-PC1", COMNAME, "", "T97 경과기록 알림", "11:00:03 000", "1", "20231105", "A")
@@ -611,10 +612,12 @@ Public Class MessageTests
             f.btnSearch.PerformClick()
             ' Department 11 sees added and PRN orders of the chosen ward's rooms.
             Dim add = f.sprAdd.Sheets(0)
-            Assert.Equal(2, add.RowCount)
+            Assert.Equal(3, add.RowCount)
             Assert.Equal({"2023-11-05", "00097001", "971/0101/01", "처방추가", "약제과", "T97 수액"},
                          {add.Cells(0, 0).Text, add.Cells(0, 1).Text, add.Cells(0, 3).Text, add.Cells(0, 4).Text, add.Cells(0, 5).Text, add.Cells(0, 6).Text})
             Assert.Equal({"PRN추가", "약제과/임상병리과"}, {add.Cells(1, 4).Text, add.Cells(1, 5).Text})
+            ' An order saved without a category shows a blank 구분.
+            Assert.Equal({"T97 구분없음", ""}, {add.Cells(2, 6).Text, add.Cells(2, 5).Text})
 
             f.tab.SelectedTab = f.tabiDC처방
             f.btnSearch.PerformClick()
