@@ -20,6 +20,7 @@ Public Class AuthNewRepository
 		 WHERE auth_user = '{0}' 
 	   And auth_gubun = 'E'", MySqlHelper.EscapeString(If(uID, "")))
         My_EXECUTE(myCon, q, WSREC.DBDir)
+        If auth.Count = 0 Then Exit Sub
         q = " REPLACE INTO authnew 
      (
      auth_index, auth_user, auth_procode, auth_promyung, auth_gubun, auth_proseq,

@@ -335,6 +335,9 @@ Public Class UserTests
         Assert.Equal({"M002", "M001"}, forms)
         Assert.Equal("E", Scalar("SELECT auth_gubun FROM cs2002.authnew WHERE auth_index = '1' AND auth_user = 'UT_UC' AND auth_procode = 'M001'"))
         Assert.Equal("A", Scalar("SELECT auth_gubun FROM cs2002.authlog WHERE auth_user = 'UT_UC' AND auth_pro = 'M001' AND auth_type = 'E'"))
+        ' An empty list leaves the user no form rights.
+        elveNix.AuthNewRepository.authNewTableInsertE(New List(Of String), "UT_UC")
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM cs2002.authnew WHERE auth_user = 'UT_UC' AND auth_gubun = 'E'")))
     End Sub
 
     <Fact>
