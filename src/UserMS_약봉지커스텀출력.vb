@@ -353,8 +353,10 @@ Public Class UserMS_약봉지커스텀출력
     Private Function SetAttrCode(AttrStr As String) As CustomNamePrintModel
         Dim result As New CustomNamePrintModel
         Dim tmp = AttrStr.Split(",")
+        ' The last three fields are x, y and the font size, so a text that holds commas keeps them.
+        If tmp.Length > 4 Then tmp = {String.Join(",", tmp, 0, tmp.Length - 3), tmp(tmp.Length - 3), tmp(tmp.Length - 2), tmp(tmp.Length - 1)}
 
-        ' Fields past index 3 are ignored. Missing fields keep the model defaults.
+        ' Missing fields keep the model defaults.
         For i As Integer = 0 To tmp.Length - 1
             If i = 0 Then
                 result.text = tmp(i)

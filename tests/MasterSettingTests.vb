@@ -354,6 +354,19 @@ Public Class MasterSettingTests
     End Sub
 
     <Fact>
+    Public Sub AnEnvelopeTextWithACommaLoadsAndSavesWhole()
+        clsBaseList.Replace("CustomYakBongTuPrint", "", "1", "식후, 30분,10,5,9", "0", 1, 1, 10, Nothing)
+        Try
+            Dim f = Open("ADMINISTRATOR")
+            Assert.Equal("식후, 30분", f.UserMS_약봉지커스텀출력1.sprCustom.Sheets(0).Cells(1, 1).Text)
+            Save(f)
+            Assert.Equal("식후, 30분,10,5,9", clsBaseList.Seeks("CustomYakBongTuPrint", "", "bl_etc1"))
+        Finally
+            clsBaseList.Delete("CustomYakBongTuPrint")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub 청구SavesItsOtherBoxesAndNotAPIUseWhenThePinIsBlank()
         Dim f = Open("ADMINISTRATOR")
         Dim api = BaseListData.산재API연동.사용
