@@ -140,7 +140,7 @@ Partial Public Class userMS_연동관련
                     My_EXECUTE(myCon, query, "mysql")
                 End If
 
-                grantUser("intfuser", "intfuser", "interface")
+                grantUser("intfuser", My.Settings.INTF_PWD, "interface")
                 Call TableCreate(myCon, "", "interface", "intfresult") '없으면 생성.
 
                 Dim service = New PLManager()

@@ -24,6 +24,15 @@ Namespace My
             End Get
         End Property
 
+        ' Password of the account intfuser that the blood pressure and height devices' program signs in to the database interface with.
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("intfuser")>
+        Public ReadOnly Property INTF_PWD() As String
+            Get
+                Return CType(Me("INTF_PWD"), String)
+            End Get
+        End Property
+
         ' Where the install programs and manuals are downloaded from: this machine, where scripts/env.sh serves stubs/download.
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("http://127.0.0.1:18080")>
