@@ -140,6 +140,7 @@ Public Class frmOrderChang
 
                 Dim stIndex As String = Trim(myRow("ad_index") & "")
                 Dim stBscode As String = Trim(myRow("ad_bscode") & "")
+                Dim stEtc2 As String = myRow("ad_etc2") & ""
 
                 ' An 8-digit date is shown dashed: 20180801 becomes "2018-08-01". A 14-digit
                 ' ad_indate gets the same treatment with the time added.
@@ -163,10 +164,10 @@ Public Class frmOrderChang
                 End Select
                 ' With two or more slashes, only trailing ones are cut: "A/B/" becomes "A/B".
                 ' Otherwise every slash is removed: "A/" becomes "A".
-                If Split(myRow("ad_etc2") & "", "/").Count > 2 Then
-                    CellX(jdTarget, i, "구분").Value = (myRow("ad_etc2") & "").TrimEnd("/"c)
+                If Split(stEtc2, "/").Count > 2 Then
+                    CellX(jdTarget, i, "구분").Value = stEtc2.TrimEnd("/"c)
                 Else
-                    CellX(jdTarget, i, "구분").Value = Replace(myRow("ad_etc2") & "", "/", "")
+                    CellX(jdTarget, i, "구분").Value = Replace(stEtc2, "/", "")
                 End If
                 jdTarget.Cells(i, jdCol("추가내용")).Value = RTrim(myRow("ad_message") & "")
                 jdTarget.Cells(i, jdCol("추가일시")).Value = Format(Val(myRow("ad_indate") & ""), "0000-00-00 00:00:00")
